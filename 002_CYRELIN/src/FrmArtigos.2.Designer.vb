@@ -1,0 +1,51 @@
+Partial Class FrmArtigos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtValidade2 As TextBox
+    Friend WithEvents LblValidade2 As Label
+    Friend WithEvents TxtValidade1 As TextBox
+    Friend WithEvents LblValidade1 As Label
+    Friend WithEvents ChkApagarStock As CheckBox
+    Friend WithEvents ChkRegistarHStock As CheckBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents DGVCBarras As DataGridView
+    Private WithEvents Panel7 As Panel
+    Friend WithEvents LblTotalCodBarras As Label
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents ChkEnviarCBarras As CheckBox
+    Friend WithEvents LblNomeArtCodbarras As Label
+    Friend WithEvents TxtQtdCodBarras As TextBox
+    Friend WithEvents LblQtdCodBarras As Label
+    Friend WithEvents TxtDescCodBarras As TextBox
+    Friend WithEvents TxtCodBarras As TextBox
+    Friend WithEvents LblDescCBarras As Label
+    Friend WithEvents LblCodBarras As Label
+    Friend WithEvents TxtDescFamilia As Label
+    Friend WithEvents LblValorIva As Label
+    Friend WithEvents LblUN As Label
+    Public WithEvents TxtCodFornecedor As TextBox
+    Public WithEvents TxtNomeFornecedor As TextBox
+    Friend WithEvents LblDescNutrientes As Label
+    Friend WithEvents LblDescIngredientes As Label
+    Friend WithEvents DGVArtigos As DataGridView
+    Private WithEvents Panel8 As Panel
+    Public WithEvents TimerAguarde As Timer
+    Public WithEvents PBFoto As PictureBox
+    Friend WithEvents CodEmpresa As DataGridViewTextBoxColumn
+    Friend WithEvents CodigoArtigo As DataGridViewTextBoxColumn
+    Friend WithEvents ID As DataGridViewTextBoxColumn
+    Friend WithEvents Data As DataGridViewTextBoxColumn
+    Friend WithEvents Descricao As DataGridViewTextBoxColumn
+    Friend WithEvents Quantidade As DataGridViewTextBoxColumn
+    Friend WithEvents Enviar As DataGridViewTextBoxColumn
+    Friend WithEvents Selected As DataGridViewTextBoxColumn
+    Friend WithEvents ContextMenuStrip2 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Private WithEvents Panel9 As Panel
+    Private WithEvents PBEliminarCBarras As PictureBox
+    Private WithEvents PBGuardarCBarras As PictureBox
+    Private WithEvents PBAdicionarCBarras As PictureBox
+    Friend WithEvents TxtIDCBarras As TextBox
+    Friend WithEvents AToolStripMenuItem As ToolStripMenuItem
+End Class

@@ -1,0 +1,55 @@
+Partial Class FrmArtigosV2
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents PnlSuperior As System.Windows.Forms.Panel
+    Friend WithEvents LblNome As System.Windows.Forms.Label
+    Private WithEvents PnlSuperiorBlack As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblReceber As System.Windows.Forms.Label
+    Friend WithEvents LblEnviar As System.Windows.Forms.Label
+    Friend WithEvents PBReceber As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEnviar As System.Windows.Forms.PictureBox
+    Friend WithEvents LblCancelar As System.Windows.Forms.Label
+    Friend WithEvents PBCancelar As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents PnlEsqPrincipal As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents LblSelectF As System.Windows.Forms.Label
+    Friend WithEvents LblFamilias As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Private WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents LblIndicacao As System.Windows.Forms.Label
+    Friend WithEvents LblTexto As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents PnlDireito As System.Windows.Forms.Panel
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents TxtCodigo As System.Windows.Forms.TextBox
+    Friend WithEvents TxtFam As System.Windows.Forms.TextBox
+    Friend WithEvents LblFam As System.Windows.Forms.Label
+    Friend WithEvents TxtDescricao2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtDescricao As System.Windows.Forms.TextBox
+    Friend WithEvents LblDescricao2 As System.Windows.Forms.Label
+    Friend WithEvents LblDescricao As System.Windows.Forms.Label
+    Friend WithEvents LblCodigo As System.Windows.Forms.Label
+    Friend WithEvents LblIndicaCampos As System.Windows.Forms.Label
+    Friend WithEvents ShapeContainer3 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSFam As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSDescricao2_1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSDescricao As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCodigo As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlSuperiorArtigo As System.Windows.Forms.Panel
+    Friend WithEvents LblGravar As System.Windows.Forms.Label
+    Friend WithEvents PBGrava As System.Windows.Forms.PictureBox
+    Friend WithEvents LblArtigoEsq As System.Windows.Forms.Label
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSGravar As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LblDescFamilia As System.Windows.Forms.Label
+    Friend WithEvents LblCodArtigo As Label
+    Friend WithEvents LblDesignArtigo As Label
+    Friend WithEvents PBApagarPesquisa As PictureBox
+End Class

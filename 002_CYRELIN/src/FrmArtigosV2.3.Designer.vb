@@ -1,0 +1,54 @@
+Partial Class FrmArtigosV2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents TxtProcurarFamilias As TextBox
+    Friend WithEvents ShapeContainer2 As PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape7 As PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer4 As PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape9 As PowerPacks.RectangleShape
+    Friend WithEvents PBApagarPesqArt As PictureBox
+    Friend WithEvents TxtProcurarArtigos As TextBox
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents LblCodBarras As Label
+    Friend WithEvents TxtCodEAN As TextBox
+    Friend WithEvents RSCodEan As PowerPacks.RectangleShape
+    Friend WithEvents PBGravarBranco As PictureBox
+    Friend WithEvents LblNovo As Label
+    Friend WithEvents PBFamGrey As PictureBox
+    Friend WithEvents TxtDescFamilia As TextBox
+    Friend WithEvents TxtDescIva As TextBox
+    Friend WithEvents TxtIva As TextBox
+    Friend WithEvents PBIVAGrey As PictureBox
+    Friend WithEvents RSIva As PowerPacks.RectangleShape
+    Friend WithEvents TxtDescUnidades As TextBox
+    Friend WithEvents TxtUnidades As TextBox
+    Friend WithEvents PBUnidadesGrey As PictureBox
+    Friend WithEvents RSUnidadades As PowerPacks.RectangleShape
+    Friend WithEvents TxtCDecimais As TextBox
+    Friend WithEvents LblCDecimais As Label
+    Friend WithEvents RectangleShape13 As PowerPacks.RectangleShape
+    Friend WithEvents TxtPreco4 As TextBox
+    Friend WithEvents TxtPreco3 As TextBox
+    Friend WithEvents TxtPreco2 As TextBox
+    Friend WithEvents TxtPreco1 As TextBox
+    Friend WithEvents LblPreco4 As Label
+    Friend WithEvents LblPreco3 As Label
+    Friend WithEvents LblPreco2 As Label
+    Friend WithEvents LblPreco1 As Label
+    Friend WithEvents RSPreco4 As PowerPacks.RectangleShape
+    Friend WithEvents RSPreco3 As PowerPacks.RectangleShape
+    Friend WithEvents RSPreco2 As PowerPacks.RectangleShape
+    Friend WithEvents RSPreco1 As PowerPacks.RectangleShape
+    Friend WithEvents ChkEnviarPreco As CheckBox
+    Friend WithEvents ChkEnviar As CheckBox
+    Friend WithEvents LblPreco As Label
+    Friend WithEvents LblDetalhes As Label
+    Friend WithEvents PBDelete As PictureBox
+    Friend WithEvents Panel13 As Panel
+    Private WithEvents Panel4 As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents PictureBox4 As PictureBox
+    Private WithEvents Panel2 As Panel
+End Class

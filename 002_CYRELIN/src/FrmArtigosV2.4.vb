@@ -1,0 +1,97 @@
+Imports System.ComponentModel.Design
+Imports System.Windows.Forms.VisualStyles.VisualStyleElement
+
+Partial Public Class FrmArtigosV2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' On leaving, the text is parsed and rewritten with the configured number of decimals. Empty
+    ''' text counts as 0, so it is shown as zero. For example, 12,5 with two decimals becomes 12,50
+    ''' under the current culture.
+    ''' </summary>
+    Private Sub TxtPreco3_Leave(sender As Object, e As EventArgs) Handles TxtPreco3.Leave
+        Dim v_preco As Double = 0
+        If Not TxtPreco3.Text = "" Then
+            ' Dots become commas before parsing, so either key works as the decimal mark where the
+            ' culture uses a comma.
+            v_preco = Convert.ToDouble(TxtPreco3.Text.Replace(".", ","))
+        End If
+
+        ' Values of 999 or more keep the text as typed. A NumberDecimalSeparator outside 0 to 5
+        ' also leaves the text unchanged.
+        If v_preco < 999 Then
+            Select Case ClsIdioma.NumberDecimalSeparator
+                Case 0
+                    TxtPreco3.Text = v_preco.ToString("N0")
+                Case 1
+                    TxtPreco3.Text = v_preco.ToString("N1")
+                Case 2
+                    TxtPreco3.Text = v_preco.ToString("N2")
+                Case 3
+                    TxtPreco3.Text = v_preco.ToString("N3")
+                Case 4
+                    TxtPreco3.Text = v_preco.ToString("N4")
+                Case 5
+                    TxtPreco3.Text = v_preco.ToString("N5")
+            End Select
+        End If
+
+    End Sub
+
+    Private Sub TxtPreco4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPreco4.KeyPress
+        If Not Char.IsNumber(e.KeyChar) And Not CStr(e.KeyChar) = Chr(Keys.Back) And Not CStr(e.KeyChar) = "," Then
+            e.Handled = True
+        End If
+        ' Any key other than a second comma, including one rejected above, switches the form into
+        ' edit mode.
+        If CStr(e.KeyChar) = "," And (InStr(TxtPreco4.Text, ",") > 0) Then
+            e.Handled = True
+        Else
+            ' A new item keeps its own label and is not switched to edit mode.
+            If LblArtigoEsq.Text <> ClsIdioma.Traducoes("Novo Artigo") Then
+                LblArtigoEsq.Text = ClsIdioma.Traducoes("Editar")
+                ClsCores.CorFundo_VermelhoEditar(LblArtigoEsq)
+                ClsCores.CorFundo_VermelhoEditar(PnlSuperiorArtigo)
+                RSGravar.Visible = True
+                PBGrava.Visible = True
+                LblGravar.Visible = True
+                ChkEnviarPreco.Checked = True
+                PBFamGrey.Visible = False
+                PBIVAGrey.Visible = False
+                PBUnidadesGrey.Visible = False
+                PBFamVer.Visible = True
+                PBIVAVer.Visible = True
+                PBUnidadesVer.Visible = True
+            End If
+        End If
+
+        ' KeyPress fires before the character reaches the text, so this sees the text without the
+        ' key just typed.
+        VerificaAlteracoes(sender)
+    End Sub
+
+    Private Sub TxtPreco4_Leave(sender As Object, e As EventArgs) Handles TxtPreco4.Leave
+        Dim v_preco As Double = 0
+        If Not TxtPreco4.Text = "" Then
+            v_preco = Convert.ToDouble(TxtPreco4.Text.Replace(".", ","))
+        End If
+
+        If v_preco < 999 Then
+            Select Case ClsIdioma.NumberDecimalSeparator
+                Case 0
+                    TxtPreco4.Text = v_preco.ToString("N0")
+                Case 1
+                    TxtPreco4.Text = v_preco.ToString("N1")
+                Case 2
+                    TxtPreco4.Text = v_preco.ToString("N2")
+                Case 3
+                    TxtPreco4.Text = v_preco.ToString("N3")
+                Case 4
+                    TxtPreco4.Text = v_preco.ToString("N4")
+                Case 5
+                    TxtPreco4.Text = v_preco.ToString("N5")
+            End Select
+        End If
+    End Sub
+
+End Class

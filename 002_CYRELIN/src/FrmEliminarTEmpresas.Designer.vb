@@ -1,0 +1,207 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmEliminarTEmpresas
+    Inherits System.Windows.Forms.Form
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmEliminarTEmpresas))
+        Me.lblMsg = New System.Windows.Forms.Label()
+        Me.PBNao = New System.Windows.Forms.PictureBox()
+        Me.PBEliminar = New System.Windows.Forms.PictureBox()
+        Me.lblSuperior = New System.Windows.Forms.Label()
+        Me.PBClose = New System.Windows.Forms.PictureBox()
+        Me.BtnSim = New System.Windows.Forms.Button()
+        Me.BtnCancelar = New System.Windows.Forms.Button()
+        Me.RectangleShape2 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
+        Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
+        Me.RSBorderForm = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
+        CType(Me.PBNao, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PBEliminar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PBClose, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lblMsg
+        '
+        Me.lblMsg.BackColor = System.Drawing.Color.White
+        Me.lblMsg.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMsg.ForeColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(103, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.lblMsg.Location = New System.Drawing.Point(12, 39)
+        Me.lblMsg.Name = "lblMsg"
+        Me.lblMsg.Size = New System.Drawing.Size(376, 82)
+        Me.lblMsg.TabIndex = 215
+        Me.lblMsg.Text = "TEXTO CENTRO"
+        Me.lblMsg.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PBNao
+        '
+        Me.PBNao.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PBNao.BackColor = System.Drawing.Color.White
+        Me.PBNao.BackgroundImage = CType(resources.GetObject("PBNao.BackgroundImage"), System.Drawing.Image)
+        Me.PBNao.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PBNao.Location = New System.Drawing.Point(12, 140)
+        Me.PBNao.Name = "PBNao"
+        Me.PBNao.Size = New System.Drawing.Size(113, 41)
+        Me.PBNao.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PBNao.TabIndex = 214
+        Me.PBNao.TabStop = False
+        Me.PBNao.Visible = False
+        '
+        'PBEliminar
+        '
+        Me.PBEliminar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PBEliminar.BackColor = System.Drawing.Color.White
+        Me.PBEliminar.BackgroundImage = CType(resources.GetObject("PBEliminar.BackgroundImage"), System.Drawing.Image)
+        Me.PBEliminar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PBEliminar.Location = New System.Drawing.Point(274, 140)
+        Me.PBEliminar.Name = "PBEliminar"
+        Me.PBEliminar.Size = New System.Drawing.Size(113, 41)
+        Me.PBEliminar.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PBEliminar.TabIndex = 213
+        Me.PBEliminar.TabStop = False
+        '
+        'lblSuperior
+        '
+        Me.lblSuperior.BackColor = System.Drawing.Color.White
+        Me.lblSuperior.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSuperior.ForeColor = System.Drawing.Color.Black
+        Me.lblSuperior.Location = New System.Drawing.Point(8, 5)
+        Me.lblSuperior.Name = "lblSuperior"
+        Me.lblSuperior.Size = New System.Drawing.Size(322, 20)
+        Me.lblSuperior.TabIndex = 212
+        Me.lblSuperior.Text = "TEXTO SUPERIOR"
+        Me.lblSuperior.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PBClose
+        '
+        Me.PBClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PBClose.BackColor = System.Drawing.Color.White
+        Me.PBClose.ErrorImage = Nothing
+        Me.PBClose.Image = CType(resources.GetObject("PBClose.Image"), System.Drawing.Image)
+        Me.PBClose.Location = New System.Drawing.Point(373, 6)
+        Me.PBClose.Name = "PBClose"
+        Me.PBClose.Size = New System.Drawing.Size(20, 20)
+        Me.PBClose.SizeMode = System.Windows.Forms.PictureBoxSizeMode.CenterImage
+        Me.PBClose.TabIndex = 211
+        Me.PBClose.TabStop = False
+        '
+        'BtnSim
+        '
+        Me.BtnSim.BackColor = System.Drawing.Color.White
+        Me.BtnSim.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.BtnSim.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnSim.FlatAppearance.BorderSize = 0
+        Me.BtnSim.FlatAppearance.MouseDownBackColor = System.Drawing.Color.White
+        Me.BtnSim.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.BtnSim.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnSim.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnSim.ForeColor = System.Drawing.Color.Black
+        Me.BtnSim.Image = My.Resources.Resources.red_eliminar_12x12
+        Me.BtnSim.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.BtnSim.Location = New System.Drawing.Point(280, 144)
+        Me.BtnSim.Name = "BtnSim"
+        Me.BtnSim.Size = New System.Drawing.Size(103, 30)
+        Me.BtnSim.TabIndex = 217
+        Me.BtnSim.Text = "       ELIMINAR"
+        Me.BtnSim.UseVisualStyleBackColor = False
+        '
+        'BtnCancelar
+        '
+        Me.BtnCancelar.BackColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(33, Byte), Integer))
+        Me.BtnCancelar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnCancelar.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(33, Byte), Integer))
+        Me.BtnCancelar.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(33, Byte), Integer))
+        Me.BtnCancelar.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(33, Byte), Integer))
+        Me.BtnCancelar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnCancelar.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnCancelar.ForeColor = System.Drawing.Color.White
+        Me.BtnCancelar.Image = CType(resources.GetObject("BtnCancelar.Image"), System.Drawing.Image)
+        Me.BtnCancelar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.BtnCancelar.Location = New System.Drawing.Point(21, 146)
+        Me.BtnCancelar.Name = "BtnCancelar"
+        Me.BtnCancelar.Size = New System.Drawing.Size(99, 28)
+        Me.BtnCancelar.TabIndex = 216
+        Me.BtnCancelar.Text = "      CANCELAR"
+        Me.BtnCancelar.UseVisualStyleBackColor = False
+        '
+        'RectangleShape2
+        '
+        Me.RectangleShape2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RectangleShape2.Location = New System.Drawing.Point(-3, 31)
+        Me.RectangleShape2.Name = "RectangleShape2"
+        Me.RectangleShape2.Size = New System.Drawing.Size(409, 0)
+        '
+        'ShapeContainer1
+        '
+        Me.ShapeContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.ShapeContainer1.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer1.Name = "ShapeContainer1"
+        Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.RSBorderForm, Me.RectangleShape2})
+        Me.ShapeContainer1.Size = New System.Drawing.Size(400, 187)
+        Me.ShapeContainer1.TabIndex = 218
+        Me.ShapeContainer1.TabStop = False
+        '
+        'RSBorderForm
+        '
+        Me.RSBorderForm.BorderColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RSBorderForm.CornerRadius = 3
+        Me.RSBorderForm.FillColor = System.Drawing.Color.White
+        Me.RSBorderForm.FillStyle = Microsoft.VisualBasic.PowerPacks.FillStyle.Solid
+        Me.RSBorderForm.Location = New System.Drawing.Point(0, 0)
+        Me.RSBorderForm.Name = "RSBorderForm"
+        Me.RSBorderForm.Size = New System.Drawing.Size(401, 186)
+        '
+        'FrmEliminarTEmpresas
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(400, 187)
+        Me.Controls.Add(Me.BtnSim)
+        Me.Controls.Add(Me.BtnCancelar)
+        Me.Controls.Add(Me.lblMsg)
+        Me.Controls.Add(Me.PBNao)
+        Me.Controls.Add(Me.PBEliminar)
+        Me.Controls.Add(Me.lblSuperior)
+        Me.Controls.Add(Me.PBClose)
+        Me.Controls.Add(Me.ShapeContainer1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "FrmEliminarTEmpresas"
+        Me.Text = "FrmEliminarTEmpresas"
+        Me.TransparencyKey = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        CType(Me.PBNao, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PBEliminar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PBClose, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents lblMsg As Label
+    Friend WithEvents PBNao As PictureBox
+    Friend WithEvents PBEliminar As PictureBox
+    Friend WithEvents lblSuperior As Label
+    Friend WithEvents PBClose As PictureBox
+    Friend WithEvents BtnSim As Button
+    Friend WithEvents BtnCancelar As Button
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSBorderForm As Microsoft.VisualBasic.PowerPacks.RectangleShape
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmEmpresasV2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LblCodEmp13 As Label
+    Friend WithEvents LblNomeEmpresa13 As Label
+    Friend WithEvents PBDelEmp13 As PictureBox
+    Friend WithEvents ShapeContainer21 As PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl13 As PowerPacks.RectangleShape
+    Friend WithEvents LblContador As Label
+    Friend WithEvents PnlEmp12 As Panel
+    Friend WithEvents LblCodEmp12 As Label
+    Friend WithEvents LblCodEmpresa12 As Label
+    Friend WithEvents LblNomeEmpresa12 As Label
+    Friend WithEvents PBDelEmp12 As PictureBox
+    Friend WithEvents ShapeContainer15 As PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl12 As PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp10 As Panel
+    Friend WithEvents LblCodEmpresa10 As Label
+    Friend WithEvents LblCodEmp10 As Label
+    Friend WithEvents LblNomeEmpresa10 As Label
+    Friend WithEvents PBDelEmp10 As PictureBox
+    Friend WithEvents ShapeContainer13 As PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl10 As PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp11 As Panel
+    Friend WithEvents LblCodEmpresa11 As Label
+    Friend WithEvents LblCodEmp11 As Label
+    Friend WithEvents LblNomeEmpresa11 As Label
+    Friend WithEvents PBDelEmp11 As PictureBox
+    Friend WithEvents ShapeContainer14 As PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl11 As PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp9 As Panel
+    Friend WithEvents LblCodEmpresa9 As Label
+    Friend WithEvents LblCodEmp9 As Label
+    Friend WithEvents LblNomeEmpresa9 As Label
+    Friend WithEvents PBDelEmp9 As PictureBox
+    Friend WithEvents ShapeContainer12 As PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl9 As PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp8 As Panel
+    Friend WithEvents LblCodEmpresa8 As Label
+    Friend WithEvents LblCodEmp8 As Label
+    Friend WithEvents LblNomeEmpresa8 As Label
+    Friend WithEvents PBDelEmp8 As PictureBox
+    Friend WithEvents ShapeContainer11 As PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl8 As PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp7 As Panel
+    Friend WithEvents LblCodEmpresa7 As Label
+    Friend WithEvents LblCodEmp7 As Label
+    Friend WithEvents LblNomeEmpresa7 As Label
+    Friend WithEvents PBDelEmp7 As PictureBox
+    Friend WithEvents ShapeContainer10 As PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl7 As PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp6 As Panel
+    Friend WithEvents LblCodEmpresa6 As Label
+    Friend WithEvents LblCodEmp6 As Label
+    Friend WithEvents LblNomeEmpresa6 As Label
+End Class

@@ -1,0 +1,62 @@
+Partial Class FrmEmpresasV2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PBDelEmp6 As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer9 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl6 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp4 As System.Windows.Forms.Panel
+    Friend WithEvents LblCodEmpresa4 As System.Windows.Forms.Label
+    Friend WithEvents LblCodEmp4 As System.Windows.Forms.Label
+    Friend WithEvents LblNomeEmpresa4 As System.Windows.Forms.Label
+    Friend WithEvents PBDelEmp4 As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer7 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp5 As System.Windows.Forms.Panel
+    Friend WithEvents LblCodEmpresa5 As System.Windows.Forms.Label
+    Friend WithEvents LblCodEmp5 As System.Windows.Forms.Label
+    Friend WithEvents LblNomeEmpresa5 As System.Windows.Forms.Label
+    Friend WithEvents PBDelEmp5 As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer8 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl5 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp3 As System.Windows.Forms.Panel
+    Friend WithEvents LblCodEmpresa3 As System.Windows.Forms.Label
+    Friend WithEvents LblCodEmp3 As System.Windows.Forms.Label
+    Friend WithEvents LblNomeEmpresa3 As System.Windows.Forms.Label
+    Friend WithEvents PBDelEmp3 As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer6 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp2 As System.Windows.Forms.Panel
+    Friend WithEvents LblCodEmpresa2 As System.Windows.Forms.Label
+    Friend WithEvents LblCodEmp2 As System.Windows.Forms.Label
+    Friend WithEvents LblNomeEmpresa2 As System.Windows.Forms.Label
+    Friend WithEvents PBDelEmp2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer5 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlEmp1 As System.Windows.Forms.Panel
+    Friend WithEvents LblCodEmpresa1 As System.Windows.Forms.Label
+    Friend WithEvents LblCodEmp1 As System.Windows.Forms.Label
+    Friend WithEvents LblNomeEmpresa As System.Windows.Forms.Label
+    Friend WithEvents PBDelEmp1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer4 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSPnl1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlMsg As System.Windows.Forms.Panel
+    Friend WithEvents lblMsg As System.Windows.Forms.Label
+    Friend WithEvents lblSuperior As System.Windows.Forms.Label
+    Friend WithEvents PBClose As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnSim As System.Windows.Forms.Button
+    Friend WithEvents BtnCancelar As System.Windows.Forms.Button
+    Friend WithEvents PBNao As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEliminar As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer22 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape11 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSBorderForm As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape12 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCDecimais2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSDescricao2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCodigo2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCMBFamilias2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCMBArtigos2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCDecimais As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSDescricao As Microsoft.VisualBasic.PowerPacks.RectangleShape
+
+End Class

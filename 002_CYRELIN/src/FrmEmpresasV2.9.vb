@@ -1,0 +1,192 @@
+Imports System.Data.SqlClient
+Partial Public Class FrmEmpresasV2
+    Inherits System.Windows.Forms.Form
+
+    Private Sub PnlSuperior_MouseHover(sender As Object, e As EventArgs)
+        ' FrmPrincipalV2 here is the default form instance. Removing a panel that is not in
+        ' PnlGlobal.Controls does nothing, so this can run on every hover without checking first.
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    Private Sub Panel6_MouseHover(sender As Object, e As EventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    Private Sub Panel4_MouseEnter(sender As Object, e As EventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    Private Sub Panel8_MouseHover(sender As Object, e As EventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    Private Sub PnlSuperiorFamilia_MouseHover(sender As Object, e As EventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    Private Sub Panel7_MouseHover(sender As Object, e As EventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    Private Sub PnlPrincipal_MouseHover(sender As Object, e As EventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    ''' <summary>
+    ''' CellMouseMove fires on every pointer move over a cell, so these six removals repeat many
+    ''' times while the mouse is over the grid.
+    ''' </summary>
+    Private Sub DGVEmpresas_CellMouseMove(sender As Object, e As DataGridViewCellMouseEventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs)
+        ' Forwards to the label's handler with Nothing as the event args, so LblCancelar_Click
+        ' must not read e.
+        LblCancelar_Click(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PBCancelar_Click(sender As Object, e As EventArgs)
+        LblCancelar_Click(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PictureBox4_MouseHover(sender As Object, e As EventArgs)
+        ' Uses the label's hover and leave handlers so the picture and the label react the same
+        ' way.
+        LblCancelar_MouseHover(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PictureBox4_MouseLeave(sender As Object, e As EventArgs)
+        LblCancelar_MouseLeave(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PBGravarBranco_Click(sender As Object, e As EventArgs)
+        LblNovo_Click(LblNovo, Nothing)
+    End Sub
+
+    Private Sub DGVEmpresas_MouseHover(sender As Object, e As EventArgs)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlVisualizacaoV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+    End Sub
+
+    ''' <summary>
+    ''' Switches the screen into edit mode. It has no declared return type, so it returns Object,
+    ''' and it is always Nothing.
+    ''' </summary>
+    Private Function EditAllIn()
+
+        ' The title is built from two translation lookups joined by a space. For example, "Edit"
+        ' and "Company" give "Edit Company".
+        LblEmpresasEsq.Text = ClsIdioma.Traducoes("Editar") + " " + ClsIdioma.Traducoes("Empresa")
+
+        'Topo esquerdo
+        ClsCores.CorFundo_Vermelho(LblEmpresasEsq)
+
+        'Topo direito
+        ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+        RSGravar.Visible = True
+        PBGrava.Visible = True
+        LblGravar.Visible = True
+
+        ClsCores.CorFundo_Branco(TxtCodigo)
+        ClsCores.CorFundo_Branco(TxtDescricao)
+        ClsCores.CorFundo_Branco(CmbArtigos)
+        ClsCores.CorFundo_Branco(CmbFamilias)
+
+        ' Swaps each field border for its "2" counterpart. Every shape hidden here has a matching
+        ' one shown below, so the four pairs must be changed together.
+        Me.RSCodigo.Visible = False
+        Me.RSDescricao.Visible = False
+        Me.RSCMBArtigos.Visible = False
+        Me.RSCMBFamilias.Visible = False
+        Me.RSCodigo2.Visible = True
+        Me.RSDescricao2.Visible = True
+        Me.RSCMBArtigos2.Visible = True
+        Me.RSCMBFamilias2.Visible = True
+
+        ' The cancel shape, picture and label are hidden together so none of them is left visible
+        ' on its own.
+        Me.RSCancelar.Visible = False
+        Me.PBCancela.Visible = False
+        Me.LblCancela.Visible = False
+
+        Me.PictureBox1.Visible = False
+
+        ClsCores.CorTextos_Branco(LblCancela)
+        ' Focus moves to the grid once the edit layout is in place.
+        DGVEmpresas.Focus()
+
+
+        Return Nothing
+    End Function
+
+    Private Sub LblCancela_Click(sender As Object, e As EventArgs)
+        ' The flag must be set before the call, because DGVEmpresas_CellEnter is entered with it
+        ' already True. Nothing is passed as the event args, so that handler must not read e.
+        BCancelar = True
+        DGVEmpresas_CellEnter(DGVEmpresas, Nothing)
+    End Sub
+
+    Private Sub PBCancela_Click(sender As Object, e As EventArgs)
+        BCancelar = True
+        DGVEmpresas_CellEnter(DGVEmpresas, Nothing)
+    End Sub
+
+    Private Sub RSCancelar_Click(sender As Object, e As EventArgs)
+        BCancelar = True
+        DGVEmpresas_CellEnter(DGVEmpresas, Nothing)
+    End Sub
+
+    Private Sub DGVEmpresas_KeyDown(sender As Object, e As KeyEventArgs)
+        ' Or evaluates both tests, which has no side effects here. Marking the key as handled
+        ' makes the grid skip its own processing of Tab and Delete in its KeyDown handling.
+        If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
+            e.Handled = True
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmFamiliasV3
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,324 @@
+Partial Public Class FrmFamiliasV3
+    Inherits System.Windows.Forms.Form
+
+    '**********************************************************************************************************
+    '****************************************** DECLARAÇÃO DE VARIÁVEIS ***************************************
+    '**********************************************************************************************************
+
+    '**********************************************************************************************************
+    '************************************ BOTÕES AO CLICAR DIREITO OU ESQUERDO ********************************
+    '**********************************************************************************************************
+
+    Private Sub LblReceber_Click(sender As Object, e As EventArgs) Handles LblReceber.Click
+        ' Names are collected first and removed in a second pass, because removing controls while
+        ' enumerating PnlGlobal.Controls would change the collection under the For Each. The array
+        ' starts as {""}, so with an empty panel iArray stays 0 and nothing is removed.
+        Dim ArrayForm() As String = {""}
+        Dim iArray As Integer = 0
+
+        For Each ctl As Object In FrmPrincipalV2.PnlGlobal.Controls
+            ReDim Preserve ArrayForm(iArray)
+            ArrayForm(iArray) = ctl.name
+
+            iArray = iArray + 1
+        Next
+
+        If iArray > 0 Then
+            For iArray = LBound(ArrayForm) To UBound(ArrayForm)
+                ' Names come only from direct children of PnlGlobal, so RemoveByKey finds the same
+                ' control. If two children share a name, RemoveByKey takes the first match on each
+                ' pass, so both are still removed.
+                Dim col As Control() = FrmPrincipalV2.PnlGlobal.Controls.Find(ArrayForm(iArray), True)
+                If col.Length > 0 Then
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(ArrayForm(iArray))
+                End If
+            Next
+        End If
+
+        ' Both branches build and embed a fresh FrmReceberFamilias in the same way.
+        If MdlGeral.FormIsOpen(Application.OpenForms, GetType(FrmReceberFamilias)) Then
+            Dim f As New FrmReceberFamilias
+            ' A Form must have TopLevel set to False before it can be added as a child control;
+            ' Controls.Add rejects a top-level form.
+            f.TopLevel = False
+            f.AutoSize = True
+            ' Dock Fill makes the embedded form take the whole of PnlGlobal, which was just
+            ' emptied.
+            f.Dock = DockStyle.Fill
+            FrmPrincipalV2.PnlGlobal.Controls.Add(f)
+            f.Show()
+        Else
+            Dim f As New FrmReceberFamilias
+            f.TopLevel = False
+            f.AutoSize = True
+            f.Dock = DockStyle.Fill
+            FrmPrincipalV2.PnlGlobal.Controls.Add(f)
+            f.Show()
+        End If
+    End Sub
+
+    '**********************************************************************************************************
+    '********************************************** OUTROS CÓDIGOS ********************************************
+    '**********************************************************************************************************
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' Setting the tooltips on every tick uses whatever ClsIdioma.Traducoes returns at that
+        ' moment for the type and category code lists.
+        TTInfo.SetToolTip(PBTipo, ClsIdioma.Traducoes("1 – Produto | 2 – Serviço | 3 – Outros | 4 - Taxas e encargos parafiscais"))
+        TTInfo.SetToolTip(PBCategoria, ClsIdioma.Traducoes("1 – Mercadorias | 2 - Matérias primas | 3 – Produtos acabados | 4 – Subprodutos"))
+    End Sub
+
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        ' The image handlers forward to the label handlers with Nothing as e, so those handlers
+        ' must not read their event args.
+        LblCancelar_Click(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PBCancelar_Click(sender As Object, e As EventArgs) Handles PBCancelar.Click
+        LblCancelar_Click(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
+        LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
+    Private Sub PBReceber_Click(sender As Object, e As EventArgs) Handles PBReceber.Click
+        LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PBEnviar_Click(sender As Object, e As EventArgs) Handles PBEnviar.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PictureBox4_MouseHover(sender As Object, e As EventArgs) Handles PictureBox4.MouseHover
+        LblCancelar_MouseHover(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PictureBox4_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox4.MouseLeave
+        LblCancelar_MouseLeave(LblCancelar, Nothing)
+    End Sub
+
+    Private Sub PictureBox8_MouseHover(sender As Object, e As EventArgs) Handles PictureBox8.MouseHover
+        LblReceber_MouseHover(LblReceber, Nothing)
+    End Sub
+
+    Private Sub PictureBox8_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox8.MouseLeave
+        LblReceber_MouseLeave(LblReceber, Nothing)
+    End Sub
+
+    Private Sub PictureBox9_MouseHover(sender As Object, e As EventArgs) Handles PictureBox9.MouseHover
+        LblEnviar_MouseHover(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PictureBox9_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox9.MouseLeave
+        LblEnviar_MouseLeave(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PBMostrarTipos_Click(sender As Object, e As EventArgs) Handles PBMostrarTipos.Click
+        CmbTipo.DroppedDown = True
+    End Sub
+
+    Private Sub PBMostrarCategorias_Click(sender As Object, e As EventArgs) Handles PBMostrarCategorias.Click
+        CmbCategoria.DroppedDown = True
+    End Sub
+
+    Private Sub PBMostrarTip_Click(sender As Object, e As EventArgs) Handles PBMostrarTip.Click
+        ' The dropdown always opens. Edit mode is entered only when the caption is not the
+        ' translated "Nova Família", so new-record mode is tracked through the label text. A
+        ' language change that alters that caption changes this test.
+        CmbTipo.DroppedDown = True
+        ' This block is repeated in PBMostrarCat_Click; keep the two in step. Unlike EditAllIn, it
+        ' also enables both combos and shows the PBTipo and PBCategoria code hints, and it leaves
+        ' the cancel controls visible.
+        If LblFamiliaEsq.Text <> ClsIdioma.Traducoes("Nova Família") Then
+            LblFamiliaEsq.Text = ClsIdioma.Traducoes("Editar")
+            ClsCores.CorFundo_Vermelho(LblFamiliaEsq)
+            ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+            RSGravar.Visible = True
+            PBGrava.Visible = True
+            LblGravar.Visible = True
+            ClsCores.CorFundo_Branco(TxtCodigo)
+            ClsCores.CorFundo_Branco(TxtDescricao)
+            ClsCores.CorFundo_Branco(TxtDescricao2)
+            ClsCores.CorFundo_Branco(CmbTipo)
+            ClsCores.CorFundo_Branco(CmbCategoria)
+            ClsCores.CorFundo_Branco(TxtSeccao)
+            ClsCores.CorFundo_Branco(TxtSeccao2)
+            ClsCores.CorFundo_Cinza(PBEscImg)
+            RSCodigo.Visible = False
+            RSDescricao_1.Visible = False
+            RSDescricao_2.Visible = False
+            RSTipo.Visible = False
+            RSCategoria.Visible = False
+            RSSeccao_1.Visible = False
+            RSSeccao_2.Visible = False
+            RSCodigo2.Visible = True
+            RSDescricao_1_2.Visible = True
+            RSDescricao_2_2.Visible = True
+            RSTipo2.Visible = True
+            RSCategoria2.Visible = True
+            ' The second section shapes are hidden too, so neither outline set is drawn around the
+            ' section fields in edit mode.
+            RSSeccao_1_2.Visible = False
+            RSSeccao_2_2.Visible = False
+            TxtCodigo.Enabled = True
+            CmbTipo.Enabled = True
+            CmbCategoria.Enabled = True
+            PBTipo.Visible = True
+            PBCategoria.Visible = True
+        End If
+    End Sub
+
+    Private Sub PBMostrarCat_Click(sender As Object, e As EventArgs) Handles PBMostrarCat.Click
+        CmbCategoria.DroppedDown = True
+        If LblFamiliaEsq.Text <> ClsIdioma.Traducoes("Nova Família") Then
+            LblFamiliaEsq.Text = ClsIdioma.Traducoes("Editar")
+            ClsCores.CorFundo_Vermelho(LblFamiliaEsq)
+            ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+            RSGravar.Visible = True
+            PBGrava.Visible = True
+            LblGravar.Visible = True
+            ClsCores.CorFundo_Branco(TxtCodigo)
+            ClsCores.CorFundo_Branco(TxtDescricao)
+            ClsCores.CorFundo_Branco(TxtDescricao2)
+            ClsCores.CorFundo_Branco(CmbTipo)
+            ClsCores.CorFundo_Branco(CmbCategoria)
+            ClsCores.CorFundo_Branco(TxtSeccao)
+            ClsCores.CorFundo_Branco(TxtSeccao2)
+            ClsCores.CorFundo_Cinza(PBEscImg)
+            RSCodigo.Visible = False
+            RSDescricao_1.Visible = False
+            RSDescricao_2.Visible = False
+            RSTipo.Visible = False
+            RSCategoria.Visible = False
+            RSSeccao_1.Visible = False
+            RSSeccao_2.Visible = False
+            RSCodigo2.Visible = True
+            RSDescricao_1_2.Visible = True
+            RSDescricao_2_2.Visible = True
+            RSTipo2.Visible = True
+            RSCategoria2.Visible = True
+            RSSeccao_1_2.Visible = False
+            RSSeccao_2_2.Visible = False
+            TxtCodigo.Enabled = True
+            CmbTipo.Enabled = True
+            CmbCategoria.Enabled = True
+            PBTipo.Visible = True
+            PBCategoria.Visible = True
+        End If
+    End Sub
+
+    Private Sub PBGrava_Click(sender As Object, e As EventArgs) Handles PBGrava.Click
+        LblGravar_Click(LblGravar, Nothing)
+    End Sub
+
+    Private Sub RSGravar_Click(sender As Object, e As EventArgs) Handles RSGravar.Click
+        LblGravar_Click(LblGravar, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Returns Nothing and is called only for its side effects. It does not enable CmbTipo or
+    ''' CmbCategoria or show the code hints. It does hide the cancel controls and PictureBox1.
+    ''' </summary>
+    Private Function EditAllIn()
+        LblFamiliaEsq.Text = ClsIdioma.Traducoes("Editar")
+        ClsCores.CorFundo_Vermelho(LblFamiliaEsq)
+        ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+        RSGravar.Visible = True
+        PBGrava.Visible = True
+        LblGravar.Visible = True
+        ClsCores.CorFundo_Branco(TxtCodigo)
+        ClsCores.CorFundo_Branco(TxtDescricao)
+        ClsCores.CorFundo_Branco(TxtDescricao2)
+        ClsCores.CorFundo_Branco(CmbTipo)
+        ClsCores.CorFundo_Branco(CmbCategoria)
+        ClsCores.CorFundo_Branco(TxtSeccao)
+        ClsCores.CorFundo_Branco(TxtSeccao2)
+        ClsCores.CorFundo_Cinza(PBEscImg)
+        RSCodigo.Visible = False
+        RSDescricao_1.Visible = False
+        RSDescricao_2.Visible = False
+        RSTipo.Visible = False
+        RSCategoria.Visible = False
+        RSSeccao_1.Visible = False
+        RSSeccao_2.Visible = False
+        RSCodigo2.Visible = True
+        RSDescricao_1_2.Visible = True
+        RSDescricao_2_2.Visible = True
+        RSTipo2.Visible = True
+        RSCategoria2.Visible = True
+        RSSeccao_1_2.Visible = False
+        RSSeccao_2_2.Visible = False
+        TxtCodigo.Enabled = True
+        RSCancelar.Visible = False
+        PBCancela.Visible = False
+        LblCancela.Visible = False
+        PictureBox1.Visible = False
+        ClsCores.CorTextos_Branco(LblCancela)
+        Return Nothing
+    End Function
+
+    Private Sub PBCancela_Click(sender As Object, e As EventArgs) Handles PBCancela.Click
+        ' The flag is set before the call, so it is already True while DGVFamilias_CellEnter runs.
+        ' That handler receives Nothing for e.
+        BCancelar = True
+        DGVFamilias_CellEnter(DGVFamilias, Nothing)
+    End Sub
+
+    Private Sub LblCancela_Click(sender As Object, e As EventArgs) Handles LblCancela.Click
+        BCancelar = True
+        DGVFamilias_CellEnter(DGVFamilias, Nothing)
+    End Sub
+
+    Private Sub RSCancelar_Click(sender As Object, e As EventArgs) Handles RSCancelar.Click
+        BCancelar = True
+        DGVFamilias_CellEnter(DGVFamilias, Nothing)
+    End Sub
+
+    Private Sub CmbCategoria_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbCategoria.KeyDown
+        ' Enter and Down move focus to the next field, and Up ("+" is Shift) to the previous one.
+        ' SendKeys queues the Tab, so the move happens after this handler returns.
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
+            SendKeys.Send("{TAB}")
+        End If
+        If e.KeyCode = Keys.Up Then
+            SendKeys.Send("+{TAB}")
+        End If
+    End Sub
+
+    Private Sub CmbTipo_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbTipo.KeyDown
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
+            SendKeys.Send("{TAB}")
+        End If
+        If e.KeyCode = Keys.Up Then
+            SendKeys.Send("+{TAB}")
+        End If
+    End Sub
+
+    Private Sub DGVFamilias_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVFamilias.KeyDown
+        ' Marking Tab and Delete as handled keeps the grid from acting on these keys in KeyDown.
+        If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub TxtDescricao_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDescricao.KeyPress
+        ' KeyPress fires before the typed character reaches Text, so the text read here does not
+        ' yet include the key being pressed.
+        VerificaAlteracoes(sender)
+    End Sub
+
+    Private Sub TxtDescricao2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDescricao2.KeyPress
+        VerificaAlteracoes(sender)
+    End Sub
+
+    Private Sub PBGravarBranco_Click(sender As Object, e As EventArgs) Handles PBGravarBranco.Click
+        ' Despite its name, this image starts a new record through LblNovo_Click rather than
+        ' saving.
+        LblNovo_Click(LblNovo, Nothing)
+    End Sub
+End Class

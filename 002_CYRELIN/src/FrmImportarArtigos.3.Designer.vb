@@ -1,0 +1,56 @@
+Partial Class FrmImportarArtigos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RSColuna5 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Private WithEvents PBMostrarColuna6 As System.Windows.Forms.PictureBox
+    Friend WithEvents CmbColuna6 As System.Windows.Forms.ComboBox
+    Friend WithEvents LblColuna6 As System.Windows.Forms.Label
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCarregarFicheiro As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Private WithEvents PBRedefinir As System.Windows.Forms.PictureBox
+    Public WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Private WithEvents PBEsquerda0 As System.Windows.Forms.PictureBox
+    Private WithEvents PBDireita17 As System.Windows.Forms.PictureBox
+    Private WithEvents PBDireita26 As System.Windows.Forms.PictureBox
+    Private WithEvents PBEsquerdaPrimeira As System.Windows.Forms.PictureBox
+    Friend WithEvents TxtNumeros As System.Windows.Forms.TextBox
+    Friend WithEvents LblColunas As System.Windows.Forms.Label
+    Private WithEvents PBMostrarColuna7 As System.Windows.Forms.PictureBox
+    Friend WithEvents CmbColuna7 As System.Windows.Forms.ComboBox
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LblColuna8 As System.Windows.Forms.Label
+    Friend WithEvents LblColuna7 As System.Windows.Forms.Label
+    Friend WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Private WithEvents PBMostrarColuna8 As System.Windows.Forms.PictureBox
+    Friend WithEvents CmbColuna8 As System.Windows.Forms.ComboBox
+    Private WithEvents PBEsquerda9 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMaxDireita As System.Windows.Forms.PictureBox
+    Private WithEvents PBEsquerda18 As System.Windows.Forms.PictureBox
+    Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LblRedefenir As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblContador As System.Windows.Forms.Label
+    Friend WithEvents LblContadorDesi As System.Windows.Forms.Label
+    Friend WithEvents CmbColuna16 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbColuna15 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbColuna14 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbColuna13 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbColuna12 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbColuna11 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbColuna10 As System.Windows.Forms.ComboBox
+    Private WithEvents PBMostrarColuna9 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMostrarColuna16 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMostrarColuna15 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMostrarColuna14 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMostrarColuna13 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMostrarColuna12 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMostrarColuna11 As System.Windows.Forms.PictureBox
+    Private WithEvents PBMostrarColuna10 As System.Windows.Forms.PictureBox
+    Friend WithEvents CmbColuna9 As System.Windows.Forms.ComboBox
+    Friend WithEvents LblImportarFicheiro As Label
+    Friend WithEvents LblCountImp As Label
+    Public WithEvents OpenFileDialog2 As OpenFileDialog
+    Friend WithEvents TimerDemo As Timer
+    Public WithEvents ChkAuto As CheckBox
+    Friend WithEvents TmrCountDown As Timer
+End Class

@@ -1,0 +1,55 @@
+Partial Class FrmLojasV2
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents PnlSuperior As Panel
+    Friend WithEvents LblNome As Label
+    Private WithEvents PnlSuperiorBlack As Panel
+    Friend WithEvents LblCancelar As Label
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents PBCancelar As PictureBox
+    Friend WithEvents ShapeContainer23 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSCancelarVer As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents PnlEsqPrincipal As Panel
+    Friend WithEvents PnlEsquerdo As Panel
+    Private WithEvents PnlEsqDir2 As Panel
+    Private WithEvents PnlEsqDir As Panel
+    Friend WithEvents PictureBoxDireita As PictureBox
+    Friend WithEvents PictureBoxEsquerda As PictureBox
+    Friend WithEvents DGVLojas As DataGridView
+    Private WithEvents Panel11 As Panel
+    Friend WithEvents LblContador As Label
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents LblNovo As Label
+    Friend WithEvents PBGravarBranco As PictureBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents PBGrelhaRed As PictureBox
+    Friend WithEvents PBListaRed As PictureBox
+    Friend WithEvents PBDelete As PictureBox
+    Friend WithEvents PBLista As PictureBox
+    Friend WithEvents PBGrelha As PictureBox
+    Friend WithEvents LBLCDescricao As Label
+    Friend WithEvents LblCCodigo As Label
+    Friend WithEvents PBBarra As PictureBox
+    Friend WithEvents PBApagarPesquisa As PictureBox
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents TxtProcurar As TextBox
+    Friend WithEvents LblIndicacao As Label
+    Friend WithEvents LblTexto As Label
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape7 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PBGravarVermelho As PictureBox
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents VScrollBarL As VScrollBar
+    Friend WithEvents PnlDireito As Panel
+    Friend WithEvents Panel8 As Panel
+    Private WithEvents Panel2 As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents TxtAno As TextBox
+    Friend WithEvents TxtNomeLoja As TextBox
+    Friend WithEvents TxtCodigo As TextBox
+    Friend WithEvents LbbAno As Label
+    Friend WithEvents LblNomeLoja As Label
+    Friend WithEvents LblCodigo As Label
+    Friend WithEvents LblIndicaCampos As Label
+End Class

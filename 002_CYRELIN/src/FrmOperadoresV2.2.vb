@@ -1,0 +1,600 @@
+Imports System.Data.SqlClient
+
+Partial Public Class FrmOperadoresV2
+    Inherits System.Windows.Forms.Form
+
+    Private Sub LblGravar_Click(sender As Object, e As EventArgs)
+
+        Dim StrConsulta As String
+        Dim strConsulta2 As String
+        Dim StrTabela As String
+
+        Dim CMD As SqlCommand
+        Dim DA As SqlDataAdapter
+        Dim CMDB As SqlCommandBuilder
+        Dim ds As DataSet
+        Dim dt As DataTable
+        Dim rc As Integer
+
+        Dim LastRowIndex As Integer
+
+        Dim myRow As DataGridViewRow
+        Dim valores As String
+
+        StrTabela = "UTILIZADORES"
+
+        ' Gravar novo registo **************************************************************
+
+        Dim DtReader As SqlDataReader
+        Dim CmdSQL As SqlCommand
+        Dim ConexaoSQL As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+
+        ConexaoSQL.Open()
+        CmdSQL = New SqlCommand("SELECT * FROM " + StrTabela + " WITH(NOLOCK) WHERE Numero = @Numero" + _
+                                " AND CODEMPRESA = @CodEmpresa", ConexaoSQL)
+        CmdSQL.Parameters.AddWithValue("@Numero", TxtCodigo.Text)
+        CmdSQL.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        DtReader = CmdSQL.ExecuteReader
+        If DtReader.HasRows = False Then
+
+            ConexaoSQL.Close()
+
+            Dim CmdGravar As SqlCommand
+            CmdGravar = New SqlCommand("INSERT INTO " + StrTabela + "(CodEmpresa,Numero,Nome,Password,BlackList,Admin,Alt_precos,Sem_preco,Rem_artlist,No_parc_tran,Fecha_contas,Enviar,Selected) Values (@CodEmpresa,@Numero,@Nome,@Password,@BlackList,@Admin,@Alt_precos,@Sem_preco,@Rem_artlist,@No_parc_tran,@Fecha_contas,@Enviar,@Selected)", ConexaoSQL)
+
+            CmdGravar.Parameters.Add("CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
+
+            If TxtCodigo.Text <> "" Then
+
+                If ReturnNumero("UTILIZADORES", TxtCodigo.Text) Then
+                    MsgBox(ClsIdioma.Traducoes("O Código indicado já existe") + "!" + vbCrLf + ClsIdioma.Traducoes("Altere o mesmo para um código não existente") + "!", vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
+                    TxtCodigo.Focus()
+                    Exit Sub
+                Else
+
+                    If TxtCodigo.Text <> "" Then
+                        CmdGravar.Parameters.Add("Numero", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text)
+                    Else
+                        CmdGravar.Parameters.Add("Numero", SqlDbType.VarChar).Value = MAXOperadores() + 1
+                    End If
+
+                End If
+
+            Else
+                CmdGravar.Parameters.Add("Numero", SqlDbType.VarChar).Value = MAXOperadores() + 1
+
+            End If
+
+            CmdGravar.Parameters.Add("Nome", SqlDbType.VarChar).Value = Trim(TxtDescricao.Text)
+            CmdGravar.Parameters.Add("Password", SqlDbType.VarChar).Value = Trim(TxtPassword.Text)
+            CmdGravar.Parameters.Add("BlackList", SqlDbType.VarChar).Value = "AAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA="
+
+            If ChkAdministrador.Checked = True Then
+                CmdGravar.Parameters.Add("Admin", SqlDbType.Int).Value = 1
+            Else
+                CmdGravar.Parameters.Add("Admin", SqlDbType.Int).Value = 0
+            End If
+
+            If ChkAlterarPrecoseArtigos.Checked = True Then
+                CmdGravar.Parameters.Add("Alt_precos", SqlDbType.Int).Value = 1
+            Else
+                CmdGravar.Parameters.Add("Alt_precos", SqlDbType.Int).Value = 0
+            End If
+
+            If ChkRegistarArtigosSemPreco.Checked = True Then
+                CmdGravar.Parameters.Add("Sem_preco", SqlDbType.Int).Value = 1
+            Else
+                CmdGravar.Parameters.Add("Sem_preco", SqlDbType.Int).Value = 0
+            End If
+
+            Select Case (Me.CmbRArtigos.SelectedIndex)
+
+                Case Is = "0" ' Se deseja remover não depois do fecho 
+                    CmdGravar.Parameters.Add("Rem_artlist", SqlDbType.Int).Value = 1
+
+                Case Is = "1" 'Se deseja remover depois do fecho 
+                    CmdGravar.Parameters.Add("Rem_artlist", SqlDbType.Int).Value = 2
+
+                Case Is = "2" ' Se deseja remover de sua tabela
+                    CmdGravar.Parameters.Add("Rem_artlist", SqlDbType.Int).Value = 3
+
+            End Select
+
+            If ChkFecharConta.Checked = True Then
+                CmdGravar.Parameters.Add("Fecha_contas", SqlDbType.Int).Value = 1
+            Else
+                CmdGravar.Parameters.Add("Fecha_contas", SqlDbType.Int).Value = 0
+            End If
+
+            If ChkMoverArtigos.Checked = True Then
+                CmdGravar.Parameters.Add("No_parc_tran", SqlDbType.Int).Value = 1
+            Else
+                CmdGravar.Parameters.Add("No_parc_tran", SqlDbType.Int).Value = 0
+            End If
+
+            CmdGravar.Parameters.Add("Enviar", SqlDbType.Int).Value = 1
+            CmdGravar.Parameters.Add("Selected", SqlDbType.Int).Value = 1
+            ConexaoSQL.Open()
+
+            CmdGravar.ExecuteNonQuery()
+            ConexaoSQL.Close()
+            ConexaoSQL.Dispose()
+
+
+            LastRowIndex = Me.DGVOperadores.Rows.Count - 1
+
+            VSelecao = LastRowIndex
+
+            myRow = DGVOperadores.Rows.Item(LastRowIndex)
+
+            valores = myRow.Cells("Numero").Value.ToString
+
+            'Atualização da data grid view com a data do SQL
+
+            StrConsulta = ClsLigacaoSql.StrQueryLig
+
+            'Faz a Ligação ao SQL 
+            strConsulta2 = "SELECT NUMERO, NOME FROM " + StrTabela + " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO As INT)"
+
+            Dim cnn2 As New SqlConnection(StrConsulta)
+            cnn2.Open()
+            CMD = New SqlCommand(strConsulta2, cnn2)
+            CMD.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            DA = New SqlDataAdapter(CMD)
+            CMDB = New SqlCommandBuilder(DA)
+            ds = New DataSet()
+            DA.Fill(ds, StrTabela)
+            dt = ds.Tables(StrTabela)
+            cnn2.Close()
+            cnn2.Dispose()
+
+
+            DGVOperadores.DataSource = ds.Tables(StrTabela)
+
+            DGVOperadores.ReadOnly = True
+
+            DGVOperadores.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+
+            DGVOperadores.AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
+            DGVOperadores.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
+            DGVOperadores.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
+
+            'Contador *************************
+            rc = Me.DGVOperadores.Rows.Count
+            LblContador.Text = ClsIdioma.Traducoes("Total") + " " + ClsIdioma.Traducoes("de") + " " + CStr(rc) + " " + ClsIdioma.Traducoes("Operadores")
+
+            LblIndicaCampos.Select()
+
+            LblOperadoresEsq.Text = ClsIdioma.Traducoes("Operadores")
+            LblOperadoresEsq.BackColor = Color.Silver
+            ClsCores.CorFundo_Vermelho(Me.PnlSuperiorFamilia)
+            Me.RSGravar.Visible = False
+            Me.PBGrava.Visible = False
+            Me.LblGravar.Visible = False
+
+            Me.DGVOperadores.AllowUserToResizeRows = False
+
+            For w As Integer = 0 To Me.DGVOperadores.Rows.Count - 1
+                Dim Row As DataGridViewRow = DGVOperadores.Rows(w)
+                Row.Height = 30
+            Next
+
+            ClsCores.CorTextos_Vermelho(LblNovo)
+            ClsCores.CorTextos_Vermelho(LblNome)
+            ClsCores.CorTextos_Preto(LblGravar)
+            ClsCores.CorTextos_PretoMAX(LblCancelar)
+            ClsCores.CorTextos_PretoMAX(LblEnviar)
+            ClsCores.CorTextos_PretoMAX(LblReceber)
+            ClsCores.CorTextos_PretoMAX(LblIndicacao)
+            LblOperadoresEsq.BackColor = Color.Silver
+            ClsCores.CorFundo_Vermelho(Me.PnlSuperiorFamilia)
+            ClsCores.CorTextos_Branco(LblOperadoresEsq)
+            TxtCodigo.BackColor = Color.WhiteSmoke
+            TxtDescricao.BackColor = Color.WhiteSmoke
+            Me.RSCodigo.Visible = True
+            Me.RSDescricao.Visible = True
+            Me.RectangleShape1.Visible = True
+            Me.RSCodigo2.Visible = False
+            Me.RSDescricao2.Visible = False
+            Me.RectangleShape5.Visible = False
+            LblOperadoresEsq.Text = ClsIdioma.Traducoes("Operadores")
+
+            Me.RSGravar.Visible = False
+            Me.PBGrava.Visible = False
+            Me.LblGravar.Visible = False
+            Me.PBGravarVermelho.Visible = False
+            Me.PBGravarBranco.Visible = True
+            Me.PBDelete.Enabled = True
+            ClsCores.CorTextos_Preto(LblNovo)
+            ClsCores.CorFundo_Branco(LblNovo)
+            Me.CmbRArtigos.BackColor = Color.White
+            Me.CmbRArtigos.Enabled = False
+
+            EditAllIn()
+
+            Me.DGVOperadores.ClearSelection()
+            Me.DGVOperadores.Rows(VSelecao2).Selected = True
+            MsgBox(ClsIdioma.Traducoes("Operador inserido com sucesso") + "!", vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            SelecaoGrid(DGVOperadores)
+
+
+            BCancelar = False
+
+
+            ' ***********************************************************************************
+
+        Else
+            BCancelar = False
+            ConexaoSQL.Close()
+
+            ' Editar registo existente
+            Dim CmdEditar As SqlCommand
+            CmdEditar = New SqlCommand("UPDATE " + StrTabela + " SET CodEmpresa = @CodEmpresa, Numero = @Numero, Nome = @Nome, Password = @Password," +
+           " BlackList = @BlackList, Admin = @Admin, Alt_precos = @Alt_precos, Sem_preco = @Sem_preco, Rem_artlist = @Rem_artlist," +
+           " No_parc_tran = @No_parc_tran, Fecha_contas = @Fecha_contas, Enviar = @Enviar,  Selected = @Selected" _
+          + " WHERE Numero = @NumeroAtual", ConexaoSQL)
+            CmdEditar.Parameters.AddWithValue("@NumeroAtual", Trim(TxtCodigo.Text))
+
+            CmdEditar.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
+
+            If TxtCodigo.Text <> "" Then
+                CmdEditar.Parameters.Add("@Numero", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text)
+            Else
+                CmdEditar.Parameters.Add("@Numero", SqlDbType.VarChar).Value = MAXUnidades() + 1
+            End If
+
+            CmdEditar.Parameters.Add("@Nome", SqlDbType.VarChar).Value = Trim(TxtDescricao.Text)
+            CmdEditar.Parameters.Add("@Password", SqlDbType.VarChar).Value = Trim(TxtPassword.Text)
+            CmdEditar.Parameters.Add("@BlackList", SqlDbType.VarChar).Value = "AAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA="
+
+            If ChkAdministrador.Checked = True Then
+                CmdEditar.Parameters.Add("@Admin", SqlDbType.Int).Value = 1
+            Else
+                CmdEditar.Parameters.Add("@Admin", SqlDbType.Int).Value = 0
+            End If
+
+            If ChkAlterarPrecoseArtigos.Checked = True Then
+                CmdEditar.Parameters.Add("@Alt_precos", SqlDbType.Int).Value = 1
+            Else
+                CmdEditar.Parameters.Add("@Alt_precos", SqlDbType.Int).Value = 0
+            End If
+
+            If ChkRegistarArtigosSemPreco.Checked = True Then
+                CmdEditar.Parameters.Add("@Sem_preco", SqlDbType.Int).Value = 1
+            Else
+                CmdEditar.Parameters.Add("@Sem_preco", SqlDbType.Int).Value = 0
+            End If
+
+            Select Case (Me.CmbRArtigos.SelectedIndex)
+
+                Case Is = "0" ' Se deseja remover não depois do fecho 
+                    CmdEditar.Parameters.Add("@Rem_artlist", SqlDbType.Int).Value = 1
+
+                Case Is = "1" 'Se deseja remover depois do fecho 
+                    CmdEditar.Parameters.Add("@Rem_artlist", SqlDbType.Int).Value = 2
+
+                Case Is = "2" ' Se deseja remover de sua tabela
+                    CmdEditar.Parameters.Add("@Rem_artlist", SqlDbType.Int).Value = 3
+
+            End Select
+
+            If ChkFecharConta.Checked = True Then
+                CmdEditar.Parameters.Add("@Fecha_contas", SqlDbType.Int).Value = 1
+            Else
+                CmdEditar.Parameters.Add("@Fecha_contas", SqlDbType.Int).Value = 0
+            End If
+
+            If ChkMoverArtigos.Checked = True Then
+                CmdEditar.Parameters.Add("@No_parc_tran", SqlDbType.Int).Value = 1
+            Else
+                CmdEditar.Parameters.Add("@No_parc_tran", SqlDbType.Int).Value = 0
+            End If
+
+            CmdEditar.Parameters.Add("@Enviar", SqlDbType.Int).Value = 1
+            CmdEditar.Parameters.Add("@Selected", SqlDbType.Int).Value = 1
+            ConexaoSQL.Open()
+
+            CmdEditar.ExecuteNonQuery()
+            ConexaoSQL.Close()
+            ConexaoSQL.Dispose()
+
+
+            LastRowIndex = Me.DGVOperadores.CurrentCell.RowIndex
+
+            VSelecao = LastRowIndex
+
+            myRow = DGVOperadores.Rows.Item(LastRowIndex)
+
+            valores = myRow.Cells("Numero").Value.ToString
+
+            'Atualização da data grid view com a data do SQL
+
+            StrConsulta = ClsLigacaoSql.StrQueryLig
+
+            'Faz a Ligação ao SQL 
+            strConsulta2 = "SELECT NUMERO, NOME FROM " + StrTabela + " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO As INT)"
+
+            Dim cnn2 As New SqlConnection(StrConsulta)
+            cnn2.Open()
+            CMD = New SqlCommand(strConsulta2, cnn2)
+            CMD.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            DA = New SqlDataAdapter(CMD)
+            CMDB = New SqlCommandBuilder(DA)
+            ds = New DataSet()
+            DA.Fill(ds, StrTabela)
+            dt = ds.Tables(StrTabela)
+            cnn2.Close()
+            cnn2.Dispose()
+
+
+            DGVOperadores.DataSource = ds.Tables(StrTabela)
+
+            DGVOperadores.ReadOnly = True
+
+            DGVOperadores.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+
+            DGVOperadores.AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
+            DGVOperadores.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
+            DGVOperadores.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
+
+            'Contador *************************
+            rc = Me.DGVOperadores.Rows.Count
+            LblContador.Text = ClsIdioma.Traducoes("Total") + " " + ClsIdioma.Traducoes("de") + " " + CStr(rc) + " " + ClsIdioma.Traducoes("Operadores")
+
+            LblIndicaCampos.Select()
+
+            LblOperadoresEsq.Text = ClsIdioma.Traducoes("Operadores")
+            LblOperadoresEsq.BackColor = Color.Silver
+            ClsCores.CorFundo_Vermelho(Me.PnlSuperiorFamilia)
+            Me.RSGravar.Visible = False
+            Me.PBGrava.Visible = False
+            Me.LblGravar.Visible = False
+            Me.PBDelete.Enabled = True
+            Me.DGVOperadores.AllowUserToResizeRows = False
+
+            For w As Integer = 0 To Me.DGVOperadores.Rows.Count - 1
+                Dim Row As DataGridViewRow = DGVOperadores.Rows(w)
+                Row.Height = 30
+            Next
+
+            ClsCores.CorTextos_Vermelho(LblNovo)
+            ClsCores.CorTextos_Vermelho(LblNome)
+            ClsCores.CorTextos_Preto(LblGravar)
+            ClsCores.CorTextos_PretoMAX(LblCancelar)
+            ClsCores.CorTextos_PretoMAX(LblEnviar)
+            ClsCores.CorTextos_PretoMAX(LblReceber)
+            ClsCores.CorTextos_PretoMAX(LblIndicacao)
+            LblOperadoresEsq.BackColor = Color.Silver
+            ClsCores.CorFundo_Vermelho(Me.PnlSuperiorFamilia)
+            ClsCores.CorTextos_Branco(LblOperadoresEsq)
+            TxtCodigo.BackColor = Color.WhiteSmoke
+            TxtDescricao.BackColor = Color.WhiteSmoke
+            Me.RSCodigo.Visible = True
+            Me.RSDescricao.Visible = True
+            Me.RectangleShape1.Visible = True
+            Me.RSCodigo2.Visible = False
+            Me.RSDescricao2.Visible = False
+            Me.RectangleShape5.Visible = False
+            LblOperadoresEsq.Text = ClsIdioma.Traducoes("Operadores")
+            Me.RSGravar.Visible = False
+            Me.PBGrava.Visible = False
+            Me.LblGravar.Visible = False
+            Me.PBGravarVermelho.Visible = False
+            Me.PBGravarBranco.Visible = True
+            Me.PBDelete.Enabled = True
+            ClsCores.CorTextos_Preto(LblNovo)
+            ClsCores.CorFundo_Branco(LblNovo)
+            Me.CmbRArtigos.BackColor = Color.White
+
+
+            Me.DGVOperadores.ClearSelection()
+            Me.DGVOperadores.Rows(LastRowIndex).Selected = True
+
+            Dim StrCodigo As String = ""
+            Dim StrNome As String = ""
+            Dim StrPassword As String = ""
+            Dim BAdminON As Boolean
+            Dim BAlteraPrecosON As Boolean
+            Dim BSemPrecoON As Boolean
+            Dim BNoParcialON As Boolean
+            Dim BFechaCLN As Boolean
+            Dim StrRArtigosON As String
+            Dim BEnviarn As Boolean
+
+            Dim myConnectionN As SqlConnection
+            myConnectionN = New SqlConnection()
+            myConnectionN.ConnectionString = ClsLigacaoSql.StrQueryLig
+
+            myConnectionN.Open()
+
+            Dim myCommandN As SqlCommand
+            Dim strSQLN As String
+            Dim reader2 As SqlDataReader
+
+            strSQLN = "SELECT * FROM " + StrTabela + " WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND NUMERO = @Numero "
+            myCommandN = New SqlCommand(strSQLN, myConnectionN)
+            myCommandN.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            myCommandN.Parameters.AddWithValue("@Numero", valores)
+            reader2 = myCommandN.ExecuteReader()
+
+            If reader2.HasRows Then
+                reader2.Read()
+
+                StrCodigo = reader2("Numero")
+
+                If Not IsDBNull(reader2("Nome")) Then
+                    StrNome = reader2("Nome")
+                Else
+                    StrNome = ""
+                End If
+
+                If Not IsDBNull(reader2("Password")) Then
+                    StrPassword = reader2("Password")
+                Else
+                    StrPassword = ""
+                End If
+
+                If Not IsDBNull(reader2("Admin")) Then
+                    BAdminON = reader2("Admin")
+                Else
+                    BAdminON = False
+                End If
+
+                If Not IsDBNull(reader2("Alt_precos")) Then
+                    BAlteraPrecosON = reader2("Alt_precos")
+                Else
+                    BAlteraPrecosON = False
+                End If
+
+                If Not IsDBNull(reader2("Sem_preco")) Then
+                    BSemPrecoON = reader2("Sem_preco")
+                Else
+                    BSemPrecoON = False
+                End If
+
+                If Not IsDBNull(reader2("No_parc_tran")) Then
+                    BNoParcialON = reader2("No_parc_tran")
+                Else
+                    BNoParcialON = False
+                End If
+
+                If Not IsDBNull(reader2("Fecha_contas")) Then
+                    BFechaCLN = reader2("Fecha_contas")
+                Else
+                    BFechaCLN = False
+                End If
+
+
+                If Not IsDBNull(reader2("Rem_artlist")) Then
+                    StrRArtigosON = reader2("Rem_artlist")
+                Else
+                    StrRArtigosON = ""
+                End If
+
+                If Not IsDBNull(reader2("Enviar")) Then
+                    BEnviarn = reader2("Enviar")
+                Else
+                    BEnviarn = False
+                End If
+
+            End If
+            myConnectionN.Close()
+
+            TxtCodigo.Text = StrCodigo
+            TxtDescricao.Text = StrNome
+            TxtPassword.Text = StrPassword
+
+            If BAdminON = True Then
+                ChkAdministrador.Checked = True
+                PBAdministrador.Visible = True
+            Else
+                ChkAdministrador.Checked = False
+                PBAdministrador.Visible = False
+
+            End If
+
+            If BAlteraPrecosON = True Then
+                ChkAlterarPrecoseArtigos.Checked = True
+                PBAlterarPrecoseArt.Visible = True
+            Else
+                ChkAlterarPrecoseArtigos.Checked = False
+                PBAlterarPrecoseArt.Visible = False
+            End If
+
+            If BSemPrecoON = True Then
+                ChkRegistarArtigosSemPreco.Checked = True
+                PBRegistarArtSemPreco.Visible = True
+            Else
+                ChkRegistarArtigosSemPreco.Checked = False
+                PBRegistarArtSemPreco.Visible = False
+            End If
+
+            If BNoParcialON = True Then
+                ChkMoverArtigos.Checked = True
+                PBMoverArtigos.Visible = True
+            Else
+                ChkMoverArtigos.Checked = False
+                PBMoverArtigos.Visible = False
+            End If
+
+            If BFechaCLN = True Then
+                ChkFecharConta.Checked = True
+                PBFecharConta.Visible = True
+            Else
+                ChkFecharConta.Checked = False
+                PBFecharConta.Visible = False
+            End If
+
+            If CValue = True Then
+
+                Select Case (StrRArtigosON)
+
+                    Case Is = "1"
+
+                        CmbRArtigos.SelectedIndex = 0
+
+                    Case Is = "2"
+
+                        CmbRArtigos.SelectedIndex = 1
+
+                    Case Is = "3"
+
+                        CmbRArtigos.SelectedIndex = 2
+
+                    Case Is = ""
+                        CmbRArtigos.SelectedIndex = 0
+
+                End Select
+
+            End If
+            ' Fim do preenchimento c/ propriedades do Registo ******************************
+
+            EditAllIn()
+
+            MsgBox(ClsIdioma.Traducoes("Operador alterado com sucesso") + "!", vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            SelecaoGrid(DGVOperadores)
+            BCancelar = False
+
+        End If
+
+    End Sub
+
+    Private Sub DGVOperadores_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+        ' Implementação da cor diferente para cada linha par permitindo 
+        ' maior clarificação da informação quando se utilizar o group ou sort
+
+        Dim bcolor As Color = Color.White
+
+        For Each Row As DataGridViewRow In DGVOperadores.Rows
+            Row.DefaultCellStyle.BackColor = bcolor
+            bcolor = If(bcolor = Color.White, Color.WhiteSmoke, Color.White)
+        Next
+
+        Dim boldFont = New Font(DGVOperadores.Font, FontStyle.Bold)
+        ' situação de linha selecionada
+        If DGVOperadores.Rows(e.RowIndex).Selected = True Then
+            e.CellStyle.Font = boldFont
+            ' Quando for selecionado vou alterar a cor do butão eliminar para branco
+            If DGVOperadores.Columns(e.ColumnIndex).Name = "Column1" Then
+
+                If Not (e.Value Is Nothing) Then
+                    e.Value = My.Resources.eliminar_12x12_white
+                Else
+                    e.Value = My.Resources.eliminar_10x10_Grey
+                End If
+            End If
+        Else
+
+        End If
+
+        For w As Integer = 0 To Me.DGVOperadores.Rows.Count - 1
+            Dim Row As DataGridViewRow = DGVOperadores.Rows(w)
+            Row.Height = 30
+        Next
+
+        ' Fica sem a possibilidade de alterar o tamanho de linhas por parte do utilizador
+        Me.DGVOperadores.AllowUserToResizeRows = False
+
+    End Sub
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmOrganigramaV3
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents PnlSuperior As System.Windows.Forms.Panel
+    Friend WithEvents LblNomeSuperior As System.Windows.Forms.Label
+    Public WithEvents PnlLoja As System.Windows.Forms.Panel
+    Friend WithEvents LblAno2 As System.Windows.Forms.Label
+    Friend WithEvents LblCodigo2 As System.Windows.Forms.Label
+    Friend WithEvents LblIpLoja2 As System.Windows.Forms.Label
+    Friend WithEvents LblNomeResponsavel As System.Windows.Forms.Label
+    Friend WithEvents LblAno1 As System.Windows.Forms.Label
+    Friend WithEvents LblCodigo1 As System.Windows.Forms.Label
+    Friend WithEvents LblIPLoja1 As System.Windows.Forms.Label
+    Friend WithEvents LblResponsavel As System.Windows.Forms.Label
+    Friend WithEvents LblLocalizacao2 As System.Windows.Forms.Label
+    Friend WithEvents LblLocalizacao1 As System.Windows.Forms.Label
+    Friend WithEvents LblNLoja As System.Windows.Forms.Label
+    Friend WithEvents LblDesignacaoLojas As System.Windows.Forms.Label
+    Friend WithEvents PBDiagrama As System.Windows.Forms.PictureBox
+    Friend WithEvents PBLista As System.Windows.Forms.PictureBox
+    Friend WithEvents LblLojas2 As System.Windows.Forms.Label
+    Friend WithEvents PBLoja As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEliminarLojas As System.Windows.Forms.PictureBox
+    Friend WithEvents LblNome As System.Windows.Forms.Label
+    Friend WithEvents LblNLoja1 As System.Windows.Forms.Label
+    Friend WithEvents PnlSepara As System.Windows.Forms.Panel
+    Friend WithEvents PBEliminar As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEditar As System.Windows.Forms.PictureBox
+    Friend WithEvents PBBaixo As System.Windows.Forms.PictureBox
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSVer2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PBCima As System.Windows.Forms.PictureBox
+    Friend WithEvents RSVer3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents DGVDepartamentos As System.Windows.Forms.DataGridView
+    Friend WithEvents LblContadorDep As System.Windows.Forms.Label
+    Friend WithEvents Lbldepartamentos As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents PBLojaBranco As System.Windows.Forms.PictureBox
+    Friend WithEvents PBDepartamentosBranco As System.Windows.Forms.PictureBox
+    Friend WithEvents DataGridViewImageColumn2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TTInfo As System.Windows.Forms.ToolTip
+    Friend WithEvents DataGridViewImageColumn3 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents DataGridViewImageColumn4 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents RSVer1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PBEliminarBranco As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEditarBranco As System.Windows.Forms.PictureBox
+    Friend WithEvents PBExisteLoja As System.Windows.Forms.PictureBox
+    Friend WithEvents PBNExisteLoja As System.Windows.Forms.PictureBox
+    Friend WithEvents LblAddLoja As System.Windows.Forms.Label
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Public WithEvents RSAddLoja As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlSepara2 As System.Windows.Forms.Panel
+    Public WithEvents RSVerPrincipal As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LblPorta As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PnlEsquerdo As Panel
+    Private WithEvents PnlStatus As Panel
+    Private WithEvents PnlSuperior As Panel
+    Private WithEvents PnlSuperiorOp As Panel
+    Friend WithEvents PnlGlobal As Panel
+    Friend WithEvents IconSystemTray As NotifyIcon
+    Private WithEvents PBMaximizar As PictureBox
+    Private WithEvents PBFechar As PictureBox
+    Private WithEvents PBRestaurar As PictureBox
+    Private WithEvents PBMinimizar As PictureBox
+    Private WithEvents PBMin As PictureBox
+    Private WithEvents PBTerminarSessao As PictureBox
+    Friend WithEvents TimerRelogio As Timer
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents pnlLicenca As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents PBRelogio As PictureBox
+    Friend WithEvents lblRelogio As Label
+    Friend WithEvents lblrolante As Label
+    Friend WithEvents TimerTextoRolante As Timer
+    Private WithEvents PBSobre As PictureBox
+    Friend WithEvents LblBemVindo As Label
+    Friend WithEvents LblUserName As Label
+    Friend WithEvents BtnEmpresa As Button
+    Private WithEvents PBUtilizadores As PictureBox
+    Friend WithEvents BtnFornecedores As Button
+    Friend WithEvents PnlBarraBotoes As Panel
+    Friend WithEvents BtnArtigos As Button
+    Friend WithEvents PnlArtigos As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents BtnPrecoDetalhe As Button
+    Friend WithEvents BtnTeclas As Button
+    Friend WithEvents BtnPCMC As Button
+    Friend WithEvents BtnArtigosOp As Button
+    Friend WithEvents BtnPreco As Button
+    Friend WithEvents BtnTiposDocumentos As Button
+    Friend WithEvents BtnOperadores As Button
+    Friend WithEvents BtnMapas As Button
+    Friend WithEvents BtnIP As Button
+    Friend WithEvents BtnClientes As Button
+    Friend WithEvents BtnFamilias As Button
+    Friend WithEvents BtnIVA As Button
+    Friend WithEvents BtnTarefasAll As Button
+    Friend WithEvents BtnTarefas As Button
+    Friend WithEvents PBFoto As PictureBox
+    Private WithEvents PBFrente As PictureBox
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents PBEmpresas As PictureBox
+    Friend WithEvents LblEmpresa As Label
+End Class

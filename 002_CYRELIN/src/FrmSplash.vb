@@ -1,0 +1,175 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Public Class FrmSplash
+
+    Public msgLicenca As String
+    Public caixalicenca As String
+    Public msgLicInativa As String
+    Public msgFecharLogin As String
+    Public msgFecharLoginInfoTipo As String
+    Public msgBD As String
+
+    Public Traducoes As Boolean = False
+    Public Intancias As Boolean = False
+    Public AlteraEstruturas As Boolean = False
+
+    Private Sub FrmSplash_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Dim Prc As Process = Process.GetCurrentProcess()
+        Dim running As Boolean = Process.GetProcessesByName(Prc.ProcessName).Any(Function(P) P.Id <> Prc.Id)
+
+        ' This is set to True on every load, so the database and table creation below runs on
+        ' every start whose connection test passes.
+        My.Settings.VersaoAposFree = True
+        My.Settings.VrsFREE = True
+        My.Settings.IPLigacao = ""
+
+        My.Settings.Save()
+
+        ' An empty demo file path resets all demo import settings to their defaults.
+        If My.Settings.PathFileDemos = "" Then
+            My.Settings.PathFileDemos = ""
+            My.Settings.TempoDemos = "9"
+            My.Settings.ChkDemo = False
+            My.Settings.VCodigoDemo = ""
+            My.Settings.VCEAN = ""
+            My.Settings.VCPreco = ""
+            My.Settings.VCDesignacao1 = ""
+            My.Settings.VCDesignacao2 = ""
+            My.Settings.VCUnidade = ""
+            My.Settings.VCSeparador = ""
+            My.Settings.VCFamilia = ""
+            My.Settings.VCIva = ""
+            My.Settings.VCPreco2 = ""
+            My.Settings.VCPreco3 = ""
+            My.Settings.VCPreco4 = ""
+            My.Settings.ExtensionFileImport = ""
+            My.Settings.VCInformacao = False
+            My.Settings.Save()
+        End If
+
+        If My.Settings.IPLigacao = "127.0.0.1" Then
+            My.Settings.IPLigacao = ""
+            My.Settings.Save()
+        End If
+
+        If running Then
+            MsgBox(ClsIdioma.Traducoes("O Software CYRELIN já está em execução!"), MsgBoxStyle.Information, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            Me.Close()
+        Else
+        End If
+
+        Dim diretoria As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Dim caminhoComSubdiretorios As String
+
+        Dim item As String = "\CYRELIN\BD\BACKUPS"
+
+        ' Because item starts with a backslash, Path.Combine returns item unchanged, so the full
+        ' Documents path is built by concatenating diretoria with it.
+        caminhoComSubdiretorios = IO.Path.Combine(diretoria, item)
+
+        If (IO.Directory.Exists(caminhoComSubdiretorios) = False) Then
+            Try
+                IO.Directory.CreateDirectory(diretoria & caminhoComSubdiretorios)
+            Catch ex As UnauthorizedAccessException
+
+            End Try
+        End If
+
+        ' If the connection test fails, only the splash image is shown. The updater, folders,
+        ' database and backup copy are skipped.
+        If (ClsLigacaoSql.TestarLigacao = False) Then
+            PBQORE.Image = My.Resources.CYRELIN_splash_screen_load
+            ClsRoundForms.ArredondaForm(Me)
+        Else
+
+            Dim UpdateCYRELIN As String = Application.StartupPath & "\OUTROS\UPDATE CYRELIN.exe"
+
+            Dim startInfo As New ProcessStartInfo(UpdateCYRELIN)
+
+            startInfo.RedirectStandardError = True
+            startInfo.RedirectStandardOutput = True
+            startInfo.CreateNoWindow = False
+            startInfo.WindowStyle = ProcessWindowStyle.Hidden
+            startInfo.UseShellExecute = False
+
+            Dim processoUpdate As Process = Process.Start(startInfo)
+
+            ' Blocks the UI thread until the updater exits, so the steps below run only after it.
+            processoUpdate.WaitForExit()
+
+            PBQORE.Image = My.Resources.CYRELIN_splash_screen_load
+            ClsRoundForms.ArredondaForm(Me)
+            ClsCriarPastas.Criar()
+            ' RenameFile throws if a file with the target name already exists.
+            If File.Exists(Application.StartupPath & "\unins000.exe") Then
+                My.Computer.FileSystem.RenameFile(Application.StartupPath & "\unins000.exe", "Uninstall CYRELIN.exe")
+            End If
+            If File.Exists(Application.StartupPath & "\unins000.dat") Then
+                My.Computer.FileSystem.RenameFile(Application.StartupPath & "\unins000.dat", "Uninstall CYRELIN.dat")
+            End If
+            If My.Settings.VersaoAposFree = True Then
+                ClsCriarBD.Criar_Base_de_Dados()
+                ClsCriarTabelas.Criar_Tabelas()
+                My.Settings.VersaoAposFree = False
+                My.Settings.Save()
+            End If
+
+            UpdateNullImage()
+            UpdatePerfilNull()
+
+            ' Overwrite is True, so backups with the same name in Documents are replaced.
+            My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\BD\BACKUPS\", diretoria & caminhoComSubdiretorios & "\", True)
+
+        End If
+
+    End Sub
+
+    Private Sub TimerBarra_Tick(sender As Object, e As EventArgs) Handles TimerBarra.Tick
+
+        ' The bar starts 7 px wide, so it passes 600 after 297 ticks (7 + 2 × 297 = 601).
+        PB_Barra.Width += 2
+
+        If PB_Barra.Width > 600 Then
+            ' Disposing the timers stops further ticks before the login window opens.
+            TimerBarra.Dispose()
+            TimerCarrinho.Dispose()
+            TimerAguarde.Dispose()
+            Me.Hide()
+            FrmLoginV2.Show()
+        Else
+            ' All three flags are False at first, so these steps all run once, on the first tick,
+            ' in this order.
+            If Traducoes = False Then
+                ClsIdioma.Traducoes("")
+                Traducoes = True
+            End If
+            If Intancias = False Then
+                ClsVerificarSQLInstalado.Verifica_Instancias()
+                Intancias = True
+            End If
+            If AlteraEstruturas = False Then
+                ClsAlterarEstruturas.Alterar_Tabelas()
+                AlteraEstruturas = True
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub TimerAguarde_Tick(sender As Object, e As EventArgs) Handles TimerAguarde.Tick
+        If LblAguarde.Visible = True Then
+            LblAguarde.Visible = False
+        Else
+            LblAguarde.Visible = True
+        End If
+    End Sub
+
+    Private Sub TimerCarrinho_Tick(sender As Object, e As EventArgs) Handles TimerCarrinho.Tick
+        PBCarrinho.Location = New Point(PBCarrinho.Location.X + 2, PBCarrinho.Location.Y)
+        ' Lets pending messages, including other timer ticks, run inside this tick.
+        Application.DoEvents()
+    End Sub
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class FrmTaxasV2
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents PnlSuperior As Panel
+    Friend WithEvents LblNome As Label
+    Private WithEvents PnlSuperiorBlack As Panel
+    Friend WithEvents PictureBox9 As PictureBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents LblReceber As Label
+    Friend WithEvents LblEnviar As Label
+    Friend WithEvents PBReceber As PictureBox
+    Friend WithEvents PBEnviar As PictureBox
+    Friend WithEvents LblCancelar As Label
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents PBCancelar As PictureBox
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents PnlEsqPrincipal As Panel
+    Friend WithEvents PnlEsquerdo As Panel
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents LblNovo As Label
+    Friend WithEvents PBGravarBranco As PictureBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents PBDelete As PictureBox
+    Friend WithEvents LBLCDescricao As Label
+    Friend WithEvents LblCCodigo As Label
+    Friend WithEvents PBApagarPesquisa As PictureBox
+    Friend WithEvents PBLupa As PictureBox
+    Friend WithEvents TxtProcurarTaxas As TextBox
+    Friend WithEvents LblIndicacao As Label
+    Friend WithEvents LblTexto As Label
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape7 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents PnlDireito As Panel
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents chkEnviar As CheckBox
+    Friend WithEvents TxtCodigo As TextBox
+    Friend WithEvents TxtValor As TextBox
+    Friend WithEvents TxtDescricao As TextBox
+    Friend WithEvents LblValor As Label
+    Friend WithEvents LblDescricao As Label
+    Friend WithEvents LblCodigo As Label
+    Friend WithEvents LblIndicaCampos As Label
+    Friend WithEvents ShapeContainer3 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RSValor As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSDescricao As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RSCodigo As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents PnlSuperiorFamilia As Panel
+    Friend WithEvents LblGravar As Label
+    Friend WithEvents PBGrava As PictureBox
+    Friend WithEvents LblTaxasEsq As Label
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+End Class

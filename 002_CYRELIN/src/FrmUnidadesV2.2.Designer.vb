@@ -1,0 +1,52 @@
+Partial Class FrmUnidadesV2
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents PnlSuperior As Panel
+    Friend WithEvents LblNome As Label
+    Private WithEvents PnlSuperiorBlack As Panel
+    Friend WithEvents PictureBox9 As PictureBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents LblReceber As Label
+    Friend WithEvents LblEnviar As Label
+    Friend WithEvents PBReceber As PictureBox
+    Friend WithEvents PBEnviar As PictureBox
+    Friend WithEvents LblCancelar As Label
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents PBCancelar As PictureBox
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents PnlEsqPrincipal As Panel
+    Friend WithEvents PnlEsquerdo As Panel
+    Private WithEvents Panel11 As Panel
+    Friend WithEvents LblContador As Label
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents LblNovo As Label
+    Friend WithEvents PBGravarBranco As PictureBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents PBDelete As PictureBox
+    Friend WithEvents PBApagarPesquisa As PictureBox
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents TxtProcurarUnidades As TextBox
+    Friend WithEvents LblIndicacao As Label
+    Friend WithEvents LblTexto As Label
+    Friend WithEvents ShapeContainer2 As PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape7 As PowerPacks.RectangleShape
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents PnlDireito As Panel
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents TxtCodigo As TextBox
+    Friend WithEvents TxtCDecimais As TextBox
+    Friend WithEvents TxtDescricao As TextBox
+    Friend WithEvents LblCDecimais As Label
+    Friend WithEvents LblDescricao As Label
+    Friend WithEvents LblCodigo As Label
+    Friend WithEvents LblIndicaCampos As Label
+    Friend WithEvents ShapeContainer3 As PowerPacks.ShapeContainer
+    Friend WithEvents RSCDecimais2 As PowerPacks.RectangleShape
+    Friend WithEvents RSDescricao2 As PowerPacks.RectangleShape
+    Friend WithEvents RSCodigo2 As PowerPacks.RectangleShape
+    Friend WithEvents PnlSuperiorFamilia As Panel
+    Friend WithEvents LblGravar As Label
+    Friend WithEvents PBGrava As PictureBox
+    Friend WithEvents LblUnidadeEsq As Label
+    Friend WithEvents ShapeContainer1 As PowerPacks.ShapeContainer
+End Class
