@@ -102,7 +102,7 @@ RetryPac:
                 Application.DoEvents()
                 ' Importar familiaS
                 ' Codigo
-                pPosicao = InStr(1, pAtual, Chr(34) & "codigo" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "codigo" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 ' A field is found by its key with both quotes and the colon, then that colon,
                 ' then the next line feed. Matching the closing quote keeps "descricao" from
                 ' hitting "descricao2" and "seccao" from hitting "seccao2". The layout assumed is
@@ -117,46 +117,46 @@ RetryPac:
                 ' skipped for it.
                 If Trim(pCodfamilia) = "" Then pAtual = "" : GoTo ProximoVolta
                 ' Descricao
-                pPosicao = InStr(1, pAtual, Chr(34) & "descricao" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "descricao" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pNomefamilia = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' Descricao 2
-                pPosicao = InStr(1, pAtual, Chr(34) & "descricao2" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "descricao2" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pDescricao2 = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' Imagem
-                pPosicao = InStr(1, pAtual, Chr(34) & "img" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "img" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pImagemFamilia = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' Tipo produto
-                pPosicao = InStr(1, pAtual, Chr(34) & "tipo" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "tipo" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pTipoProduto = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' Categoria
-                pPosicao = InStr(1, pAtual, Chr(34) & "categoria" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "categoria" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pCategoria = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' Seccao
-                pPosicao = InStr(1, pAtual, Chr(34) & "seccao" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "seccao" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 ' For unquoted values, +1 starts at the space after the colon, which Trim removes,
                 ' and -2 drops the comma. With "seccao": 12, and then an LF, the colon is at 9 and
                 ' the LF at 14, so Mid(pAtual, 10, 3) is " 12" and the value is 12.
                 pSeccao = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' Seccao2
-                pPosicao = InStr(1, pAtual, Chr(34) & "seccao2" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "seccao2" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pSeccao2 = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' Departamento
-                pPosicao = InStr(1, pAtual, Chr(34) & "dep" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "dep" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pDepartamento = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' Botao Fonte
-                pPosicao = InStr(1, pAtual, Chr(34) & "btn_fnt" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "btn_fnt" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pBtn_fnt = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' Botao Pallete
-                pPosicao = InStr(1, pAtual, Chr(34) & "btn_plt" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "btn_plt" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pBtn_plt = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' Botao Cor de Fundo
-                pPosicao = InStr(1, pAtual, Chr(34) & "btn_rgb" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "btn_rgb" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pBtn_rgb = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' Grupo 
-                pPosicao = InStr(1, pAtual, Chr(34) & "grupo" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "grupo" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pGrupo = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' Blacklist
-                pPosicao = InStr(1, pAtual, Chr(34) & "blacklist" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "blacklist" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pBlacklist = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' A new connection is made per object. It is opened for the existence check,
                 ' closed, then reopened for the write.

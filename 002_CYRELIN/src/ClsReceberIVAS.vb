@@ -77,21 +77,21 @@ RetryPac:
                 'IMPORTAR OS OBJETOS DENTRO DAS CHAVETAS
                 ' Importar IVAS
                 ' Zona Fiscal
-                pPosicao = InStr(1, pAtual, Chr(34) & "zona_fiscal" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "zona_fiscal" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 ' zona_fiscal, numero and taxa are read as unquoted values (+1, -2), and descricao
                 ' as a quoted one (+3, -5). The same one-field-per-line layout applies, with a
                 ' trailing comma and an LF. Keys are matched with both quotes and the colon.
                 pZonaFiscal = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' Numero
-                pPosicao = InStr(1, pAtual, Chr(34) & "numero" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "numero" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pNumero = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' A record with an empty number is skipped before any database call.
                 If Trim(pNumero) = "" Then pAtual = "" : GoTo ProximoVolta
                 ' Descricao
-                pPosicao = InStr(1, pAtual, Chr(34) & "descricao" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "descricao" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pDescricao = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' Taxa
-                pPosicao = InStr(1, pAtual, Chr(34) & "taxa" & Chr(34) & ":") : pPosicao = InStr(pPosicao, pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
+                pPosicao = InStr(1, pAtual, Chr(34) & "taxa" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pTaxa = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' The existence check matches number, company and fiscal zone.
                 Dim ConProcedimentos As New SqlConnection(ClsLigacaoSql.StrQueryLig)

@@ -63,7 +63,7 @@ SICRONIZA_Operadores:
                     SharpNumero = TotalRegOperadores
                     ' extrair numero documento
                     PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "numero" & Chr(34) & ":")
-                    PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                    PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                     PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                     Numero_Dev = Trim(Mid(TextoSelecionado, PosAux1 + 1, PosAux - PosAux1 - 2))
                     'extrair_nome
@@ -72,14 +72,14 @@ SICRONIZA_Operadores:
                         GoTo 1
                     Else
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "nome" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         Nome = Trim(Mid(TextoSelecionado, PosAux1 + 3, PosAux - PosAux1 - 5))
 
                         'extrair_password
 
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "password" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         password = Trim(Mid(TextoSelecionado, PosAux1 + 3, PosAux - PosAux1 - 5))
                         Dim utilstring As [String] = password
@@ -89,37 +89,37 @@ SICRONIZA_Operadores:
 
                         'extrair_rem_artlist
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "rem_artlist" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         rem_artlist = Trim(Mid(TextoSelecionado, PosAux1 + 3, PosAux - PosAux1 - 5))
 
                         'extrair_admin
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "admin" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         admin = Trim(Mid(TextoSelecionado, PosAux1 + 1, PosAux - PosAux1 - 2))
 
                         'extrair_alt_precos
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "alt_precos" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         alt_precos = Trim(Mid(TextoSelecionado, PosAux1 + 1, PosAux - PosAux1 - 2))
 
                         'extrair_sem_preco
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "sem_preco" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         sem_preco = Trim(Mid(TextoSelecionado, PosAux1 + 1, PosAux - PosAux1 - 2))
 
                         'extrair_fecha_contas
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "fecha_contas" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         fecha_contas = Trim(Mid(TextoSelecionado, PosAux1 + 1, PosAux - PosAux1 - 2))
 
                         'extrair_no_parc_tran
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "no_parc_tran" & Chr(34) & ":")
-                        PosAux1 = InStr(PosAux1, TextoSelecionado, ":")
+                        PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
                         no_parc_tran = Trim(Mid(TextoSelecionado, PosAux1 + 1, PosAux - PosAux1 - 2))
 

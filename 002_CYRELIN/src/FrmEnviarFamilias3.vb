@@ -88,7 +88,7 @@ Public Class FrmEnviarFamilias3
                 ' Empty entries are skipped. For example, "a;b;" splits into "a", "b" and "", and
                 ' only two sends are made.
                 If Not Ip_Servidor = "" Then
-                    Send_Familia(Ip_Servidor, Porta_Servidores, "Familias")
+                    ClsEnviarFamilias.Send_Familia(Ip_Servidor, Porta_Servidores, "Familias")
                 End If
             Next
             Cursor = Cursors.Default

@@ -92,13 +92,13 @@ Public Class FrmEnviarOperadores3
 
 
             For Each s In Ip
-                If Not (s = "") Then Send_Operadores(s, Porta_Servidores(), "/site/operadores")
+                If Not (s = "") Then ClsEnviarOperadores.Send_Operadores(s, Porta_Servidores(), "/site/operadores")
             Next
 
             Me.Cursor = Cursors.Default
             ' When this control value is set, the progress animation and the database reset are
             ' both skipped. The screen goes straight to Concluir.
-            If (Not (ClsEnviarIvas.Controlo = "")) Then
+            If (Not (ClsEnviarOperadores.Controlo = "")) Then
                 LblConcluir_Click(LblConcluir, Nothing)
             Else
                 ' Runs once after every server has been tried. It clears ENVIAR and SELECTED for
