@@ -2704,5 +2704,15 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property white_logotipo_marques_36x36() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("white_logotipo_marques_36x36", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
