@@ -78,6 +78,53 @@ Partial Public Class FrmFamiliasV3
         LblCancelar_Click(LblCancelar, Nothing)
     End Sub
 
+    ''' <summary>
+    ''' The form closes before the organisation chart is built inside PnlGlobal. The picture
+    ''' handlers call this with Nothing as e.
+    ''' </summary>
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click
+        Close()
+        If FormIsOpen(Application.OpenForms, GetType(FrmOrganigramaV3)) Then
+            Dim subMenu As New FrmOrganigramaV3 With {.TopLevel = False, .AutoSize = True}
+            subMenu.Dock = DockStyle.Fill
+            FrmPrincipalV2.PnlGlobal.Controls.Add(subMenu)
+            subMenu.Show()
+
+        Else
+            Dim subMenu As New FrmOrganigramaV3 With {.TopLevel = False, .AutoSize = True}
+            subMenu.Dock = DockStyle.Fill
+            FrmPrincipalV2.PnlGlobal.Controls.Add(subMenu)
+            subMenu.Show()
+
+        End If
+        FrmPrincipalV2.PnlGlobal.Select()
+        ' Restores every side-menu button to its colour icon on the grey menu background, and the
+        ' home button to white on red.
+        FrmPrincipalV2.BtnArtigos.BackgroundImage = My.Resources.artigos_menu_color_50x50
+        FrmPrincipalV2.BtnFamilias.BackgroundImage = My.Resources.familia_menu_color_50x50
+        FrmPrincipalV2.BtnLojas.BackgroundImage = My.Resources.loja_menu_color_50x50
+        FrmPrincipalV2.BtnDepartamentos.BackgroundImage = My.Resources.departamento_menu_color_50x50
+        FrmPrincipalV2.BtnUnidades.BackgroundImage = My.Resources.unidades_menu_color_50x50
+        FrmPrincipalV2.BtnTaxas.BackgroundImage = My.Resources.taxa_menu_color_50x50
+        FrmPrincipalV2.BtnUtilizadores.BackgroundImage = My.Resources.utilizadores_menu_color_50x50
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUtilizadores)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUtilizadores)
+        FrmPrincipalV2.PBHome.Image = My.Resources.home_white
+        ClsCores.CorFundo_Vermelho(FrmPrincipalV2.PBHome)
+    End Sub
+
     Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
         LblReceber_Click(LblReceber, Nothing)
     End Sub
@@ -262,6 +309,40 @@ Partial Public Class FrmFamiliasV3
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' ModifiedChanged fires when a box's Modified flag changes, not on every keystroke. Every box
+    ''' listed switches the form into edit mode in the same way.
+    ''' </summary>
+    Private Sub ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        TxtCodigo.ModifiedChanged, TxtDescricao.ModifiedChanged, TxtDescricao2.ModifiedChanged,
+        TxtEscolherImagem.ModifiedChanged, TxtSeccao.ModifiedChanged, TxtSeccao2.ModifiedChanged
+
+        VerificaAlteracoes(CType(sender, Control))
+
+    End Sub
+
+    ''' <summary>
+    ''' Puts the record into edit mode with the cancel controls shown. A new family keeps its "Nova
+    ''' Família" caption, and only an edit of an existing one marks unsaved changes in BCancelar.
+    ''' </summary>
+    Private Sub VerificaAlteracoes(ByVal ctl As Control)
+        If LblFamiliaEsq.Text <> ClsIdioma.Traducoes("Nova Família") Then
+            EditAllIn()
+        End If
+
+        RSCancelar.Visible = True
+        PBCancela.Visible = True
+        LblCancela.Visible = True
+        PictureBox1.Visible = True
+
+        ClsCores.CorTextos_Preto(LblCancela)
+        If LblCancela.Visible = True And LblFamiliaEsq.Text = ClsIdioma.Traducoes("Editar") Then
+            BCancelar = True
+        Else
+            BCancelar = False
+        End If
+    End Sub
+
     Private Sub PBCancela_Click(sender As Object, e As EventArgs) Handles PBCancela.Click
         ' The flag is set before the call, so it is already True while DGVFamilias_CellEnter runs.
         ' That handler receives Nothing for e.
@@ -282,6 +363,16 @@ Partial Public Class FrmFamiliasV3
     Private Sub CmbCategoria_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbCategoria.KeyDown
         ' Enter and Down move focus to the next field, and Up ("+" is Shift) to the previous one.
         ' SendKeys queues the Tab, so the move happens after this handler returns.
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
+            SendKeys.Send("{TAB}")
+        End If
+        If e.KeyCode = Keys.Up Then
+            SendKeys.Send("+{TAB}")
+        End If
+    End Sub
+
+    Private Sub TxtCodigo_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtCodigo.KeyDown, TxtDescricao.KeyDown,
+        TxtDescricao2.KeyDown, TxtEscolherImagem.KeyDown, TxtSeccao.KeyDown, TxtSeccao2.KeyDown
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
             SendKeys.Send("{TAB}")
         End If
@@ -320,5 +411,41 @@ Partial Public Class FrmFamiliasV3
         ' Despite its name, this image starts a new record through LblNovo_Click rather than
         ' saving.
         LblNovo_Click(LblNovo, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Puts the form into new-family mode: the edit look with the "Nova Família" caption, empty
+    ''' fields and no grid selection. A blank code is given the next free one when saved.
+    ''' </summary>
+    Private Sub LblNovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblNovo.Click
+        EditAllIn()
+        LblFamiliaEsq.Text = ClsIdioma.Traducoes("Nova Família")
+
+        PBGravarBranco.Visible = False
+        PBGravarVermelho.Visible = True
+
+        ClsCores.CorTextos_Branco(LblNovo)
+        LblNovo.BackColor = Color.FromArgb(213, 37, 36)
+
+        TxtCodigo.Text = ""
+        TxtDescricao.Text = ""
+        TxtDescricao2.Text = ""
+        CmbTipo.SelectedIndex = -1
+        CmbCategoria.SelectedIndex = -1
+        TxtSeccao.Text = ""
+        TxtSeccao2.Text = ""
+        TxtEscolherImagem.Text = ClsIdioma.Traducoes("Escolher Imagem")
+        CmbTipo.Enabled = True
+        CmbCategoria.Enabled = True
+        PBTipo.Visible = True
+        PBCategoria.Visible = True
+        ' Delete stays disabled while a new family is being typed.
+        PBDelete.Enabled = False
+        TxtCodigo.Focus()
+
+        DGVFamilias.ClearSelection()
+
+        BCancelar = False
+
     End Sub
 End Class

@@ -10,7 +10,7 @@ Partial Public Class FrmFamiliasV3
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub FrmFamiliasV3_Load(sender As Object, e As EventArgs)
+    Private Sub FrmFamiliasV3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'CRIAR CONFIGURAÇÕES DO IDIOMA 
         Idioma = My.Settings.Linguagem 'criar variavel e atribuir valor de Idioma do settings, onde ficar guardadd (ts.dat)
@@ -236,7 +236,7 @@ Partial Public Class FrmFamiliasV3
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub FrmFamiliasV3_SizeChanged(sender As Object, e As EventArgs)
+    Private Sub FrmFamiliasV3_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
 
         ClsRoundObjetos.ArredondaObjetos(PnlEsqPrincipal)
         ClsRoundObjetos.ArredondaObjetos(PnlDireito)
@@ -498,6 +498,83 @@ Partial Public Class FrmFamiliasV3
         ' filtered on every keystroke.
         FilterDataF(TxtProcurarFamilias.Text)
 
+    End Sub
+
+    ''' <summary>
+    ''' Fills the family list, searched by name or code when the search box holds real text. The
+    ''' order is the one Load uses, so row indices match after either fill.
+    ''' </summary>
+    Sub FilterDataF(ByVal ValoraProcurar As String)
+
+        Dim sSQL As String
+        ' The translated "Pesquisar" placeholder and an empty box both mean no search.
+        If TxtProcurarFamilias.Text <> ClsIdioma.Traducoes("Pesquisar") And TxtProcurarFamilias.Text.Length > 0 Then
+            sSQL = "SELECT CODFAMILIA, NOMEFAMILIA FROM FAMILIAS WITH (NOLOCK) WHERE (NOMEFAMILIA LIKE @Procurar OR CODFAMILIA LIKE @Procurar) AND CODEMPRESA = @CodEmpresa ORDER BY Cast(CODFAMILIA AS INT)"
+            PBApagarPesquisa.Visible = True
+        Else
+            sSQL = "SELECT CODFAMILIA, NOMEFAMILIA FROM FAMILIAS WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(CODFAMILIA AS INT)"
+            PBApagarPesquisa.Visible = False
+        End If
+
+        Dim thisConnection As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Dim thisCommand As New SqlCommand(sSQL, thisConnection)
+        thisCommand.Parameters.AddWithValue("@Procurar", "%" & ValoraProcurar & "%")
+        thisCommand.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Dim thisAdapter As New SqlDataAdapter(thisCommand)
+        Dim thisTable As New DataTable
+        thisAdapter.Fill(thisTable)
+        thisConnection.Close()
+        thisConnection.Dispose()
+        DGVFamilias.DataSource = thisTable
+        DGVFamilias.ReadOnly = True
+        DGVFamilias.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        DGVFamilias.AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
+        DGVFamilias.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
+        DGVFamilias.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
+
+        For i = 0 To DGVFamilias.Rows.Count - 1
+            Dim Row As DataGridViewRow = DGVFamilias.Rows(i)
+            Row.Height = 30
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Restoring the placeholder makes FilterDataF list every family again.
+    ''' </summary>
+    Private Sub PBApagarPesquisa_Click(sender As System.Object, e As System.EventArgs) Handles PBApagarPesquisa.Click
+        TxtProcurarFamilias.Text = ClsIdioma.Traducoes("Pesquisar")
+
+        DGVFamilias.ClearSelection()
+
+        DGVFamilias.Focus()
+
+    End Sub
+
+    ''' <summary>
+    ''' Clearing the placeholder on focus keeps typed text from being appended to it.
+    ''' </summary>
+    Private Sub TxtProcurarFamilias_Enter(sender As Object, e As EventArgs) Handles TxtProcurarFamilias.Enter
+        If TxtProcurarFamilias.Text = ClsIdioma.Traducoes("Pesquisar") Then
+            TxtProcurarFamilias.Text = ""
+        End If
+
+    End Sub
+
+    Private Sub TxtEscolherImagem_Enter(sender As Object, e As EventArgs) Handles TxtEscolherImagem.Enter
+        If TxtEscolherImagem.Text = ClsIdioma.Traducoes("Escolher Imagem") Then
+            TxtEscolherImagem.Text = ""
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' A flat combo draws no border of its own, so the border is drawn on the combo's parent, in
+    ''' the given colour and width, every time the parent paints.
+    ''' </summary>
+    Private Sub BorderColor(ByVal Cmb As ComboBox, ByVal Cor As Color, ByVal Largura As Integer)
+        AddHandler Cmb.Parent.Paint, Sub(s, pe) ControlPaint.DrawBorder(pe.Graphics, Rectangle.Inflate(Cmb.Bounds, Largura, Largura), Cor, Largura, ButtonBorderStyle.Solid, Cor, Largura, ButtonBorderStyle.Solid, Cor, Largura, ButtonBorderStyle.Solid, Cor, Largura, ButtonBorderStyle.Solid)
+        Cmb.Parent.Invalidate()
     End Sub
 
 End Class
