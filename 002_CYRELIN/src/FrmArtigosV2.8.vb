@@ -410,6 +410,90 @@ Partial Public Class FrmArtigosV2
     End Function
 
     ''' <summary>
+    ''' Loads the article of the current row into the editor. The cancel handlers call it with
+    ''' Nothing as e, so it reads only CurrentRow. With unsaved edits (BCancelar) it asks first, and
+    ''' No keeps the edits.
+    ''' </summary>
+    Private Sub DGVArtigos_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVArtigos.CellEnter
+
+        Try
+
+            If DGVArtigos.RowCount > 0 Then
+
+                If BCancelar Then
+
+                    If MsgBox(ClsIdioma.Traducoes("Pretende descartar as alterações realizadas") + "?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO")) = MsgBoxResult.No Then
+                        BCancelar = True
+                        Exit Sub
+                    Else
+                        BCancelar = False
+                    End If
+
+                End If
+
+                PBGravarVermelho.Visible = False
+                PBGravarBranco.Visible = True
+                ClsCores.CorTextos_Preto(LblNovo)
+                ClsCores.CorFundo_Branco(LblNovo)
+                PBDelete.Enabled = True
+
+                Dim conn1 As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+                conn1.Open()
+                Dim Cmd As New SqlClient.SqlCommand("SELECT * FROM ARTIGOS WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND CODIGO = @Codigo", conn1)
+                Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                Cmd.Parameters.AddWithValue("@Codigo", DGVArtigos.CurrentRow.Cells("Codigo").Value.ToString)
+                Dim DR As SqlClient.SqlDataReader = Cmd.ExecuteReader
+                ' A missing row, or a NULL column, shows as an empty field or an unticked box.
+                Dim Campo = Function(Nome As String) If(DR.HasRows AndAlso Not IsDBNull(DR.Item(Nome)), DR.Item(Nome).ToString, "")
+                If DR.HasRows Then DR.Read()
+                TxtCodigo.Text = Campo("Codigo")
+                TxtCodEAN.Text = Campo("Codigo2")
+                TxtDescricao.Text = Campo("Designacao")
+                TxtDescricao2.Text = Campo("Designacao2")
+                TxtFam.Text = Campo("Familia")
+                TxtIva.Text = Campo("N_IVA")
+                TxtUnidades.Text = Campo("Num_unidades")
+                ' Unidades holds the unit description that the save takes from TxtDescUnidades.
+                TxtDescUnidades.Text = Campo("Unidades")
+                TxtCDecimais.Text = ClsIdioma.NumberDecimalSeparator
+                TxtPreco1.Text = Campo("Preco1")
+                TxtPreco2.Text = Campo("Preco2")
+                TxtPreco3.Text = Campo("Preco3")
+                TxtPreco4.Text = Campo("Preco4")
+                ChkEnviar.Checked = (Campo("Enviar") = "True")
+                ChkEnviarPreco.Checked = (Campo("Flg_preco") = "True")
+                conn1.Close()
+
+                ' The family and VAT descriptions come from their tables, as when the codes are
+                ' typed.
+                TxtFam_Leave(TxtFam, Nothing)
+                TxtIVA_Leave(TxtIva, Nothing)
+
+                EditAllIn()
+            Else
+                TxtCodigo.Text = ""
+                TxtCodEAN.Text = ""
+                TxtDescricao.Text = ""
+                TxtDescricao2.Text = ""
+                TxtFam.Text = ""
+                TxtDescFamilia.Text = ""
+                TxtIva.Text = ""
+                TxtDescIva.Text = ""
+                TxtUnidades.Text = ""
+                TxtDescUnidades.Text = ""
+                TxtPreco1.Text = ""
+                TxtPreco2.Text = ""
+                TxtPreco3.Text = ""
+                TxtPreco4.Text = ""
+            End If
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+
+    End Sub
+
+    ''' <summary>
     ''' LblCancela, PBCancela and RSCancelar all cancel the same way. The flag must be set before
     ''' DGVArtigos_CellEnter runs.
     ''' </summary>
