@@ -4,7 +4,8 @@ Partial Public Class ClsIdioma
     ''' </summary>
     Public Shared decimalSeparator As String = ""
     Public Shared NumberDecimalSeparator As String = ""
-    Public Shared FileVersion As String = ""
+    ' The program's file version (AssemblyFileVersion, from the project's Version), shown in the titles.
+    Public Shared FileVersion As String = CType(Attribute.GetCustomAttribute(GetType(ClsIdioma).Assembly, GetType(Reflection.AssemblyFileVersionAttribute)), Reflection.AssemblyFileVersionAttribute).Version
 
 
 End Class
