@@ -225,7 +225,7 @@ Public Class FrmEnviarArtigos2
     End Sub
 
 
-    Private Sub PBCancelar_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PBCancelar_MouseHover(sender As Object, e As EventArgs) Handles PBCancelar.MouseHover
         'Muda a cor 
         CorBorder_Vermelho(RSCancelarVer)
         RSCancelarVer.Visible = True

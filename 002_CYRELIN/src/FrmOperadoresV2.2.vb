@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class FrmOperadoresV2
     Inherits System.Windows.Forms.Form
 
-    Private Sub LblGravar_Click(sender As Object, e As EventArgs)
+    Private Sub LblGravar_Click(sender As Object, e As EventArgs) Handles LblGravar.Click
 
         Dim StrConsulta As String
         Dim strConsulta2 As String
@@ -559,7 +559,7 @@ Partial Public Class FrmOperadoresV2
 
     End Sub
 
-    Private Sub DGVOperadores_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub DGVOperadores_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGVOperadores.CellFormatting
         ' Implementação da cor diferente para cada linha par permitindo 
         ' maior clarificação da informação quando se utilizar o group ou sort
 
@@ -596,5 +596,42 @@ Partial Public Class FrmOperadoresV2
         Me.DGVOperadores.AllowUserToResizeRows = False
 
     End Sub
+
+    ''' <summary>
+    ''' Puts the operator record into edit mode, as FrmLojasV2.EditAllIn does for shops: red
+    ''' header, save control shown, cancel controls hidden, white boxes and the edit outlines.
+    ''' </summary>
+    Private Function EditAllIn()
+        LblOperadoresEsq.Text = ClsIdioma.Traducoes("Editar")
+        ClsCores.CorFundo_Vermelho(LblOperadoresEsq)
+        ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+
+        RSGravar.Visible = True
+        PBGrava.Visible = True
+        LblGravar.Visible = True
+
+        ClsCores.CorFundo_Branco(TxtCodigo)
+        ClsCores.CorFundo_Branco(TxtDescricao)
+        ClsCores.CorFundo_Branco(TxtPassword)
+
+        RSCodigo.Visible = False
+        RSDescricao.Visible = False
+        RSPassword.Visible = False
+        RectangleShape1.Visible = False
+
+        RSCodigo2.Visible = True
+        RSDescricao2.Visible = True
+        RSPassword2.Visible = True
+        RectangleShape5.Visible = True
+
+        RSCancelar.Visible = False
+        PBCancela.Visible = False
+        LblCancela.Visible = False
+        PictureBox1.Visible = False
+        ClsCores.CorTextos_Branco(LblCancela)
+
+        DGVOperadores.Focus()
+
+    End Function
 
 End Class

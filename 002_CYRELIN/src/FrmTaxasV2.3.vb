@@ -610,7 +610,7 @@ Partial Public Class FrmTaxasV2
     '-----------------------------------------------------------------
     '--------------------- IMPEDIR DO USER MEXER NO GRID -------------
     '-----------------------------------------------------------------
-    Private Sub PnlSuperior_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlSuperior_MouseHover(sender As Object, e As EventArgs) Handles PnlSuperior.MouseHover
 
 
         ' ControlCollection.Remove does nothing for a panel that is not in PnlGlobal, so all six
@@ -646,6 +646,40 @@ Partial Public Class FrmTaxasV2
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlOutrosV2)
 
     End Sub
+    ''' <summary>
+    ''' Puts the rate record into edit mode, as FrmLojasV2.EditAllIn does for shops: red header,
+    ''' save control shown, cancel controls hidden, white boxes and the edit outlines.
+    ''' </summary>
+    Private Function EditAllIn()
+        LblTaxasEsq.Text = ClsIdioma.Traducoes("Editar")
+        ClsCores.CorFundo_Vermelho(LblTaxasEsq)
+        ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+
+        RSGravar.Visible = True
+        PBGrava.Visible = True
+        LblGravar.Visible = True
+
+        ClsCores.CorFundo_Branco(TxtCodigo)
+        ClsCores.CorFundo_Branco(TxtDescricao)
+        ClsCores.CorFundo_Branco(TxtValor)
+
+        RSCodigo.Visible = False
+        RSDescricao.Visible = False
+        RSValor.Visible = False
+
+        RSCodigo2.Visible = True
+        RSDescricao2.Visible = True
+        RSValor2.Visible = True
+
+        RSCancelar.Visible = False
+        PBCancela.Visible = False
+        LblCancela.Visible = False
+        PictureBox1.Visible = False
+        ClsCores.CorTextos_Branco(LblCancela)
+
+        DGVTaxas.Focus()
+
+    End Function
 #End Region
 
 

@@ -527,7 +527,7 @@ Partial Public Class FrmUnidadesV2
     ''' Remove does nothing for a panel that is not there. FrmPrincipalV2 is reached through its
     ''' default instance, so only that instance is affected.
     ''' </summary>
-    Private Sub PnlSuperior_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlSuperior_MouseHover(sender As Object, e As EventArgs) Handles PnlSuperior.MouseHover
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
@@ -536,7 +536,7 @@ Partial Public Class FrmUnidadesV2
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlOutrosV2)
     End Sub
 
-    Private Sub DGVTaxas_MouseHover(sender As Object, e As EventArgs)
+    Private Sub DGVTaxas_MouseHover(sender As Object, e As EventArgs) Handles DGVUnidades.MouseHover
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
