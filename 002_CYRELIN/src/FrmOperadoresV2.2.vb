@@ -634,4 +634,103 @@ Partial Public Class FrmOperadoresV2
 
     End Function
 
+    ''' <summary>
+    ''' Opens the send-operators wizard (FrmEnviarOperadores) in PnlGlobal, as FrmArtigosV2 does for
+    ''' articles.
+    ''' </summary>
+    Private Sub LblEnviar_Click(sender As Object, e As EventArgs) Handles LblEnviar.Click
+
+        Dim cntList() As String = {""}
+        Dim cnt As Integer = 0
+        For Each y As Object In FrmPrincipalV2.PnlGlobal.Controls
+            ReDim Preserve cntList(cnt)
+            cntList(cnt) = y.name
+            cnt += 1
+        Next
+
+        If cnt > 0 Then
+            For cnt = LBound(cntList) To UBound(cntList)
+                If FrmPrincipalV2.PnlGlobal.Controls.Find(cntList(cnt), True).Length > 0 Then
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(cntList(cnt))
+                End If
+            Next
+        End If
+
+        Dim newform As New FrmEnviarOperadores With {
+            .TopLevel = False,
+            .AutoSize = True
+            }
+        newform.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(newform)
+        newform.Show()
+
+    End Sub
+
+    ''' <summary>
+    ''' Operators have no receive wizard: every server is asked for its operators at once
+    ''' (ClsReceberOperadores writes them into UTILIZADORES), and the screen is opened again.
+    ''' </summary>
+    Private Sub LblReceber_Click(sender As Object, e As EventArgs) Handles LblReceber.Click
+
+        If GetPermissoes(My.Settings.NomeLogin, "ReceberDados") = 0 Then Exit Sub
+
+        If IPS_Servidores() = "" Then
+            MsgBox(ClsIdioma.Traducoes("Não existe nenhum Servidor criado"), MsgBoxStyle.Information, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            Exit Sub
+        End If
+
+        Cursor = Cursors.AppStarting
+        ClsReceberOperadores.Controlo = ""
+        For Each Ip_Servidor As String In IP().Split(";")
+            If Ip_Servidor <> "" Then ClsReceberOperadores.Recebe_pedido(Ip_Servidor, Porta_Servidores(), "/site/operadores")
+        Next
+        Cursor = Cursors.Default
+
+        ' A failure has already been reported by ClsReceberOperadores.
+        If ClsReceberOperadores.Controlo = "" Then
+            MsgBox(ClsIdioma.Traducoes("Operadores recebidos com sucesso") & "!", MsgBoxStyle.Information, ClsIdioma.Traducoes("INFORMAÇÃO"))
+        End If
+
+        Dim cntList() As String = {""}
+        Dim cnt As Integer = 0
+        For Each y As Object In FrmPrincipalV2.PnlGlobal.Controls
+            ReDim Preserve cntList(cnt)
+            cntList(cnt) = y.name
+            cnt += 1
+        Next
+
+        If cnt > 0 Then
+            For cnt = LBound(cntList) To UBound(cntList)
+                If FrmPrincipalV2.PnlGlobal.Controls.Find(cntList(cnt), True).Length > 0 Then
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(cntList(cnt))
+                End If
+            Next
+        End If
+
+        Dim newform As New FrmOperadoresV2 With {
+            .TopLevel = False,
+            .AutoSize = True
+            }
+        newform.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(newform)
+        newform.Show()
+
+    End Sub
+
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PBEnviar_Click(sender As Object, e As EventArgs) Handles PBEnviar.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
+        LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
+    Private Sub PBReceber_Click(sender As Object, e As EventArgs) Handles PBReceber.Click
+        LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
 End Class

@@ -680,6 +680,84 @@ Partial Public Class FrmTaxasV2
         DGVTaxas.Focus()
 
     End Function
+    ''' <summary>
+    ''' Opens the send-rates wizard (FrmEnviarTaxas) in PnlGlobal, as FrmArtigosV2 does for articles.
+    ''' </summary>
+    Private Sub LblEnviar_Click(sender As Object, e As EventArgs) Handles LblEnviar.Click
+
+        Dim cntList() As String = {""}
+        Dim cnt As Integer = 0
+        For Each y As Object In FrmPrincipalV2.PnlGlobal.Controls
+            ReDim Preserve cntList(cnt)
+            cntList(cnt) = y.name
+            cnt += 1
+        Next
+
+        If cnt > 0 Then
+            For cnt = LBound(cntList) To UBound(cntList)
+                If FrmPrincipalV2.PnlGlobal.Controls.Find(cntList(cnt), True).Length > 0 Then
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(cntList(cnt))
+                End If
+            Next
+        End If
+
+        Dim newform As New FrmEnviarTaxas With {
+            .TopLevel = False,
+            .AutoSize = True
+            }
+        newform.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(newform)
+        newform.Show()
+
+    End Sub
+
+    ''' <summary>
+    ''' Opens the receive-rates wizard (FrmReceberTaxas) in PnlGlobal.
+    ''' </summary>
+    Private Sub LblReceber_Click(sender As Object, e As EventArgs) Handles LblReceber.Click
+
+        Dim cntList() As String = {""}
+        Dim cnt As Integer = 0
+        For Each y As Object In FrmPrincipalV2.PnlGlobal.Controls
+            ReDim Preserve cntList(cnt)
+            cntList(cnt) = y.name
+            cnt += 1
+        Next
+
+        If cnt > 0 Then
+            For cnt = LBound(cntList) To UBound(cntList)
+                If FrmPrincipalV2.PnlGlobal.Controls.Find(cntList(cnt), True).Length > 0 Then
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(cntList(cnt))
+                End If
+            Next
+        End If
+
+        Dim newform As New FrmReceberTaxas With {
+            .TopLevel = False,
+            .AutoSize = True
+            }
+        newform.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(newform)
+        newform.Show()
+
+    End Sub
+
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PBEnviar_Click(sender As Object, e As EventArgs) Handles PBEnviar.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
+        LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
+    Private Sub PBReceber_Click(sender As Object, e As EventArgs) Handles PBReceber.Click
+        LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
 #End Region
 
 

@@ -553,4 +553,43 @@ Partial Public Class FrmUnidadesV2
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlOutrosV2)
     End Sub
+    ''' <summary>
+    ''' Opens the send-units wizard (FrmEnviarUnidades) in PnlGlobal, as FrmArtigosV2 does for articles.
+    ''' </summary>
+    Private Sub LblEnviar_Click(sender As Object, e As EventArgs) Handles LblEnviar.Click
+
+        Dim cntList() As String = {""}
+        Dim cnt As Integer = 0
+        For Each y As Object In FrmPrincipalV2.PnlGlobal.Controls
+            ReDim Preserve cntList(cnt)
+            cntList(cnt) = y.name
+            cnt += 1
+        Next
+
+        If cnt > 0 Then
+            For cnt = LBound(cntList) To UBound(cntList)
+                If FrmPrincipalV2.PnlGlobal.Controls.Find(cntList(cnt), True).Length > 0 Then
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(cntList(cnt))
+                End If
+            Next
+        End If
+
+        Dim newform As New FrmEnviarUnidades With {
+            .TopLevel = False,
+            .AutoSize = True
+            }
+        newform.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(newform)
+        newform.Show()
+
+    End Sub
+
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
+    Private Sub PBEnviar_Click(sender As Object, e As EventArgs) Handles PBEnviar.Click
+        LblEnviar_Click(LblEnviar, Nothing)
+    End Sub
+
 End Class
