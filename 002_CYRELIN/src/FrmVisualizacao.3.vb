@@ -11,6 +11,36 @@ Partial Public Class FrmVisualizacao
 #End Region
 
 #Region "FUNÇÕES, SUBROTINAS"
+    ''' <summary>
+    ''' Gives every terminal a FAMILIAPOSTO row per family of the company (new rows start with
+    ''' ENVIAR = 0, as a new family's blacklist starts empty), drops the rows of deleted families and
+    ''' lists the sections. DGVFamiliasPosto_CellEnter calls it again with Nothing as e after a
+    ''' toggle, with NFazDelete set: then only the families of the selected terminal are reloaded, so
+    ''' the terminal stays selected. The reload goes through Timer1, outside the grid's own events.
+    ''' </summary>
+    Private Sub FrmVisualizacao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If NFazDelete = False Then
+            TxtProcurarSeccoes.Text = Traducoes("Pesquisar")
+            TxtProcurarFamilias.Text = Traducoes("Pesquisar")
+
+            Dim myConnection As New SqlConnection(StrQueryLig)
+            myConnection.Open()
+            For Each StrSql In {"DELETE FROM FAMILIAPOSTO WHERE CODEMPRESA = @CodEmpresa AND CODFAMILIA NOT IN (SELECT CODFAMILIA FROM FAMILIAS WHERE CODEMPRESA = @CodEmpresa)",
+                                "INSERT INTO FAMILIAPOSTO (CODEMPRESA, CODPOSTO, CODFAMILIA, NOMEFAMILIA, ENVIAR) SELECT DISTINCT F.CODEMPRESA, B.POSTO, F.CODFAMILIA, F.NOMEFAMILIA, 0" &
+                                " FROM FAMILIAS F INNER JOIN BM5CAIXAIP B ON B.CODEMPRESA = F.CODEMPRESA WHERE F.CODEMPRESA = @CodEmpresa" &
+                                " AND NOT EXISTS (SELECT * FROM FAMILIAPOSTO P WHERE P.CODEMPRESA = F.CODEMPRESA AND P.CODPOSTO = B.POSTO AND P.CODFAMILIA = F.CODFAMILIA)"}
+                Dim comando As New SqlCommand(StrSql, myConnection)
+                comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                comando.ExecuteNonQuery()
+            Next
+            myConnection.Close()
+            myConnection.Dispose()
+
+            FilterDataD(Traducoes("Pesquisar"))
+        End If
+        Timer1.Enabled = True
+    End Sub
+
     Public Sub FilterDataD(ByVal ValoraProcurar As String)
 
         Dim str As String = StrQueryLig
@@ -83,7 +113,7 @@ Partial Public Class FrmVisualizacao
 
 #End Region
 #Region "BOTÕES"
-    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs)
+    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisa.Click
         ' Resetting the box to the placeholder sends FilterDataD down the "all registers of the
         ' company" branch.
         TxtProcurarSeccoes.Text = Traducoes("Pesquisar")
@@ -96,14 +126,14 @@ Partial Public Class FrmVisualizacao
     ''' <summary>
     ''' Clears the placeholder on focus so typed text does not get appended to it.
     ''' </summary>
-    Private Sub TxtProcurarSeccoes_Enter(sender As Object, e As EventArgs)
+    Private Sub TxtProcurarSeccoes_Enter(sender As Object, e As EventArgs) Handles TxtProcurarSeccoes.Enter
         If TxtProcurarSeccoes.Text = Traducoes("Pesquisar") Then
             TxtProcurarSeccoes.Text = ""
         End If
     End Sub
 
 
-    Private Sub TxtProcurarFamilias_Enter(sender As Object, e As EventArgs)
+    Private Sub TxtProcurarFamilias_Enter(sender As Object, e As EventArgs) Handles TxtProcurarFamilias.Enter
         If TxtProcurarFamilias.Text = Traducoes("Pesquisar") Then
             TxtProcurarFamilias.Text = ""
         End If
@@ -114,7 +144,7 @@ Partial Public Class FrmVisualizacao
     ''' Closes this view, empties the main panel and embeds a fresh organisation view, then restores
     ''' the sidebar colours.
     ''' </summary>
-    Private Sub LblCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click
         FrmPrincipal.Close()
 
         Dim a As String() = {""}
@@ -173,12 +203,12 @@ Partial Public Class FrmVisualizacao
     End Sub
 
 
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
         LblCancelar_Click(LblCancelar, Nothing)
     End Sub
 
 
-    Private Sub PBCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub PBCancelar_Click(sender As Object, e As EventArgs) Handles PBCancelar.Click
         LblCancelar_Click(LblCancelar, Nothing)
     End Sub
 
@@ -188,7 +218,7 @@ Partial Public Class FrmVisualizacao
     ''' and rewrites the blacklist of every family of the company. Unchecking only hides the clear
     ''' button.
     ''' </summary>
-    Private Sub ChkTodas_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkTodas_CheckedChanged(sender As Object, e As EventArgs) Handles ChkTodas.CheckedChanged
         If ChkTodas.Checked = True Then
             If TT = "1" Then
                 ControloGrid = "1"
@@ -296,7 +326,7 @@ Partial Public Class FrmVisualizacao
     ''' Clears the send mark on every family of the selected terminal, reloads the list and resets
     ''' the company's family blacklist.
     ''' </summary>
-    Private Sub PBChkVerF_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkVerF_Click(sender As Object, e As EventArgs) Handles PBChkVerF.Click
         ' Unchecking runs before ControloGrid is chosen below, so a reset of ControloGrid by the
         ' check box handler cannot undo that choice.
         ChkTodas.Checked = False
@@ -390,7 +420,7 @@ Partial Public Class FrmVisualizacao
     End Sub
 
 
-    Private Sub DGVTerminais2_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub DGVTerminais2_MouseClick(sender As Object, e As MouseEventArgs) Handles DGVTerminais2.MouseClick
         ' Any error skips only the failing statement. With no row selected, for example, the
         ' following statements still run.
         On Error GoTo L0
@@ -450,6 +480,50 @@ Partial Public Class FrmVisualizacao
         Exit Sub
 L0:
         Resume Next
+    End Sub
+
+    ''' <summary>
+    ''' Lists the terminals of the chosen section: those of its scale server (type 0) in
+    ''' DGVTerminais1 and of its POS server (type 1) in DGVTerminais2. A server saved without a
+    ''' section serves every section. FilterDataD and PBApagarPesquisa_Click call it with Nothing as
+    ''' e, so it reads only CurrentRow. Timer1 then loads the families of the first terminal.
+    ''' </summary>
+    Private Sub DGVSeccoes_MouseClick(sender As Object, e As MouseEventArgs) Handles DGVSeccoes.MouseClick
+        ' Any error skips only the failing statement; with no section selected the lists are empty.
+        On Error Resume Next
+        Dim IDSeccao As String = ""
+        IDSeccao = DGVSeccoes.CurrentRow.Cells("ID").Value.ToString
+        Dim Grelhas() As DataGridView = {DGVTerminais1, DGVTerminais2}
+        Dim NomesServidor() As Label = {LblNomeDes, LblNome2}
+        Dim SemTerminais() As Label = {LblSemTerminais1, LblSemTerminais2}
+
+        For Tipo As Integer = 0 To 1
+            Dim sqlCnn As New SqlConnection(StrQueryLig)
+            Dim sqlCmd As New SqlCommand("SELECT NOME FROM SERVIDORES WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND TIPOSERVIDOR = @Tipo AND (ID = @ID OR ID = '' OR ID IS NULL)", sqlCnn)
+            sqlCmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            sqlCmd.Parameters.AddWithValue("@Tipo", Tipo)
+            sqlCmd.Parameters.AddWithValue("@ID", IDSeccao)
+            sqlCnn.Open()
+            NomesServidor(Tipo).Text = CStr(If(sqlCmd.ExecuteScalar(), ""))
+            ' The columns are the ones the grids bind, so Posto stays the ninth selected cell.
+            sqlCmd.CommandText = "SELECT TIPOSERVIDOR, CASH_DESC, CASH_ID, ONOFF, SERVIDOR, POSTO FROM BM5CAIXAIP WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND TIPOSERVIDOR = @Tipo" &
+                                 " AND SERVIDOR IN (SELECT CODIGO FROM SERVIDORES WHERE CODEMPRESA = @CodEmpresa AND TIPOSERVIDOR = @Tipo AND (ID = @ID OR ID = '' OR ID IS NULL)) ORDER BY CASH_ID"
+            Dim sqlDt As New DataTable
+            Dim sqlDa As New SqlDataAdapter(sqlCmd)
+            sqlDa.Fill(sqlDt)
+            sqlCnn.Close()
+            sqlCnn.Dispose()
+
+            Grelhas(Tipo).DataSource = sqlDt
+            Grelhas(Tipo).ReadOnly = True
+            Grelhas(Tipo).SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            Grelhas(Tipo).AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
+            Grelhas(Tipo).AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
+            Grelhas(Tipo).AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
+            SemTerminais(Tipo).Visible = (Grelhas(Tipo).Rows.Count = 0)
+        Next
+
+        Timer1.Enabled = True
     End Sub
 #End Region
 

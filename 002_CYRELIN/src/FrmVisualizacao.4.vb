@@ -11,7 +11,7 @@ Partial Public Class FrmVisualizacao
     ''' FAMILIAS row with a rebuilt 128-byte blocking list and reloads the screen. Each write runs
     ''' on its own connection.
     ''' </summary>
-    Private Sub DGVFamiliasPosto_CellEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DGVFamiliasPosto_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamiliasPosto.CellEnter
         Dim StrCodPostoSend1 As String
         Dim StrCodigoFamiliaReaderSend1 As String
         Dim StrNomeFamiliaReaderSend1 As String
@@ -19,9 +19,9 @@ Partial Public Class FrmVisualizacao
         Dim StrFamiliaVariavelSend1 As String
         Dim StrCampoPostoSend1 As String
 
-        ' CellEnter fires whenever column 19 becomes the current cell, so moving onto it by
-        ' keyboard toggles the flag just as a click does.
-        If e.ColumnIndex = 19 And T1 = "" Then
+        ' CellEnter fires whenever the Enviar check column becomes the current cell, so moving onto
+        ' it by keyboard toggles the flag just as a click does.
+        If DGVFamiliasPosto.Columns(e.ColumnIndex).Name = "Enviar" And T1 = "" Then
             Dim EnviarConnectionSend1 As New SqlConnection
             EnviarConnectionSend1.ConnectionString = ClsLigacaoSql.StrQueryLig
             EnviarConnectionSend1.Open()
@@ -35,11 +35,11 @@ Partial Public Class FrmVisualizacao
 
             Dim EnviarCommandSend1 As New SqlCommand(EnviarQuerySend1, EnviarConnectionSend1)
             EnviarCommandSend1.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-            ' SelectedCells is indexed by position in the selection, not by column. Index 8 here
-            ' and index 21 below land on the terminal and family codes only when a whole row is
-            ' selected in each grid.
+            ' SelectedCells is indexed by position in the selection, not by column. Index 8 lands
+            ' on the terminal code (Posto) only when a whole row of DGVTerminais1 is selected. The
+            ' family code is read from the entered row's CodFamilia cell.
             EnviarCommandSend1.Parameters.AddWithValue("@CODPOSTO", Me.DGVTerminais1.SelectedCells(8).Value)
-            EnviarCommandSend1.Parameters.AddWithValue("@CODFAMILIA", Me.DGVFamiliasPosto.SelectedCells(21).Value)
+            EnviarCommandSend1.Parameters.AddWithValue("@CODFAMILIA", Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value)
             Dim EnviarReaderSend1 As SqlDataReader = EnviarCommandSend1.ExecuteReader
             ' With no matching row, or with NULL columns, the locals keep their defaults: the flag
             ' stays False and the codes stay Nothing, so the handler takes the turn-on branch.
@@ -298,7 +298,7 @@ Partial Public Class FrmVisualizacao
                 Else
                     ' The last non-empty entry between semicolons wins: "4;" gives "4", "2;5"
                     ' gives "5", and "" or ";" leave "0".
-                    Dim StrPostosTerminal1 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND1")
+                    Dim StrPostosTerminal1 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND1")
                     Dim Split1 As String() = StrPostosTerminal1.Split(";"c)
                     Dim terminal1 As String
                     For Each terminal1 In Split1
@@ -317,7 +317,7 @@ Partial Public Class FrmVisualizacao
                 If PLU2PostoSend1 <> 0 Then
                     V_StrCodPosto2 = PLU2PostoSend1
                 Else
-                    Dim StrPostosTerminal2 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND2")
+                    Dim StrPostosTerminal2 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND2")
                     Dim Split2 As String() = StrPostosTerminal2.Split(";"c)
                     Dim terminal2 As String
                     For Each terminal2 In Split2
@@ -334,7 +334,7 @@ Partial Public Class FrmVisualizacao
                 If PLU3PostoSend1 <> 0 Then
                     V_StrCodPosto3 = PLU3PostoSend1
                 Else
-                    Dim StrPostosTerminal3 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND3")
+                    Dim StrPostosTerminal3 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND3")
                     Dim Split3 As String() = StrPostosTerminal3.Split(";"c)
                     Dim terminal3 As String
                     For Each terminal3 In Split3
@@ -351,7 +351,7 @@ Partial Public Class FrmVisualizacao
                 If PLU4PostoSend1 <> 0 Then
                     V_StrCodPosto4 = PLU4PostoSend1
                 Else
-                    Dim StrPostosTerminal4 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND4")
+                    Dim StrPostosTerminal4 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND4")
                     Dim Split4 As String() = StrPostosTerminal4.Split(";"c)
                     Dim terminal4 As String
                     For Each terminal4 In Split4
@@ -368,7 +368,7 @@ Partial Public Class FrmVisualizacao
                 If PLU5PostoSend1 <> 0 Then
                     V_StrCodPosto5 = PLU5PostoSend1
                 Else
-                    Dim StrPostosTerminal5 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND5")
+                    Dim StrPostosTerminal5 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND5")
                     Dim Split5 As String() = StrPostosTerminal5.Split(";"c)
                     Dim terminal5 As String
                     For Each terminal5 In Split5
@@ -385,7 +385,7 @@ Partial Public Class FrmVisualizacao
                 If PLU6PostoSend1 <> 0 Then
                     V_StrCodPosto6 = PLU6PostoSend1
                 Else
-                    Dim StrPostosTerminal6 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND6")
+                    Dim StrPostosTerminal6 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND6")
                     Dim Split6 As String() = StrPostosTerminal6.Split(";"c)
                     Dim terminal6 As String
                     For Each terminal6 In Split6
@@ -402,7 +402,7 @@ Partial Public Class FrmVisualizacao
                 If PLU7PostoSend1 <> 0 Then
                     V_StrCodPosto7 = PLU7PostoSend1
                 Else
-                    Dim StrPostosTerminal7 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND7")
+                    Dim StrPostosTerminal7 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND7")
                     Dim Split7 As String() = StrPostosTerminal7.Split(";"c)
                     Dim terminal7 As String
                     For Each terminal7 In Split7
@@ -419,7 +419,7 @@ Partial Public Class FrmVisualizacao
                 If PLU8PostoSend1 <> 0 Then
                     V_StrCodPosto8 = PLU8PostoSend1
                 Else
-                    Dim StrPostosTerminal8 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND8")
+                    Dim StrPostosTerminal8 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND8")
                     Dim Split8 As String() = StrPostosTerminal8.Split(";"c)
                     Dim terminal8 As String
                     For Each terminal8 In Split8
@@ -436,7 +436,7 @@ Partial Public Class FrmVisualizacao
                 If PLU9PostoSend1 <> 0 Then
                     V_StrCodPosto9 = PLU9PostoSend1
                 Else
-                    Dim StrPostosTerminal9 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND9")
+                    Dim StrPostosTerminal9 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND9")
                     Dim Split9 As String() = StrPostosTerminal9.Split(";"c)
                     Dim terminal9 As String
                     For Each terminal9 In Split9
@@ -453,7 +453,7 @@ Partial Public Class FrmVisualizacao
                 If PLU10PostoSend1 <> 0 Then
                     V_StrCodPosto10 = PLU10PostoSend1
                 Else
-                    Dim StrPostosTerminal10 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND10")
+                    Dim StrPostosTerminal10 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND10")
                     Dim Split10 As String() = StrPostosTerminal10.Split(";"c)
                     Dim terminal10 As String
                     For Each terminal10 In Split10
@@ -590,7 +590,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND1" Then
                     V_StrCodPostoSemPosto1 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto1 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND1")
+                    Dim StrPostosTerminalSemPosto1 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND1")
                     Dim Split1 As String() = StrPostosTerminalSemPosto1.Split(";"c)
                     Dim terminal1 As String
                     For Each terminal1 In Split1
@@ -608,7 +608,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND2" Then
                     V_StrCodPostoSemPoste2 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto2 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND2")
+                    Dim StrPostosTerminalSemPosto2 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND2")
                     Dim Split2 As String() = StrPostosTerminalSemPosto2.Split(";"c)
                     Dim terminal2 As String
                     For Each terminal2 In Split2
@@ -625,7 +625,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND3" Then
                     V_StrCodPostoSemPoste3 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto3 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND3")
+                    Dim StrPostosTerminalSemPosto3 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND3")
                     Dim Split3 As String() = StrPostosTerminalSemPosto3.Split(";"c)
                     Dim terminal3 As String
                     For Each terminal3 In Split3
@@ -642,7 +642,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND4" Then
                     V_StrCodPostoSemPoste4 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto4 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND4")
+                    Dim StrPostosTerminalSemPosto4 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND4")
                     Dim Split4 As String() = StrPostosTerminalSemPosto4.Split(";"c)
                     Dim terminal4 As String
                     For Each terminal4 In Split4
@@ -659,7 +659,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND5" Then
                     V_StrCodPostoSemPoste5 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto5 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND5")
+                    Dim StrPostosTerminalSemPosto5 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND5")
                     Dim Split5 As String() = StrPostosTerminalSemPosto5.Split(";"c)
                     Dim terminal5 As String
                     For Each terminal5 In Split5
@@ -676,7 +676,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND6" Then
                     V_StrCodPostoSemPoste6 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto6 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND6")
+                    Dim StrPostosTerminalSemPosto6 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND6")
                     Dim Split6 As String() = StrPostosTerminalSemPosto6.Split(";"c)
                     Dim terminal6 As String
                     For Each terminal6 In Split6
@@ -693,7 +693,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND7" Then
                     V_StrCodPostoSemPoste7 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto7 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND7")
+                    Dim StrPostosTerminalSemPosto7 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND7")
                     Dim Split7 As String() = StrPostosTerminalSemPosto7.Split(";"c)
                     Dim terminal7 As String
                     For Each terminal7 In Split7
@@ -710,7 +710,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND8" Then
                     V_StrCodPostoSemPoste8 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto8 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND8")
+                    Dim StrPostosTerminalSemPosto8 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND8")
                     Dim Split8 As String() = StrPostosTerminalSemPosto8.Split(";"c)
                     Dim terminal8 As String
                     For Each terminal8 In Split8
@@ -727,7 +727,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND9" Then
                     V_StrCodPostoSemPoste9 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto9 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND9")
+                    Dim StrPostosTerminalSemPosto9 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND9")
                     Dim Split9 As String() = StrPostosTerminalSemPosto9.Split(";"c)
                     Dim terminal9 As String
                     For Each terminal9 In Split9
@@ -744,7 +744,7 @@ Partial Public Class FrmVisualizacao
                 If StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND10" Then
                     V_StrCodPostoSemPoste10 = "0"
                 Else
-                    Dim StrPostosTerminalSemPosto10 As String = GetPostosSEND(Me.DGVFamiliasPosto.SelectedCells(21).Value, "POSTOSSEND10")
+                    Dim StrPostosTerminalSemPosto10 As String = GetPostosSEND(Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value, "POSTOSSEND10")
                     Dim Split10 As String() = StrPostosTerminalSemPosto10.Split(";"c)
                     Dim terminal10 As String
                     For Each terminal10 In Split10

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class FrmVisualizacao
     Inherits System.Windows.Forms.Form
 
-    Private Sub DGVTerminais1_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub DGVTerminais1_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DGVTerminais1.CellMouseClick
         ' Any failing statement is skipped and the next one runs, so later steps such as binding
         ' the grid and resetting the search box still happen after a failed open, query or fill.
         On Error GoTo Erro
@@ -70,7 +70,7 @@ Erro:
         Resume Next
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The handler is given Nothing for its event args, so it must never read e.
         Call DGVTerminais1_CellMouseClick(DGVTerminais1, Nothing)
     End Sub
@@ -78,20 +78,20 @@ Erro:
     ''' <summary>
     ''' Each tick reloads families from the first terminal grid, which then disables the timer.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Call Button1_Click(Button1, Nothing)
     End Sub
-    Private Sub LblCancelar_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub LblCancelar_MouseLeave(sender As Object, e As EventArgs) Handles LblCancelar.MouseLeave
         RSCancelarVer.Visible = False
         PBCancelar.Visible = True
     End Sub
 
-    Private Sub PictureBox4_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub PictureBox4_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox4.MouseLeave
         RSCancelarVer.Visible = False
         PBCancelar.Visible = True
     End Sub
 
-    Private Sub PBCancelar_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub PBCancelar_MouseLeave(sender As Object, e As EventArgs) Handles PBCancelar.MouseLeave
         RSCancelarVer.Visible = False
         PBCancelar.Visible = True
     End Sub
@@ -100,19 +100,19 @@ Erro:
     ''' The hover shows the red-bordered rectangle in place of the cancel picture. The matching
     ''' MouseLeave handlers restore it.
     ''' </summary>
-    Private Sub LblCancelar_MouseHover(sender As Object, e As EventArgs)
+    Private Sub LblCancelar_MouseHover(sender As Object, e As EventArgs) Handles LblCancelar.MouseHover
         Call CorBorder_Vermelho(RSCancelarVer)
         RSCancelarVer.Visible = True
         PBCancelar.Visible = False
     End Sub
 
-    Private Sub PictureBox4_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PictureBox4_MouseHover(sender As Object, e As EventArgs) Handles PictureBox4.MouseHover
         Call CorBorder_Vermelho(RSCancelarVer)
         RSCancelarVer.Visible = True
         PBCancelar.Visible = False
     End Sub
 
-    Private Sub PBCancelar_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PBCancelar_MouseHover(sender As Object, e As EventArgs) Handles PBCancelar.MouseHover
         Call CorBorder_Vermelho(RSCancelarVer)
         RSCancelarVer.Visible = True
         PBCancelar.Visible = False
@@ -122,7 +122,7 @@ Erro:
     ''' This is the same load as for the first grid, but it reads from DGVTerminais2 and clears
     ''' ControloGrid.
     ''' </summary>
-    Private Sub DGVTerminais2_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub DGVTerminais2_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DGVTerminais2.CellMouseClick
         On Error GoTo Erro
 
         PBChkVerF.Visible = False
@@ -178,12 +178,12 @@ Erro:
         Resume Next
     End Sub
 
-    Private Sub PBApagarPesquisaFamilias_Click(sender As Object, e As EventArgs)
+    Private Sub PBApagarPesquisaFamilias_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisaFamilias.Click
         TxtProcurarFamilias.Text = Traducoes("Pesquisar")
         DGVFamiliasPosto.Focus()
     End Sub
 
-    Private Sub TxtProcurarFamilias_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtProcurarFamilias_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarFamilias.TextChanged
         FilterDataF(TxtProcurarFamilias.Text)
     End Sub
 
@@ -236,25 +236,25 @@ Erro:
     ''' <summary>
     ''' Tab and Delete are marked handled so the grid skips its own handling of those keys.
     ''' </summary>
-    Private Sub DGVFamiliasPosto_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DGVFamiliasPosto_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVFamiliasPosto.KeyDown
         If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub DGVSeccoes_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DGVSeccoes_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVSeccoes.KeyDown
         If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub DGVTerminais1_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DGVTerminais1_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVTerminais1.KeyDown
         If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub DGVTerminais2_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DGVTerminais2_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVTerminais2.KeyDown
         If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
             e.Handled = True
         End If
