@@ -229,7 +229,11 @@ Partial Public Class FrmImportarArtigos
         End If
     End Sub
 
-    'Combos 2,3,4.
+    'Combos 1,2,3,4.
+    Private Sub PBMostrarColuna1_Click(sender As Object, e As EventArgs) Handles PBMostrarColuna1.Click
+        CmbColuna1.DroppedDown = True
+    End Sub
+
     Private Sub PBMostrarColuna2_Click(sender As Object, e As EventArgs) Handles PBMostrarColuna2.Click
         CmbColuna2.DroppedDown = True
     End Sub
@@ -321,7 +325,7 @@ Partial Public Class FrmImportarArtigos
         PBImportarNormal.Visible = False
     End Sub
 
-    Private Sub PBImportarVer_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PBImportarVer_MouseHover(sender As Object, e As EventArgs) Handles RSImportarVer.MouseHover
         ClsCores.CorBorder_Vermelho(RSImportarVer)
         RSImportarVer.Visible = True
         PBImportarNormal.Visible = False

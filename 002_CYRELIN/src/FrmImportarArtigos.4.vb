@@ -18,6 +18,117 @@ Partial Public Class FrmImportarArtigos
     End Sub
 
     ''' <summary>
+    ''' Imports the previewed rows into ARTIGOS as ImpData imports a file. Each combo names the field
+    ''' of its file column (CmbColuna1 is the first), rows are upserted by code for the current
+    ''' company, rows without a code are skipped, and the same fix-ups run afterwards. The mapping,
+    ''' separator, file and extension are kept in the settings ImpData reads, and automatic mode
+    ''' can then be switched on. PBImportar and RSImportarVer call it with Nothing as e.
+    ''' </summary>
+    Private Sub LblImportar_Click(sender As Object, e As EventArgs) Handles LblImportar.Click
+        Dim Combos() As ComboBox = {CmbColuna1, CmbColuna2, CmbColuna3, CmbColuna4, CmbColuna5, CmbColuna6, CmbColuna7, CmbColuna8,
+                                    CmbColuna9, CmbColuna10, CmbColuna11, CmbColuna12, CmbColuna13, CmbColuna14, CmbColuna15, CmbColuna16}
+        ' The same texts PBRedefinir_Click fills the combos with, in the order of the settings below.
+        Dim Campos() As String = {ClsIdioma.Traducoes("Código"), ClsIdioma.Traducoes("Código EAN"), ClsIdioma.Traducoes("Descrição"),
+                                  ClsIdioma.Traducoes("Descrição") & "2", ClsIdioma.Traducoes("Família"), ClsIdioma.Traducoes("IVA"),
+                                  ClsIdioma.Traducoes("Unidade"), ClsIdioma.Traducoes("Preço") & "1", ClsIdioma.Traducoes("Preço") & "2",
+                                  ClsIdioma.Traducoes("Preço") & "3", ClsIdioma.Traducoes("Preço") & "4"}
+        ' The file column index of each field as text, "" when no combo names it.
+        Dim Colunas(Campos.Length - 1) As String
+        For c As Integer = 0 To Combos.Length - 1
+            Dim i As Integer = Array.IndexOf(Campos, CStr(Combos(c).SelectedItem))
+            If i >= 0 Then Colunas(i) = CStr(c)
+        Next
+
+        If Colunas(0) = "" Then
+            MsgBox(ClsIdioma.Traducoes("Indique a coluna do Código") + "!", vbInformation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            Exit Sub
+        End If
+
+        Me.Cursor = Cursors.WaitCursor
+        Dim Importados As Integer = 0
+        Try
+            Dim Empresa As String = NEmpresa()
+            Using conDataBaseUpdate As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+                conDataBaseUpdate.Open()
+                For Each Linha As DataGridViewRow In DGVArtigos.Rows
+                    ' An unmapped field is "", and an unmapped price "0.00", as in ImpData.
+                    Dim Valores(Campos.Length - 1) As String
+                    For i As Integer = 0 To Campos.Length - 1
+                        If Colunas(i) = "" Then
+                            Valores(i) = If(i >= 7, "0.00", "")
+                        Else
+                            Valores(i) = CStr(If(Linha.Cells(CInt(Colunas(i))).Value, ""))
+                        End If
+                    Next
+                    If Valores(6) = "P" Then Valores(6) = "Kg"
+                    If Valores(6) = "U" Then Valores(6) = "UN"
+
+                    If Valores(0).Trim <> "" Then
+                        Dim CmdString = "IF EXISTS(select * from Artigos where Codigo = @Codigo AND CODEMPRESA = @Empresa)
+                                             update Artigos set Unidades = @Unidade, Codigo2 = @EAN, Preco1 = @Preco, Designacao = @Designacao, Designacao2 = @Designacao2, Familia = @Familia, Iva = @Iva, Preco2 = @Preco2, Preco3 = @Preco3, Preco4 = @Preco4 where Codigo = @Codigo ELSE
+                                               insert into Artigos(Codigo,Unidades,Codigo2,Preco1,Designacao,Designacao2,Familia,Iva,Preco2,Preco3,Preco4,Codempresa) 
+                                            values(@Codigo, @Unidade, @EAN, @Preco, @Designacao, @Designacao2, @Familia, @Iva, @Preco2, @Preco3, @Preco4, @Empresa);"
+                        Dim cmdDataBase As New SqlClient.SqlCommand(CmdString, conDataBaseUpdate)
+                        cmdDataBase.Parameters.AddWithValue("@Codigo", Valores(0))
+                        cmdDataBase.Parameters.AddWithValue("@Empresa", If(Empresa, ""))
+                        cmdDataBase.Parameters.AddWithValue("@EAN", Valores(1))
+                        cmdDataBase.Parameters.AddWithValue("@Designacao", Valores(2))
+                        cmdDataBase.Parameters.AddWithValue("@Designacao2", Valores(3))
+                        cmdDataBase.Parameters.AddWithValue("@Familia", Valores(4))
+                        cmdDataBase.Parameters.AddWithValue("@Iva", Valores(5))
+                        cmdDataBase.Parameters.AddWithValue("@Unidade", Valores(6))
+                        cmdDataBase.Parameters.AddWithValue("@Preco", Valores(7))
+                        cmdDataBase.Parameters.AddWithValue("@Preco2", Valores(8))
+                        cmdDataBase.Parameters.AddWithValue("@Preco3", Valores(9))
+                        cmdDataBase.Parameters.AddWithValue("@Preco4", Valores(10))
+                        cmdDataBase.ExecuteNonQuery()
+                        Importados += 1
+                    End If
+                Next
+            End Using
+
+            UpdatePrecosSeparadorP("ARTIGOS", "PRECO1")
+            UpdatePrecos("ARTIGOS", "PRECO1")
+            UpdatePrecosSeparadorV("ARTIGOS", "PRECO1")
+            UpdateUnidadesKg()
+            UpdateUnidadesUn()
+            UpdateArtFam()
+            UpdateArtPr("PRECO2")
+            UpdateArtPr("PRECO3")
+            UpdateArtPr("PRECO4")
+            UpdatePrecos("ARTIGOS", "PRECO2")
+            UpdatePrecos("ARTIGOS", "PRECO3")
+            UpdatePrecos("ARTIGOS", "PRECO4")
+            UpdateArtIVA()
+            UpdateArtImportarNOK()
+
+            My.Settings.VCodigoDemo = Colunas(0)
+            My.Settings.VCEAN = Colunas(1) & ""
+            My.Settings.VCDesignacao1 = Colunas(2) & ""
+            My.Settings.VCDesignacao2 = Colunas(3) & ""
+            My.Settings.VCFamilia = Colunas(4) & ""
+            My.Settings.VCIva = Colunas(5) & ""
+            My.Settings.VCUnidade = Colunas(6) & ""
+            My.Settings.VCPreco = Colunas(7) & ""
+            My.Settings.VCPreco2 = Colunas(8) & ""
+            My.Settings.VCPreco3 = Colunas(9) & ""
+            My.Settings.VCPreco4 = Colunas(10) & ""
+            My.Settings.VCSeparador = TxtSeparador.Text.Trim
+            My.Settings.PathFileDemos = LblSelectFile.Text.Trim
+            My.Settings.ExtensionFileImport = IO.Path.GetExtension(LblSelectFile.Text.Trim)
+            My.Settings.Save()
+
+            ChkAuto.Visible = True
+            RSTarefa.Visible = True
+            Me.Cursor = Cursors.Default
+            MsgBox(ClsIdioma.Traducoes("Artigos importados com sucesso") + "! (" & Importados & ")", vbInformation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' CellFormatting is raised for each cell as it is painted, and each call walks every row
     ''' twice. The striping and row heights are therefore reapplied once per formatted cell, not
     ''' once per repaint.
@@ -223,6 +334,18 @@ Partial Public Class FrmImportarArtigos
     Private Sub PBCarregarFicheiro_MouseLeave(sender As Object, e As EventArgs) Handles PBCarregarFicheiro.MouseLeave
         RSCarregarFicheiro.Visible = False
         PBCarregarFicheiro.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The column combos are filled and put in ListaCombos as PBRedefinir does. Automatic mode can
+    ''' be switched on once a file has been imported (PathFileDemos), as the main window does.
+    ''' </summary>
+    Private Sub FrmImportarArtigos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PBRedefinir_Click(PBRedefinir, Nothing)
+        If My.Settings.PathFileDemos <> "" Then
+            ChkAuto.Visible = True
+            RSTarefa.Visible = True
+        End If
     End Sub
 
     Private Sub PBRedefinir_Click(sender As Object, e As EventArgs) Handles PBRedefinir.Click
@@ -464,11 +587,9 @@ Partial Public Class FrmImportarArtigos
     End Sub
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only if it is attached to DGVArtigos.KeyDown with
-    ''' AddHandler. Once attached, it marks Tab and Delete as handled, so grid key processing that
-    ''' checks Handled skips them.
+    ''' Marks Tab and Delete as handled, so grid key processing that checks Handled skips them.
     ''' </summary>
-    Private Sub DGVArtigos_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DGVArtigos_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVArtigos.KeyDown
         If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
             e.Handled = True
         End If

@@ -338,10 +338,11 @@ Partial Public Class FrmImportarArtigos
     Private Sub ImpData(ByRef selectedFile As String)
         EnvioImport = False
         Dim Path As String
-        ' A saved folder takes precedence. Otherwise the dialog value is passed to GetFiles, so it
-        ' must name a folder; if it does not, the error jumps to L0.
+        ' The saved file (Lbl1..6 and LblImportar keep the chosen file) gives the folder whose files
+        ' are imported. Otherwise the dialog value is passed to GetFiles, so it must name a folder;
+        ' if it does not, the error jumps to L0.
         If My.Settings.PathFileDemos <> "" Then
-            Path = My.Settings.PathFileDemos
+            Path = GetDirPath(My.Settings.PathFileDemos)
         Else
             Path = OpenFileDialog2.FileName
         End If
