@@ -760,7 +760,382 @@ Partial Public Class FrmTaxasV2
 
 #End Region
 
+#Region "EVENTOS DO EDITOR"
 
+    ''' <summary>
+    ''' Loads the current row into the boxes, as DGVLojas_CellEnter does for shops, and puts the
+    ''' editor back in its viewing look. It reads the row from CurrentRow and never from e, because
+    ''' the cancel handlers call it with Nothing. With unsaved edits (BCancelar) it asks first.
+    ''' </summary>
+    Private Sub DGVTaxas_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVTaxas.CellEnter
+        Try
+            If DGVTaxas.RowCount > 0 And Not DGVTaxas.CurrentRow Is Nothing Then
 
+                If BCancelar = True Then
+                    Select Case MsgBox(ClsIdioma.Traducoes("Pretende descartar as alterações realizadas") + "?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO"))
+                        Case MsgBoxResult.No
+                            BCancelar = True
+                            Exit Sub
+                        Case MsgBoxResult.Yes
+                            BCancelar = False
+                    End Select
+                End If
+
+                ClsCores.CorTextos_Vermelho(LblNome)
+                ClsCores.CorTextos_Preto(LblGravar)
+                ClsCores.CorTextos_PretoMAX(LblCancelar)
+                ClsCores.CorTextos_CinzaEscuro(LblIndicacao)
+                LblTaxasEsq.BackColor = Color.Silver
+                ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+                ClsCores.CorTextos_Branco(LblTaxasEsq)
+                LblTaxasEsq.Text = ClsIdioma.Traducoes("Taxas")
+
+                TxtCodigo.BackColor = Color.WhiteSmoke
+                TxtDescricao.BackColor = Color.WhiteSmoke
+                TxtValor.BackColor = Color.WhiteSmoke
+                RSCodigo.Visible = True
+                RSDescricao.Visible = True
+                RSValor.Visible = True
+                RSCodigo2.Visible = False
+                RSDescricao2.Visible = False
+                RSValor2.Visible = False
+
+                RSGravar.Visible = False
+                PBGrava.Visible = False
+                LblGravar.Visible = False
+                PBAllEmpresas.Visible = False
+                RSCancelar.Visible = False
+                PBCancela.Visible = False
+                LblCancela.Visible = False
+                PictureBox1.Visible = False
+                PBGravarVermelho.Visible = False
+                PBGravarBranco.Visible = True
+                ClsCores.CorTextos_Preto(LblNovo)
+                ClsCores.CorFundo_Branco(LblNovo)
+                PBDelete.Enabled = True
+
+                Dim Numero As String = ""
+                Dim Descricao As String = ""
+                Dim Valor As String = ""
+                Dim Enviar As Boolean = False
+
+                Dim Ligacao As New SqlClient.SqlConnection(StrQueryLig)
+                Ligacao.Open()
+                Dim Cmd As New SqlClient.SqlCommand("SELECT * FROM TAXAS WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND NUMERO = @Numero", Ligacao)
+                Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                Cmd.Parameters.Add("@Numero", SqlDbType.VarChar).Value = DGVTaxas.CurrentRow.Cells("Numero").Value.ToString()
+                Dim Leitor As SqlClient.SqlDataReader = Cmd.ExecuteReader
+
+                If Leitor.HasRows = True Then
+                    Leitor.Read()
+                    Numero = Leitor("Numero").ToString()
+                    If IsDBNull(Leitor("Descricao")) = False Then Descricao = Leitor("Descricao")
+                    If IsDBNull(Leitor("Taxa")) = False Then Valor = Leitor("Taxa").ToString()
+                    If IsDBNull(Leitor("Enviar")) = False Then Enviar = Leitor("Enviar")
+                End If
+                Ligacao.Close()
+                Ligacao.Dispose()
+
+                TxtCodigo.Text = Numero
+                TxtDescricao.Text = Descricao
+                TxtValor.Text = Valor
+                chkEnviar.Checked = Enviar
+            Else
+                TxtCodigo.Text = ""
+                TxtDescricao.Text = ""
+                TxtValor.Text = ""
+                chkEnviar.Checked = False
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A click on the delete icon column (Column1) asks, in PnlMsg, whether to delete the row;
+    ''' BtnSim_Click then deletes the rate whose code CellEnter put in TxtCodigo.
+    ''' </summary>
+    Private Sub DGVTaxas_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVTaxas.CellClick
+        If e.RowIndex >= 0 And DGVTaxas.Columns(e.ColumnIndex).Name = "Column1" Then
+            Dim Codigo As String = DGVTaxas.CurrentRow.Cells("Numero").Value.ToString
+            Dim Nome As String = DGVTaxas.CurrentRow.Cells("Descricao").Value.ToString
+            PnlMsg.Visible = True
+            lblSuperior.Text = ClsIdioma.Traducoes("Eliminar Taxa") + "?"
+            lblMsg.Text = (ClsIdioma.Traducoes("Deseja Eliminar a Taxa ") + "( " + Codigo + " - " + Nome + " ) ?")
+            BtnCancelar.Text = "       " + ClsIdioma.Traducoes("Cancelar").ToUpper
+            BtnSim.Text = "       " + ClsIdioma.Traducoes("Eliminar").ToUpper
+        End If
+    End Sub
+
+    Private Sub DGVTaxas_CellMouseMove(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DGVTaxas.CellMouseMove
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlOutrosV2)
+    End Sub
+
+    Private Sub DGVTaxas_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVTaxas.KeyDown
+        ' Tab and Delete are marked handled so the grid does not act on them.
+        If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub Panel2_MouseHover(sender As Object, e As EventArgs) Handles Panel2.MouseHover, Panel3.MouseHover, Panel4.MouseHover, Panel5.MouseHover, Panel6.MouseHover, Panel7.MouseHover, Panel8.MouseHover, Panel9.MouseHover, Panel11.MouseHover, PnlDireito.MouseHover, PnlEsqPrincipal.MouseHover, PnlEsquerdo.MouseHover, PnlSuperiorBlack.MouseHover, PnlSuperiorFamilia.MouseHover
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUnidadesV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlTaxasV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlUtilizadoresV2)
+        FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlOutrosV2)
+    End Sub
+
+    ''' <summary>
+    ''' The form closes and the organisation chart takes its place, as in FrmDepartamentosV2.
+    ''' </summary>
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click
+        Close()
+        Dim subMenu As New FrmOrganigramaV3 With {.TopLevel = False, .AutoSize = True}
+        subMenu.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(subMenu)
+        subMenu.Show()
+        FrmPrincipalV2.PnlGlobal.Select()
+        FrmPrincipalV2.BtnArtigos.BackgroundImage = My.Resources.artigos_menu_color_50x50
+        FrmPrincipalV2.BtnFamilias.BackgroundImage = My.Resources.familia_menu_color_50x50
+        FrmPrincipalV2.BtnLojas.BackgroundImage = My.Resources.loja_menu_color_50x50
+        FrmPrincipalV2.BtnDepartamentos.BackgroundImage = My.Resources.departamento_menu_color_50x50
+        FrmPrincipalV2.BtnUnidades.BackgroundImage = My.Resources.unidades_menu_color_50x50
+        FrmPrincipalV2.BtnTaxas.BackgroundImage = My.Resources.taxa_menu_color_50x50
+        FrmPrincipalV2.BtnUtilizadores.BackgroundImage = My.Resources.utilizadores_menu_color_50x50
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUtilizadores)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUtilizadores)
+        FrmPrincipalV2.PBHome.Image = My.Resources.home_white
+        ClsCores.CorFundo_Vermelho(FrmPrincipalV2.PBHome)
+    End Sub
+
+    Private Sub PBCancelar_Click(sender As Object, e As EventArgs) Handles PBCancelar.Click, PictureBox4.Click
+        LblCancelar_Click(LblCancelar, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' New-rate mode, as FrmDepartamentosV2.LblNovo_Click: red header, save shown, white empty
+    ''' boxes with the next free code, and no grid row selected.
+    ''' </summary>
+    Private Sub LblNovo_Click(sender As Object, e As EventArgs) Handles LblNovo.Click
+        LblTaxasEsq.Text = ClsIdioma.Traducoes("Nova Taxa")
+        ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+        ClsCores.CorFundo_Vermelho(LblTaxasEsq)
+        PBGravarBranco.Visible = False
+        PBGravarVermelho.Visible = True
+        ClsCores.CorTextos_Branco(LblNovo)
+        LblNovo.BackColor = Color.FromArgb(213, 37, 36)
+
+        RSGravar.Visible = True
+        PBGrava.Visible = True
+        LblGravar.Visible = True
+        PBAllEmpresas.Visible = True
+
+        ClsCores.CorFundo_Branco(TxtCodigo)
+        ClsCores.CorFundo_Branco(TxtDescricao)
+        ClsCores.CorFundo_Branco(TxtValor)
+        TxtDescricao.Text = ""
+        TxtValor.Text = ""
+        TxtCodigo.Text = MAXTaxasIva() + 1
+        TxtDescricao.Select()
+        TxtDescricao.Focus()
+
+        RSCodigo.Visible = False
+        RSDescricao.Visible = False
+        RSValor.Visible = False
+        RSCodigo2.Visible = True
+        RSDescricao2.Visible = True
+        RSValor2.Visible = True
+
+        DGVTaxas.ClearSelection()
+        BCancelar = False
+    End Sub
+
+    Private Sub PBGravarBranco_Click(sender As Object, e As EventArgs) Handles PBGravarBranco.Click
+        LblNovo_Click(LblNovo, Nothing)
+    End Sub
+
+    Private Sub PBGrava_Click(sender As Object, e As EventArgs) Handles PBGrava.Click, RSGravar.Click
+        LblGravar_Click(LblGravar, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Cancelling the edit reloads the current row; BCancelar is set first so CellEnter asks
+    ''' before discarding.
+    ''' </summary>
+    Private Sub LblCancela_Click(sender As Object, e As EventArgs) Handles LblCancela.Click, PBCancela.Click, RSCancelar.Click
+        BCancelar = True
+        DGVTaxas_CellEnter(DGVTaxas, Nothing)
+    End Sub
+
+    Private Sub LblCancelar_MouseHover(sender As Object, e As EventArgs) Handles LblCancelar.MouseHover, PBCancelar.MouseHover, PictureBox4.MouseHover, RSCancelarVer.MouseHover
+        ClsCores.CorBorder_Vermelho(RSCancelarVer)
+        RSCancelarVer.Visible = True
+        PBCancelar.Visible = False
+    End Sub
+
+    Private Sub LblCancelar_MouseLeave(sender As Object, e As EventArgs) Handles LblCancelar.MouseLeave, PBCancelar.MouseLeave, PictureBox4.MouseLeave
+        RSCancelarVer.Visible = False
+        PBCancelar.Visible = True
+    End Sub
+
+    Private Sub LblEnviar_MouseHover(sender As Object, e As EventArgs) Handles LblEnviar.MouseHover, PBEnviar.MouseHover, PictureBox9.MouseHover
+        ClsCores.CorBorder_Vermelho(RSEnviarVer)
+        RSEnviarVer.Visible = True
+        PBEnviar.Visible = False
+    End Sub
+
+    Private Sub LblEnviar_MouseLeave(sender As Object, e As EventArgs) Handles LblEnviar.MouseLeave, PBEnviar.MouseLeave, PictureBox9.MouseLeave
+        RSEnviarVer.Visible = False
+        PBEnviar.Visible = True
+    End Sub
+
+    Private Sub LblReceber_MouseHover(sender As Object, e As EventArgs) Handles LblReceber.MouseHover, PBReceber.MouseHover, PictureBox8.MouseHover
+        ClsCores.CorBorder_Vermelho(RSReceberVer)
+        RSReceberVer.Visible = True
+        PBReceber.Visible = False
+    End Sub
+
+    Private Sub LblReceber_MouseLeave(sender As Object, e As EventArgs) Handles LblReceber.MouseLeave, PBReceber.MouseLeave, PictureBox8.MouseLeave
+        RSReceberVer.Visible = False
+        PBReceber.Visible = True
+    End Sub
+
+    Private Sub TxtCodigo_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtCodigo.KeyDown, TxtDescricao.KeyDown, TxtValor.KeyDown
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
+            SendKeys.Send("{TAB}")
+        ElseIf e.KeyCode = Keys.Up Then
+            SendKeys.Send("+{TAB}")
+        End If
+    End Sub
+
+    Private Sub TxtCodigo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodigo.KeyPress
+        Dim KeyAscii As Short = Asc(e.KeyChar)
+        KeyAscii = SoNumeros(KeyAscii)
+        If KeyAscii = 0 Or KeyAscii = 32 Then
+            e.Handled = True
+        End If
+        VerificaAlteracoes(DirectCast(sender, Control))
+    End Sub
+
+    Private Sub TxtDescricao_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDescricao.KeyPress
+        VerificaAlteracoes(DirectCast(sender, Control))
+    End Sub
+
+    Private Sub TxtValor_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtValor.KeyPress
+        If Not Char.IsNumber(e.KeyChar) And Not CStr(e.KeyChar) = Chr(Keys.Back) And Not CStr(e.KeyChar) = "," Then
+            e.Handled = True
+        End If
+        If CStr(e.KeyChar) = "," And (InStr(TxtValor.Text, ",") > 0) Then
+            e.Handled = True
+        End If
+        VerificaAlteracoes(DirectCast(sender, Control))
+    End Sub
+
+    ''' <summary>
+    ''' A box the user has changed switches the editor into edit mode. Text set from code clears
+    ''' Modified, which also raises this event, so only a box left modified counts.
+    ''' </summary>
+    Private Sub ValueChanged(sender As Object, e As EventArgs) Handles TxtCodigo.ModifiedChanged, TxtDescricao.ModifiedChanged, TxtValor.ModifiedChanged
+        If DirectCast(sender, TextBox).Modified Then VerificaAlteracoes(DirectCast(sender, Control))
+    End Sub
+
+    ''' <summary>
+    ''' Switches the form into edit mode, as FrmDepartamentosV2.VerificaAlteracoes does. A new
+    ''' record keeps its header; unsaved edits set BCancelar so CellEnter asks before discarding.
+    ''' </summary>
+    Private Sub VerificaAlteracoes(ctl As Control)
+        If LblTaxasEsq.Text <> ClsIdioma.Traducoes("Nova Taxa") Then
+            LblTaxasEsq.Text = ClsIdioma.Traducoes("Editar")
+        End If
+        ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
+        ClsCores.CorFundo_Vermelho(LblTaxasEsq)
+        RSGravar.Visible = True
+        PBGrava.Visible = True
+        LblGravar.Visible = True
+        PBAllEmpresas.Visible = True
+        ClsCores.CorFundo_Branco(TxtCodigo)
+        ClsCores.CorFundo_Branco(TxtDescricao)
+        ClsCores.CorFundo_Branco(TxtValor)
+        RSCodigo.Visible = False
+        RSDescricao.Visible = False
+        RSValor.Visible = False
+        RSCodigo2.Visible = True
+        RSDescricao2.Visible = True
+        RSValor2.Visible = True
+        RSCancelar.Visible = True
+        PBCancela.Visible = True
+        LblCancela.Visible = True
+        PictureBox1.Visible = True
+        ClsCores.CorTextos_Preto(LblCancela)
+        BCancelar = (LblTaxasEsq.Text = ClsIdioma.Traducoes("Editar"))
+    End Sub
+
+    Private Sub TxtProcurarTaxas_Enter(sender As Object, e As EventArgs) Handles TxtProcurarTaxas.Enter
+        If TxtProcurarTaxas.Text = ClsIdioma.Traducoes("Pesquisar") Then
+            TxtProcurarTaxas.Text = ""
+        End If
+    End Sub
+
+    Private Sub TxtProcurarTaxas_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarTaxas.TextChanged
+        FilterData(TxtProcurarTaxas.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Rebinds the grid to the rates whose code or description holds the search text, or to all
+    ''' of the company's rates when the box is empty or shows the placeholder.
+    ''' </summary>
+    Public Sub FilterData(ByVal ValoraProcurar As String)
+        Dim Sql As String
+        If TxtProcurarTaxas.Text <> ClsIdioma.Traducoes("Pesquisar") And TxtProcurarTaxas.Text.Length > 0 Then
+            Sql = "SELECT NUMERO, DESCRICAO FROM TAXAS WITH (NOLOCK) WHERE (DESCRICAO LIKE '%' + @Procurar + '%' OR NUMERO LIKE '%' + @Procurar + '%') AND CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
+            PBApagarPesquisa.Visible = True
+        Else
+            Sql = "SELECT NUMERO, DESCRICAO FROM TAXAS WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
+            PBApagarPesquisa.Visible = False
+        End If
+
+        Dim Ligacao As New SqlClient.SqlConnection(StrQueryLig)
+        Dim Cmd As New SqlClient.SqlCommand(Sql, Ligacao)
+        Cmd.Parameters.AddWithValue("@Procurar", If(ValoraProcurar, ""))
+        Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Dim Adaptador As New SqlClient.SqlDataAdapter(Cmd)
+        Dim Tabela As New DataTable
+        Adaptador.Fill(Tabela)
+        Ligacao.Dispose()
+
+        DGVTaxas.DataSource = Tabela
+        DGVTaxas.ReadOnly = True
+        DGVTaxas.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        For i As Integer = 0 To DGVTaxas.Rows.Count - 1
+            DGVTaxas.Rows(i).Height = 30
+        Next
+    End Sub
+
+    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisa.Click
+        TxtProcurarTaxas.Text = ClsIdioma.Traducoes("Pesquisar")
+        FilterData(TxtProcurarTaxas.Text)
+        DGVTaxas.Focus()
+    End Sub
+
+#End Region
 
 End Class
