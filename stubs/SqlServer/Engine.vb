@@ -435,7 +435,6 @@ Public Class Engine
     End Function
 
     ' ---------- running SQL on SQLite ----------
-    Private usedVars As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
     Private Function Lookup(name As String) As SqlParam
         Dim v As SqlParam = Nothing
@@ -447,8 +446,11 @@ Public Class Engine
     Private Function Command(sql As String) As SqliteCommand
         Dim cmd = conn.CreateCommand()
         cmd.CommandText = sql
-        For Each name In usedVars
-            Dim p = Lookup(name)
+        Dim bound As New HashSet(Of String)
+        For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(sql, "@[\w#$]+")
+            If Not bound.Add(m.Value) Then Continue For
+            Dim p = All().FirstOrDefault(Function(x) VarName(x.Name) = m.Value)
+            If p Is Nothing Then Continue For
             Dim v = p.Value
             If v Is Nothing Then
                 v = DBNull.Value
@@ -457,10 +459,20 @@ Public Class Engine
             ElseIf TypeOf v Is Decimal Then
                 v = CDec(v).ToString(CultureInfo.InvariantCulture)
             End If
-            cmd.Parameters.AddWithValue(VarName(name), v)
+            cmd.Parameters.AddWithValue(m.Value, v)
         Next
-        usedVars.Clear()
         Return cmd
+    End Function
+
+    Private Iterator Function All() As IEnumerable(Of SqlParam)
+        For Each v In vars.Values
+            Yield v
+        Next
+        If params IsNot Nothing Then
+            For Each v In params.Values
+                Yield v
+            Next
+        End If
     End Function
 
     Private Function NonQuery(sql As String) As Long
@@ -643,7 +655,7 @@ Public Class Engine
                     i += 4 : Continue While
                 End If
                 If x.Text.ToLower() = "sys" AndAlso t(i + 2).IsWord("objects", "tables") Then
-                    o.Add("(SELECT __OBJNAME(name) AS object_id, name AS name, 'U' AS type, 'USER_TABLE' AS type_desc FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite^_%' ESCAPE '^')")
+                    o.Add("(SELECT __OBJNAME(name) AS object_id, name COLLATE CI AS name, 'U' AS type, 'USER_TABLE' AS type_desc FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite^_%' ESCAPE '^')")
                     i += 3 : Continue While
                 End If
             End If
@@ -727,7 +739,6 @@ Public Class Engine
                     o.Add(Q(x.Text))
                 Case TK.Var
                     Lookup(x.Text)
-                    usedVars.Add(x.Text)
                     o.Add(VarName(x.Text))
                 Case TK.Sym
                     If x.Text = "+" AndAlso ((i > 0 AndAlso IsStringOperand(t(i - 1))) OrElse IsStringOperand(nx)) Then
