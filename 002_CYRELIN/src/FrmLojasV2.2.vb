@@ -6,7 +6,7 @@ Partial Public Class FrmLojasV2
     Public WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Public WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 
-    Private Sub FrmLojas_Load(sender As Object, e As EventArgs)
+    Private Sub FrmLojas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Definição do contador a 0
         contador = 0
@@ -405,7 +405,7 @@ Partial Public Class FrmLojasV2
     ''' <summary>
     ''' Rounding is applied again to both panels on every resize, and row heights are reset to 30.
     ''' </summary>
-    Private Sub FrmLojasV2_SizeChanged(sender As Object, e As EventArgs)
+    Private Sub FrmLojasV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
 
         ClsRoundObjetos.ArredondaObjetos(PnlEsqPrincipal)
         ClsRoundObjetos.ArredondaObjetos(PnlDireito)

@@ -3043,5 +3043,51 @@ Partial Public Class FrmLojasV2
         Esconde_Mostra_Empr()
     End Sub
 
+    ''' <summary>
+    ''' Shows the cards whose code label holds a store and hides the empty ones. The right arrow
+    ''' shows when the second page (card 7 on) has a store.
+    ''' </summary>
+    Public Sub Esconde_Mostra_Empr()
+        Dim Cartoes() As Panel = {PnlEmp1, PnlEmp2, PnlEmp3, PnlEmp4, PnlEmp5, PnlEmp6, PnlEmp7, PnlEmp8, PnlEmp9,
+            PnlEmp10, PnlEmp11, PnlEmp12, PnlEmp13, PnlEmp14, PnlEmp15, PnlEmp16, PnlEmp17, PnlEmp18}
+        Dim Codigos() As Label = {LblCodEmpresa1, LblCodEmpresa2, LblCodEmpresa3, LblCodEmpresa4, LblCodEmpresa5, LblCodEmpresa6,
+            LblCodEmpresa7, LblCodEmpresa8, LblCodEmpresa9, LblCodEmpresa10, LblCodEmpresa11, LblCodEmpresa12,
+            LblCodEmpresa13, LblCodEmpresa14, LblCodEmpresa15, LblCodEmpresa16, LblCodEmpresa17, LblCodEmpresa18}
+        For i As Integer = 0 To 17
+            Cartoes(i).Visible = Codigos(i).Text <> ""
+        Next
+        PictureBoxDireita.Visible = LblCodEmpresa7.Text <> ""
+    End Sub
+
+    ''' <summary>
+    ''' One column of the current company's stores, in store order, as a ";"-separated list that
+    ''' PBGrelha_Click splits onto the cards. An empty value is sent as a space, so it still takes
+    ''' its card and the codes, names and locations stay paired.
+    ''' </summary>
+    Private Function Get_Lojas(Coluna As String) As String
+        Dim Lista As String = ""
+        Using Ligacao As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+            Ligacao.Open()
+            Dim Cmd As New SqlClient.SqlCommand("SELECT " & Coluna & " FROM IP WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY POSTO", Ligacao)
+            Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            Dim Leitor As SqlClient.SqlDataReader = Cmd.ExecuteReader
+            While Leitor.Read()
+                Lista = Lista & If(Leitor(0).ToString = "", " ", Leitor(0).ToString) & ";"
+            End While
+        End Using
+        Return Lista
+    End Function
+
+    Public Function Get_CodigoLoja() As String
+        Return Get_Lojas("POSTO")
+    End Function
+
+    Public Function Get_NomeLoja() As String
+        Return Get_Lojas("NOMEPOSTO")
+    End Function
+
+    Public Function Get_LocationLoja() As String
+        Return Get_Lojas("LOCALIZACAO")
+    End Function
 
 End Class

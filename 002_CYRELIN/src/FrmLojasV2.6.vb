@@ -136,4 +136,72 @@ Partial Public Class FrmLojasV2
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Highlights the store card named by Objeto_Lbl ("LblCodEmpresa" for card 1, then
+    ''' "LblCodEmpresa2" to "LblCodEmpresa18") and loads the store whose code is Desc into the edit
+    ''' fields, as FrmEmpresasV2.Click_Empresas does for companies. It always returns Nothing.
+    ''' </summary>
+    Public Function Click_Empresas(DGV As DataGridView, Objeto_Lbl As String, Desc As String) As String
+        Dim Campos() As TextBox = {TxtCodigo, TxtNomeLoja, TxtAno, TxtLocalizacao, TxtArmazem, TxtIp, TxtResponsavel, TxtTelefone, TxtEmail}
+        Try
+            If DGV.RowCount > 0 Then
+                Dim Marcas() As Microsoft.VisualBasic.PowerPacks.RectangleShape = {RSPnl1, RSPnl2, RSPnl3, RSPnl4, RSPnl5, RSPnl6,
+                    RSPnl7, RSPnl8, RSPnl9, RSPnl10, RSPnl11, RSPnl12, RSPnl13, RSPnl14, RSPnl15, RSPnl16, RSPnl17, RSPnl18}
+                Dim Apagar() As PictureBox = {PBDelEmp1, PBDelEmp2, PBDelEmp3, PBDelEmp4, PBDelEmp5, PBDelEmp6, PBDelEmp7, PBDelEmp8,
+                    PBDelEmp9, PBDelEmp10, PBDelEmp11, PBDelEmp12, PBDelEmp13, PBDelEmp14, PBDelEmp15, PBDelEmp16, PBDelEmp17, PBDelEmp18}
+                ' The labels of each card: name, code caption, code, location caption and location.
+                ' Card 1's name label is LblNomeEmpresa, without a number.
+                Dim Etiquetas()() As Label = {
+                    New Label() {LblNomeEmpresa, LblCodEmp1, LblCodEmpresa1, LblLocEmp1, LblLocEmpresa1},
+                    New Label() {LblNomeEmpresa2, LblCodEmp2, LblCodEmpresa2, LblLocEmp2, LblLocEmpresa2},
+                    New Label() {LblNomeEmpresa3, LblCodEmp3, LblCodEmpresa3, LblLocEmp3, LblLocEmpresa3},
+                    New Label() {LblNomeEmpresa4, LblCodEmp4, LblCodEmpresa4, LblLocEmp4, LblLocEmpresa4},
+                    New Label() {LblNomeEmpresa5, LblCodEmp5, LblCodEmpresa5, LblLocEmp5, LblLocEmpresa5},
+                    New Label() {LblNomeEmpresa6, LblCodEmp6, LblCodEmpresa6, LblLocEmp6, LblLocEmpresa6},
+                    New Label() {LblNomeEmpresa7, LblCodEmp7, LblCodEmpresa7, LblLocEmp7, LblLocEmpresa7},
+                    New Label() {LblNomeEmpresa8, LblCodEmp8, LblCodEmpresa8, LblLocEmp8, LblLocEmpresa8},
+                    New Label() {LblNomeEmpresa9, LblCodEmp9, LblCodEmpresa9, LblLocEmp9, LblLocEmpresa9},
+                    New Label() {LblNomeEmpresa10, LblCodEmp10, LblCodEmpresa10, LblLocEmp10, LblLocEmpresa10},
+                    New Label() {LblNomeEmpresa11, LblCodEmp11, LblCodEmpresa11, LblLocEmp11, LblLocEmpresa11},
+                    New Label() {LblNomeEmpresa12, LblCodEmp12, LblCodEmpresa12, LblLocEmp12, LblLocEmpresa12},
+                    New Label() {LblNomeEmpresa13, LblCodEmp13, LblCodEmpresa13, LblLocEmp13, LblLocEmpresa13},
+                    New Label() {LblNomeEmpresa14, LblCodEmp14, LblCodEmpresa14, LblLocEmp14, LblLocEmpresa14},
+                    New Label() {LblNomeEmpresa15, LblCodEmp15, LblCodEmpresa15, LblLocEmp15, LblLocEmpresa15},
+                    New Label() {LblNomeEmpresa16, LblCodEmp16, LblCodEmpresa16, LblLocEmp16, LblLocEmpresa16},
+                    New Label() {LblNomeEmpresa17, LblCodEmp17, LblCodEmpresa17, LblLocEmp17, LblLocEmpresa17},
+                    New Label() {LblNomeEmpresa18, LblCodEmp18, LblCodEmpresa18, LblLocEmp18, LblLocEmpresa18}}
+                ' The chosen card gets its marker and white text on red; every other card goes back to
+                ' black on white with its marker hidden.
+                For i As Integer = 0 To 17
+                    Dim Escolhido As Boolean = Objeto_Lbl = "LblCodEmpresa" & If(i = 0, "", CStr(i + 1))
+                    Marcas(i).Visible = Escolhido
+                    For Each Etiqueta As Label In Etiquetas(i)
+                        If Escolhido Then ClsCores.CorTextos_Branco(Etiqueta) : ClsCores.CorFundo_Vermelho(Etiqueta) Else ClsCores.CorTextos_Preto(Etiqueta) : ClsCores.CorFundo_Branco(Etiqueta)
+                    Next
+                    If Escolhido Then ClsCores.CorFundo_Vermelho(Marcas(i)) : ClsCores.CorFundo_Vermelho(Apagar(i)) Else ClsCores.CorFundo_Branco(Apagar(i))
+                Next
+
+                ' The store is read for the current company; with no match the fields are left empty.
+                Using Ligacao As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+                    Ligacao.Open()
+                    Dim Cmd As New SqlCommand("SELECT POSTO, NOMEPOSTO, ANOATUAL, LOCALIZACAO, ARMAZEM, IP, RESPONSAVEL, TELEFONE, EMAIL FROM IP WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND POSTO = @Posto", Ligacao)
+                    Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                    Cmd.Parameters.AddWithValue("@Posto", If(Desc, ""))
+                    Dim Leitor As SqlDataReader = Cmd.ExecuteReader
+                    Dim Encontrou As Boolean = Leitor.Read()
+                    For i As Integer = 0 To Campos.Length - 1
+                        Campos(i).Text = If(Encontrou, Leitor(i).ToString, "")
+                    Next
+                End Using
+            Else
+                For Each Campo As TextBox In Campos
+                    Campo.Text = ""
+                Next
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+        Return Nothing
+    End Function
+
 End Class
