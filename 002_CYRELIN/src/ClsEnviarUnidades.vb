@@ -35,7 +35,7 @@ Public Class ClsEnviarUnidades
         Dim Total As Long
         Dim Str As String = ""
 
-        Str = "SELECT * FROM " & CmdSql & " WITH(NOLOCK) WHERE ENVIAR = 1 OR SELECTED = 1 AND CODEMPRESA = @CodEmpresa"
+        Str = "SELECT * FROM " & CmdSql & " WITH(NOLOCK) WHERE (ENVIAR = 1 OR SELECTED = 1) AND CODEMPRESA = @CodEmpresa"
         Total = ToTalUnidades()
 
         cmd = New SqlCommand(Str, strCmdSql)
