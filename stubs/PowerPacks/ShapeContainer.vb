@@ -53,6 +53,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 End If
             Next
             Region = area
+            X11Shape.Apply(Me, area)
         End Sub
 
         Private Function ShapeAt(pt As Point) As Shape
@@ -88,6 +89,19 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 ShapeChanged()
             End If
             _lastSize = Size
+        End Sub
+
+        ' Form auto-scaling scales the controls; the shapes go with them (and the size the anchors
+        ' count from, so the resize that follows does not move them again).
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            If factor.Width = 1.0F AndAlso factor.Height = 1.0F Then Return
+            For Each s In _shapes
+                Dim simple = TryCast(s, SimpleShape)
+                If simple IsNot Nothing Then simple.ScaleBy(factor.Width, factor.Height)
+            Next
+            _lastSize = New Size(CInt(Math.Round(_lastSize.Width * factor.Width)), CInt(Math.Round(_lastSize.Height * factor.Height)))
+            ShapeChanged()
         End Sub
 
         Private Sub SetHot(s As Shape)

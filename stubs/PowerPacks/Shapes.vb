@@ -275,6 +275,11 @@ Namespace Microsoft.VisualBasic.PowerPacks
             _bounds = r
         End Sub
 
+        Friend Sub ScaleBy(fx As Single, fy As Single)
+            _bounds = New Rectangle(CInt(Math.Round(_bounds.X * fx)), CInt(Math.Round(_bounds.Y * fy)),
+                                    CInt(Math.Round(_bounds.Width * fx)), CInt(Math.Round(_bounds.Height * fy)))
+        End Sub
+
         ''' <summary>Outline of the shape fitted in r.</summary>
         Protected Friend MustOverride Function Outline(r As Rectangle) As GraphicsPath
 
