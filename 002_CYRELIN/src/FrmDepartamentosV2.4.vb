@@ -540,6 +540,62 @@ Partial Public Class FrmDepartamentosV2
     End Sub
 
     ''' <summary>
+    ''' Loads the chosen section into the editor in its viewing look. LblCancela_Click calls it with
+    ''' e = Nothing, so the row comes from CurrentRow, never from e.
+    ''' </summary>
+    Private Sub DGVDepartamentos_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVDepartamentos.CellEnter
+        Try
+            If DGVDepartamentos.RowCount > 0 And DGVDepartamentos.CurrentRow IsNot Nothing Then
+
+                ' Unsaved edits are dropped only when the user agrees.
+                If BCancelar = True Then
+                    If MsgBox(ClsIdioma.Traducoes("Pretende descartar as alterações realizadas") + "?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO")) = MsgBoxResult.No Then Exit Sub
+                    BCancelar = False
+                End If
+
+                LblDepartamentoEsq.Text = ClsIdioma.Traducoes("Secções")
+                ClsCores.CorFundo_Vermelho(LblDepartamentoEsq)
+                ClsCores.CorFundo_Vermelho(PnlSuperiorDepart)
+                TxtDescDep.BackColor = Color.WhiteSmoke
+                TxtID.BackColor = Color.WhiteSmoke
+
+                RSDesc.Visible = True
+                RSID.Visible = True
+                RSDesc2.Visible = False
+                RSID2.Visible = False
+
+                RSGravar.Visible = False
+                PBGrava.Visible = False
+                LblGravar.Visible = False
+                RSCancelar.Visible = False
+                PBCancela.Visible = False
+                LblCancela.Visible = False
+                PictureBox5.Visible = False
+
+                PBGravarVermelho.Visible = False
+                PBGravarBranco.Visible = True
+                ClsCores.CorTextos_Preto(LblNovo)
+                ClsCores.CorFundo_Branco(LblNovo)
+                PBDelete.Enabled = True
+
+                Dim Linha As DataGridViewRow = DGVDepartamentos.CurrentRow
+                TxtID.Text = Linha.Cells("Cash_ID").Value & ""
+                TxtDescDep.Text = Linha.Cells("Cash_Desc").Value & ""
+                TxtDDNSIP.Text = Linha.Cells("Cash_IP").Value & ""
+                TxtIPLoja.Text = MGetIPTerminais(Linha.Cells("CodEmpresa").Value & "")
+
+            Else
+                TxtID.Text = ""
+                TxtDescDep.Text = ""
+                TxtDDNSIP.Text = ""
+                TxtIPLoja.Text = ""
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Switches the form to the edit look and hides the cancel controls. Focus ends on the grid. It
     ''' returns Nothing and callers ignore the result.
     ''' </summary>
