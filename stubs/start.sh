@@ -1,0 +1,35 @@
+# Starts what CYRELIN needs from stubs/ and sets the environment it runs with. Source it:
+#   . stubs/start.sh
+# - the Windows sign-in stand-in (a local Kerberos realm, stubs/krb5-realm.sh),
+# - the SQL Server stand-in (stubs/SqlServer) on 127.0.0.1:1433 with SQL Browser on UDP 1434,
+# - the shop terminal stand-in (stubs/Terminal) on 127.0.0.1:7878,
+# - the firmware server stand-in (stubs/Firmware) on 127.0.0.1:8079, reached through http_proxy,
+# - Xvfb on :99 when there is no display.
+# State (databases, terminal data, Kerberos realm) goes under $CYRELIN_STATE (default /tmp/cyrelin-stubs).
+_stubs="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
+. "$_stubs/krb5-env.sh"
+mkdir -p "$CYRELIN_STATE"
+sh "$_stubs/krb5-realm.sh" || return 1
+
+_start() { # name, then the command
+  local name=$1; shift
+  if [ -f "$CYRELIN_STATE/$name.pid" ] && kill -0 "$(cat "$CYRELIN_STATE/$name.pid")" 2>/dev/null; then return 0; fi
+  nohup "$@" >"$CYRELIN_STATE/$name.log" 2>&1 &
+  echo $! >"$CYRELIN_STATE/$name.pid"
+}
+_start sql mono "$_stubs/SqlServer/bin/Release/net48/SqlServer.exe" "$CYRELIN_STATE/sql" 1433 CYRELIN=YOUR_DB_PASSWORD
+_start terminal mono "$_stubs/Terminal/bin/Release/net48/Terminal.exe" 127.0.0.1:7878 "$CYRELIN_STATE/terminal"
+if [ -f "$_stubs/Firmware/bin/Release/net48/Firmware.exe" ]; then
+  _start firmware mono "$_stubs/Firmware/bin/Release/net48/Firmware.exe" 127.0.0.1:8079 "${CYRELIN_FIRMWARE:-$CYRELIN_STATE/firmware}"
+fi
+if [ -z "${DISPLAY:-}" ]; then
+  _start xvfb Xvfb :99 -screen 0 1600x1000x24 -nolisten tcp
+  export DISPLAY=:99
+fi
+export MONO_IOMAP=all LANG=pt_PT.UTF-8 LC_ALL=pt_PT.UTF-8
+export http_proxy=http://127.0.0.1:8079 no_proxy=127.0.0.1,localhost
+for _i in $(seq 1 100); do
+  (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && (exec 3<>/dev/tcp/127.0.0.1/7878) 2>/dev/null && break
+  sleep 0.2
+done
+unset _i _stubs
