@@ -2,12 +2,12 @@ Partial Class FrmEmpresasV2
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' No Handles clause is attached, so this runs only when called directly or attached to an
-    ''' event with AddHandler. sender and e are never read. The steps are: switch which buttons and
-    ''' panels show, restyle labels and inputs, fill up to eighteen code and name slot pairs from
-    ''' semicolon-separated lists, then refresh the slots with Esconde_Mostra_Empr.
+    ''' Runs on PBGrelha.Click and from FrmEmpresasV2_Load, which passes e = Nothing; sender and e
+    ''' are never read. The steps are: switch which buttons and panels show, restyle labels and
+    ''' inputs, fill up to eighteen code and name slot pairs from semicolon-separated lists, then
+    ''' refresh the slots with Esconde_Mostra_Empr.
     ''' </summary>
-    Private Sub PBGrelha_Click(sender As Object, e As EventArgs)
+    Private Sub PBGrelha_Click(sender As Object, e As EventArgs) Handles PBGrelha.Click
 
         ' PBLista with PBListaRed, and PBGrelha with PBGrelhaRed, are switched as opposite pairs.
         ' Afterwards PBLista and PBGrelhaRed show, while PBListaRed and PBGrelha are hidden. If
@@ -2087,5 +2087,46 @@ Partial Class FrmEmpresasV2
 
     End Sub
 
+    ''' <summary>
+    ''' Shows the cards whose code label holds a company and hides the empty ones. The right arrow
+    ''' shows when the second page (card 7 on) has a company.
+    ''' </summary>
+    Public Sub Esconde_Mostra_Empr()
+        Dim Cartoes() As Panel = {PnlEmp1, PnlEmp2, PnlEmp3, PnlEmp4, PnlEmp5, PnlEmp6, PnlEmp7, PnlEmp8, PnlEmp9,
+            PnlEmp10, PnlEmp11, PnlEmp12, PnlEmp13, PnlEmp14, PnlEmp15, PnlEmp16, PnlEmp17, PnlEmp18}
+        Dim Codigos() As Label = {LblCodEmpresa1, LblCodEmpresa2, LblCodEmpresa3, LblCodEmpresa4, LblCodEmpresa5, LblCodEmpresa6,
+            LblCodEmpresa7, LblCodEmpresa8, LblCodEmpresa9, LblCodEmpresa10, LblCodEmpresa11, LblCodEmpresa12,
+            LblCodEmpresa13, LblCodEmpresa14, LblCodEmpresa15, LblCodEmpresa16, LblCodEmpresa17, LblCodEmpresa18}
+        For i As Integer = 0 To 17
+            Cartoes(i).Visible = Codigos(i).Text <> ""
+        Next
+        PictureBoxDireita.Visible = LblCodEmpresa7.Text <> ""
+    End Sub
+
+    ''' <summary>
+    ''' One column of the companies, in the grid's order (so card n is grid row n), as a
+    ''' ";"-separated list that PBGrelha_Click splits onto the cards. An empty value is sent as a
+    ''' space, so it still takes its card and codes and names stay paired.
+    ''' </summary>
+    Private Function Get_Empresas(Coluna As String) As String
+        Dim Lista As String = ""
+        Using Ligacao As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+            Ligacao.Open()
+            Dim Cmd As New SqlClient.SqlCommand("SELECT " & Coluna & " FROM EMPRESAS WITH (NOLOCK) ORDER BY CAST(CODEMPRESA AS INT)", Ligacao)
+            Dim Leitor As SqlClient.SqlDataReader = Cmd.ExecuteReader
+            While Leitor.Read()
+                Lista = Lista & If(Leitor(0).ToString = "", " ", Leitor(0).ToString) & ";"
+            End While
+        End Using
+        Return Lista
+    End Function
+
+    Public Function Get_Codigo() As String
+        Return Get_Empresas("CODEMPRESA")
+    End Function
+
+    Public Function Get_Nome() As String
+        Return Get_Empresas("NOMEEMPRESA")
+    End Function
 
 End Class

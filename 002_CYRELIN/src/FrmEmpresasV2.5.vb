@@ -16,7 +16,7 @@ Partial Public Class FrmEmpresasV2
 
 #Region "Botões"
 
-    Private Sub ValueChanged(sender As Object, e As EventArgs)
+    Private Sub ValueChanged(sender As Object, e As EventArgs) Handles TxtCodigo.ModifiedChanged, TxtDescricao.ModifiedChanged
         VerificaAlteracoes(CType(sender, Control))
     End Sub
 
@@ -77,7 +77,7 @@ Partial Public Class FrmEmpresasV2
     ''' Opens the article list first; the edit look is applied only when the header is not "Nova
     ''' Empresa", so a company being created keeps its header.
     ''' </summary>
-    Private Sub PBMostrarArt_Click(sender As Object, e As EventArgs)
+    Private Sub PBMostrarArt_Click(sender As Object, e As EventArgs) Handles PBMostrarArt.Click
         CmbArtigos.DroppedDown = True
         If LblEmpresasEsq.Text <> traducoes("Nova Empresa") Then
             LblEmpresasEsq.Text = traducoes("Editar")
@@ -108,7 +108,7 @@ Partial Public Class FrmEmpresasV2
     ''' <summary>
     ''' Same as PBMostrarArt_Click but for the family list.
     ''' </summary>
-    Private Sub PBMostrarFam_Click(sender As Object, e As EventArgs)
+    Private Sub PBMostrarFam_Click(sender As Object, e As EventArgs) Handles PBMostrarFam.Click
         CmbFamilias.DroppedDown = True
         If LblEmpresasEsq.Text <> traducoes("Nova Empresa") Then
             LblEmpresasEsq.Text = traducoes("Editar")
@@ -142,7 +142,7 @@ Partial Public Class FrmEmpresasV2
     ''' Closes this form, then shows a new organisation view in the main window's PnlGlobal and
     ''' resets the side menu to its unselected look, with Home highlighted.
     ''' </summary>
-    Private Sub LblCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click
         Me.Close()
         If FormIsOpen(Application.OpenForms, GetType(FrmOrganigramaV3)) = True Then
             ' TopLevel must be False before a Form can be added to another control's Controls
@@ -209,7 +209,7 @@ Partial Public Class FrmEmpresasV2
     ''' Switches to grid view, stores the choice in the Cinterno setting, and reloads the companies
     ''' form in PnlGlobal.
     ''' </summary>
-    Private Sub PBLista_Click(sender As Object, e As EventArgs)
+    Private Sub PBLista_Click(sender As Object, e As EventArgs) Handles PBLista.Click
         My.Settings.Cinterno = True
         My.Settings.Save()
 
@@ -325,7 +325,7 @@ L1:     If Err.Number = 5 Then GoTo L0
     ''' per 1000 px page). The Do Until loops test for exact equality, so the step must divide 1000
     ''' evenly.
     ''' </summary>
-    Private Sub TimerDireita_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerDireita_Tick(sender As Object, e As EventArgs) Handles TimerDireita.Tick
         If pnlPrincipal.Left = -100 Then
             Do Until pnlPrincipal.Left = -1100
                 pnlPrincipal.Left = pnlPrincipal.Left - 200
@@ -368,7 +368,7 @@ L1:     If Err.Number = 5 Then GoTo L0
     ''' <summary>
     ''' Reverse of TimerDireita_Tick: -1100 back to -100, or -2100 back to -1100, 200 px per step.
     ''' </summary>
-    Private Sub TimerEsquerda_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerEsquerda_Tick(sender As Object, e As EventArgs) Handles TimerEsquerda.Tick
         If pnlPrincipal.Left = -1100 Then
             Do Until pnlPrincipal.Left = -100
                 pnlPrincipal.Left = pnlPrincipal.Left + 200
@@ -401,7 +401,7 @@ L1:     If Err.Number = 5 Then GoTo L0
     ''' Drops the edit look before paging: header back to "Empresas", fields WhiteSmoke, white save
     ''' icon. The slide itself runs in TimerEsquerda.
     ''' </summary>
-    Private Sub PictureBoxEsquerda_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBoxEsquerda_Click(sender As Object, e As EventArgs) Handles PictureBoxEsquerda.Click
 
 
         CorTextos_Vermelho(LblNovo)
@@ -445,7 +445,7 @@ L1:     If Err.Number = 5 Then GoTo L0
     ''' <summary>
     ''' Same reset as PictureBoxEsquerda_Click, then pages right through TimerDireita.
     ''' </summary>
-    Private Sub PictureBoxDireita_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBoxDireita_Click(sender As Object, e As EventArgs) Handles PictureBoxDireita.Click
 
 
         CorTextos_Vermelho(LblNovo)
@@ -543,27 +543,27 @@ L1:     If Err.Number = 5 Then GoTo L0
         Click_Empresas(DGVEmpresas, "LblCodEmpresa12", LblCodEmpresa12.Text)
     End Sub
 
-    Private Sub PnlEmp13_Click(sender As Object, e As EventArgs)
+    Private Sub PnlEmp13_Click(sender As Object, e As EventArgs) Handles PnlEmp13.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa13", LblCodEmpresa13.Text)
     End Sub
 
-    Private Sub PnlEmp14_Click(sender As Object, e As EventArgs)
+    Private Sub PnlEmp14_Click(sender As Object, e As EventArgs) Handles PnlEmp14.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa14", LblCodEmpresa14.Text)
     End Sub
 
-    Private Sub PnlEmp15_Click(sender As Object, e As EventArgs)
+    Private Sub PnlEmp15_Click(sender As Object, e As EventArgs) Handles PnlEmp15.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa15", LblCodEmpresa15.Text)
     End Sub
 
-    Private Sub PnlEmp16_Click(sender As Object, e As EventArgs)
+    Private Sub PnlEmp16_Click(sender As Object, e As EventArgs) Handles PnlEmp16.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa16", LblCodEmpresa16.Text)
     End Sub
 
-    Private Sub PnlEmp17_Click(sender As Object, e As EventArgs)
+    Private Sub PnlEmp17_Click(sender As Object, e As EventArgs) Handles PnlEmp17.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa17", LblCodEmpresa17.Text)
     End Sub
 
-    Private Sub PnlEmp18_Click(sender As Object, e As EventArgs)
+    Private Sub PnlEmp18_Click(sender As Object, e As EventArgs) Handles PnlEmp18.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa18", LblCodEmpresa18.Text)
     End Sub
 

@@ -2,42 +2,79 @@ Imports System.Data.SqlClient
 Partial Public Class FrmEmpresasV2
     Inherits System.Windows.Forms.Form
 
+    Private Sub PBDelEmp1_Click(sender As Object, e As EventArgs) Handles PBDelEmp1.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa", LblCodEmpresa1.Text)
+        Delete_Empresas(DGVEmpresas, LblCodEmpresa1.Text, LblNomeEmpresa.Text, Me.ChkAtual.CheckState)
+    End Sub
+    Private Sub PBDelEmp2_Click(sender As Object, e As EventArgs) Handles PBDelEmp2.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa2", LblCodEmpresa2.Text)
+        Delete_Empresas(DGVEmpresas, LblCodEmpresa2.Text, LblNomeEmpresa2.Text, Me.ChkAtual.CheckState)
+    End Sub
+    Private Sub PBDelEmp3_Click(sender As Object, e As EventArgs) Handles PBDelEmp3.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa3", LblCodEmpresa3.Text)
+        Delete_Empresas(DGVEmpresas, LblCodEmpresa3.Text, LblNomeEmpresa3.Text, Me.ChkAtual.CheckState)
+    End Sub
+    Private Sub PBDelEmp4_Click(sender As Object, e As EventArgs) Handles PBDelEmp4.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa4", LblCodEmpresa4.Text)
+        Delete_Empresas(DGVEmpresas, LblCodEmpresa4.Text, LblNomeEmpresa4.Text, Me.ChkAtual.CheckState)
+    End Sub
+    Private Sub PBDelEmp5_Click(sender As Object, e As EventArgs) Handles PBDelEmp5.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa5", LblCodEmpresa5.Text)
+        Delete_Empresas(DGVEmpresas, LblCodEmpresa5.Text, LblNomeEmpresa5.Text, Me.ChkAtual.CheckState)
+    End Sub
+    Private Sub PBDelEmp6_Click(sender As Object, e As EventArgs) Handles PBDelEmp6.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa6", LblCodEmpresa6.Text)
+        Delete_Empresas(DGVEmpresas, LblCodEmpresa6.Text, LblNomeEmpresa6.Text, Me.ChkAtual.CheckState)
+    End Sub
     Private Sub PBDelEmp7_Click(sender As Object, e As EventArgs) Handles PBDelEmp7.Click
-        ' Every slot passes the same ChkAtual state. A CheckState converts to Boolean as True for
-        ' both Checked and Indeterminate, so only Unchecked lets the delete go ahead.
+        ' Each icon first loads its own card's company, so ChkAtual holds that company's in-use flag.
+        ' A CheckState converts to Boolean as True for both Checked and Indeterminate, so only
+        ' Unchecked lets the delete go ahead.
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa7", LblCodEmpresa7.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa7.Text, LblNomeEmpresa7.Text, Me.ChkAtual.CheckState)
     End Sub
     Private Sub PBDelEmp8_Click(sender As Object, e As EventArgs) Handles PBDelEmp8.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa8", LblCodEmpresa8.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa8.Text, LblNomeEmpresa8.Text, Me.ChkAtual.CheckState)
     End Sub
     Private Sub PBDelEmp9_Click(sender As Object, e As EventArgs) Handles PBDelEmp9.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa9", LblCodEmpresa9.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa9.Text, LblNomeEmpresa9.Text, Me.ChkAtual.CheckState)
     End Sub
     Private Sub PBDelEmp10_Click(sender As Object, e As EventArgs) Handles PBDelEmp10.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa10", LblCodEmpresa10.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa10.Text, LblNomeEmpresa10.Text, Me.ChkAtual.CheckState)
     End Sub
     Private Sub PBDelEmp11_Click(sender As Object, e As EventArgs) Handles PBDelEmp11.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa11", LblCodEmpresa11.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa11.Text, LblNomeEmpresa11.Text, Me.ChkAtual.CheckState)
     End Sub
     Private Sub PBDelEmp12_Click(sender As Object, e As EventArgs) Handles PBDelEmp12.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa12", LblCodEmpresa12.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa12.Text, LblNomeEmpresa12.Text, Me.ChkAtual.CheckState)
     End Sub
     Private Sub PBDelEmp13_Click(sender As Object, e As EventArgs) Handles PBDelEmp13.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa13", LblCodEmpresa13.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa13.Text, LblNomeEmpresa13.Text, Me.ChkAtual.CheckState)
     End Sub
-    Private Sub PBDelEmp14_Click(sender As Object, e As EventArgs)
+    Private Sub PBDelEmp14_Click(sender As Object, e As EventArgs) Handles PBDelEmp14.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa14", LblCodEmpresa14.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa14.Text, LblNomeEmpresa14.Text, Me.ChkAtual.CheckState)
     End Sub
-    Private Sub PBDelEmp15_Click(sender As Object, e As EventArgs)
+    Private Sub PBDelEmp15_Click(sender As Object, e As EventArgs) Handles PBDelEmp15.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa15", LblCodEmpresa15.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa15.Text, LblNomeEmpresa15.Text, Me.ChkAtual.CheckState)
     End Sub
-    Private Sub PBDelEmp16_Click(sender As Object, e As EventArgs)
+    Private Sub PBDelEmp16_Click(sender As Object, e As EventArgs) Handles PBDelEmp16.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa16", LblCodEmpresa16.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa16.Text, LblNomeEmpresa16.Text, Me.ChkAtual.CheckState)
     End Sub
-    Private Sub PBDelEmp17_Click(sender As Object, e As EventArgs)
+    Private Sub PBDelEmp17_Click(sender As Object, e As EventArgs) Handles PBDelEmp17.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa17", LblCodEmpresa17.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa17.Text, LblNomeEmpresa17.Text, Me.ChkAtual.CheckState)
     End Sub
-    Private Sub PBDelEmp18_Click(sender As Object, e As EventArgs)
+    Private Sub PBDelEmp18_Click(sender As Object, e As EventArgs) Handles PBDelEmp18.Click
+        Click_Empresas(DGVEmpresas, "LblCodEmpresa18", LblCodEmpresa18.Text)
         Delete_Empresas(DGVEmpresas, LblCodEmpresa18.Text, LblNomeEmpresa18.Text, Me.ChkAtual.CheckState)
     End Sub
 

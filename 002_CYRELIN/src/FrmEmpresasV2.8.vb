@@ -55,7 +55,7 @@ Partial Public Class FrmEmpresasV2
     ''' <summary>
     ''' Only column 0 gets the hand cursor, marking it as the clickable column.
     ''' </summary>
-    Private Sub DGVEmpresas_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DGVEmpresas_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVEmpresas.CellMouseEnter
         If e.ColumnIndex = 0 Then
             Me.Cursor = Cursors.Hand
         Else
@@ -66,7 +66,7 @@ Partial Public Class FrmEmpresasV2
     ''' <summary>
     ''' Any click in a grid cell restores the placeholder when the search box is empty.
     ''' </summary>
-    Private Sub DGVEmpresas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGVEmpresas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVEmpresas.CellContentClick
 
         If TxtProcurar.Text.Length = 0 Then
             ' The placeholder is passed through Traducoes, so it follows the interface language.
@@ -75,7 +75,7 @@ Partial Public Class FrmEmpresasV2
 
     End Sub
 
-    Private Sub PBDelete_Click(sender As Object, e As EventArgs)
+    Private Sub PBDelete_Click(sender As Object, e As EventArgs) Handles PBDelete.Click
 
         ' Deletion is refused only when exactly one company remains, so the last company cannot be
         ' removed from this button.
@@ -355,19 +355,19 @@ Partial Public Class FrmEmpresasV2
     ''' On hover the picture box is hidden and the red-bordered shape shown in its place; the
     ''' matching MouseLeave handler swaps them back.
     ''' </summary>
-    Private Sub PBCancelar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PBCancelar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBCancelar.MouseHover
         CorBorder_Vermelho(RSCancelarVer)
         RSCancelarVer.Visible = True
         PBCancelar.Visible = False
     End Sub
 
-    Private Sub PBReceberVer_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PBReceberVer_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBReceber.MouseHover
         CorBorder_Vermelho(RSReceberVer)
         RSReceberVer.Visible = True
         PBReceber.Visible = False
     End Sub
 
-    Private Sub PBEnviar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PBEnviar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBEnviar.MouseHover
         CorBorder_Vermelho(RSEnviarVer)
         RSEnviarVer.Visible = True
         PBEnviar.Visible = False
@@ -377,19 +377,19 @@ Partial Public Class FrmEmpresasV2
     ''' The label and the picture box share the same hover effect, so both parts of the button react
     ''' alike.
     ''' </summary>
-    Private Sub LblCancelar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LblCancelar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblCancelar.MouseHover
         CorBorder_Vermelho(RSCancelarVer)
         RSCancelarVer.Visible = True
         PBCancelar.Visible = False
     End Sub
 
-    Private Sub LblReceber_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LblReceber_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblReceber.MouseHover
         CorBorder_Vermelho(RSReceberVer)
         RSReceberVer.Visible = True
         PBReceber.Visible = False
     End Sub
 
-    Private Sub LblEnviar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LblEnviar_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblEnviar.MouseHover
         CorBorder_Vermelho(RSEnviarVer)
         RSEnviarVer.Visible = True
         PBEnviar.Visible = False
@@ -398,33 +398,33 @@ Partial Public Class FrmEmpresasV2
     ''' <summary>
     ''' Restores the normal picture box hidden on hover.
     ''' </summary>
-    Private Sub PBCancelar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PBCancelar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBCancelar.MouseLeave
         RSCancelarVer.Visible = False
         PBCancelar.Visible = True
 
     End Sub
 
-    Private Sub PBReceber_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PBReceber_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBReceber.MouseLeave
         RSReceberVer.Visible = False
         PBReceber.Visible = True
     End Sub
 
-    Private Sub PBEnviar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PBEnviar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBEnviar.MouseLeave
         RSEnviarVer.Visible = False
         PBEnviar.Visible = True
     End Sub
 
-    Private Sub LblCancelar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LblCancelar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblCancelar.MouseLeave
         RSCancelarVer.Visible = False
         PBCancelar.Visible = True
     End Sub
 
-    Private Sub LblReceber_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LblReceber_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblReceber.MouseLeave
         RSReceberVer.Visible = False
         PBReceber.Visible = True
     End Sub
 
-    Private Sub LblEnviar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LblEnviar_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblEnviar.MouseLeave
         RSEnviarVer.Visible = False
         PBEnviar.Visible = True
     End Sub
@@ -579,7 +579,7 @@ Partial Public Class FrmEmpresasV2
         Click_Empresas(DGVEmpresas, "LblCodEmpresa12", LblCodEmpresa12.Text)
     End Sub
 
-    Private Sub LblCodEmpresa13_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmpresa13_Click(sender As Object, e As EventArgs) Handles LblCodEmpresa13.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa13", LblCodEmpresa13.Text)
     End Sub
 
@@ -591,73 +591,136 @@ Partial Public Class FrmEmpresasV2
         Click_Empresas(DGVEmpresas, "LblCodEmpresa13", LblCodEmpresa13.Text)
     End Sub
 
-    Private Sub LblCodEmpresa14_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmpresa14_Click(sender As Object, e As EventArgs) Handles LblCodEmpresa14.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa14", LblCodEmpresa14.Text)
     End Sub
 
-    Private Sub LblCodEmp14_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmp14_Click(sender As Object, e As EventArgs) Handles LblCodEmp14.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa14", LblCodEmpresa14.Text)
     End Sub
 
-    Private Sub LblNomeEmpresa14_Click(sender As Object, e As EventArgs)
+    Private Sub LblNomeEmpresa14_Click(sender As Object, e As EventArgs) Handles LblNomeEmpresa14.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa14", LblCodEmpresa14.Text)
     End Sub
 
-    Private Sub LblCodEmpresa15_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmpresa15_Click(sender As Object, e As EventArgs) Handles LblCodEmpresa15.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa15", LblCodEmpresa15.Text)
     End Sub
 
-    Private Sub LblCodEmp15_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmp15_Click(sender As Object, e As EventArgs) Handles LblCodEmp15.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa15", LblCodEmpresa15.Text)
     End Sub
 
-    Private Sub LblNomeEmpresa15_Click(sender As Object, e As EventArgs)
+    Private Sub LblNomeEmpresa15_Click(sender As Object, e As EventArgs) Handles LblNomeEmpresa15.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa15", LblCodEmpresa15.Text)
     End Sub
 
-    Private Sub LblCodEmpresa16_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmpresa16_Click(sender As Object, e As EventArgs) Handles LblCodEmpresa16.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa16", LblCodEmpresa16.Text)
     End Sub
 
-    Private Sub LblCodEmp16_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmp16_Click(sender As Object, e As EventArgs) Handles LblCodEmp16.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa16", LblCodEmpresa16.Text)
     End Sub
 
-    Private Sub LblNomeEmpresa16_Click(sender As Object, e As EventArgs)
+    Private Sub LblNomeEmpresa16_Click(sender As Object, e As EventArgs) Handles LblNomeEmpresa16.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa16", LblCodEmpresa16.Text)
     End Sub
 
-    Private Sub LblCodEmpresa17_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmpresa17_Click(sender As Object, e As EventArgs) Handles LblCodEmpresa17.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa17", LblCodEmpresa17.Text)
     End Sub
 
-    Private Sub LblCodEmp17_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmp17_Click(sender As Object, e As EventArgs) Handles LblCodEmp17.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa17", LblCodEmpresa17.Text)
     End Sub
 
-    Private Sub LblNomeEmpresa17_Click(sender As Object, e As EventArgs)
+    Private Sub LblNomeEmpresa17_Click(sender As Object, e As EventArgs) Handles LblNomeEmpresa17.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa17", LblCodEmpresa17.Text)
     End Sub
 
-    Private Sub LblCodEmpresa18_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmpresa18_Click(sender As Object, e As EventArgs) Handles LblCodEmpresa18.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa18", LblCodEmpresa18.Text)
     End Sub
 
-    Private Sub LblCodEmp18_Click(sender As Object, e As EventArgs)
+    Private Sub LblCodEmp18_Click(sender As Object, e As EventArgs) Handles LblCodEmp18.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa18", LblCodEmpresa18.Text)
     End Sub
 
-    Private Sub LblNomeEmpresa18_Click(sender As Object, e As EventArgs)
+    Private Sub LblNomeEmpresa18_Click(sender As Object, e As EventArgs) Handles LblNomeEmpresa18.Click
         Click_Empresas(DGVEmpresas, "LblCodEmpresa18", LblCodEmpresa18.Text)
     End Sub
 
-    Private Sub PBGrava_Click(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' Saves the company in the edit fields to EMPRESAS: a code not there yet is inserted (not the
+    ''' current company, this year, the decimals shown), an existing one gets its name, code sizes
+    ''' and change date updated. The main window's company list is refreshed and the screen is
+    ''' rebuilt, as after a delete. PBGrava and RSGravar call it with e = Nothing.
+    ''' </summary>
+    Private Sub LblGravar_Click(sender As Object, e As EventArgs) Handles LblGravar.Click
+        ' A company needs its code and its name; focus goes to the first one missing.
+        If TxtCodigo.Text.Trim = "" Then
+            TxtCodigo.Focus()
+            Exit Sub
+        End If
+        If TxtDescricao.Text.Trim = "" Then
+            TxtDescricao.Focus()
+            Exit Sub
+        End If
+
+        Dim Novo As Boolean
+        Try
+            Using Ligacao As New SqlConnection(StrQueryLig)
+                Ligacao.Open()
+                Dim Existe As New SqlCommand("SELECT COUNT(*) FROM EMPRESAS WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa", Ligacao)
+                Existe.Parameters.AddWithValue("@CodEmpresa", TxtCodigo.Text.Trim)
+                Novo = CInt(Existe.ExecuteScalar()) = 0
+
+                Dim Sql As String
+                If Novo Then
+                    Sql = "INSERT INTO EMPRESAS (CodEmpresa, NomeEmpresa, DataCriacao, DataAlteracao, NCD, AnoAtual, TamCodArtigo, TamCodFamilia, EmpresaAtual) " &
+                          "VALUES (@CodEmpresa, @NomeEmpresa, @Data, @Data, @NCD, @AnoAtual, @TamCodArtigo, @TamCodFamilia, 0)"
+                Else
+                    Sql = "UPDATE EMPRESAS SET NomeEmpresa = @NomeEmpresa, DataAlteracao = @Data, TamCodArtigo = @TamCodArtigo, TamCodFamilia = @TamCodFamilia " &
+                          "WHERE CODEMPRESA = @CodEmpresa"
+                End If
+                Dim Cmd As New SqlCommand(Sql, Ligacao)
+                Cmd.Parameters.AddWithValue("@CodEmpresa", TxtCodigo.Text.Trim)
+                Cmd.Parameters.AddWithValue("@NomeEmpresa", TxtDescricao.Text)
+                ' The date goes as text in the form the DEMO seed uses.
+                Cmd.Parameters.AddWithValue("@Data", Date.Now.ToString("yyyy-MM-dd HH:mm:ss"))
+                Cmd.Parameters.AddWithValue("@NCD", TxtCDecimais.Text)
+                Cmd.Parameters.AddWithValue("@AnoAtual", CStr(Year(Now)))
+                Cmd.Parameters.AddWithValue("@TamCodArtigo", CmbArtigos.Text)
+                Cmd.Parameters.AddWithValue("@TamCodFamilia", CmbFamilias.Text)
+                Cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+            Exit Sub
+        End Try
+
+        BCancelar = False
+        If Novo Then
+            MsgBox(Traducoes("Empresa inserida com sucesso!"), vbInformation, Traducoes("INFORMAÇÃO"))
+        Else
+            MsgBox(Traducoes("Empresa alterada com sucesso!"), vbInformation, Traducoes("INFORMAÇÃO"))
+        End If
+
+        CEmpresas()
+        FrmPrincipalV2.PnlGlobal.Controls.Clear()
+        Dim Empresas As New FrmEmpresasV2 With {.TopLevel = False, .AutoSize = True, .Dock = DockStyle.Fill}
+        FrmPrincipalV2.PnlGlobal.Controls.Add(Empresas)
+        Empresas.Show()
+    End Sub
+
+    Private Sub PBGrava_Click(sender As Object, e As EventArgs) Handles PBGrava.Click
         ' Forwards to the save handler with LblGravar as sender and Nothing as the event
         ' arguments, so that handler must not use e.
         LblGravar_Click(LblGravar, Nothing)
     End Sub
 
-    Private Sub RSGravar_Click(sender As Object, e As EventArgs)
+    Private Sub RSGravar_Click(sender As Object, e As EventArgs) Handles RSGravar.Click
         ' Same forwarding as the picture box, so either control saves.
         LblGravar_Click(LblGravar, Nothing)
     End Sub
@@ -666,7 +729,7 @@ Partial Public Class FrmEmpresasV2
     ''' Hovering this panel takes the other screens' panels off PnlGlobal, leaving this screen in
     ''' front.
     ''' </summary>
-    Private Sub Panel3_MouseHover(sender As Object, e As EventArgs)
+    Private Sub Panel3_MouseHover(sender As Object, e As EventArgs) Handles Panel3.MouseHover
         'Fecha os outros forms
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
@@ -679,7 +742,7 @@ Partial Public Class FrmEmpresasV2
     ''' <summary>
     ''' Same removal as the Panel3 hover, triggered from the top bar.
     ''' </summary>
-    Private Sub PnlSuperiorBlack_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlSuperiorBlack_MouseHover(sender As Object, e As EventArgs) Handles PnlSuperiorBlack.MouseHover
         'Fecha os outros forms
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlArtigosV2)
         FrmPrincipalV2.PnlGlobal.Controls.Remove(FrmPrincipalV2.PnlFamiliasV2)
