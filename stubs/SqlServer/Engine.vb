@@ -709,7 +709,7 @@ Public Class Engine
                         Dim pathTok = def.FirstOrDefault(Function(a) a.Kind = TK.Str)
                         Dim jpath = If(pathTok IsNot Nothing, pathTok.Text, "$." & def(0).Text)
                         Dim typeText = String.Join("", def.Skip(1).Where(Function(a) a.Kind <> TK.Str).Select(Function(a) If(a.IsWord("MAX"), "-1", a.Text)))
-                        cols.Add("__CONV(json_extract(value, '" & jpath.Replace("'", "''") & "'), '" & typeText & "', '" & def(0).Text & "') AS " & Q(def(0).Text))
+                        cols.Add("__CONV(json_extract(value, '" & jpath.Replace("'", "''") & "'), '" & typeText & "', '') AS " & Q(def(0).Text))
                     Next
                     nextAt = wclose + 1
                 Else

@@ -212,7 +212,7 @@ Public Class BatchParser
         If kind = "MERGE" Then Return True
         If k.IsWord("SET") AndAlso (kind = "UPDATE" OrElse kind = "ALTER") Then Return True
         If k.IsWord("SELECT") Then
-            If kind = "INSERT" Then Return True
+            If kind = "INSERT" Then Return Not sofar.Any(Function(x) x.IsWord("VALUES"))
             If sofar.Count > 0 AndAlso sofar.Last().IsWord("UNION", "ALL", "EXCEPT", "INTERSECT") Then Return True
         End If
         If kind = "CREATE" OrElse kind = "DROP" OrElse kind = "ALTER" Then
