@@ -261,31 +261,22 @@ Public Class FrmLogin
                     Me.Hide()
                     My.Settings.NomeLogin = TxtUtilizador.Text
                     'TROCA DE LINGUA UTILIZADORES
-                    FrmUtilizadores.lblUtilizadores.Text = ClsIdioma.Traducoes("Utilizadores")
-                    FrmUtilizadores.lblUtilizadores.Text = FrmUtilizadores.lblUtilizadores.Text.ToUpper
-                    FrmUtilizadores.LblPassword.Text = ClsIdioma.Traducoes("Palavra Passe")
-                    FrmUtilizadores.ChkAdmin.Text = ClsIdioma.Traducoes("Administrador")
-                    FrmUtilizadores.ChkAtivo.Text = ClsIdioma.Traducoes("Ativo")
-                    FrmUtilizadores.ChkNPermiteImportDocs.Text = ClsIdioma.Traducoes("Não permite importar Documentos")
-                    FrmUtilizadores.ChkNPermiteImportTabelas.Text = ClsIdioma.Traducoes("Não permite importar Tabelas")
-                    FrmUtilizadores.ChkNPermiteVMapas.Text = ClsIdioma.Traducoes("Não permite visualizar Mapas")
-                    FrmUtilizadores.TPGeral.Text = ClsIdioma.Traducoes("   GERAL   ")
-                    FrmUtilizadores.TPMenu.Text = ClsIdioma.Traducoes("   MENU   ")
-                    FrmUtilizadores.TPBarra.Text = ClsIdioma.Traducoes("   BARRA   ")
-                    FrmUtilizadores.DGVUtilizadores.Columns.Item(0).HeaderText = ClsIdioma.Traducoes("Utilizador")
-                    FrmUtilizadores.DGVUtilizadores.Columns.Item(0).HeaderText = FrmUtilizadores.DGVUtilizadores.Columns.Item(0).HeaderText.ToUpper()
-                    FrmUtilizadores.DGVUtilizadores.Columns.Item(1).HeaderText = ClsIdioma.Traducoes("Ativo")
-                    FrmUtilizadores.DGVUtilizadores.Columns.Item(1).HeaderText = FrmUtilizadores.DGVUtilizadores.Columns.Item(1).HeaderText.ToUpper()
+                    ' FrmUtilizadoresV2 is the users screen now: its title is LblNome, the active toggle's
+                    ' caption LblActivo and the user/active columns 2 and 4. It has no permission boxes
+                    ' (profiles hold those, FrmConfPerfis) and no tab pages, so those captions have no target.
+                    FrmUtilizadoresV2.LblNome.Text = ClsIdioma.Traducoes("Utilizadores")
+                    FrmUtilizadoresV2.LblNome.Text = FrmUtilizadoresV2.LblNome.Text.ToUpper
+                    FrmUtilizadoresV2.LblPassword.Text = ClsIdioma.Traducoes("Palavra Passe")
+                    FrmUtilizadoresV2.ChkAdmin.Text = ClsIdioma.Traducoes("Administrador")
+                    FrmUtilizadoresV2.LblActivo.Text = ClsIdioma.Traducoes("Ativo")
+                    FrmUtilizadoresV2.DGVUtilizadores.Columns.Item(2).HeaderText = ClsIdioma.Traducoes("Utilizador")
+                    FrmUtilizadoresV2.DGVUtilizadores.Columns.Item(2).HeaderText = FrmUtilizadoresV2.DGVUtilizadores.Columns.Item(2).HeaderText.ToUpper()
+                    FrmUtilizadoresV2.DGVUtilizadores.Columns.Item(4).HeaderText = ClsIdioma.Traducoes("Ativo")
+                    FrmUtilizadoresV2.DGVUtilizadores.Columns.Item(4).HeaderText = FrmUtilizadoresV2.DGVUtilizadores.Columns.Item(4).HeaderText.ToUpper()
 
-                    FrmUtilizadores.LblPassword.Text = ClsIdioma.Traducoes("Palavra Passe")
-                    FrmUtilizadores.ChkAdmin.Text = ClsIdioma.Traducoes("Administrador")
-                    FrmUtilizadores.ChkAtivo.Text = ClsIdioma.Traducoes("Ativo")
-                    FrmUtilizadores.ChkNPermiteImportDocs.Text = ClsIdioma.Traducoes("Não permite importar Documentos")
-                    FrmUtilizadores.ChkNPermiteImportTabelas.Text = ClsIdioma.Traducoes("Não permite importar Tabelas")
-                    FrmUtilizadores.ChkNPermiteVMapas.Text = ClsIdioma.Traducoes("Não permite visualizar Mapas")
-                    FrmUtilizadores.TPGeral.Text = ClsIdioma.Traducoes("   GERAL   ")
-                    FrmUtilizadores.TPMenu.Text = ClsIdioma.Traducoes("   MENU   ")
-                    FrmUtilizadores.TPBarra.Text = ClsIdioma.Traducoes("   BARRA   ")
+                    FrmUtilizadoresV2.LblPassword.Text = ClsIdioma.Traducoes("Palavra Passe")
+                    FrmUtilizadoresV2.ChkAdmin.Text = ClsIdioma.Traducoes("Administrador")
+                    FrmUtilizadoresV2.LblActivo.Text = ClsIdioma.Traducoes("Ativo")
 
                     FrmPrincipal.LblBemVindo.Text = My.Settings.NomeLogin.ToUpper
                     FrmPrincipal.LblUserName.Text = ClsIdioma.Traducoes("Utilizador")
@@ -372,37 +363,33 @@ Public Class FrmLogin
                     FrmClientes.ContextMenuStrip1.Items(1).Text = ClsIdioma.Traducoes("Desselecionar todos")
 
                     'MODOS PAGAMENTO
-                    FrmModosPagamento.lblModosPagamento.Text = ClsIdioma.Traducoes("Modos Pagamento").ToUpper
-                    FrmModosPagamento.LblProcurar.Text = ClsIdioma.Traducoes("Procurar")
-                    FrmModosPagamento.LblCodigo.Text = ClsIdioma.Traducoes("Código")
-                    FrmModosPagamento.LblDescricao.Text = ClsIdioma.Traducoes("Descrição")
-                    FrmModosPagamento.CBTipo.Text = ClsIdioma.Traducoes("Tipo")
-                    FrmModosPagamento.ChkEnviar.Text = ClsIdioma.Traducoes("Enviar")
-                    FrmModosPagamento.DGVModos.Columns.Item(2).HeaderText = ClsIdioma.Traducoes("Código")
-                    FrmModosPagamento.DGVModos.Columns.Item(4).HeaderText = ClsIdioma.Traducoes("Descrição")
-                    FrmModosPagamento.DGVModos.Columns.Item(13).HeaderText = ClsIdioma.Traducoes("Enviar")
-                    FrmModosPagamento.ContextMenuStrip1.Items(0).Text = ClsIdioma.Traducoes("Selecionar todos")
-                    FrmModosPagamento.ContextMenuStrip1.Items(1).Text = ClsIdioma.Traducoes("Desselecionar todos")
+                    ' FrmModosPagamentoV2: title LblNome, type caption LblTipo, columns 2/3/5 are code,
+                    ' description and Enviar. It has no search caption, Enviar box or grid menu.
+                    FrmModosPagamentoV2.LblNome.Text = ClsIdioma.Traducoes("Modos Pagamento").ToUpper
+                    FrmModosPagamentoV2.LblCodigo.Text = ClsIdioma.Traducoes("Código")
+                    FrmModosPagamentoV2.LblDescricao.Text = ClsIdioma.Traducoes("Descrição")
+                    FrmModosPagamentoV2.LblTipo.Text = ClsIdioma.Traducoes("Tipo")
+                    FrmModosPagamentoV2.DGVModosPaga.Columns.Item(2).HeaderText = ClsIdioma.Traducoes("Código")
+                    FrmModosPagamentoV2.DGVModosPaga.Columns.Item(3).HeaderText = ClsIdioma.Traducoes("Descrição")
+                    FrmModosPagamentoV2.DGVModosPaga.Columns.Item(5).HeaderText = ClsIdioma.Traducoes("Enviar")
 
                     'OPERADORES
-                    FrmOperadores.lblOperadores.Text = ClsIdioma.Traducoes("Operadores").ToUpper
-                    FrmOperadores.LblProcurar.Text = ClsIdioma.Traducoes("Procurar")
-                    FrmOperadores.LblCodigo.Text = ClsIdioma.Traducoes("Código")
-                    FrmOperadores.LblNome.Text = ClsIdioma.Traducoes("Nome")
-                    FrmOperadores.LblPalavraPasse.Text = ClsIdioma.Traducoes("Palavra Passe")
-                    FrmOperadores.LblRemoverArtigos.Text = ClsIdioma.Traducoes("Remover Artigos")
-                    FrmOperadores.ChkAdministrador.Text = ClsIdioma.Traducoes("Administrador")
-                    FrmOperadores.ChkAlterarPArtigos.Text = ClsIdioma.Traducoes("Alterar Preços Artigos")
-                    FrmOperadores.ChkRArtigosSPreco.Text = ClsIdioma.Traducoes("Registar Artigos S\ Preço")
-                    FrmOperadores.ChkFecharConta.Text = ClsIdioma.Traducoes("Fechar Conta")
-                    FrmOperadores.ChkMoverArtigo.Text = ClsIdioma.Traducoes("Mover Artigo")
-                    FrmOperadores.ChkModCriar.Text = ClsIdioma.Traducoes("Mover Lista")
-                    FrmOperadores.ChkEnviar.Text = ClsIdioma.Traducoes("Enviar")
-                    FrmOperadores.DGVOperadores.Columns.Item(1).HeaderText = ClsIdioma.Traducoes("Código")
-                    FrmOperadores.DGVOperadores.Columns.Item(2).HeaderText = ClsIdioma.Traducoes("Nome")
-                    FrmOperadores.DGVOperadores.Columns.Item(36).HeaderText = ClsIdioma.Traducoes("Enviar")
-                    FrmOperadores.ContextMenuStrip1.Items(0).Text = ClsIdioma.Traducoes("Selecionar todos")
-                    FrmOperadores.ContextMenuStrip1.Items(1).Text = ClsIdioma.Traducoes("Desselecionar todos")
+                    ' FrmOperadoresV2: title LblNome, name caption LblDescricao, password caption LblPassword,
+                    ' columns 2/3/5 are code, name and Enviar. It has no search caption, "Mover Lista" or
+                    ' Enviar box, or grid menu.
+                    FrmOperadoresV2.LblNome.Text = ClsIdioma.Traducoes("Operadores").ToUpper
+                    FrmOperadoresV2.LblCodigo.Text = ClsIdioma.Traducoes("Código")
+                    FrmOperadoresV2.LblDescricao.Text = ClsIdioma.Traducoes("Nome")
+                    FrmOperadoresV2.LblPassword.Text = ClsIdioma.Traducoes("Palavra Passe")
+                    FrmOperadoresV2.LblRemoverArtigos.Text = ClsIdioma.Traducoes("Remover Artigos")
+                    FrmOperadoresV2.ChkAdministrador.Text = ClsIdioma.Traducoes("Administrador")
+                    FrmOperadoresV2.ChkAlterarPrecoseArtigos.Text = ClsIdioma.Traducoes("Alterar Preços Artigos")
+                    FrmOperadoresV2.ChkRegistarArtigosSemPreco.Text = ClsIdioma.Traducoes("Registar Artigos S\ Preço")
+                    FrmOperadoresV2.ChkFecharConta.Text = ClsIdioma.Traducoes("Fechar Conta")
+                    FrmOperadoresV2.ChkMoverArtigos.Text = ClsIdioma.Traducoes("Mover Artigo")
+                    FrmOperadoresV2.DGVOperadores.Columns.Item(2).HeaderText = ClsIdioma.Traducoes("Código")
+                    FrmOperadoresV2.DGVOperadores.Columns.Item(3).HeaderText = ClsIdioma.Traducoes("Nome")
+                    FrmOperadoresV2.DGVOperadores.Columns.Item(5).HeaderText = ClsIdioma.Traducoes("Enviar")
 
                     'OBTEM IMAGEM
                     Dim connString As String = "Data Source=(local)\SQLEXPRESS;" _

@@ -583,9 +583,9 @@ Partial Public Class FrmPrincipal
 
         VEmail = False
 
-        ' A new FrmUtilizadores is embedded whichever way this test goes, after the article,
+        ' A new FrmUtilizadoresV2 is embedded whichever way this test goes, after the article,
         ' others, families and stocks panels are removed.
-        If FormIsOpen(Application.OpenForms, GetType(FrmUtilizadores)) Then
+        If FormIsOpen(Application.OpenForms, GetType(FrmUtilizadoresV2)) Then
 
             PnlGlobal.Controls.Remove(PnlArtigos)
             PnlGlobal.Controls.Remove(PnlOutros)
@@ -595,7 +595,7 @@ Partial Public Class FrmPrincipal
 
             ' TopLevel must be False before a Form can be added to another control's Controls.
             ' Dock Fill makes the embedded form take the whole of PnlGlobal.
-            Dim FrmUtil = New FrmUtilizadores With {.TopLevel = False, .AutoSize = True}
+            Dim FrmUtil = New FrmUtilizadoresV2 With {.TopLevel = False, .AutoSize = True}
             FrmUtil.Dock = DockStyle.Fill
             PnlGlobal.Controls.Add(FrmUtil)
             FrmUtil.Show()
@@ -606,7 +606,7 @@ Partial Public Class FrmPrincipal
             PnlGlobal.Controls.Remove(PnlStocks)
 
 
-            Dim FrmUtil = New FrmUtilizadores With {.TopLevel = False, .AutoSize = True}
+            Dim FrmUtil = New FrmUtilizadoresV2 With {.TopLevel = False, .AutoSize = True}
             FrmUtil.Dock = DockStyle.Fill
             PnlGlobal.Controls.Add(FrmUtil)
             FrmUtil.Show()

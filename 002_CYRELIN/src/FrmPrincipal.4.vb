@@ -239,12 +239,12 @@ Partial Public Class FrmPrincipal
         End If
 
         ' This handler opens the payment methods screen.
-        If FormIsOpen(Application.OpenForms, GetType(FrmModosPagamento)) = True Then
+        If FormIsOpen(Application.OpenForms, GetType(FrmModosPagamentoV2)) = True Then
             PnlGlobal.Controls.Remove(PnlArtigos)
             PnlGlobal.Controls.Remove(PnlOutros)
             PnlGlobal.Controls.Remove(PnlFamilias)
             PnlGlobal.Controls.Remove(PnlStocks)
-            Dim newform As New FrmModosPagamento
+            Dim newform As New FrmModosPagamentoV2
             newform.TopLevel = False
             newform.AutoSize = True
             newform.Dock = DockStyle.Fill
@@ -255,7 +255,7 @@ Partial Public Class FrmPrincipal
             PnlGlobal.Controls.Remove(PnlOutros)
             PnlGlobal.Controls.Remove(PnlFamilias)
             PnlGlobal.Controls.Remove(PnlStocks)
-            Dim newform As New FrmModosPagamento
+            Dim newform As New FrmModosPagamentoV2
             newform.TopLevel = False
             newform.AutoSize = True
             newform.Dock = DockStyle.Fill
@@ -287,12 +287,12 @@ Partial Public Class FrmPrincipal
             Next
         End If
 
-        If FormIsOpen(Application.OpenForms, GetType(FrmOperadores)) = True Then
+        If FormIsOpen(Application.OpenForms, GetType(FrmOperadoresV2)) = True Then
             PnlGlobal.Controls.Remove(PnlArtigos)
             PnlGlobal.Controls.Remove(PnlOutros)
             PnlGlobal.Controls.Remove(PnlFamilias)
             PnlGlobal.Controls.Remove(PnlStocks)
-            Dim newform As New FrmOperadores
+            Dim newform As New FrmOperadoresV2
             newform.TopLevel = False
             newform.AutoSize = True
             newform.Dock = DockStyle.Fill
@@ -303,7 +303,7 @@ Partial Public Class FrmPrincipal
             PnlGlobal.Controls.Remove(PnlOutros)
             PnlGlobal.Controls.Remove(PnlFamilias)
             PnlGlobal.Controls.Remove(PnlStocks)
-            Dim newform As New FrmOperadores
+            Dim newform As New FrmOperadoresV2
             newform.TopLevel = False
             newform.AutoSize = True
             newform.Dock = DockStyle.Fill
