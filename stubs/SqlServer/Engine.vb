@@ -403,6 +403,9 @@ Public Class Engine
             Dim thenAt = sec.FindIndex(Function(x) x.IsWord("THEN"))
             Dim notMatched = sec.Take(thenAt).Any(Function(x) x.IsWord("NOT"))
             Dim action = sec.Skip(thenAt + 1).ToList()
+            If Not notMatched AndAlso CLng(Scalar("SELECT COUNT(*) FROM (SELECT " & Q(talias) & ".rowid FROM " & Q(target) & " AS " & Q(talias) & ", temp.__merge_src AS " & Q(salias) & " WHERE " & onCond & " GROUP BY " & Q(talias) & ".rowid HAVING COUNT(*) > 1)")) > 0 Then
+                Throw New SqlError(8672, 16, "The MERGE statement attempted to UPDATE or DELETE the same row more than once. This happens when a target row matches more than one source row. A MERGE statement cannot UPDATE/DELETE the same row of the target table multiple times. Refine the ON clause to ensure a target row matches at most one source row, or use the GROUP BY clause to group the source rows.")
+            End If
             If action(0).IsWord("UPDATE") Then
                 Dim assigns = SplitTop(action.Skip(2).ToList()).Select(Function(a)
                                                                            Dim eq = a.FindIndex(Function(x) x.IsSym("="))
@@ -455,7 +458,7 @@ Public Class Engine
             If v Is Nothing Then
                 v = DBNull.Value
             ElseIf TypeOf v Is Date Then
-                v = CDate(v).ToString(If(p.Type = "smalldatetime", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm:ss.fff"), CultureInfo.InvariantCulture)
+                v = Values.DateText(CDate(v))
             ElseIf TypeOf v Is Decimal Then
                 v = CDec(v).ToString(CultureInfo.InvariantCulture)
             End If
@@ -718,17 +721,26 @@ Public Class Engine
                 o.Add("(SELECT " & String.Join(", ", cols) & " FROM json_each(" & source & "))")
                 i = nextAt : Continue While
             End If
-            ' text column compared with a number: SQL Server converts the text to the number
+            ' A comparison converts by type precedence: a text column compared with a number becomes
+            ' that number; a text value compared with a bit, number or date column becomes its type.
             If x.IsName AndAlso Not inSet AndAlso Not nx.IsSym("(") AndAlso (i = 0 OrElse Not t(i - 1).IsSym(".")) Then
                 Dim j = i
                 While j + 2 < t.Count AndAlso t(j + 1).IsSym(".") AndAlso t(j + 2).IsName : j += 2 : End While
-                If j + 2 < t.Count AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(t(j + 1).Text) AndAlso t(j + 1).Kind = TK.Sym AndAlso (t(j + 2).Kind = TK.Num OrElse IsNumericVar(t(j + 2))) Then
+                If j + 2 < t.Count AndAlso t(j + 1).Kind = TK.Sym AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(t(j + 1).Text) AndAlso (t(j + 2).Kind = TK.Num OrElse t(j + 2).Kind = TK.Str OrElse t(j + 2).Kind = TK.Var) AndAlso Not (j + 3 < t.Count AndAlso (t(j + 3).IsSym("+") OrElse t(j + 3).IsSym("."))) Then
                     Dim colName = t(j).Text
                     Dim decl = tables.Select(Function(tb) Columns(tb)).Where(Function(c) c.ContainsKey(colName)).Select(Function(c) c(colName)).FirstOrDefault()
-                    If decl IsNot Nothing AndAlso IsCharType(decl) Then
-                        Dim target = If(t(j + 2).Kind = TK.Num AndAlso Not t(j + 2).Text.Contains("."), "int", If(t(j + 2).Kind = TK.Num, "numeric", Lookup(t(j + 2).Text).Type))
-                        o.Add("__TONUM(" & String.Join(".", t.GetRange(i, j - i + 1).Where(Function(a) a.IsName).Select(Function(a) Q(a.Text))) & ", '" & target & "')")
+                    Dim operand = t(j + 2)
+                    Dim colRef = String.Join(".", t.GetRange(i, j - i + 1).Where(Function(a) a.IsName).Select(Function(a) Q(a.Text)))
+                    If decl IsNot Nothing AndAlso IsCharType(decl) AndAlso (operand.Kind = TK.Num OrElse IsNumericVar(operand)) Then
+                        Dim target = If(operand.Kind = TK.Num AndAlso Not operand.Text.Contains("."), "int", If(operand.Kind = TK.Num, "numeric", Lookup(operand.Text).Type))
+                        o.Add("__TONUM(" & colRef & ", '" & target & "')")
                         i = j + 1 : Continue While
+                    End If
+                    If decl IsNot Nothing AndAlso Not IsCharType(decl) AndAlso ColumnInfo.FromDecl("", decl) IsNot Nothing AndAlso IsStringOperand(operand) Then
+                        o.Add(colRef) : o.Add(t(j + 1).Text)
+                        o.Add("__CONVERT('" & decl & "', " & If(operand.Kind = TK.Var, VarName(operand.Text), "'" & operand.Text.Replace("'", "''") & "'") & ")")
+                        If operand.Kind = TK.Var Then Lookup(operand.Text)
+                        i = j + 3 : Continue While
                     End If
                 End If
             End If

@@ -107,12 +107,17 @@ Public Module Values
                     Return d.ToString("yyyy-MM-dd HH:mm:ss", Inv)
                 End If
                 If d.Year < 1753 Then Throw Fail(242, "The conversion of a " & SourceType(v) & " data type to a datetime data type resulted in an out-of-range value.")
-                Return d.ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
+                Return DateText(d)
             Case "varbinary"
                 If TypeOf v Is Byte() Then Return v
                 Return Encoding.GetEncoding(1252).GetBytes(s)
         End Select
         Return v
+    End Function
+
+    ' Dates are kept as sortable text; milliseconds only when there are some.
+    Public Function DateText(d As Date) As String
+        Return d.ToString(If(d.Millisecond = 0, "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm:ss.fff"), Inv)
     End Function
 
     ' Gives a value read from SQLite the CLR type its TDS column type travels as.
