@@ -2,7 +2,84 @@ Imports System.Data.SqlClient
 Partial Public Class FrmServidores3
     Inherits System.Windows.Forms.Form
 
-    Private Sub DGVServidores_CellEnter(sender As Object, e As DataGridViewCellEventArgs)
+    ''' <summary>
+    ''' Translates the labels, fills the type combo (index 0 Balança, 1 POS) and lists the servers
+    ''' of the section chosen in the organisation chart (My.Settings.IDDepLoja). The combo is
+    ''' filled before the grid, because binding the grid can already run DGVServidores_CellEnter.
+    ''' </summary>
+    Private Sub FrmServidores3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Idioma = My.Settings.Linguagem
+        LblNome.Text = ClsIdioma.Traducoes("Servidores").ToUpper
+        LblTexto.Text = ClsIdioma.Traducoes("Lista de Servidores")
+        LblIndicacao.Text = ClsIdioma.Traducoes("Selecione o servidor a editar")
+        LblServidorEsq.Text = ClsIdioma.Traducoes("Criar Novo Servidor")
+        LblIndicaCampos.Text = ClsIdioma.Traducoes("Preencha os campos que se seguem para criar o Servidor")
+        LblNovo.Text = ClsIdioma.Traducoes("Novo").ToUpper
+        LblGravar.Text = ClsIdioma.Traducoes("Gravar").ToUpper
+        LblCancelar.Text = ClsIdioma.Traducoes("Voltar").ToUpper
+        LblTipoServidor.Text = ClsIdioma.Traducoes("Tipo Servidor")
+        LblNomeServer.Text = ClsIdioma.Traducoes("Nome")
+        LblIP.Text = ClsIdioma.Traducoes("IP Interno")
+        LblPorta.Text = ClsIdioma.Traducoes("Porta Ligação Externa")
+        LblTerminais.Text = ClsIdioma.Traducoes("Terminais")
+        LblTipo.Text = ClsIdioma.Traducoes("Tipo de Terminal")
+        LblNomeT.Text = ClsIdioma.Traducoes("Nome")
+        LblCodigo.Text = ClsIdioma.Traducoes("Código")
+        LblSemTerminais.Text = ClsIdioma.Traducoes("Não foram encontrados terminais. Deverá adicionar um Servidor.")
+        LblSemServidores.Text = ClsIdioma.Traducoes("Não foram encontrados servidores.")
+        LblNLoja.Text = My.Settings.DepLoja
+
+        CmbTipos.Items.Add(ClsIdioma.Traducoes("Balança"))
+        CmbTipos.Items.Add(ClsIdioma.Traducoes("POS"))
+        CmbTipos.SelectedIndex = 0
+        ' Every server is stored and looked up with port 7878.
+        TxtPorta.Text = "7878"
+
+        ' Only the designer's columns are shown; they name the columns they are bound to.
+        DGVServidores.AutoGenerateColumns = False
+        DGVTerminais.AutoGenerateColumns = False
+
+        Dim LigacaoS As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Dim CommandS As New SqlCommand("SELECT TipoServidor, Nome, IP, Porta FROM SERVIDORES WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND ID = @ID ORDER BY Nome", LigacaoS)
+        CommandS.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        CommandS.Parameters.AddWithValue("@ID", My.Settings.IDDepLoja)
+        Dim DataTableS As New DataTable
+        Dim DataAdapterS As New SqlDataAdapter(CommandS)
+        DataAdapterS.Fill(DataTableS)
+        LigacaoS.Dispose()
+        DGVServidores.DataSource = DataTableS
+        DGVServidores.AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
+        DGVServidores.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
+        DGVServidores.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
+        For Each row As DataGridViewRow In DGVServidores.Rows
+            row.Height = 30
+        Next
+        LblSemServidores.Visible = (DGVServidores.Rows.Count = 0)
+
+        ClsCores.CorTextos_Vermelho(LblNome)
+        ClsCores.CorTextos_Preto(LblNovo)
+        ClsCores.CorTextos_Preto(LblGravar)
+        ClsCores.CorTextos_PretoMAX(LblCancelar)
+        ClsCores.CorTextos_CinzaEscuro(LblIndicacao)
+        ClsRoundObjetos.ArredondaObjetos(PBCancelar)
+        ClsRoundObjetos.ArredondaObjetos(PictureBox1)
+        ClsRoundObjetos.ArredondaObjetos(PnlMsg)
+        ClsRoundObjetos.ArredondaObjetos(PnlTodos)
+    End Sub
+
+    Private Sub FrmServidores3_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+        ClsRoundObjetos.ArredondaObjetos(PnlEsqPrincipal)
+        ClsRoundObjetos.ArredondaObjetos(PnlDireito)
+
+        For Each row As DataGridViewRow In DGVServidores.Rows
+            row.Height = 30
+        Next
+        For Each row As DataGridViewRow In DGVTerminais.Rows
+            row.Height = 45
+        Next
+    End Sub
+
+    Private Sub DGVServidores_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVServidores.CellEnter
         Dim NomeTabela As String = "SERVIDORES"
         Try
 
@@ -141,7 +218,7 @@ Partial Public Class FrmServidores3
     ''' <summary>
     ''' Index -1 is raised when there is no item to draw, for example in an empty combo.
     ''' </summary>
-    Private Sub CmbTipos_DrawItem(sender As Object, e As DrawItemEventArgs)
+    Private Sub CmbTipos_DrawItem(sender As Object, e As DrawItemEventArgs) Handles CmbTipos.DrawItem
         If e.Index <> -1 Then
             e.Graphics.DrawImage(ImageList1.Images(e.Index), e.Bounds.Left, e.Bounds.Top)
             ' The text starts after the icon's width and is lowered 3 pixels.
@@ -150,13 +227,13 @@ Partial Public Class FrmServidores3
         End If
     End Sub
 
-    Private Sub CmbTipos_MeasureItem(sender As Object, e As MeasureItemEventArgs)
+    Private Sub CmbTipos_MeasureItem(sender As Object, e As MeasureItemEventArgs) Handles CmbTipos.MeasureItem
         ' Each item is sized to the ImageList icon.
         e.ItemHeight = ImageList1.ImageSize.Height
         e.ItemWidth = ImageList1.ImageSize.Width
     End Sub
 
-    Private Sub PBMostrarTipos_Click(sender As Object, e As EventArgs)
+    Private Sub PBMostrarTipos_Click(sender As Object, e As EventArgs) Handles PBMostrarTipos.Click
         CmbTipos.DroppedDown = True
     End Sub
 
@@ -164,7 +241,7 @@ Partial Public Class FrmServidores3
     ''' This clears the panel and shows the organisation chart. Any unsaved edits are discarded
     ''' without a prompt.
     ''' </summary>
-    Private Sub LblCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click
         Dim Objeto() As String = {""}
         Dim DiMobj As Integer = 0
 
@@ -203,15 +280,15 @@ Partial Public Class FrmServidores3
     ''' <summary>
     ''' This routes to the same cancel logic as LblCancelar.
     ''' </summary>
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
         LblCancelar_Click(LblCancelar, Nothing)
     End Sub
 
-    Private Sub PBCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub PBCancelar_Click(sender As Object, e As EventArgs) Handles PBCancelar.Click
         LblCancelar_Click(LblCancelar, Nothing)
     End Sub
 
-    Private Sub DGVTerminais_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub DGVTerminais_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGVTerminais.CellFormatting
         'CORES LINHAS DO DATA GRID
         Dim backColor As Color = Color.White
         ' Every row's colour is reset on each cell format, alternating White and WhiteSmoke from

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Partial Public Class FrmServidores3
     Inherits System.Windows.Forms.Form
 
-    Private Sub LblGravar_Click(sender As Object, e As EventArgs)
+    Private Sub LblGravar_Click(sender As Object, e As EventArgs) Handles LblGravar.Click
         ' When ToTalServidoresMAXFREE returns True, both free-edition limits are shown together,
         ' the name and IP boxes are cleared, and nothing is written.
         If ToTalServidoresMAXFREE() = True Then
