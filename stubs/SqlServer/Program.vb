@@ -54,7 +54,13 @@ Module Program
     ' SQL Server Resolution Protocol: CLNT_UCAST_INST (4) names one instance, CLNT_UCAST_EX (3)
     ' and CLNT_BCAST_EX (2) ask for all. The answer is SVR_RESP (5), its length, then the text.
     Private Sub RunBrowser()
-        Dim udp As New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434))
+        Dim udp As UdpClient
+        Try
+            udp = New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434))
+        Catch ex As SocketException
+            Console.Error.WriteLine("SQL Browser not started (UDP 1434): " & ex.Message)
+            Return
+        End Try
         Do
             Try
                 Dim from As New IPEndPoint(IPAddress.Any, 0)
