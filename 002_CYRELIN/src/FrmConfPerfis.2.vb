@@ -4,7 +4,7 @@ Partial Public Class FrmConfPerfis
     Inherits Form
 
     ' Click to save data
-    Private Sub LblGravar_Click(sender As Object, e As EventArgs)
+    Private Sub LblGravar_Click(sender As Object, e As EventArgs) Handles LblGravar.Click
         ' Saves the profile. It inserts when the name is new for the current company and updates
         ' otherwise. Only the constant table name is concatenated into the SQL, and every typed or
         ' checked value goes in as a parameter. After a write, the whole content of PnlGlobal is
@@ -379,7 +379,7 @@ Partial Public Class FrmConfPerfis
     End Sub
 
     ' Delete Perfil
-    Private Sub DGVPerfis_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DGVPerfis_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVPerfis.CellContentClick
         ' Column 0 is the delete column, and CellMouseEnter shows a hand cursor there. The name is
         ' read from the bound row, not from TxtNome.
         If e.ColumnIndex = 0 Then
@@ -405,17 +405,17 @@ Partial Public Class FrmConfPerfis
     End Sub
 
     ' Fecha Message Painel
-    Private Sub PBClose_Click(sender As Object, e As EventArgs)
+    Private Sub PBClose_Click(sender As Object, e As EventArgs) Handles PBClose.Click
         PnlMsg.Visible = False
     End Sub
 
     ' Cancel deleting Perfil
-    Private Sub BtnCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub BtnCancelar_Click(sender As Object, e As EventArgs) Handles BtnCancelar.Click
         PnlMsg.Visible = False
     End Sub
 
     ' Confirm deleting Perfil
-    Private Sub BtnSim_Click(sender As Object, e As EventArgs)
+    Private Sub BtnSim_Click(sender As Object, e As EventArgs) Handles BtnSim.Click
         ' Confirms deletion. If a row matching TxtNome.Text exists for the current company, it is
         ' deleted, the grid is reloaded and VValor is passed to UpdateUsersPerfil. With no
         ' matching row, only the header colours are reset and a message is shown.
@@ -504,7 +504,7 @@ Partial Public Class FrmConfPerfis
         TxtProcurarPerfis.Text = Traducoes("Pesquisar")
     End Sub
 
-    Private Sub DGVPerfis_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DGVPerfis_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVPerfis.CellMouseEnter
         If e.ColumnIndex = 0 Then
             Cursor = Cursors.Hand
         Else
@@ -516,13 +516,13 @@ Partial Public Class FrmConfPerfis
     ''' ChkAdmin and ChkNotAdmin work as a two-state toggle. Only one is visible at a time, and the
     ''' visible one is what the save reads.
     ''' </summary>
-    Private Sub ChkAdmin_Click(sender As Object, e As EventArgs)
+    Private Sub ChkAdmin_Click(sender As Object, e As EventArgs) Handles ChkAdmin.Click
         ChkNotAdmin.Visible = True
         ChkAdmin.Visible = False
         LblActivo.Text = Traducoes("Desativo")
     End Sub
 
-    Private Sub ChkNotAdmin_Click(sender As Object, e As EventArgs)
+    Private Sub ChkNotAdmin_Click(sender As Object, e As EventArgs) Handles ChkNotAdmin.Click
         ChkNotAdmin.Visible = False
         ChkAdmin.Visible = True
         LblActivo.Text = Traducoes("Ativo")
@@ -561,37 +561,111 @@ Partial Public Class FrmConfPerfis
         End If
     End Sub
 
-    Private Sub ValueChanged(sender As Object, e As EventArgs)
+    Private Sub ValueChanged(sender As Object, e As EventArgs) Handles TxtNome.ModifiedChanged, ChkAdmin.Click, ChkNotAdmin.Click, ChkTodas.CheckedChanged,
+        ChkCriarEditarPerfis.CheckedChanged, ChkCriarEditarUsers.CheckedChanged, ChkAlterarPrecos.CheckedChanged, ChkAlterarArtigos.CheckedChanged,
+        ChkAlterarTaxas.CheckedChanged, ChkAlterarUnidades.CheckedChanged, ChkAlterarFamilias.CheckedChanged, ChkEnviarDados.CheckedChanged,
+        ChkReceberDados.CheckedChanged, ChkImportarDocs.CheckedChanged, ChkImportarTabelas.CheckedChanged, ChkAlterarBD.CheckedChanged,
+        ChkVerPrecosCusto.CheckedChanged
         VerificaAlteracoes(CType(sender, Control))
     End Sub
 
-    Private Sub LblCancela_Click(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' Loads the profile of the current grid row into the name box, the Ativo switch and the
+    ''' permission boxes, then puts the screen back in its view look (save and cancel hidden). It
+    ''' reads the row from CurrentRow, never from e, because the cancel handlers pass Nothing.
+    ''' </summary>
+    Private Sub DGVPerfis_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVPerfis.CellEnter
+        Try
+            If DGVPerfis.RowCount > 0 Then
+                ' With unsaved edits, No keeps them and Yes drops them and loads the row.
+                If BCancelar = True Then
+                    If MsgBox(Traducoes("Pretende descartar as alterações realizadas") + "?", vbYesNo + vbInformation, Traducoes("INFORMAÇÃO")) = vbNo Then
+                        Exit Sub
+                    End If
+                    BCancelar = False
+                End If
+
+                Dim CneClient As New SqlConnection(StrQueryLig)
+                CneClient.Open()
+                Dim Cmd1 As New SqlCommand("SELECT * FROM PERFIS WITH(NOLOCK) WHERE NOMEPERFIL = @NomePerfil AND CODEMPRESA = @CodEmpresa", CneClient)
+                Cmd1.Parameters.Add("@NomePerfil", SqlDbType.VarChar).Value = "" & DGVPerfis.CurrentRow.Cells("NomePerfil").Value
+                Cmd1.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
+                Dim Dr1 As SqlDataReader = Cmd1.ExecuteReader
+                ' A null BIT reads as not ticked.
+                Dim Bit = Function(Campo As String) Not IsDBNull(Dr1(Campo)) AndAlso CBool(Dr1(Campo))
+                If Dr1.Read() Then
+                    TxtNome.Text = Dr1("NomePerfil")
+                    ChkAdmin.Visible = Bit("Ativo")
+                    ChkNotAdmin.Visible = Not ChkAdmin.Visible
+                    LblActivo.Text = If(ChkAdmin.Visible, Traducoes("Ativo"), Traducoes("Desativo"))
+                    ' ChkTodas first: unticking it clears every box, which the lines below then set.
+                    ChkTodas.Checked = Bit("SelectAll")
+                    ChkCriarEditarPerfis.Checked = Bit("CriarEditarPerfis")
+                    ChkCriarEditarUsers.Checked = Bit("CriarEditarUtilizadores")
+                    ChkAlterarPrecos.Checked = Bit("AlterarPrecos")
+                    ChkAlterarArtigos.Checked = Bit("AlterarArtigos")
+                    ChkAlterarTaxas.Checked = Bit("AlterarTaxas")
+                    ChkAlterarUnidades.Checked = Bit("AlterarUnidades")
+                    ChkAlterarFamilias.Checked = Bit("AlterarFamilias")
+                    ChkEnviarDados.Checked = Bit("EnviarDados")
+                    ChkReceberDados.Checked = Bit("ReceberDados")
+                    ChkImportarDocs.Checked = Bit("ImportarDocumentos")
+                    ChkImportarTabelas.Checked = Bit("ImportarTabelas")
+                    ChkAlterarBD.Checked = Bit("AlterarBaseDados")
+                    ChkVerPrecosCusto.Checked = Bit("VerPrecosCusto")
+                End If
+                CneClient.Close()
+
+                ' Loading the boxes went through ValueChanged, so the view look is set last.
+                LblPerfisEsq.Text = Traducoes("Perfis")
+                RSGravar.Visible = False
+                PBGrava.Visible = False
+                LblGravar.Visible = False
+                RSCancelar.Visible = False
+                PBCancela.Visible = False
+                LblCancela.Visible = False
+                RSNome.Visible = True
+                RSNome2.Visible = False
+                TxtNome.BackColor = Color.WhiteSmoke
+                PBGravarVermelho.Visible = False
+                PBGravarBranco.Visible = True
+                CorTextos_Preto(LblNovo)
+                CorFundo_Branco(LblNovo)
+                PBDelete.Enabled = True
+                BCancelar = False
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    Private Sub LblCancela_Click(sender As Object, e As EventArgs) Handles LblCancela.Click
         BCancelar = True
         ' The event args are Nothing, so DGVPerfis_CellEnter must not read e on this path.
         DGVPerfis_CellEnter(DGVPerfis, Nothing)
     End Sub
 
-    Private Sub PBCancela_Click(sender As Object, e As EventArgs)
+    Private Sub PBCancela_Click(sender As Object, e As EventArgs) Handles PBCancela.Click
         BCancelar = True
         DGVPerfis_CellEnter(DGVPerfis, Nothing)
     End Sub
 
-    Private Sub RSCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub RSCancelar_Click(sender As Object, e As EventArgs) Handles RSCancelar.Click
         BCancelar = True
         DGVPerfis_CellEnter(DGVPerfis, Nothing)
     End Sub
 
-    Private Sub PBGrava_Click(sender As Object, e As EventArgs)
+    Private Sub PBGrava_Click(sender As Object, e As EventArgs) Handles PBGrava.Click
         ' LblGravar_Click uses neither argument, so passing Nothing is enough.
         LblGravar_Click(LblGravar, Nothing)
     End Sub
 
-    Private Sub RSGravar_Click(sender As Object, e As EventArgs)
+    Private Sub RSGravar_Click(sender As Object, e As EventArgs) Handles RSGravar.Click
         LblGravar_Click(LblGravar, Nothing)
     End Sub
 
     ' Filter Grid Ops
-    Private Sub TxtProcurarPerfis_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtProcurarPerfis_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarPerfis.TextChanged
         FilterDataP(TxtProcurarPerfis.Text)
     End Sub
 
@@ -643,13 +717,13 @@ Partial Public Class FrmConfPerfis
     ''' <summary>
     ''' Clearing the placeholder on entry raises TextChanged, which reloads the full list.
     ''' </summary>
-    Private Sub TxtProcurarPerfis_Enter(sender As Object, e As EventArgs)
+    Private Sub TxtProcurarPerfis_Enter(sender As Object, e As EventArgs) Handles TxtProcurarPerfis.Enter
         If TxtProcurarPerfis.Text = Traducoes("Pesquisar") Then
             TxtProcurarPerfis.Text = ""
         End If
     End Sub
 
-    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs)
+    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisa.Click
         ' Restoring the placeholder reloads the unfiltered list through TextChanged, and focus
         ' then moves to the grid.
         TxtProcurarPerfis.Text = Traducoes("Pesquisar")
@@ -660,7 +734,7 @@ Partial Public Class FrmConfPerfis
     ''' Unchecking any single right also clears ChkTodas and hides its mark. The PB image shows the
     ''' checked state.
     ''' </summary>
-    Private Sub ChkAlterarUnidades_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkAlterarUnidades_CheckedChanged(sender As Object, e As EventArgs) Handles ChkAlterarUnidades.CheckedChanged
         If ChkAlterarUnidades.Checked = True Then
             PBChkAlterarUnidades.Visible = True
         Else
@@ -673,14 +747,14 @@ Partial Public Class FrmConfPerfis
         End If
     End Sub
 
-    Private Sub PBChkAlterarUnidades_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkAlterarUnidades_Click(sender As Object, e As EventArgs) Handles PBChkAlterarUnidades.Click
         ' The handler is also called directly, so its unchecking steps run even when the box was
         ' already clear and no change event fires.
         ChkAlterarUnidades.Checked = False
         ChkAlterarUnidades_CheckedChanged(ChkAlterarUnidades, Nothing)
     End Sub
 
-    Private Sub ChkAlterarFamilias_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkAlterarFamilias_CheckedChanged(sender As Object, e As EventArgs) Handles ChkAlterarFamilias.CheckedChanged
         If ChkAlterarFamilias.Checked = True Then
             PBChkAlterarFamilias.Visible = True
         Else
@@ -691,7 +765,7 @@ Partial Public Class FrmConfPerfis
         End If
     End Sub
 
-    Private Sub ChkAlterarTaxas_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkAlterarTaxas_CheckedChanged(sender As Object, e As EventArgs) Handles ChkAlterarTaxas.CheckedChanged
         If ChkAlterarTaxas.Checked = True Then
             PBChkAlterarTaxas.Visible = True
         Else
@@ -702,17 +776,17 @@ Partial Public Class FrmConfPerfis
         End If
     End Sub
 
-    Private Sub PBChkAlterarFamilias_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkAlterarFamilias_Click(sender As Object, e As EventArgs) Handles PBChkAlterarFamilias.Click
         ChkAlterarFamilias.Checked = False
         ChkAlterarFamilias_CheckedChanged(ChkAlterarFamilias, Nothing)
     End Sub
 
-    Private Sub PBChkAlterarTaxas_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkAlterarTaxas_Click(sender As Object, e As EventArgs) Handles PBChkAlterarTaxas.Click
         ChkAlterarTaxas.Checked = False
         ChkAlterarTaxas_CheckedChanged(ChkAlterarTaxas, Nothing)
     End Sub
 
-    Private Sub ChkAlterarArtigos_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkAlterarArtigos_CheckedChanged(sender As Object, e As EventArgs) Handles ChkAlterarArtigos.CheckedChanged
         If ChkAlterarArtigos.Checked = True Then
             PBChkAlterarArtigos.Visible = True
         Else

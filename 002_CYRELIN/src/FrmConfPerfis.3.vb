@@ -1,14 +1,14 @@
 Partial Public Class FrmConfPerfis
     Inherits System.Windows.Forms.Form
 
-    Private Sub PBChkAlterarArtigos_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkAlterarArtigos_Click(sender As Object, e As EventArgs) Handles PBChkAlterarArtigos.Click
         ChkAlterarArtigos.Checked = False
         ' The handler is also called directly because setting Checked to a value it already
         ' has raises no CheckedChanged. This way the tick image and "select all" are cleared
         ' even when the box was already unticked.
         ChkAlterarArtigos_CheckedChanged(ChkAlterarArtigos, Nothing)
     End Sub
-    Private Sub ChkAlterarPrecos_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkAlterarPrecos_CheckedChanged(sender As Object, e As EventArgs) Handles ChkAlterarPrecos.CheckedChanged
         ' Ticking a permission only shows its own tick image. ChkTodas is never ticked from
         ' here, even when every permission ends up ticked.
         If ChkAlterarPrecos.Checked = True Then
@@ -25,12 +25,12 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkAlterarPrecos_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkAlterarPrecos_Click(sender As Object, e As EventArgs) Handles PBChkAlterarPrecos.Click
         ChkAlterarPrecos.Checked = False
         ChkAlterarPrecos_CheckedChanged(ChkAlterarPrecos, Nothing)
     End Sub
 
-    Private Sub ChkCriarEditarUsers_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkCriarEditarUsers_CheckedChanged(sender As Object, e As EventArgs) Handles ChkCriarEditarUsers.CheckedChanged
         If ChkCriarEditarUsers.Checked = True Then
             PBChkCriarEditarUsers.Visible = True
         Else
@@ -40,11 +40,11 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkCriarEditarUsers_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkCriarEditarUsers_Click(sender As Object, e As EventArgs) Handles PBChkCriarEditarUsers.Click
         ChkCriarEditarUsers.Checked = False
         ChkCriarEditarUsers_CheckedChanged(ChkCriarEditarUsers, Nothing)
     End Sub
-    Private Sub ChkCriarEditarPerfis_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkCriarEditarPerfis_CheckedChanged(sender As Object, e As EventArgs) Handles ChkCriarEditarPerfis.CheckedChanged
         If ChkCriarEditarPerfis.Checked = True Then
             PBChkCriarEditarPerfis.Visible = True
         Else
@@ -54,17 +54,17 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkCriarEditarPerfis_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkCriarEditarPerfis_Click(sender As Object, e As EventArgs) Handles PBChkCriarEditarPerfis.Click
         ChkCriarEditarPerfis.Checked = False
         ChkCriarEditarPerfis_CheckedChanged(ChkCriarEditarPerfis, Nothing)
     End Sub
-    Private Sub PBChkSelectAll_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkSelectAll_Click(sender As Object, e As EventArgs) Handles PBChkSelectAll.Click
         ' The direct call runs the ChkTodas handling even when ChkTodas was already unticked
         ' and so raises no CheckedChanged.
         ChkTodas.Checked = False
         ChkTodas_CheckedChanged(ChkTodas, Nothing)
     End Sub
-    Private Sub ChkEnviarDados_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkEnviarDados_CheckedChanged(sender As Object, e As EventArgs) Handles ChkEnviarDados.CheckedChanged
         If ChkEnviarDados.Checked = True Then
             PBChkEnviarDados.Visible = True
         Else
@@ -74,11 +74,11 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkEnviarDados_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkEnviarDados_Click(sender As Object, e As EventArgs) Handles PBChkEnviarDados.Click
         ChkEnviarDados.Checked = False
         ChkEnviarDados_CheckedChanged(ChkEnviarDados, Nothing)
     End Sub
-    Private Sub ChkReceberDados_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkReceberDados_CheckedChanged(sender As Object, e As EventArgs) Handles ChkReceberDados.CheckedChanged
         If ChkReceberDados.Checked = True Then
             PBChkReceberDados.Visible = True
         Else
@@ -88,11 +88,11 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkReceberDados_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkReceberDados_Click(sender As Object, e As EventArgs) Handles PBChkReceberDados.Click
         ChkReceberDados.Checked = False
         ChkReceberDados_CheckedChanged(ChkReceberDados, Nothing)
     End Sub
-    Private Sub ChkImportarDocs_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkImportarDocs_CheckedChanged(sender As Object, e As EventArgs) Handles ChkImportarDocs.CheckedChanged
         If ChkImportarDocs.Checked = True Then
             PBChkImportarDocs.Visible = True
         Else
@@ -102,11 +102,11 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkImportarDocs_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkImportarDocs_Click(sender As Object, e As EventArgs) Handles PBChkImportarDocs.Click
         ChkImportarDocs.Checked = False
         ChkImportarDocs_CheckedChanged(ChkImportarDocs, Nothing)
     End Sub
-    Private Sub ChkImportarTabelas_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkImportarTabelas_CheckedChanged(sender As Object, e As EventArgs) Handles ChkImportarTabelas.CheckedChanged
         If ChkImportarTabelas.Checked = True Then
             PBChkImportarTabelas.Visible = True
         Else
@@ -116,11 +116,11 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkImportarTabelas_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkImportarTabelas_Click(sender As Object, e As EventArgs) Handles PBChkImportarTabelas.Click
         ChkImportarTabelas.Checked = False
         ChkImportarTabelas_CheckedChanged(ChkImportarTabelas, Nothing)
     End Sub
-    Private Sub ChkAlterarBD_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkAlterarBD_CheckedChanged(sender As Object, e As EventArgs) Handles ChkAlterarBD.CheckedChanged
         If ChkAlterarBD.Checked = True Then
             PBChkAlterarDB.Visible = True
         Else
@@ -130,11 +130,11 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkAlterarDB_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkAlterarDB_Click(sender As Object, e As EventArgs) Handles PBChkAlterarDB.Click
         ChkAlterarBD.Checked = False
         ChkAlterarBD_CheckedChanged(ChkAlterarBD, Nothing)
     End Sub
-    Private Sub ChkVerPrecosCusto_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkVerPrecosCusto_CheckedChanged(sender As Object, e As EventArgs) Handles ChkVerPrecosCusto.CheckedChanged
         If ChkVerPrecosCusto.Checked = True Then
             PBChkVerPrecoCusto.Visible = True
         Else
@@ -144,11 +144,11 @@ Partial Public Class FrmConfPerfis
             ChkTodas.Checked = False
         End If
     End Sub
-    Private Sub PBChkVerPrecoCusto_Click(sender As Object, e As EventArgs)
+    Private Sub PBChkVerPrecoCusto_Click(sender As Object, e As EventArgs) Handles PBChkVerPrecoCusto.Click
         ChkVerPrecosCusto.Checked = False
         ChkVerPrecosCusto_CheckedChanged(ChkVerPrecosCusto, Nothing)
     End Sub
-    Private Sub PBCancelar_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PBCancelar_MouseHover(sender As Object, e As EventArgs) Handles PBCancelar.MouseHover
         ' The picture and the label give the same hover result: the red-bordered rectangle
         ' replaces the picture. Both mouse-leave handlers restore the picture, so all four
         ' handlers must stay in step.
@@ -156,7 +156,7 @@ Partial Public Class FrmConfPerfis
         RSCancelarVer.Visible = True
         PBCancelar.Visible = False
     End Sub
-    Private Sub LblCancelar_MouseHover(sender As Object, e As EventArgs)
+    Private Sub LblCancelar_MouseHover(sender As Object, e As EventArgs) Handles LblCancelar.MouseHover
         ClsCores.CorBorder_Vermelho(RSCancelarVer)
         RSCancelarVer.Visible = True
         PBCancelar.Visible = False
@@ -165,15 +165,15 @@ Partial Public Class FrmConfPerfis
     ''' Leaving either the label or the picture undoes the hover, whichever one the pointer
     ''' entered through.
     ''' </summary>
-    Private Sub LblCancelar_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub LblCancelar_MouseLeave(sender As Object, e As EventArgs) Handles LblCancelar.MouseLeave
         RSCancelarVer.Visible = False
         PBCancelar.Visible = True
     End Sub
-    Private Sub PBCancelar_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub PBCancelar_MouseLeave(sender As Object, e As EventArgs) Handles PBCancelar.MouseLeave
         RSCancelarVer.Visible = False
         PBCancelar.Visible = True
     End Sub
-    Private Sub LblConfig4_Click(sender As Object, e As EventArgs)
+    Private Sub LblConfig4_Click(sender As Object, e As EventArgs) Handles LblConfig4.Click
         FrmPrincipal.Close()
         Call CEmpresas()
 
@@ -219,7 +219,7 @@ Partial Public Class FrmConfPerfis
             Novo.Show()
         End If
     End Sub
-    Private Sub LblConfig1_Click(sender As Object, e As EventArgs)
+    Private Sub LblConfig1_Click(sender As Object, e As EventArgs) Handles LblConfig1.Click
         ' Same sequence as LblConfig4_Click: empty PnlGlobal, then embed the prices screen in
         ' it.
         FrmPrincipal.Close()
@@ -258,24 +258,97 @@ Partial Public Class FrmConfPerfis
             Novo.Show()
         End If
     End Sub
-    Private Sub LblConfig2_Click(sender As Object, e As EventArgs)
+    Private Sub LblConfig2_Click(sender As Object, e As EventArgs) Handles LblConfig2.Click
 
     End Sub
-    Private Sub LblConfig3_Click(sender As Object, e As EventArgs)
+    Private Sub LblConfig3_Click(sender As Object, e As EventArgs) Handles LblConfig3.Click
 
     End Sub
-    Private Sub LblConfig5_Click(sender As Object, e As EventArgs)
+    Private Sub LblConfig5_Click(sender As Object, e As EventArgs) Handles LblConfig5.Click
 
     End Sub
-    Private Sub DGVPerfis_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DGVPerfis_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVPerfis.KeyDown
         ' Only Tab and Delete are marked handled. Every other key is left for the grid.
         If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Delete Then
             e.Handled = True
         End If
     End Sub
-    Private Sub PBGravarBranco_Click(sender As Object, e As EventArgs)
+    Private Sub PBGravarBranco_Click(sender As Object, e As EventArgs) Handles PBGravarBranco.Click
         ' LblNovo's click handler is reused with LblNovo as sender and Nothing as e, so that
         ' handler must not read e.
         Call LblNovo_Click(LblNovo, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Ticking ChkTodas ticks every permission. Unticking it clears them all, except when a single
+    ''' permission was unticked (RemoveAll), which only takes the "select all" tick away.
+    ''' </summary>
+    Private Sub ChkTodas_CheckedChanged(sender As Object, e As EventArgs) Handles ChkTodas.CheckedChanged
+        If ChkTodas.Checked = True Then
+            PBChkSelectAll.Visible = True
+            ChkCriarEditarPerfis.Checked = True
+            ChkCriarEditarUsers.Checked = True
+            ChkAlterarPrecos.Checked = True
+            ChkAlterarArtigos.Checked = True
+            ChkAlterarTaxas.Checked = True
+            ChkAlterarUnidades.Checked = True
+            ChkAlterarFamilias.Checked = True
+            ChkEnviarDados.Checked = True
+            ChkReceberDados.Checked = True
+            ChkImportarDocs.Checked = True
+            ChkImportarTabelas.Checked = True
+            ChkAlterarBD.Checked = True
+            ChkVerPrecosCusto.Checked = True
+        Else
+            PBChkSelectAll.Visible = False
+            If RemoveAll = False Then
+                ChkCriarEditarPerfis.Checked = False
+                ChkCriarEditarUsers.Checked = False
+                ChkAlterarPrecos.Checked = False
+                ChkAlterarArtigos.Checked = False
+                ChkAlterarTaxas.Checked = False
+                ChkAlterarUnidades.Checked = False
+                ChkAlterarFamilias.Checked = False
+                ChkEnviarDados.Checked = False
+                ChkReceberDados.Checked = False
+                ChkImportarDocs.Checked = False
+                ChkImportarTabelas.Checked = False
+                ChkAlterarBD.Checked = False
+                ChkVerPrecosCusto.Checked = False
+            End If
+        End If
+        RemoveAll = False
+    End Sub
+
+    ''' <summary>
+    ''' New-profile mode: empty name, active, no permission, save shown. LblGravar_Click inserts the
+    ''' profile because its name is not in PERFIS yet. PBGravarBranco_Click calls this with Nothing.
+    ''' </summary>
+    Private Sub LblNovo_Click(sender As Object, e As EventArgs) Handles LblNovo.Click
+        ChkTodas.Checked = False
+        ChkTodas_CheckedChanged(ChkTodas, Nothing)
+        ChkNotAdmin_Click(ChkNotAdmin, Nothing)
+        TxtNome.Text = ""
+
+        ' The boxes above went through ValueChanged, which titles the header "Editar"; set it now.
+        LblPerfisEsq.Text = Traducoes("Novo") + " " + Traducoes("Perfil")
+        CorFundo_Vermelho(LblPerfisEsq)
+        PBGravarBranco.Visible = False
+        PBGravarVermelho.Visible = True
+        CorTextos_Branco(LblNovo)
+        LblNovo.BackColor = Color.FromArgb(213, 37, 36)
+
+        RSGravar.Visible = True
+        PBGrava.Visible = True
+        LblGravar.Visible = True
+        PBAllEmpresas.Visible = True
+        CorFundo_Branco(TxtNome)
+        RSNome.Visible = False
+        RSNome2.Visible = True
+        TxtNome.Select()
+        TxtNome.Focus()
+
+        DGVPerfis.ClearSelection()
+        BCancelar = False
     End Sub
 End Class
