@@ -79,7 +79,10 @@ ERRO:
 
         On Error GoTo ERRO
 
-        ZipFile.CreateFromDirectory("\", "\" & NomeBK, CompressionLevel.Optimal, True)
+        ' Only the backup Verificar just wrote goes into the zip, which is written beside it.
+        Using Zip As ZipArchive = ZipFile.Open("\" & NomeBK, ZipArchiveMode.Create)
+            Zip.CreateEntryFromFile("\" & ClsBackup.NomeBK, ClsBackup.NomeBK, CompressionLevel.Optimal)
+        End Using
 
 
         If Len(Dir("\" & ClsBackup.NomeBK)) > 0 Then
@@ -95,6 +98,48 @@ ERRO:
             Resume Next
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Restores CYRELIN from the last backup recorded in BACKUPS for the current company, the one
+    ''' FrmConfBackupRestore shows as "Último backup". The file is read where Verificar writes it,
+    ''' the root of the SQL Server host's drive, and the database is taken over from master as
+    ''' ReporFabrica does.
+    ''' </summary>
+    Public Shared Sub Restore()
+        On Error GoTo ERRO
+
+        Dim nomeDaBase = "CYRELIN"
+        Dim barra = "\"
+        Dim NomeRestauro As String = ""
+
+        Dim myConnection As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        myConnection.Open()
+        Dim myQuery As New SqlCommand("SELECT TOP 1 NomeBK FROM BACKUPS WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY CONVERT(DATETIME, DATABK, 103) DESC, HORABK DESC", myConnection)
+        myQuery.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Dim myReader As SqlDataReader = myQuery.ExecuteReader
+        If myReader.Read() Then NomeRestauro = "" & myReader("NomeBK")
+        myConnection.Close()
+
+        If NomeRestauro = "" Then
+            MsgBox(ClsIdioma.Traducoes("Não existem backups para restaurar") & "!", MsgBoxStyle.Information, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            Exit Sub
+        End If
+
+        Dim myRestore As New SqlCommand("USE master; " &
+                                        "ALTER DATABASE " & nomeDaBase & " SET SINGLE_USER WITH ROLLBACK IMMEDIATE; " &
+                                        "RESTORE DATABASE " & nomeDaBase & " FROM DISK = @Disco WITH REPLACE; " &
+                                        "ALTER DATABASE " & nomeDaBase & " SET MULTI_USER;", myConnection)
+        myRestore.Parameters.AddWithValue("@Disco", barra & NomeRestauro)
+        myConnection.Open()
+        myRestore.ExecuteNonQuery()
+        myConnection.Close()
+
+        MsgBox(ClsIdioma.Traducoes("RESTAURO EFETUADO COM SUCESSO"), MsgBoxStyle.Information, ClsIdioma.Traducoes("INFORMAÇÃO"))
+
+        Exit Sub
+ERRO:
+        MsgBox(Err.Number & " " & Err.Description)
     End Sub
 
     Public Shared Sub ReporFabrica()
