@@ -54,7 +54,7 @@ Public Class Atualizar
             Dim FirmWare As String = String.Empty
 
             'Indentifica o disco local de alocação do software CYRELIN
-            FirmWare = PastaRede.Substring(0, PastaLocalDISCO.LastIndexOf("\"))
+            FirmWare = Path.GetDirectoryName(PastaLocalDISCO)
 
             'Limpa todos os ficheiros *.EXE_OLD  numa pasta onde foi alocado o software CYRELIN
             For Each found As String In Directory.GetFiles(FirmWare, "*_OLD")
@@ -64,22 +64,6 @@ Public Class Atualizar
             'Efectua Backup da Base de Dados Automaticamente Antes da Actualizacao
             ClsBackup.Verificar()
             ClsBackup.CompressZipBD()
-
-            'Renomeia o processo principal CYRELIN.exe com "* .exe_OLD"
-
-            Dim FirmWareCheck1 As String = Application.StartupPath
-            Dim FirmWareCheck2 As String = Application.StartupPath
-            Dim PastaRaizDoSoftware As String = String.Empty
-
-            PastaRaizDoSoftware = FirmWareCheck1.Substring(0, FirmWareCheck2.LastIndexOf("\"))
-            My.Computer.FileSystem.RenameFile(PastaRaizDoSoftware & "\CYRELIN.exe", "CYRELIN.exe" & "_" & System.DateTime.Now.ToString("yyyyMMdd") & "_" & "OLD")
-
-            'Se o processo de UPDATE estiver a ser executado então termina as aplicações CYRELIN que poderão  estar abertas, 
-            'libertando o . EXE para ser substituído pelo novo
-            Dim Processos() As Process = Process.GetProcessesByName("CYRELIN")
-            For Each ndx In Processos
-                ndx.Kill()
-            Next
 
             'Permite o refresh da interface gráfica na WIndow Forms durante o processamento de eventos.
             Call Application.DoEvents()
@@ -157,7 +141,7 @@ Public Class Atualizar
             Dim localPath As String = Application.StartupPath
             Dim FirmWare As String = String.Empty
 
-            FirmWare = localPath.Substring(0, localPath.LastIndexOf("\"))
+            FirmWare = Path.GetDirectoryName(localPath)
 
             txtDestinoDownload.Text = FirmWare & "\CYRELIN.zip"
 
@@ -193,22 +177,48 @@ Public Class Atualizar
             Dim PastaLocalDISCO As String = Application.StartupPath
             Dim FirmWare As String = String.Empty
 
-            FirmWare = PastaLocalDISCO.Substring(0, PastaLocalDISCO.LastIndexOf("\"))
+            FirmWare = Path.GetDirectoryName(PastaLocalDISCO)
 
-            'Extrai o conteúdo do ficheiro ZIP para listagem de ficheiros para EXE
-
-            ZipFile.ExtractToDirectory(FirmWare & "\CYRELIN.zip", FirmWare)
+            If e.Error IsNot Nothing Then Throw e.Error
 
             Dim FicheiroZip As String = FirmWare & "\CYRELIN.zip"
+            Dim VersaoNova As Boolean
+
+            Using Zip As ZipArchive = ZipFile.OpenRead(FicheiroZip)
+                'Só atualiza quando o CYRELIN.exe do ZIP é mais recente do que o instalado (data do ficheiro; o ZIP guarda-a ao par de segundos)
+                VersaoNova = Zip.GetEntry("CYRELIN.exe").LastWriteTime.DateTime > File.GetLastWriteTime(FirmWare & "\CYRELIN.exe").AddSeconds(2)
+
+                If VersaoNova = True Then
+                    'Renomeia o processo principal CYRELIN.exe com "* .exe_OLD"
+                    My.Computer.FileSystem.RenameFile(FirmWare & "\CYRELIN.exe", "CYRELIN.exe" & "_" & System.DateTime.Now.ToString("yyyyMMdd") & "_" & "OLD")
+
+                    'Se o processo de UPDATE estiver a ser executado então termina as aplicações CYRELIN que poderão  estar abertas, 
+                    'libertando o . EXE para ser substituído pelo novo
+                    'Em Mono os programas .NET têm o nome do mono: aí o CYRELIN reconhece-se pela linha de comando (mono ... CYRELIN.exe)
+                    Dim Processos() As Process = Process.GetProcessesByName("CYRELIN").Concat(Process.GetProcesses().Where(Function(P) File.Exists("/proc/" & P.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & P.Id & "/cmdline").Split(ChrW(0)).Skip(1).Any(Function(A) Path.GetFileName(A) = "CYRELIN.exe"))).ToArray()
+                    For Each ndx In Processos
+                        ndx.Kill()
+                    Next
+
+                    'Extrai o conteúdo do ficheiro ZIP para listagem de ficheiros para EXE, substituindo os que já existem
+                    For Each Entrada As ZipArchiveEntry In Zip.Entries
+                        Directory.CreateDirectory(Path.GetDirectoryName(FirmWare & "\" & Entrada.FullName))
+                        If Entrada.Name <> "" Then Entrada.ExtractToFile(FirmWare & "\" & Entrada.FullName, True)
+                    Next
+                End If
+            End Using
 
             If File.Exists(FicheiroZip) = True Then
                 File.Delete(FicheiroZip)
             End If
 
+            'Sem versão mais recente termina, e o CYRELIN que o chamou continua
+            If VersaoNova = False Then End
+
             'Mensagem de Informação que informa o utilizador para proceder à atuailziçao do programa
             MessageBox.Show(ClsIdioma.Traducoes("O software CYRELIN foi atualizado com sucesso") & "!", ClsIdioma.Traducoes("Update").ToUpper() & " CYRELIN", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-            Process.Start(PastaLocalDISCO.Substring(0, PastaLocalDISCO.LastIndexOf("\")) + "\" + "CYRELIN.exe")
+            Process.Start(Path.GetDirectoryName(PastaLocalDISCO) + "\" + "CYRELIN.exe")
 
             End 'Termina a aplicação
         Catch ex As Exception
@@ -233,20 +243,21 @@ Public Class Atualizar
     Public Sub RollBack()
         'Rotina que faz o roll Back das ações de actualização em caso de falha
         Dim FirmWare As String = Application.StartupPath
-        Dim FirmWareAUX As String = FirmWare.Substring(0, FirmWare.LastIndexOf("\")) + "\" + "CYRELIN.zip"
+        Dim FirmWareAUX As String = Path.GetDirectoryName(FirmWare) + "\" + "CYRELIN.zip"
 
         If File.Exists(FirmWareAUX) = True Then
             File.Delete(FirmWareAUX)
         End If
         Dim PastaLocalDISCO As String = Application.StartupPath : Dim FirmWareRAIZ As String = String.Empty
-        FirmWareRAIZ = FirmWare.Substring(0, PastaLocalDISCO.LastIndexOf("\"))
+        FirmWareRAIZ = Path.GetDirectoryName(PastaLocalDISCO)
 
         If File.Exists(FirmWareRAIZ + "\CYRELIN.exe" & "_" & System.DateTime.Now.ToString("yyyyMMdd") & "_" & "OLD") Then
             My.Computer.FileSystem.RenameFile(FirmWareRAIZ + "\CYRELIN.exe" & "_" & System.DateTime.Now.ToString("yyyyMMdd") & "_" & "OLD", "CYRELIN.exe")
 
+            'Só reinicia o CYRELIN que a atualização terminou; antes disso, o que espera por este programa continua
+            Process.Start(FirmWareRAIZ + "\" + "CYRELIN.exe")
         End If
 
-        Process.Start(FirmWare.Substring(0, FirmWare.LastIndexOf("\")) + "\" + "CYRELIN.exe")
         End
     End Sub
 

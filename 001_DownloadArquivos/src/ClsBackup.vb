@@ -15,7 +15,7 @@ Public Class ClsBackup
 
         Dim CurrentDir = System.Windows.Forms.Application.StartupPath
         ' Backups live beside the startup folder, in its parent folder plus BD\BACKUPS.
-        Dim ExeDir1 = CurrentDir.Substring(0, CurrentDir.LastIndexOf("\"))
+        Dim ExeDir1 = Path.GetDirectoryName(CurrentDir)
         Dim PathBK As String = ExeDir1 + "\" + "BD" + "\" + "BACKUPS" + "\"
 
         ' Empties the folder first, so only the new backup is left for zipping.
@@ -50,7 +50,7 @@ Trata_Erro:
 
     Public Shared Sub CompressZipBD()
         Dim CurrentDir = System.Windows.Forms.Application.StartupPath
-        Dim ExeDir1 = CurrentDir.Substring(0, CurrentDir.LastIndexOf("\"))
+        Dim ExeDir1 = Path.GetDirectoryName(CurrentDir)
         Dim PathBK As String = ExeDir1 + "\" + "BD" + "\" + "BACKUPS" + "\"
 
         ' Needs NomeBK set by Verificar. On an empty name, Substring throws here, before the error
@@ -61,7 +61,10 @@ Trata_Erro:
 
         Dim Diretorio As String = PathBK
         Dim Arquivo As String = DeleteNomeBK
-        ZipFile.CreateFromDirectory(Diretorio, Diretorio + Arquivo, CompressionLevel.Optimal, True)
+        ' Only the backup Verificar just wrote goes into the zip, which is written beside it.
+        Using Zip As ZipArchive = ZipFile.Open(Diretorio + Arquivo, ZipArchiveMode.Create)
+            Zip.CreateEntryFromFile(Diretorio + ClsBackup.NomeBK, ClsBackup.NomeBK, CompressionLevel.Optimal)
+        End Using
 
         If Len(Dir(Diretorio + ClsBackup.NomeBK)) > 0 Then
             File.Delete(Diretorio + ClsBackup.NomeBK)

@@ -9,7 +9,10 @@
 ' Start: mono Firmware.exe [address:port] [folder]
 '        (defaults 127.0.0.1:8079 and the folder "firmware" beside Firmware.exe)
 ' Publish a release: put its zip (CYRELIN.exe and what goes with it, at the zip's root) at
-' <folder>/Cyrelin/CYRELIN.zip. Each request is logged on the standard output.
+' <folder>/Cyrelin/CYRELIN.zip. The updater replaces the installed CYRELIN.exe only when the
+' CYRELIN.exe in the zip is newer (its date in the zip later than the installed file's, by more
+' than the zip's 2-second precision); so a zip of the installed CYRELIN.exe offers no update.
+' Each request is logged on the standard output.
 
 Module Program
 
