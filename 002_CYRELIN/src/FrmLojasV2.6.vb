@@ -11,8 +11,10 @@ Partial Public Class FrmLojasV2
             If MsgBox(ClsIdioma.Traducoes("Deseja Eliminar a Loja ") + "( " + cellCodigo + " - " + cellDesignacao + " ) ?", vbYesNo + vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO")) = vbYes Then
                 Dim ConnDelete As New SqlConnection(ClsLigacaoSql.StrQueryLig)
                 'apagar tabela IP
-                Dim sqlDelete As SqlCommand = New SqlCommand("DELETE FROM " + tabela + " WHERE CodEmpresa = @CodEmpresa", ConnDelete)
-                sqlDelete.Parameters.AddWithValue("@CodEmpresa", If(cellCodigo, ""))
+                ' The card's store of the current company, as BtnSim_Click deletes a store.
+                Dim sqlDelete As SqlCommand = New SqlCommand("DELETE FROM " + tabela + " WHERE CodEmpresa = @CodEmpresa AND Posto = @Posto", ConnDelete)
+                sqlDelete.Parameters.AddWithValue("@CodEmpresa", If(NEmpresa(), ""))
+                sqlDelete.Parameters.AddWithValue("@Posto", If(cellCodigo, ""))
                 ' Each delete opens its own connection and there is no transaction. If the CAIXAIP
                 ' delete below fails, the IP rows stay deleted.
                 ConnDelete.Open()
