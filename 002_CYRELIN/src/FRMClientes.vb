@@ -141,11 +141,11 @@ Partial Public Class FrmClientes
 
 #Region "Declarações Do Formulário"
     ''' <summary>
-    ''' Both strings are Nothing until a caller assigns them, so code that reads them before then
-    ''' must allow for Nothing.
+    ''' Idioma is Nothing until a caller assigns it; BaseDados, the database the connection strings
+    ''' name, starts as the program's database (MdlGeral.BaseDados).
     ''' </summary>
     Public Idioma As String
-    Public BaseDados As String
+    Public BaseDados As String = MdlGeral.BaseDados
     ''' <summary>
     ''' Shared, so every open copy of this form reads and writes the same pair of values, and a
     ''' second window overwrites what the first stored. Both hold 0 until something assigns them.

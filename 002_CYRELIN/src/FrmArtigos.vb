@@ -166,11 +166,10 @@ Partial Class FrmArtigos
 
     Public I As String
     ''' <summary>
-    ''' ReadOnly allows assignment only in this declaration or in a constructor of this class. With
-    ''' no initializer it holds Nothing until a constructor sets it, and no other method can change
-    ''' it afterwards.
+    ''' The database every connection string of this form names after Initial Catalog=master; it is
+    ''' the program's database (MdlGeral.BaseDados), set here since nothing else assigns it.
     ''' </summary>
-    Private ReadOnly BaseDados As String
+    Private ReadOnly BaseDados As String = MdlGeral.BaseDados
     ''' <summary>
     ''' Integer fields start at 0, so reading this pair before any assignment gives the point 0, 0.
     ''' </summary>

@@ -18,7 +18,7 @@ Partial Public Class FrmFornecedores
     ''' Sets every label, header, menu item and tooltip in the chosen language, then loads the
     ''' company's suppliers into the grid.
     ''' </summary>
-    Private Sub FrmFornecedores_Load(sender As Object, e As EventArgs)
+    Private Sub FrmFornecedores_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' -- Idioma -- '
 

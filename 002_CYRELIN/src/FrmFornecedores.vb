@@ -17,10 +17,10 @@ Partial Public Class FrmFornecedores
     '////Declaração de variaveis
     Public Idioma As String
     ''' <summary>
-    ''' Public fields with no checks. Like Idioma, they start as Nothing rather than an empty string
-    ''' until a caller assigns them, so any code that reads them must allow for Nothing.
+    ''' Public fields with no checks. Idioma starts as Nothing until Load assigns it; BaseDados, the
+    ''' database the connection strings name, starts as the program's database (MdlGeral.BaseDados).
     ''' </summary>
-    Public BaseDados As String
+    Public BaseDados As String = MdlGeral.BaseDados
 
     ''' <summary>
     ''' Shared, so every open FrmFornecedores window reads and writes the same pair of coordinates.

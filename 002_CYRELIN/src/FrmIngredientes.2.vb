@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class FrmIngredientes
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmIngredientes_Load(sender As Object, e As EventArgs)
+    Private Sub FrmIngredientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Idioma = My.Settings.Linguagem
         My.Settings.Save()
         ClsIdioma.Traducoes("")

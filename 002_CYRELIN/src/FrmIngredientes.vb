@@ -11,11 +11,12 @@ Partial Public Class FrmIngredientes
 
     Private components As System.ComponentModel.IContainer
     ''' <summary>
-    ''' Public instance fields with no initial value, so each form carries its own Idioma and
-    ''' BaseDados. Both hold Nothing until a caller sets them.
+    ''' Public instance fields, so each form carries its own Idioma and BaseDados. Idioma holds
+    ''' Nothing until Load sets it; BaseDados, the database the connection strings name, starts as
+    ''' the program's database (MdlGeral.BaseDados).
     ''' </summary>
     Public Idioma As String
-    Public BaseDados As String
+    Public BaseDados As String = MdlGeral.BaseDados
     ''' <summary>
     ''' Shared, so every open FrmIngredientes reads and writes the same MouseX and MouseY. With two
     ''' of these forms open, one overwrites the other's values. Both start at 0 until assigned.

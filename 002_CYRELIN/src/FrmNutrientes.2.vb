@@ -7,7 +7,7 @@ Partial Public Class FrmNutrientes
     Private WithEvents PBEnviar As PictureBox
 
 
-    Private Sub FrmNutrientes_Load(sender As Object, e As EventArgs)
+    Private Sub FrmNutrientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         I = My.Settings.Linguagem
         My.Settings.Save()

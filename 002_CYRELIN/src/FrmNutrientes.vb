@@ -59,7 +59,8 @@ Partial Public Class FrmNutrientes
     ''' assigned.
     ''' </summary>
     Public I As String
-    Public BaseDados As String
+    ' The database the connection strings name: the program's database.
+    Public BaseDados As String = MdlGeral.BaseDados
     ''' <summary>
     ''' Shared, so every open instance of this form reads and writes the same MouseX and MouseY. A
     ''' second instance overwrites the first one's values. Instance-specific data must not be kept

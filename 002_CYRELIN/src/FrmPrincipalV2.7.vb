@@ -197,4 +197,76 @@ Partial Public Class FrmPrincipalV2
             LblInformacao.Location = New System.Drawing.Point(LblInformacao.Location.X - 3, LblInformacao.Location.Y)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Opens one of the Outros panel's older screens in PnlGlobal the way LblOperadores_Click opens
+    ''' FrmOperadoresV2: everything in PnlGlobal (the Outros panel too) is removed by name first.
+    ''' </summary>
+    Private Sub AbrirEmPnlGlobal(FormToOpen As Form)
+        FrmPrincipal.Close()
+        CEmpresas()
+
+        ' remove todos os forms
+        Dim ListControlos As String() = {""}
+        Dim intCount As Integer = 0
+        For Each ctl In PnlGlobal.Controls
+            ReDim Preserve ListControlos(intCount)
+            ListControlos(intCount) = ctl.name
+            intCount += 1
+        Next
+        If (intCount > 0) Then
+            For Each el In ListControlos
+                If (PnlGlobal.Controls.Find(el, True).Length > 0) Then
+                    PnlGlobal.Controls.RemoveByKey(el)
+                End If
+            Next
+        End If
+
+        FormToOpen.TopLevel = False
+        FormToOpen.AutoSize = True
+        FormToOpen.Dock = DockStyle.Fill
+        PnlGlobal.Controls.Add(FormToOpen)
+        FormToOpen.Show()
+    End Sub
+
+    Private Sub LblClientes_Click(sender As Object, e As EventArgs) Handles LblClientes.Click
+        AbrirEmPnlGlobal(New FrmClientes)
+    End Sub
+
+    Private Sub PBClientes_Click(sender As Object, e As EventArgs) Handles PBClientes.Click
+        LblClientes_Click(LblClientes, Nothing)
+    End Sub
+
+    Private Sub LblFornecedores_Click(sender As Object, e As EventArgs) Handles LblFornecedores.Click
+        AbrirEmPnlGlobal(New FrmFornecedores)
+    End Sub
+
+    Private Sub PBFornecedores_Click(sender As Object, e As EventArgs) Handles PBFornecedores.Click
+        LblFornecedores_Click(LblFornecedores, Nothing)
+    End Sub
+
+    Private Sub LblNutrientes_Click(sender As Object, e As EventArgs) Handles LblNutrientes.Click
+        AbrirEmPnlGlobal(New FrmNutrientes)
+    End Sub
+
+    Private Sub PBNutrientes_Click(sender As Object, e As EventArgs) Handles PBNutrientes.Click
+        LblNutrientes_Click(LblNutrientes, Nothing)
+    End Sub
+
+    Private Sub LblIngredientes_Click(sender As Object, e As EventArgs) Handles LblIngredientes.Click
+        AbrirEmPnlGlobal(New FrmIngredientes)
+    End Sub
+
+    Private Sub PBIngredientes_Click(sender As Object, e As EventArgs) Handles PBIngredientes.Click
+        LblIngredientes_Click(LblIngredientes, Nothing)
+    End Sub
+
+    ' Barcodes are edited only in the article screen FrmArtigos (its Códigos de Barras tab).
+    Private Sub LblCBarras_Click(sender As Object, e As EventArgs) Handles LblCBarras.Click
+        AbrirEmPnlGlobal(New FrmArtigos)
+    End Sub
+
+    Private Sub PBCBarras_Click(sender As Object, e As EventArgs) Handles PBCBarras.Click
+        LblCBarras_Click(LblCBarras, Nothing)
+    End Sub
 End Class
