@@ -152,14 +152,17 @@ Partial Class FrmServidores3
         Me.Panel7.BackColor = System.Drawing.Color.FromArgb(CType(CType(249, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(251, Byte), Integer))
         Me.Panel7.Dock = System.Windows.Forms.DockStyle.Right
         Me.Panel7.Name = "Panel7"
+        Me.Panel7.Location = New System.Drawing.Point(1178, 41)
         Me.Panel7.Size = New System.Drawing.Size(22, 501)
         Me.Panel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(249, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(251, Byte), Integer))
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Left
         Me.Panel3.Name = "Panel3"
+        Me.Panel3.Location = New System.Drawing.Point(0, 41)
         Me.Panel3.Size = New System.Drawing.Size(22, 501)
         Me.Panel4.BackColor = System.Drawing.Color.FromArgb(CType(CType(249, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(251, Byte), Integer))
         Me.Panel4.Dock = System.Windows.Forms.DockStyle.Left
         Me.Panel4.Name = "Panel4"
+        Me.Panel4.Location = New System.Drawing.Point(311, 41)
         Me.Panel4.Size = New System.Drawing.Size(27, 501)
         '
         'PnlSuperior
@@ -168,6 +171,7 @@ Partial Class FrmServidores3
         Me.PnlSuperior.Controls.Add(Me.LblNome)
         Me.PnlSuperior.Dock = System.Windows.Forms.DockStyle.Top
         Me.PnlSuperior.Name = "PnlSuperior"
+        Me.PnlSuperior.Location = New System.Drawing.Point(0, 0)
         Me.PnlSuperior.Size = New System.Drawing.Size(1200, 41)
         '
         'LblNome
@@ -190,6 +194,7 @@ Partial Class FrmServidores3
         Me.PnlSuperiorBlack.Controls.Add(Me.ShapeContainer5)
         Me.PnlSuperiorBlack.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.PnlSuperiorBlack.Name = "PnlSuperiorBlack"
+        Me.PnlSuperiorBlack.Location = New System.Drawing.Point(0, 542)
         Me.PnlSuperiorBlack.Size = New System.Drawing.Size(1200, 58)
         '
         'PictureBox4
@@ -258,6 +263,7 @@ Partial Class FrmServidores3
         Me.PnlEsqPrincipal.Controls.Add(Me.Panel2)
         Me.PnlEsqPrincipal.Dock = System.Windows.Forms.DockStyle.Left
         Me.PnlEsqPrincipal.Name = "PnlEsqPrincipal"
+        Me.PnlEsqPrincipal.Location = New System.Drawing.Point(22, 41)
         Me.PnlEsqPrincipal.Size = New System.Drawing.Size(289, 501)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Visible = False
@@ -278,6 +284,7 @@ Partial Class FrmServidores3
         Me.Panel6.Controls.Add(Me.PBGravarVermelho)
         Me.Panel6.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel6.Name = "Panel6"
+        Me.Panel6.Location = New System.Drawing.Point(0, 0)
         Me.Panel6.Size = New System.Drawing.Size(289, 95)
         '
         'LblNovo
@@ -358,6 +365,7 @@ Partial Class FrmServidores3
         Me.Panel11.BackColor = System.Drawing.Color.FromArgb(CType(CType(249, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(251, Byte), Integer))
         Me.Panel11.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel11.Name = "Panel11"
+        Me.Panel11.Location = New System.Drawing.Point(0, 482)
         Me.Panel11.Size = New System.Drawing.Size(289, 19)
         '
         'DGVServidores: TipoServidor, Nome, IP e Porta de SERVIDORES
@@ -378,6 +386,8 @@ Partial Class FrmServidores3
         Me.DGVServidores.GridColor = System.Drawing.Color.White
         Me.DGVServidores.MultiSelect = False
         Me.DGVServidores.Name = "DGVServidores"
+        Me.DGVServidores.Location = New System.Drawing.Point(0, 95)
+        Me.DGVServidores.Size = New System.Drawing.Size(289, 387)
         Me.DGVServidores.ReadOnly = True
         Me.DGVServidores.RowHeadersVisible = False
         Me.DGVServidores.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
@@ -418,6 +428,8 @@ Partial Class FrmServidores3
         Me.LblSemServidores.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LblSemServidores.Font = New System.Drawing.Font("Segoe UI Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LblSemServidores.Name = "LblSemServidores"
+        Me.LblSemServidores.Location = New System.Drawing.Point(0, 95)
+        Me.LblSemServidores.Size = New System.Drawing.Size(289, 387)
         Me.LblSemServidores.Text = "Não foram encontrados servidores."
         Me.LblSemServidores.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LblSemServidores.Visible = False
@@ -437,6 +449,7 @@ Partial Class FrmServidores3
         Me.Panel5.Controls.Add(Me.ShapeContainer3)
         Me.Panel5.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel5.Name = "Panel5"
+        Me.Panel5.Location = New System.Drawing.Point(0, 95)
         Me.Panel5.Size = New System.Drawing.Size(289, 150)
         Me.Panel5.Visible = False
         Me.LblSeccoes.Location = New System.Drawing.Point(6, 8)
@@ -496,6 +509,8 @@ Partial Class FrmServidores3
         Me.PnlDireito.Controls.Add(Me.Panel13)
         Me.PnlDireito.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PnlDireito.Name = "PnlDireito"
+        Me.PnlDireito.Location = New System.Drawing.Point(338, 41)
+        Me.PnlDireito.Size = New System.Drawing.Size(840, 501)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.Visible = False
         Me.Panel13.Name = "Panel13"
@@ -513,6 +528,7 @@ Partial Class FrmServidores3
         Me.PnlSuperiorDepart.Controls.Add(Me.Panel15)
         Me.PnlSuperiorDepart.Dock = System.Windows.Forms.DockStyle.Top
         Me.PnlSuperiorDepart.Name = "PnlSuperiorDepart"
+        Me.PnlSuperiorDepart.Location = New System.Drawing.Point(0, 0)
         Me.PnlSuperiorDepart.Size = New System.Drawing.Size(840, 59)
         Me.Panel14.Name = "Panel14"
         Me.Panel14.Visible = False
@@ -589,11 +605,14 @@ Partial Class FrmServidores3
         Me.Panel1.Controls.Add(Me.Panel9)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel1.Name = "Panel1"
+        Me.Panel1.Location = New System.Drawing.Point(0, 59)
+        Me.Panel1.Size = New System.Drawing.Size(840, 442)
         Me.Panel16.Name = "Panel16"
         Me.Panel16.Visible = False
         Me.Panel8.BackColor = System.Drawing.Color.FromArgb(CType(CType(249, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(251, Byte), Integer))
         Me.Panel8.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel8.Name = "Panel8"
+        Me.Panel8.Location = New System.Drawing.Point(0, 423)
         Me.Panel8.Size = New System.Drawing.Size(840, 19)
         '
         'Panel9: campos do servidor (como em FrmServidores)
@@ -623,6 +642,7 @@ Partial Class FrmServidores3
         Me.Panel9.Controls.Add(Me.ShapeContainer2)
         Me.Panel9.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel9.Name = "Panel9"
+        Me.Panel9.Location = New System.Drawing.Point(0, 0)
         Me.Panel9.Size = New System.Drawing.Size(840, 180)
         Me.LblTipoTerminal.Name = "LblTipoTerminal"
         Me.LblTipoTerminal.Visible = False
@@ -800,6 +820,8 @@ Partial Class FrmServidores3
         Me.DGVTerminais.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DGVTerminais.GridColor = System.Drawing.Color.White
         Me.DGVTerminais.Name = "DGVTerminais"
+        Me.DGVTerminais.Location = New System.Drawing.Point(0, 180)
+        Me.DGVTerminais.Size = New System.Drawing.Size(840, 243)
         Me.DGVTerminais.ReadOnly = True
         Me.DGVTerminais.RowHeadersVisible = False
         Me.DGVTerminais.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
@@ -832,6 +854,8 @@ Partial Class FrmServidores3
         Me.LblSemTerminais.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LblSemTerminais.Font = New System.Drawing.Font("Segoe UI Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LblSemTerminais.Name = "LblSemTerminais"
+        Me.LblSemTerminais.Location = New System.Drawing.Point(0, 180)
+        Me.LblSemTerminais.Size = New System.Drawing.Size(840, 243)
         Me.LblSemTerminais.Text = "Não foram encontrados terminais. Deverá adicionar um Servidor."
         Me.LblSemTerminais.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
