@@ -373,4 +373,90 @@ Partial Public Class FrmFornecedores
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlFamilias)
     End Sub
 
+    ''' <summary>
+    ''' Deletes the supplier whose code is in TxtCodigo, for the current company, once the user
+    ''' confirms (as FrmNutrientes' PBEliminar_Click does), then reloads the grid and the counter.
+    ''' </summary>
+    Private Sub PBEliminar_Click(sender As Object, e As EventArgs) Handles PBEliminar.Click
+        Dim Tabela As String = "FORNECEDORES"
+        Dim StrLigacao As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
+        Using objLigacao As New SqlConnection(StrLigacao)
+            objLigacao.Open()
+            Dim ObjComando As New SqlCommand("SELECT COUNT(*) FROM " & Tabela & " WITH (NOLOCK) WHERE CODIGO = @Codigo AND CODEMPRESA = @CodEmpresa", objLigacao)
+            ObjComando.Parameters.AddWithValue("@Codigo", TxtCodigo.Text)
+            ObjComando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            If ObjComando.ExecuteScalar() = 0 Then Exit Sub
+            If MsgBox(ClsIdioma.Traducoes("Deseja Eliminar o Fornecedor ") & TxtCodigo.Text & " ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO")) <> MsgBoxResult.Yes Then Exit Sub
+            ObjComando.CommandText = "DELETE FROM " & Tabela & " WHERE CODIGO = @Codigo AND CODEMPRESA = @CodEmpresa"
+            ObjComando.ExecuteNonQuery()
+        End Using
+
+        FilterData(TxtProcurar.Text)
+        LblContador.Text = DGVFornecedores.Rows.Count
+        ' With no supplier left no row is entered, so the boxes are emptied here.
+        If DGVFornecedores.RowCount = 0 Then PBAdicionar_Click(PBAdicionar, Nothing)
+        TxtProcurar.Select()
+    End Sub
+
+    ' Esc closes the screen, like the KeyPress of the other boxes (FrmFornecedores.2.vb).
+    Private Sub ChkDesativo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ChkDesativo.KeyPress, ChkEnviar.KeyPress,
+        DGVFornecedores.KeyPress, PnlDados.KeyPress, TxtData.KeyPress, TxtDesc2.KeyPress, TxtFax.KeyPress
+        If e.KeyChar = Chr(27) Then
+            Me.Close()
+            FrmPrincipal.PnlGlobal.Select()
+        End If
+    End Sub
+
+    ' The payment condition number and the term take digits only; Esc closes the screen.
+    Private Sub TxtCondPaga_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCondPaga.KeyPress, TxtPrazo.KeyPress
+        If e.KeyChar = Chr(27) Then
+            Me.Close()
+            FrmPrincipal.PnlGlobal.Select()
+        End If
+        If SoNumeros(Asc(e.KeyChar)) = 0 Then e.Handled = True
+    End Sub
+
+    ' The discount and the balance are amounts: digits, backspace and the decimal comma; Esc closes.
+    Private Sub TxtDesconto_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDesconto.KeyPress, TxtSaldo.KeyPress
+        If e.KeyChar = Chr(27) Then
+            Me.Close()
+            FrmPrincipal.PnlGlobal.Select()
+        End If
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+    End Sub
+
+    ' Shows the discount as a percentage, which is what PBGuardar_Click expects: it drops the last
+    ' character (the "%") before saving. Same formatting as FrmArtigos' TxtDesconto.
+    Private Sub TxtDesconto_TextChanged(sender As Object, e As EventArgs) Handles TxtDesconto.TextChanged
+        TxtDesconto.Text = Format(Val(TxtDesconto.Text) / 100, "#0%")
+        TxtDesconto.SelectionStart = Len(TxtDesconto.Text) - 1
+    End Sub
+
+    ' The box being edited turns white; leaving it gives back the designer's Gainsboro.
+    Private Sub TxtCodigo_Enter(sender As Object, e As EventArgs) Handles TxtCodigo.Enter, TxtNome.Enter, TxtNome2.Enter,
+        TxtMorada.Enter, TxtLocalidade.Enter, TxtCodPostal.Enter, TxtSitio.Enter, TxtTelefone.Enter, TxtNIF.Enter, TxtTlm.Enter,
+        TxtObs.Enter, TxtEmail.Enter, TxtData.Enter, TxtFax.Enter, TxtCondPaga.Enter, TxtDesc2.Enter, TxtPrazo.Enter,
+        TxtDesconto.Enter, TxtSaldo.Enter
+        CType(sender, TextBox).BackColor = Color.White
+    End Sub
+
+    Private Sub TxtCodigo_Leave(sender As Object, e As EventArgs) Handles TxtCodigo.Leave, TxtNome.Leave, TxtNome2.Leave,
+        TxtMorada.Leave, TxtLocalidade.Leave, TxtCodPostal.Leave, TxtSitio.Leave, TxtTelefone.Leave, TxtNIF.Leave, TxtTlm.Leave,
+        TxtObs.Leave, TxtEmail.Leave, TxtData.Leave, TxtFax.Leave, TxtCondPaga.Leave, TxtDesc2.Leave, TxtPrazo.Leave,
+        TxtDesconto.Leave, TxtSaldo.Leave
+        CType(sender, TextBox).BackColor = Color.Gainsboro
+    End Sub
+
+    ' Enter and Down move to the next box, Up to the previous one.
+    Private Sub TxtCodigo_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtCodigo.KeyDown, TxtNome.KeyDown, TxtNome2.KeyDown,
+        TxtMorada.KeyDown, TxtLocalidade.KeyDown, TxtCodPostal.KeyDown, TxtSitio.KeyDown, TxtTelefone.KeyDown, TxtNIF.KeyDown,
+        TxtTlm.KeyDown, TxtObs.KeyDown, TxtEmail.KeyDown, TxtData.KeyDown, TxtFax.KeyDown, TxtCondPaga.KeyDown, TxtDesc2.KeyDown,
+        TxtPrazo.KeyDown, TxtDesconto.KeyDown, TxtSaldo.KeyDown
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
+            SendKeys.Send("{TAB}")
+        ElseIf e.KeyCode = Keys.Up Then
+            SendKeys.Send("+{TAB}")
+        End If
+    End Sub
+
 End Class
