@@ -318,4 +318,80 @@ Partial Public Class FrmNutrientes
             FormatarGrid(DGVNutrientes)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Saves the nutrient on screen for the current company, as its twin FrmIngredientes'
+    ''' PBGuardar_Click does: no row with that number inserts (a blank number takes the highest plus
+    ''' one, and a new nutrient is marked to send), an existing row updates (Enviar follows ChkEnviar).
+    ''' The boxes are those DGVNutrientes_CellEnter fills: Txt0..Txt19 are TxtV1..TxtV20, Val_a0..
+    ''' Val_a19 the pairs TxtV1_1, TxtV1_2 .. TxtV10_2 and Val_b0..Val_b19 the pairs TxtV11_1 .. TxtV20_2.
+    ''' </summary>
+    Private Sub PBGuardar_Click(sender As Object, e As EventArgs) Handles PBGuardar.Click
+        Dim Tabela As String = "NUTRIENTES"
+        Dim cString As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
+        Dim Existe As Boolean
+        Using con As New SqlConnection(cString)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM " & Tabela & " WITH(NOLOCK) WHERE NUMERO = @NumeroAtual AND CODEMPRESA = @CodEmpresa", con)
+            cmd.Parameters.AddWithValue("@NumeroAtual", Trim(TxtCodigo.Text))
+            cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            Existe = cmd.ExecuteScalar() > 0
+
+            If Trim(TxtCodigo.Text) <> "" Then
+                cmd.Parameters.AddWithValue("@Numero", Trim(TxtCodigo.Text))
+            Else
+                cmd.CommandText = "SELECT ISNULL(MAX(NUMERO), 0) + 1 FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa"
+                cmd.Parameters.AddWithValue("@Numero", cmd.ExecuteScalar())
+            End If
+            Dim Colunas As New List(Of String) From {"Designacao", "Designacao2", "Mod_a", "Mod_b", "Enviar"}
+            cmd.Parameters.AddWithValue("@Designacao", TxtDescricao1.Text)
+            cmd.Parameters.AddWithValue("@Designacao2", TxtDescricao2.Text)
+            cmd.Parameters.AddWithValue("@Mod_a", TxtDescricao3.Text)
+            cmd.Parameters.AddWithValue("@Mod_b", TxtDescricao4.Text)
+            cmd.Parameters.AddWithValue("@Enviar", If(Existe, If(ChkEnviar.Checked, 1, 0), 1))
+            For n = 0 To 19
+                Colunas.AddRange({"Txt" & n, "Val_a" & n, "Val_b" & n})
+                cmd.Parameters.AddWithValue("@Txt" & n, Controls.Find("TxtV" & (n + 1), True)(0).Text)
+                cmd.Parameters.AddWithValue("@Val_a" & n, Controls.Find("TxtV" & (n \ 2 + 1) & "_" & (n Mod 2 + 1), True)(0).Text)
+                cmd.Parameters.AddWithValue("@Val_b" & n, Controls.Find("TxtV" & (n \ 2 + 11) & "_" & (n Mod 2 + 1), True)(0).Text)
+            Next
+
+            If Existe = False Then
+                cmd.CommandText = "INSERT INTO " & Tabela & " (CodEmpresa,Numero," & String.Join(",", Colunas) & ") VALUES (@CodEmpresa,@Numero,@" & String.Join(",@", Colunas) & ")"
+            Else
+                cmd.CommandText = "UPDATE " & Tabela & " SET Numero = @Numero, " & String.Join(", ", Colunas.Select(Function(c) c & " = @" & c)) & " WHERE NUMERO = @NumeroAtual AND CODEMPRESA = @CodEmpresa"
+            End If
+            cmd.ExecuteNonQuery()
+        End Using
+
+        ' The Load fills the grid, the counter and the column formats again; it does not read e.
+        FrmNutrientes_Load(Me, Nothing)
+        If Existe = False Then
+            MsgBox(ClsIdioma.Traducoes("Nutriente inserido com sucesso!"), vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
+        Else
+            MsgBox(ClsIdioma.Traducoes("Nutriente alterado com sucesso!"), vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
+        End If
+        TCIngredientes.SelectedIndex = 0
+    End Sub
+
+    ' The box being edited turns white; leaving it gives back the designer's Gainsboro.
+    Private Sub TxtCodigo_Enter(sender As Object, e As EventArgs) Handles TxtCodigo.Enter, TxtDescricao1.Enter, TxtDescricao2.Enter,
+        TxtDescricao3.Enter, TxtDescricao4.Enter
+        CType(sender, TextBox).BackColor = Color.White
+    End Sub
+
+    Private Sub TxtCodigo_Leave(sender As Object, e As EventArgs) Handles TxtCodigo.Leave, TxtDescricao1.Leave, TxtDescricao2.Leave,
+        TxtDescricao3.Leave, TxtDescricao4.Leave
+        CType(sender, TextBox).BackColor = Color.Gainsboro
+    End Sub
+
+    ' Enter and Down move to the next box, Up to the previous one.
+    Private Sub TxtCodigo_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtCodigo.KeyDown, TxtDescricao1.KeyDown,
+        TxtDescricao2.KeyDown, TxtDescricao3.KeyDown, TxtDescricao4.KeyDown
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
+            SendKeys.Send("{TAB}")
+        ElseIf e.KeyCode = Keys.Up Then
+            SendKeys.Send("+{TAB}")
+        End If
+    End Sub
 End Class
