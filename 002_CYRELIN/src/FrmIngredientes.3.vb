@@ -452,4 +452,119 @@ Partial Public Class FrmIngredientes
     Private Sub TxtV20_TextChanged(sender As Object, e As EventArgs) Handles TxtV20.TextChanged
         LblV20.Text = TxtV20.Text.Length
     End Sub
+
+    ''' <summary>
+    ''' Deletes the ingredient whose number is in TxtCodigo, for the current company, once the user
+    ''' confirms (as its twin FrmNutrientes' PBEliminar_Click does), then reloads the grid.
+    ''' </summary>
+    Private Sub PBEliminar_Click(sender As Object, e As EventArgs) Handles PBEliminar.Click
+        Dim NTabela As String = "INGREDIENTES"
+        Dim cString As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
+        Using con As New SqlClient.SqlConnection(cString)
+            con.Open()
+            Dim cmd As New SqlClient.SqlCommand("SELECT COUNT(*) FROM " & NTabela & " WITH(NOLOCK) WHERE NUMERO = @Numero AND CODEMPRESA = @CodEmpresa", con)
+            cmd.Parameters.AddWithValue("@Numero", Trim(TxtCodigo.Text))
+            cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            If cmd.ExecuteScalar() = 0 Then Exit Sub
+            If MsgBox(ClsIdioma.Traducoes("Deseja Eliminar o Ingrediente ") & TxtCodigo.Text & " ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO")) <> MsgBoxResult.Yes Then Exit Sub
+            cmd.CommandText = "DELETE FROM " & NTabela & " WHERE NUMERO = @Numero AND CODEMPRESA = @CodEmpresa"
+            cmd.ExecuteNonQuery()
+        End Using
+        ' The Load fills the grid and the counter again; it does not read e.
+        FrmIngredientes_Load(Me, Nothing)
+        If DGVIngredientes.RowCount = 0 Then PBAdicionar_Click(PBAdicionar, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Double-clicking a row flips its send mark (ENVIAR) and reloads the grid, as in FrmNutrientes.
+    ''' </summary>
+    Private Sub DGVIngredientes_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles DGVIngredientes.MouseDoubleClick
+        Try
+            If DGVIngredientes.RowCount > 0 Then
+                Dim Enviar As Boolean = DGVIngredientes.CurrentRow.Cells("Enviar").Value.ToString
+                Using con As New SqlClient.SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados)
+                    Dim cmd As New SqlClient.SqlCommand("UPDATE INGREDIENTES SET ENVIAR = @Enviar WHERE NUMERO = @Numero AND CODEMPRESA = @CodEmpresa", con)
+                    cmd.Parameters.AddWithValue("@Enviar", If(Enviar, 0, 1))
+                    cmd.Parameters.AddWithValue("@Numero", TxtCodigo.Text)
+                    cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                End Using
+                ChkEnviar.Checked = Not Enviar
+                FrmIngredientes_Load(Me, Nothing)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation)
+        End Try
+    End Sub
+
+    ' Selecionar todos / Desselecionar todos: every ingredient of the company is marked (or
+    ' unmarked) to send, then the grid is reloaded.
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click, DesselecionarTodosToolStripMenuItem.Click
+        Using con As New SqlClient.SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados)
+            Dim cmd As New SqlClient.SqlCommand("UPDATE INGREDIENTES SET ENVIAR = @Enviar WHERE CODEMPRESA = @CodEmpresa", con)
+            cmd.Parameters.AddWithValue("@Enviar", If(sender Is ToolStripMenuItem1, 1, 0))
+            cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        FrmIngredientes_Load(Me, Nothing)
+    End Sub
+
+    Private Sub DGVIngredientes_MouseDown(sender As Object, e As MouseEventArgs) Handles DGVIngredientes.MouseDown
+        MouseX = e.X
+        MouseY = e.Y
+    End Sub
+
+    ' A right click on a row selects it and opens the select/deselect menu where the mouse went down.
+    Private Sub DGVIngredientes_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DGVIngredientes.CellMouseDown
+        If e.Button = MouseButtons.Right AndAlso e.RowIndex > -1 Then
+            DGVIngredientes.ClearSelection()
+            DGVIngredientes.Rows(e.RowIndex).Selected = True
+            ContextMenuStrip1.Show(DGVIngredientes, New Point(MouseX, MouseY))
+        End If
+    End Sub
+
+    ' Esc closes the screen.
+    Private Sub DGVIngredientes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DGVIngredientes.KeyPress, ChkEnviar.KeyPress,
+        TCIngredientes.KeyPress, TxtCodigo.KeyPress, TxtDescricao.KeyPress, TxtProcurar.KeyPress
+        If e.KeyChar = ChrW(27) Then
+            Me.Close()
+            FrmPrincipal.PnlGlobal.Select()
+        End If
+    End Sub
+
+    ' Hovering the screen closes the main window's menus, as in FrmNutrientes.
+    Private Sub DGVIngredientes_MouseHover(sender As Object, e As EventArgs) Handles DGVIngredientes.MouseHover, PnlSuperior.MouseHover,
+        PnlSuperiorBlack.MouseHover, PnlInferiorDir.MouseHover
+        FrmPrincipal.BtnPreco.Visible = False
+        FrmPrincipal.BtnPCMC.Visible = False
+        FrmPrincipal.BtnPCMV.Visible = False
+        FrmPrincipal.BtnTeclas.Visible = False
+        FrmPrincipal.BtnPrecoDetalhe.Visible = False
+        FrmPrincipal.BtnArtigosOp.Visible = False
+        FrmPrincipal.Panel2.Visible = False
+        FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlArtigos)
+        FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlOutros)
+        FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlStocks)
+        FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlFamilias)
+    End Sub
+
+    ' The box being edited turns white; leaving it gives back the designer's Gainsboro.
+    Private Sub TxtCodigo_Enter(sender As Object, e As EventArgs) Handles TxtCodigo.Enter, TxtDescricao.Enter
+        CType(sender, TextBox).BackColor = Color.White
+    End Sub
+
+    Private Sub TxtCodigo_Leave(sender As Object, e As EventArgs) Handles TxtCodigo.Leave, TxtDescricao.Leave
+        CType(sender, TextBox).BackColor = Color.Gainsboro
+    End Sub
+
+    ' Enter and Down move to the next box, Up to the previous one.
+    Private Sub TxtCodigo_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtCodigo.KeyDown, TxtDescricao.KeyDown
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
+            SendKeys.Send("{TAB}")
+        ElseIf e.KeyCode = Keys.Up Then
+            SendKeys.Send("+{TAB}")
+        End If
+    End Sub
 End Class
