@@ -177,6 +177,19 @@ Partial Public Class FrmImportarArtigos
     End Sub
 
     ''' <summary>
+    ''' Mono raises SelectedIndexChanged on a combo while an item before its selection is being
+    ''' removed, with the removed item still selected; its handler would then take that item away
+    ''' from every combo. ARemover makes the handlers ignore events raised by a removal.
+    ''' </summary>
+    Dim ARemover As Boolean = False
+
+    Private Sub RemoverItem(ByVal Combo As ComboBox, ByVal i As Integer)
+        ARemover = True
+        Combo.Items.RemoveAt(i)
+        ARemover = False
+    End Sub
+
+    ''' <summary>
     ''' The chosen field is removed from every other combo in ListaCombos, so one field maps to at
     ''' most one file column. These handlers never put a value back. If a selection is changed, the
     ''' earlier choice stays missing from the other combos until PBRedefinir_Click rebuilds the
@@ -188,7 +201,7 @@ Partial Public Class FrmImportarArtigos
         ' Clearing the items of a combo that has a selection raises this event with no selected
         ' item, as happens in PBRedefinir_Click. Returning here avoids calling ToString on
         ' Nothing.
-        If comboBoxSelecionado.SelectedItem Is Nothing Then Exit Sub
+        If comboBoxSelecionado.SelectedItem Is Nothing Or ARemover Then Exit Sub
 
         ' The selection is compared as text against each item of the other combos, so items must
         ' stay plain strings built the same way in every combo.
@@ -204,7 +217,7 @@ Partial Public Class FrmImportarArtigos
                     ' item after each removal. Every entry equal to the selected text is removed,
                     ' not just the first.
                     If combo.Items(i) = valor Then
-                        combo.Items.RemoveAt(i)
+                        RemoverItem(combo, i)
                     End If
                 Next
             End If
@@ -213,7 +226,7 @@ Partial Public Class FrmImportarArtigos
 
     Private Sub CmbColuna2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna2.SelectedIndexChanged
         Dim comboBoxSelecionado As ComboBox = CType(sender, ComboBox)
-        If comboBoxSelecionado.SelectedItem Is Nothing Then Exit Sub
+        If comboBoxSelecionado.SelectedItem Is Nothing Or ARemover Then Exit Sub
 
         Dim valor As String = comboBoxSelecionado.SelectedItem.ToString()
 
@@ -223,7 +236,7 @@ Partial Public Class FrmImportarArtigos
                 ' Remover o valor selecionado dos outros ComboBox
                 For i As Integer = combo.Items.Count - 1 To 0 Step -1
                     If combo.Items(i) = valor Then
-                        combo.Items.RemoveAt(i)
+                        RemoverItem(combo, i)
                     End If
                 Next
             End If
@@ -232,7 +245,7 @@ Partial Public Class FrmImportarArtigos
 
     Private Sub CmbColuna3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna3.SelectedIndexChanged
         Dim comboBoxSelecionado As ComboBox = CType(sender, ComboBox)
-        If comboBoxSelecionado.SelectedItem Is Nothing Then Exit Sub
+        If comboBoxSelecionado.SelectedItem Is Nothing Or ARemover Then Exit Sub
 
         Dim valor As String = comboBoxSelecionado.SelectedItem.ToString()
 
@@ -242,7 +255,7 @@ Partial Public Class FrmImportarArtigos
                 ' Remover o valor selecionado dos outros ComboBox
                 For i As Integer = combo.Items.Count - 1 To 0 Step -1
                     If combo.Items(i) = valor Then
-                        combo.Items.RemoveAt(i)
+                        RemoverItem(combo, i)
                     End If
                 Next
             End If
@@ -251,7 +264,7 @@ Partial Public Class FrmImportarArtigos
 
     Private Sub CmbColuna4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna4.SelectedIndexChanged
         Dim comboBoxSelecionado As ComboBox = CType(sender, ComboBox)
-        If comboBoxSelecionado.SelectedItem Is Nothing Then Exit Sub
+        If comboBoxSelecionado.SelectedItem Is Nothing Or ARemover Then Exit Sub
 
         Dim valor As String = comboBoxSelecionado.SelectedItem.ToString()
 
@@ -261,7 +274,7 @@ Partial Public Class FrmImportarArtigos
                 ' Remover o valor selecionado dos outros ComboBox
                 For i As Integer = combo.Items.Count - 1 To 0 Step -1
                     If combo.Items(i) = valor Then
-                        combo.Items.RemoveAt(i)
+                        RemoverItem(combo, i)
                     End If
                 Next
             End If
@@ -270,7 +283,7 @@ Partial Public Class FrmImportarArtigos
 
     Private Sub CmbColuna5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna5.SelectedIndexChanged
         Dim comboBoxSelecionado As ComboBox = CType(sender, ComboBox)
-        If comboBoxSelecionado.SelectedItem Is Nothing Then Exit Sub
+        If comboBoxSelecionado.SelectedItem Is Nothing Or ARemover Then Exit Sub
 
         Dim valor As String = comboBoxSelecionado.SelectedItem.ToString()
 
@@ -280,7 +293,7 @@ Partial Public Class FrmImportarArtigos
                 ' Remover o valor selecionado dos outros ComboBox
                 For i As Integer = combo.Items.Count - 1 To 0 Step -1
                     If combo.Items(i) = valor Then
-                        combo.Items.RemoveAt(i)
+                        RemoverItem(combo, i)
                     End If
                 Next
             End If
@@ -289,7 +302,7 @@ Partial Public Class FrmImportarArtigos
 
     Private Sub CmbColuna6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna6.SelectedIndexChanged
         Dim comboBoxSelecionado As ComboBox = CType(sender, ComboBox)
-        If comboBoxSelecionado.SelectedItem Is Nothing Then Exit Sub
+        If comboBoxSelecionado.SelectedItem Is Nothing Or ARemover Then Exit Sub
 
         Dim valor As String = comboBoxSelecionado.SelectedItem.ToString()
 
@@ -299,7 +312,7 @@ Partial Public Class FrmImportarArtigos
                 ' Remover o valor selecionado dos outros ComboBox
                 For i As Integer = combo.Items.Count - 1 To 0 Step -1
                     If combo.Items(i) = valor Then
-                        combo.Items.RemoveAt(i)
+                        RemoverItem(combo, i)
                     End If
                 Next
             End If

@@ -104,8 +104,9 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna7.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
-        ' Assumes an item is selected. If SelectedIndex is set to -1, this event is raised with
-        ' SelectedItem Nothing and ToString fails.
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
+        ' With no item selected (SelectedIndex set to -1, e.g. by Items.Clear) there is nothing to
+        ' remove from the other selectors.
         Dim Item As String = Aux.SelectedItem.ToString
         ' A title chosen in one selector is removed from every other selector in ListaCombos.
         ' Nothing here adds it back, so restoring choices is left to PBRedefinir_Click.
@@ -115,7 +116,7 @@ Partial Public Class FrmImportarArtigos
                 ' yet.
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -125,13 +126,14 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna8.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 ' Same backwards walk as the other selectors, so removals do not skip items.
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -142,12 +144,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna9_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna9.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -157,12 +160,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna10.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -173,12 +177,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna11_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna11.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -188,12 +193,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna12_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna12.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -204,12 +210,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna13_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna13.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -220,12 +227,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna14_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna14.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -235,12 +243,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna15_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna15.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If
@@ -251,12 +260,13 @@ Partial Public Class FrmImportarArtigos
     Private Sub CmbColuna16_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbColuna16.SelectedIndexChanged
         'Na selecao dos titulos das colunas o titulo selecionado por exemplo em CmbCategoria1 ao ser elecionado sera removido da CmbCategoria2, ao selicionar uma categoria nessa combobox sera removida a anterior da combobox 3 e assim susscetivemente
         Dim Aux As ComboBox = CType(sender, ComboBox)
+        If Aux.SelectedItem Is Nothing Or ARemover Then Exit Sub
         Dim Item As String = Aux.SelectedItem.ToString
         For Each Combo As ComboBox In ListaCombos
             If Combo IsNot Aux Then
                 For i As Integer = (Combo.Items.Count - 1) To 0 Step -1
                     If Combo.Items.Item(i) = Item Then
-                        Combo.Items.RemoveAt(i)
+                        RemoverItem(Combo, i)
                     End If
                 Next
             End If

@@ -505,8 +505,9 @@ L0:
             sqlCmd.Parameters.AddWithValue("@ID", IDSeccao)
             sqlCnn.Open()
             NomesServidor(Tipo).Text = CStr(If(sqlCmd.ExecuteScalar(), ""))
-            ' The columns are the ones the grids bind, so Posto stays the ninth selected cell.
-            sqlCmd.CommandText = "SELECT TIPOSERVIDOR, CASH_DESC, CASH_ID, ONOFF, SERVIDOR, POSTO FROM BM5CAIXAIP WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND TIPOSERVIDOR = @Tipo" &
+            ' Only text columns the grids bind, so Posto stays the ninth selected cell; the type and
+            ' on/off image columns keep their designer images.
+            sqlCmd.CommandText = "SELECT CASH_DESC, CASH_ID, SERVIDOR, POSTO FROM BM5CAIXAIP WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND TIPOSERVIDOR = @Tipo" &
                                  " AND SERVIDOR IN (SELECT CODIGO FROM SERVIDORES WHERE CODEMPRESA = @CodEmpresa AND TIPOSERVIDOR = @Tipo AND (ID = @ID OR ID = '' OR ID IS NULL)) ORDER BY CASH_ID"
             Dim sqlDt As New DataTable
             Dim sqlDa As New SqlDataAdapter(sqlCmd)
