@@ -6,7 +6,7 @@ Partial Public Class FrmClientes
     ''' matching row inserts and an existing row updates. Both branches then reload the grid,
     ''' refresh the count and show a translated message.
     ''' </summary>
-    Private Sub PBGuardar_Click(sender As Object, e As EventArgs)
+    Private Sub PBGuardar_Click(sender As Object, e As EventArgs) Handles PBGuardar.Click
         Dim NEnviado As Integer
         Dim Tabela As String = "CLIENTES"
 
@@ -73,8 +73,7 @@ Partial Public Class FrmClientes
             SQL.Parameters.Add("@Cond_pag", SqlDbType.VarChar).Value = TxtDesc2.Text
             SQL.Parameters.Add("@Prazo", SqlDbType.VarChar).Value = TxtPrazo.Text
             ' The last character of the discount text is dropped before it is converted to
-            ' Decimal, so "10%" is sent as 10. The field is expected to end with exactly one
-            ' suffix character, because "10" would become 1.
+            ' Decimal, so "10%" is sent as 10; TxtDesconto_TextChanged keeps the box in that form.
             Dim NTextBoxtxt As String = TxtDesconto.Text
             If NTextBoxtxt.Length > 0 Then
                 NTextBoxtxt = NTextBoxtxt.Remove(NTextBoxtxt.Length - 1)
@@ -318,7 +317,7 @@ Partial Public Class FrmClientes
     ''' that is not attached, and it does not dispose the panel, so the main window can add it back
     ''' later.
     ''' </summary>
-    Private Sub PnlDados_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlDados_MouseHover(sender As Object, e As EventArgs) Handles PnlDados.MouseHover
         FrmPrincipal.BtnPreco.Visible = False
         FrmPrincipal.BtnPCMC.Visible = False
         FrmPrincipal.BtnPCMV.Visible = False
@@ -336,7 +335,7 @@ Partial Public Class FrmClientes
     ''' Same body as the other hover handlers. A new menu control in FrmPrincipal has to be hidden
     ''' in all six.
     ''' </summary>
-    Private Sub DGVClientes_MouseHover(sender As Object, e As EventArgs)
+    Private Sub DGVClientes_MouseHover(sender As Object, e As EventArgs) Handles DGVClientes.MouseHover
         FrmPrincipal.BtnPreco.Visible = False
         FrmPrincipal.BtnPCMC.Visible = False
         FrmPrincipal.BtnPCMV.Visible = False
@@ -350,7 +349,7 @@ Partial Public Class FrmClientes
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlFamilias)
     End Sub
 
-    Private Sub PnlSuperiorBlack_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlSuperiorBlack_MouseHover(sender As Object, e As EventArgs) Handles PnlSuperiorBlack.MouseHover
         FrmPrincipal.BtnPreco.Visible = False
         FrmPrincipal.BtnPCMC.Visible = False
         FrmPrincipal.BtnPCMV.Visible = False
@@ -364,7 +363,7 @@ Partial Public Class FrmClientes
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlFamilias)
     End Sub
 
-    Private Sub PnlSuperior_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlSuperior_MouseHover(sender As Object, e As EventArgs) Handles PnlSuperior.MouseHover
         FrmPrincipal.BtnPreco.Visible = False
         FrmPrincipal.BtnPCMC.Visible = False
         FrmPrincipal.BtnPCMV.Visible = False
@@ -378,7 +377,7 @@ Partial Public Class FrmClientes
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlFamilias)
     End Sub
 
-    Private Sub PnlInferiorEsq_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlInferiorEsq_MouseHover(sender As Object, e As EventArgs) Handles PnlInferiorEsq.MouseHover
         FrmPrincipal.BtnPreco.Visible = False
         FrmPrincipal.BtnPCMC.Visible = False
         FrmPrincipal.BtnPCMV.Visible = False
@@ -392,7 +391,7 @@ Partial Public Class FrmClientes
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlFamilias)
     End Sub
 
-    Private Sub PnlInferiorDir_MouseHover(sender As Object, e As EventArgs)
+    Private Sub PnlInferiorDir_MouseHover(sender As Object, e As EventArgs) Handles PnlInferiorDir.MouseHover
         FrmPrincipal.BtnPreco.Visible = False
         FrmPrincipal.BtnPCMC.Visible = False
         FrmPrincipal.BtnPCMV.Visible = False
@@ -404,6 +403,142 @@ Partial Public Class FrmClientes
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlOutros)
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlStocks)
         FrmPrincipal.PnlGlobal.Controls.Remove(FrmPrincipal.PnlFamilias)
+    End Sub
+
+    ''' <summary>
+    ''' Sets the labels, headers, menu items and tooltips in the chosen language (the texts FrmLogin
+    ''' gave the old screen) and loads the company's customers into the grid, as its twin
+    ''' FrmFornecedores_Load does.
+    ''' </summary>
+    Private Sub FrmClientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Idioma = My.Settings.Linguagem
+        ClsIdioma.Traducoes("")
+        LblProcurar.Text = ClsIdioma.Traducoes("Procurar")
+        lblClientes.Text = ClsIdioma.Traducoes("Clientes").ToUpper
+        LblCodigo.Text = ClsIdioma.Traducoes("Código")
+        ChkDesativo.Text = ClsIdioma.Traducoes("Desativo")
+        LblNome.Text = ClsIdioma.Traducoes("Nome")
+        LblNome2.Text = ClsIdioma.Traducoes("Nome") & " 2"
+        LblMorada.Text = ClsIdioma.Traducoes("Morada")
+        LblLocalidade.Text = ClsIdioma.Traducoes("Localidade")
+        LblCodPostal.Text = ClsIdioma.Traducoes("Cód. Postal")
+        LblSitio.Text = ClsIdioma.Traducoes("Sítio")
+        LblProfissao.Text = ClsIdioma.Traducoes("Profissão")
+        LblTelefone.Text = ClsIdioma.Traducoes("Telefone")
+        LblNif.Text = ClsIdioma.Traducoes("NIF")
+        LblTelemovel.Text = ClsIdioma.Traducoes("Telemovel")
+        LblObs.Text = ClsIdioma.Traducoes("Obs.")
+        LblEmail.Text = ClsIdioma.Traducoes("Email")
+        LblData.Text = ClsIdioma.Traducoes("Data")
+        LblFax.Text = ClsIdioma.Traducoes("Fax")
+        LblClassID.Text = ClsIdioma.Traducoes("Class ID")
+        LblDesc1.Text = ClsIdioma.Traducoes("Desc.")
+        LblCPaga.Text = ClsIdioma.Traducoes("Cond. Paga.")
+        LblDesc2.Text = ClsIdioma.Traducoes("Desc.")
+        LblPrazo.Text = ClsIdioma.Traducoes("Prazo")
+        LblDesconto.Text = ClsIdioma.Traducoes("Desconto")
+        LblLPreco.Text = ClsIdioma.Traducoes("L. Preço")
+        LblSaldo.Text = ClsIdioma.Traducoes("Saldo")
+        LblCartao.Text = ClsIdioma.Traducoes("Cartão")
+        LblSalubridade.Text = ClsIdioma.Traducoes("Salubridade")
+        ChkEnviar.Text = ClsIdioma.Traducoes("Enviar")
+        DGVClientes.Columns.Item(0).HeaderText = ClsIdioma.Traducoes("Código")
+        DGVClientes.Columns.Item(2).HeaderText = ClsIdioma.Traducoes("Nome")
+        DGVClientes.Columns.Item(3).HeaderText = ClsIdioma.Traducoes("Enviar")
+        ContextMenuStrip1.Items(0).Text = ClsIdioma.Traducoes("Selecionar todos")
+        ContextMenuStrip1.Items(1).Text = ClsIdioma.Traducoes("Desselecionar todos")
+        ToolTip1.SetToolTip(PBAdicionar, ClsIdioma.Traducoes("Adicionar"))
+        ToolTip1.SetToolTip(PBGuardar, ClsIdioma.Traducoes("Guardar"))
+        ToolTip1.SetToolTip(PBEliminar, ClsIdioma.Traducoes("Eliminar"))
+        ToolTip1.SetToolTip(PBEnviar, ClsIdioma.Traducoes("Enviar"))
+        ToolTip1.SetToolTip(PBReceber, ClsIdioma.Traducoes("Receber"))
+
+        Dim Tabela As String = "CLIENTES"
+        Dim vDatasSet As New DataSet
+        Using conexao_SQL As New SqlClient.SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados)
+            Dim vCommand As New SqlClient.SqlCommand("SELECT * FROM " & Tabela & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa", conexao_SQL)
+            vCommand.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            Dim vDataAdapter As New SqlClient.SqlDataAdapter(vCommand)
+            vDataAdapter.Fill(vDatasSet, Tabela)
+        End Using
+        DGVClientes.DataSource = vDatasSet.Tables(Tabela)
+        DGVClientes.ReadOnly = True
+        DGVClientes.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        DGVClientes.AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
+        DGVClientes.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
+        DGVClientes.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
+        LblContador.Text = DGVClientes.Rows.Count
+        TxtProcurar.Select()
+        MonthCalendar1.MaxSelectionCount = 1
+    End Sub
+
+    ''' <summary>
+    ''' Shows the entered customer in the boxes PBGuardar_Click saves from (empty boxes when the grid
+    ''' is empty); a NULL column shows as an empty box.
+    ''' </summary>
+    Private Sub DGVClientes_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVClientes.CellEnter
+        Try
+            Dim Campos As New Dictionary(Of TextBox, String) From {
+                {TxtCodigo, "Codigo"}, {TxtNome, "Nome"}, {TxtNome2, "Nome2"}, {TxtMorada, "Morada"}, {TxtLocalidade, "Localidade"},
+                {TxtCodPostal, "CodPostal"}, {TxtSitio, "Concelho"}, {TxtProfissao, "Profissao"}, {TxtObs, "Obs"}, {TxtClassID, "Num_Classe"},
+                {TxtDesc1, "Des_Classe"}, {TxtTlm, "Telemovel"}, {TxtNIF, "Contribuinte"}, {TxtTelefone, "Telefone"}, {TxtFax, "Fax"},
+                {TxtEmail, "Email"}, {TxtCondPaga, "Num_cond_pag"}, {TxtDesc2, "Cond_pag"}, {TxtPrazo, "Prazo"}, {TxtDesconto, "Desconto"},
+                {TxtLPreco, "Linha_precos"}, {TxtSaldo, "Saldo"}, {TxtCartao, "Valor_cartao"}, {TxtData, "CliDate"}}
+            Dim Linha As DataGridViewRow = If(DGVClientes.RowCount > 0, DGVClientes.CurrentRow, Nothing)
+            For Each Campo In Campos
+                Campo.Key.Text = If(Linha Is Nothing, "", Linha.Cells(Campo.Value).Value & "")
+            Next
+            ChkDesativo.Checked = Linha IsNot Nothing AndAlso Linha.Cells("Desativo").Value.ToString = "True"
+            ChkEnviar.Checked = Linha IsNot Nothing AndAlso Linha.Cells("Enviar").Value.ToString = "True"
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the customer whose code is in TxtCodigo, for the current company, once the user
+    ''' confirms (as FrmNutrientes' PBEliminar_Click does), then reloads the grid and the counter.
+    ''' </summary>
+    Private Sub PBEliminar_Click(sender As Object, e As EventArgs) Handles PBEliminar.Click
+        Dim Tabela As String = "CLIENTES"
+        Using conexao_com_BaseDados As New SqlClient.SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados)
+            conexao_com_BaseDados.Open()
+            Dim Consulta_sql As New SqlClient.SqlCommand("SELECT COUNT(*) FROM " & Tabela & " WITH(NOLOCK) WHERE CODIGO = @Codigo AND CODEMPRESA = @CodEmpresa", conexao_com_BaseDados)
+            Consulta_sql.Parameters.AddWithValue("@Codigo", Trim(TxtCodigo.Text))
+            Consulta_sql.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            If Consulta_sql.ExecuteScalar() = 0 Then Exit Sub
+            If MsgBox(ClsIdioma.Traducoes("Deseja Eliminar o Cliente ") & TxtCodigo.Text & " ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO")) <> MsgBoxResult.Yes Then Exit Sub
+            Consulta_sql.CommandText = "DELETE FROM " & Tabela & " WHERE CODIGO = @Codigo AND CODEMPRESA = @CodEmpresa"
+            Consulta_sql.ExecuteNonQuery()
+        End Using
+        ' The Load fills the grid and the counter again; it does not read e.
+        FrmClientes_Load(Me, Nothing)
+        If DGVClientes.RowCount = 0 Then PBAdicionar_Click(PBAdicionar, Nothing)
+    End Sub
+
+    ' Empties the boxes for a new customer (the date takes the calendar's day), as in FrmFornecedores.
+    Private Sub PBAdicionar_Click(sender As Object, e As EventArgs) Handles PBAdicionar.Click
+        For Each Caixa In {TxtCodigo, TxtNome, TxtNome2, TxtMorada, TxtLocalidade, TxtCodPostal, TxtSitio, TxtProfissao, TxtObs, TxtClassID,
+                           TxtDesc1, TxtTlm, TxtNIF, TxtTelefone, TxtFax, TxtEmail, TxtCondPaga, TxtDesc2, TxtPrazo, TxtDesconto, TxtLPreco,
+                           TxtSaldo, TxtCartao}
+            Caixa.Text = ""
+        Next
+        TxtData.Text = MonthCalendar1.SelectionStart.Date.ToShortDateString
+        ChkDesativo.Checked = False
+        ChkEnviar.Checked = False
+        TxtCodigo.Select()
+    End Sub
+
+    Private Sub PBClose_Click(sender As Object, e As EventArgs) Handles PBClose.Click
+        Me.Close()
+        FrmPrincipal.PnlGlobal.Select()
+    End Sub
+
+    ' Shows the discount as a percentage, which is what PBGuardar_Click expects: it drops the last
+    ' character (the "%") before saving. Same formatting as FrmFornecedores' TxtDesconto.
+    Private Sub TxtDesconto_TextChanged(sender As Object, e As EventArgs) Handles TxtDesconto.TextChanged
+        TxtDesconto.Text = Format(Val(TxtDesconto.Text) / 100, "#0%")
+        TxtDesconto.SelectionStart = Len(TxtDesconto.Text) - 1
     End Sub
 
 End Class

@@ -65,9 +65,9 @@ Partial Public Class FrmFornecedores
 
             SqlCom2.Parameters.Add("@Cond_pag", SqlDbType.VarChar).Value = TxtDesc2.Text
             SqlCom2.Parameters.Add("@Prazo", SqlDbType.VarChar).Value = TxtPrazo.Text
-            ' The discount box is expected to end with exactly one suffix character, which is cut
-            ' off before conversion. So "10%" is sent as 10, but plain "10" would be sent as 1. An
-            ' empty box sends 0.
+            ' The discount box holds a percentage (TxtDesconto_TextChanged keeps it as "10%"), whose
+            ' last character is cut off before conversion, so "10%" is sent as 10. An empty box
+            ' sends 0.
             Dim Descont As String = TxtDesconto.Text
             If Descont.Length > 0 Then
                 Descont = Descont.Remove(Descont.Length - 1)
