@@ -222,9 +222,9 @@ ErrMsg:
         ' If a cell read fails, the local stays Nothing, and Resume Next still assigns it. The
         ' shared field is then cleared rather than keeping the previous row's value.
         On Error Resume Next
-        ' Cells 8 and 10 are positional and break if the column order changes.
-        Dim Dados As String = DGVDepartamentos.Rows(e.RowIndex).Cells(8).Value
-        Dim IdSeccao As String = DGVDepartamentos.Rows(e.RowIndex).Cells(10).Value
+        ' The section's description and ID (SERVIDORES.ID holds the section's CASH_ID).
+        Dim Dados As String = DGVDepartamentos.Rows(e.RowIndex).Cells("Cash_Desc").Value
+        Dim IdSeccao As String = DGVDepartamentos.Rows(e.RowIndex).Cells("Cash_ID").Value
 
 
         NDoDep = Dados
