@@ -315,8 +315,9 @@ Partial Public Class FrmArtigos
                     Else
                         Qtd_Max = ""
                     End If
-                    If Not IsDBNull(SQLDataReader1("Qtd_etq")) Then
-                        Etiqueta = SQLDataReader1("Qtd_etq")
+                    ' TxtEtiqueta is saved to Num_etq (PBGuardar_Click), so that is the column it shows.
+                    If Not IsDBNull(SQLDataReader1("Num_etq")) Then
+                        Etiqueta = SQLDataReader1("Num_etq")
                     Else
                         Etiqueta = ""
                     End If

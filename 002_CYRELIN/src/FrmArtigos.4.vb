@@ -3,14 +3,14 @@ Partial Public Class FrmArtigos
     Inherits Form
 
     '-Limpar Pesquisa do Artigo-
-    Private Sub PBApagarProcura_Click(sender As Object, e As EventArgs)
+    Private Sub PBApagarProcura_Click(sender As Object, e As EventArgs) Handles PBApagarProcura.Click
         ' Clears both the family search and the item search boxes.
         TxtProcurarF.Text = ""
         TxtProcurarArt.Text = ""
     End Sub
 
     '-Limpar Pesquisa dos Artigos-
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         TxtProcurarArt.Text = ""
         ' Reloads every item of the company, with no description or family filter.
         Dim Tabela As String = "ARTIGOS"
@@ -46,11 +46,11 @@ Partial Public Class FrmArtigos
         FormatarGrid(DGVArtigos)
     End Sub
 
-    Private Sub TxtProcurarArt_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtProcurarArt_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarArt.TextChanged
         FilterDataArt(TxtProcurarArt.Text)
     End Sub
 
-    Private Sub TxtProcurar_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtProcurar_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarF.TextChanged
         FilterDataF(TxtProcurarF.Text)
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class FrmArtigos
     '-Validações-
 
     '-Validação da Família-
-    Private Sub TxtFamilia_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtFamilia_Leave(sender As Object, e As EventArgs) Handles TxtFamilia.Leave
         If (TxtFamilia.Text <> "") Then
             ' Starts as "0", so a code with no match in FAMILIAS leaves 0 in the box and a blank
             ' description.
@@ -174,7 +174,7 @@ Partial Public Class FrmArtigos
         TxtFamilia.BackColor = Color.Gainsboro
     End Sub
 
-    Private Sub TxtIVA_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtIVA_Leave(sender As Object, e As EventArgs) Handles TxtIVA.Leave
         If (TxtIVA.Text <> "") Then
             ' Same rule as the family lookup: no matching NUMERO leaves 0 in the box.
             Dim codTax As String = 0
@@ -215,7 +215,7 @@ Partial Public Class FrmArtigos
         TxtIVA.BackColor = Color.Gainsboro
     End Sub
 
-    Private Sub TxtIngredientes_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtIngredientes_Leave(sender As Object, e As EventArgs) Handles TxtIngredientes.Leave
         If (TxtIngredientes.Text <> "") Then
             ' Same rule as the family lookup: no match leaves 0 and a blank description.
             Dim codIng As String = 0
@@ -252,7 +252,7 @@ Partial Public Class FrmArtigos
         TxtIngredientes.BackColor = Color.Gainsboro
     End Sub
 
-    Private Sub TxtUnidade_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtUnidade_Leave(sender As Object, e As EventArgs) Handles TxtUnidade.Leave
         If (TxtUnidade.Text <> "") Then
             ' Same rule as the family lookup: no match leaves 0 and a blank unit label.
             Dim codUni As String = 0
@@ -367,7 +367,7 @@ Partial Public Class FrmArtigos
         TxtNomeFornecedor.BackColor = Color.Gainsboro
     End Sub
 
-    Private Sub TxtNutrientes_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtNutrientes_Leave(sender As Object, e As EventArgs) Handles TxtNutrientes.Leave
         If (TxtNutrientes.Text <> "") Then
             ' Same rule as the family lookup: no match leaves 0 and a blank description.
             Dim codNut As String = 0
@@ -406,7 +406,7 @@ Partial Public Class FrmArtigos
 
     '-Fechar-
     '-Por click no Codigo-
-    Private Sub TxtCodigo_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtCodigo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodigo.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Closes the screen and hands focus back to the main form's global panel.
@@ -424,7 +424,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click na Procura da Familia-
-    Private Sub TxtProcurarF_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtProcurarF_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtProcurarF.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Escape in either search box closes the screen, like in every other field.
@@ -434,7 +434,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click na Pesquisa do Artigo-
-    Private Sub TxtProcurarArt_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtProcurarArt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtProcurarArt.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             Me.Close()
@@ -442,7 +442,7 @@ Partial Public Class FrmArtigos
         End If
     End Sub
     '-Por click na Descrição-
-    Private Sub TxtNome_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtNome_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNome.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             Me.Close()
@@ -451,7 +451,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click na Descrição 2-
-    Private Sub TxtNome2_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtNome2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNome2.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             Me.Close()
@@ -460,7 +460,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no EAN Principal-
-    Private Sub TxtEAN_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtEAN_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtEAN.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             Me.Close()
@@ -469,7 +469,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click na Familia-
-    Private Sub TxtFamilia_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtFamilia_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtFamilia.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Escape closes the screen. Other keys pass the same SoNumeros filter as the code box.
@@ -485,7 +485,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no IVA-
-    Private Sub TxtIVA_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtIVA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIVA.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Escape closes the screen. Other keys pass the same SoNumeros filter as the code box.
@@ -502,7 +502,7 @@ Partial Public Class FrmArtigos
 
 
     '-Por click na Unidade-
-    Private Sub TxtUnidade_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtUnidade_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtUnidade.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Escape closes the screen. Other keys pass the same SoNumeros filter as the code box.
@@ -518,7 +518,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no Numero de Isenção-
-    Private Sub TxtNIsencao_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtNIsencao_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNIsencao.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Escape closes the screen. Other keys pass the same SoNumeros filter as the code box.
@@ -534,7 +534,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no CDecimais-
-    Private Sub TxtCDecimais_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtCDecimais_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCDecimais.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Escape closes the screen. Other keys pass the same SoNumeros filter as the code box.
@@ -550,7 +550,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no Preço 1-
-    Private Sub TxtPreco1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPreco1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPreco1.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Besides closing on Escape, this handler lets only digits, backspace (8) and the
@@ -566,7 +566,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no Preço 2-
-    Private Sub TxtPreco2_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPreco2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPreco2.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Same key filter as Preço 1, and any key pressed ticks ChkEnviarPreco.
@@ -580,7 +580,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no Preço 3-
-    Private Sub TxtPreco3_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPreco3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPreco3.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Same key filter as Preço 1, and any key pressed ticks ChkEnviarPreco.
@@ -594,7 +594,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no Preço 4-
-    Private Sub TxtPreco4_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPreco4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPreco4.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Same key filter as Preço 1, and any key pressed ticks ChkEnviarPreco.
@@ -608,7 +608,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no Custo-
-    Private Sub TxtCusto_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtCusto_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCusto.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Same digit, backspace and comma filter as the price boxes, but the send-price check
@@ -621,7 +621,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Margem-
-    Private Sub TxtMargem1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtMargem1_TextChanged(sender As Object, e As EventArgs) Handles TxtMargem1.TextChanged
         ' Val reads only the leading number and stops at the "%", so "15%" gives 15. Dividing by
         ' 100 undoes the ×100 of the "%" format. Typing 5 before the sign of "15%" gives "155%",
         ' which reads as 155 and shows as "155%". An empty box becomes "0%".
@@ -631,19 +631,19 @@ Partial Public Class FrmArtigos
         TxtMargem1.SelectionStart = Len(TxtMargem1.Text) - 1
     End Sub
 
-    Private Sub TxtMargem2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtMargem2_TextChanged(sender As Object, e As EventArgs) Handles TxtMargem2.TextChanged
         ' Same reformatting as TxtMargem1: the leading number becomes a whole percent.
         TxtMargem2.Text = Format(Val(TxtMargem2.Text) / 100, "#0%")
         TxtMargem2.SelectionStart = Len(TxtMargem2.Text) - 1
     End Sub
 
-    Private Sub TxtMargem3_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtMargem3_TextChanged(sender As Object, e As EventArgs) Handles TxtMargem3.TextChanged
         ' Same reformatting as TxtMargem1: the leading number becomes a whole percent.
         TxtMargem3.Text = Format(Val(TxtMargem3.Text) / 100, "#0%")
         TxtMargem3.SelectionStart = Len(TxtMargem3.Text) - 1
     End Sub
 
-    Private Sub TxtMargem4_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtMargem4_TextChanged(sender As Object, e As EventArgs) Handles TxtMargem4.TextChanged
         ' Same reformatting as TxtMargem1: the leading number becomes a whole percent.
         TxtMargem4.Text = Format(Val(TxtMargem4.Text) / 100, "#0%")
         TxtMargem4.SelectionStart = Len(TxtMargem4.Text) - 1
@@ -667,7 +667,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no PSIVA1-
-    Private Sub TxtPSIVA1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPSIVA1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPSIVA1.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Same digit, backspace and comma filter as the price boxes, without ticking the
@@ -680,7 +680,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no PSIVA2-
-    Private Sub TxtPSIVA2_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPSIVA2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPSIVA2.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Same digit, backspace and comma filter as the price boxes, without ticking the
@@ -693,7 +693,7 @@ Partial Public Class FrmArtigos
     End Sub
 
     '-Por click no PSIVA3-
-    Private Sub TxtPSIVA3_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPSIVA3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPSIVA3.KeyPress
         '-Escape-
         If e.KeyChar = Chr(Keys.Escape) Then
             ' Same digit, backspace and comma filter as the price boxes, without ticking the

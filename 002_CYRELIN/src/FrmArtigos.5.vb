@@ -1,7 +1,7 @@
 Partial Public Class FrmArtigos
     Inherits System.Windows.Forms.Form
 
-    Private Sub TxtPSIVA4_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtPSIVA4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPSIVA4.KeyPress
         ' After closing, focus goes back to the main form's panel. Escape is not a digit, so the
         ' filter below also swallows the key.
         If e.KeyChar = ChrW(Keys.Escape) Then
@@ -27,7 +27,7 @@ Partial Public Class FrmArtigos
         End If
     End Sub
 
-    Private Sub DGVFamilias_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub DGVFamilias_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DGVFamilias.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -48,7 +48,7 @@ Partial Public Class FrmArtigos
         End If
     End Sub
 
-    Private Sub TxtNutrientes_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtNutrientes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNutrientes.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -61,7 +61,7 @@ Partial Public Class FrmArtigos
         End If
     End Sub
 
-    Private Sub TxtIngredientes_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtIngredientes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIngredientes.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -74,7 +74,7 @@ Partial Public Class FrmArtigos
         End If
     End Sub
 
-    Private Sub TxtBalanca_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtBalanca_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtBalanca.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -87,7 +87,7 @@ Partial Public Class FrmArtigos
         End If
     End Sub
 
-    Private Sub TxtTara_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtTara_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtTara.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -95,7 +95,7 @@ Partial Public Class FrmArtigos
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
     End Sub
 
-    Private Sub TxtQtdmin_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtQtdmin_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtQtdmin.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -103,7 +103,7 @@ Partial Public Class FrmArtigos
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
     End Sub
 
-    Private Sub TxtQtdDef_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtQtdDef_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtQtdDef.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -111,7 +111,7 @@ Partial Public Class FrmArtigos
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
     End Sub
 
-    Private Sub TxtQtdMax_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtQtdMax_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtQtdMax.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -119,7 +119,7 @@ Partial Public Class FrmArtigos
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
     End Sub
 
-    Private Sub TxtEtiqueta_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtEtiqueta_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtEtiqueta.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
@@ -178,7 +178,7 @@ Partial Public Class FrmArtigos
         End If
     End Sub
 
-    Private Sub TxtTaraPercentagem_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtTaraPercentagem_TextChanged(sender As Object, e As EventArgs) Handles TxtTaraPercentagem.TextChanged
         ' Assigning Text raises TextChanged again. The second pass settles because Val reads only
         ' the leading digits: "15" becomes 0.15, which shows as "15%", and Val("15%") gives 15
         ' again. An empty field becomes "0%". Val stops at a comma, so "12,5" is treated as 12.
@@ -188,12 +188,12 @@ Partial Public Class FrmArtigos
         TxtTaraPercentagem.SelectionStart = Len(TxtTaraPercentagem.Text) - 1
     End Sub
 
-    Private Sub TxtDesconto_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtDesconto_TextChanged(sender As Object, e As EventArgs) Handles TxtDesconto.TextChanged
         TxtDesconto.Text = Format(Val(TxtDesconto.Text) / 100, "#0%")
         TxtDesconto.SelectionStart = Len(TxtDesconto.Text) - 1
     End Sub
 
-    Private Sub TxtPreco1_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtPreco1_Leave(sender As Object, e As EventArgs) Handles TxtPreco1.Leave
         Dim iva As String = ""
         Dim Pr As String
         If Trim(LblValorIva.Text) <> "" Then
@@ -228,7 +228,7 @@ Partial Public Class FrmArtigos
     ''' This runs on every text change, not on leaving the field as tier 1 does. Each keystroke
     ''' therefore rewrites the net price and the button.
     ''' </summary>
-    Private Sub TxtPreco2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtPreco2_TextChanged(sender As Object, e As EventArgs) Handles TxtPreco2.TextChanged
         Dim iva As String = ""
         Dim Pr As String
         If Trim(LblValorIva.Text) <> "" Then
@@ -253,7 +253,7 @@ Partial Public Class FrmArtigos
         TxtPreco2.BackColor = Color.Gainsboro
     End Sub
 
-    Private Sub TxtPreco3_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtPreco3_TextChanged(sender As Object, e As EventArgs) Handles TxtPreco3.TextChanged
         Dim iva As String = ""
         Dim Pr As String
 
@@ -279,7 +279,7 @@ Partial Public Class FrmArtigos
         End If
         TxtPreco3.BackColor = Color.Gainsboro
     End Sub
-    Private Sub TxtPreco4_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtPreco4_TextChanged(sender As Object, e As EventArgs) Handles TxtPreco4.TextChanged
         Dim iva As String = ""
         Dim Pr As String
         If Trim(LblValorIva.Text) <> "" Then
@@ -304,7 +304,7 @@ Partial Public Class FrmArtigos
         TxtPreco4.BackColor = Color.Gainsboro
     End Sub
 
-    Private Sub TxtPSIVA1_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtPSIVA1_Leave(sender As Object, e As EventArgs) Handles TxtPSIVA1.Leave
         Dim iva As String = ""
         If Trim(LblValorIva.Text) <> "" Then
             iva = LblValorIva.Text.Substring(0, Me.LblValorIva.Text.Length - 1)
@@ -330,7 +330,7 @@ Partial Public Class FrmArtigos
         TxtPSIVA1.BackColor = Color.Gainsboro
     End Sub
 
-    Private Sub TxtPSIVA2_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtPSIVA2_Leave(sender As Object, e As EventArgs) Handles TxtPSIVA2.Leave
         Dim iva As String = ""
         If Trim(LblValorIva.Text) <> "" Then
             iva = LblValorIva.Text.Substring(0, Me.LblValorIva.Text.Length - 1)
@@ -349,7 +349,7 @@ Partial Public Class FrmArtigos
         End If
         TxtPSIVA2.BackColor = Color.Gainsboro
     End Sub
-    Private Sub TxtPSIVA3_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtPSIVA3_Leave(sender As Object, e As EventArgs) Handles TxtPSIVA3.Leave
         Dim iva As String = ""
         If Trim(LblValorIva.Text) <> "" Then
             iva = LblValorIva.Text.Substring(0, Me.LblValorIva.Text.Length - 1)
@@ -370,7 +370,7 @@ Partial Public Class FrmArtigos
         End If
         TxtPSIVA3.BackColor = Color.Gainsboro
     End Sub
-    Private Sub TxtPSIVA4_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtPSIVA4_Leave(sender As Object, e As EventArgs) Handles TxtPSIVA4.Leave
         Dim iva As String = ""
         If Trim(LblValorIva.Text) <> "" Then
             iva = LblValorIva.Text.Substring(0, Me.LblValorIva.Text.Length - 1)
@@ -394,8 +394,9 @@ Partial Public Class FrmArtigos
     ''' This derives the tier-1 prices from cost and margin. Example: cost 8,00 at margin 25 gives a
     ''' profit of 2,00 and a net price of 10,00. At rate 23 that becomes 12,30 with VAT.
     ''' </summary>
-    Private Sub TxtMargem1_Leave(sender As Object, e As EventArgs)
-        Dim Margem As String = TxtMargem1.Text
+    Private Sub TxtMargem1_Leave(sender As Object, e As EventArgs) Handles TxtMargem1.Leave
+        ' TxtMargem1_TextChanged keeps the margin as "10%"; the number is what is left without the "%".
+        Dim Margem As String = TxtMargem1.Text.TrimEnd("%"c)
         Dim Custo As String = TxtCusto.Text
         Dim iva As String = ""
         If Trim(LblValorIva.Text) <> "" Then

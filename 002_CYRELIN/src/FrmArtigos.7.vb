@@ -6,7 +6,7 @@ Partial Public Class FrmArtigos
     ''' Saves the article shown on the form: it inserts a new row or updates the existing one, then
     ''' reloads the article grid and the counter. Each step opens its own connection.
     ''' </summary>
-    Private Sub PBGuardar_Click(sender As Object, e As EventArgs)
+    Private Sub PBGuardar_Click(sender As Object, e As EventArgs) Handles PBGuardar.Click
         Dim Tabela As String = "ARTIGOS"
         Dim ChecarMXNumero As Integer = 0
         Dim FILTERnumero As Integer = 0
@@ -422,5 +422,34 @@ Errado:
         ' The label shows how many barcode rows were loaded for the company.
         Dim TOTALCodBArtE As Integer = DGVCBarras.Rows.Count
         LblTotalCodBarras.Text = TOTALCodBArtE
+    End Sub
+
+    ''' <summary>
+    ''' The screen opens with the company's families and articles listed: FilterDataF with the
+    ''' family search as it is fills both grids and the counter.
+    ''' </summary>
+    Private Sub FrmArtigos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FilterDataF(TxtProcurarF.Text)
+        FormatarGrid(DGVArtigos)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the article in TxtCodigo together with its barcodes, for the current company, once
+    ''' the user confirms; then lists the articles again (PictureBox2_Click, which does not read e).
+    ''' </summary>
+    Private Sub PBEliminar_Click(sender As Object, e As EventArgs) Handles PBEliminar.Click
+        Using connection As New SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados)
+            connection.Open()
+            Dim comando As New SqlCommand("SELECT COUNT(*) FROM ARTIGOS WITH(NOLOCK) WHERE CODIGO = @Codigo AND CODEMPRESA = @CodEmpresa", connection)
+            comando.Parameters.AddWithValue("@Codigo", TxtCodigo.Text)
+            comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            If comando.ExecuteScalar() = 0 Then Exit Sub
+            If MsgBox(Traducoes("Deseja Eliminar o Artigo ") & TxtCodigo.Text & " ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, Traducoes("INFORMAÇÃO")) <> MsgBoxResult.Yes Then Exit Sub
+            comando.CommandText = "DELETE FROM CODIGOBARRAS WHERE CODIGOARTIGO = @Codigo AND CODEMPRESA = @CodEmpresa"
+            comando.ExecuteNonQuery()
+            comando.CommandText = "DELETE FROM ARTIGOS WHERE CODIGO = @Codigo AND CODEMPRESA = @CodEmpresa"
+            comando.ExecuteNonQuery()
+        End Using
+        PictureBox2_Click(PictureBox2, Nothing)
     End Sub
 End Class

@@ -410,7 +410,7 @@ Partial Public Class FrmArtigos
     ''' <summary>
     ''' Sets FLG_PRECO = 0 on every product of the current company, then reloads the products grid.
     ''' </summary>
-    Private Sub BToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BToolStripMenuItem.Click
         Dim TBTemp As String
         TBTemp = "ARTIGOS"
 
@@ -465,7 +465,7 @@ Partial Public Class FrmArtigos
 
     End Sub
 
-    Private Sub PBEnviar_Click(sender As Object, e As EventArgs)
+    Private Sub PBEnviar_Click(sender As Object, e As EventArgs) Handles PBEnviar.Click
 
 
         'Escrever Texto
