@@ -218,7 +218,7 @@ Public Class Atualizar
             'Mensagem de Informação que informa o utilizador para proceder à atuailziçao do programa
             MessageBox.Show(ClsIdioma.Traducoes("O software CYRELIN foi atualizado com sucesso") & "!", ClsIdioma.Traducoes("Update").ToUpper() & " CYRELIN", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-            Process.Start(Path.GetDirectoryName(PastaLocalDISCO) + "\" + "CYRELIN.exe")
+            Process.Start(Path.Combine(Path.GetDirectoryName(PastaLocalDISCO), "CYRELIN.exe"))
 
             End 'Termina a aplicação
         Catch ex As Exception
@@ -255,7 +255,7 @@ Public Class Atualizar
             My.Computer.FileSystem.RenameFile(FirmWareRAIZ + "\CYRELIN.exe" & "_" & System.DateTime.Now.ToString("yyyyMMdd") & "_" & "OLD", "CYRELIN.exe")
 
             'Só reinicia o CYRELIN que a atualização terminou; antes disso, o que espera por este programa continua
-            Process.Start(FirmWareRAIZ + "\" + "CYRELIN.exe")
+            Process.Start(Path.Combine(FirmWareRAIZ, "CYRELIN.exe"))
         End If
 
         End

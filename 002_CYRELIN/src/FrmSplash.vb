@@ -83,7 +83,8 @@ Public Class FrmSplash
             ClsRoundForms.ArredondaForm(Me)
         Else
 
-            Dim UpdateCYRELIN As String = Application.StartupPath & "\OUTROS\UPDATE CYRELIN.exe"
+            ' The full path has only "/" under Mono (MONO_IOMAP): a program started by a path with "\" can't load the DLLs beside it.
+            Dim UpdateCYRELIN As String = IO.Path.GetFullPath(Application.StartupPath & "\OUTROS\UPDATE CYRELIN.exe")
 
             Dim startInfo As New ProcessStartInfo(UpdateCYRELIN)
 
