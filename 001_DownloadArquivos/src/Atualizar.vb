@@ -195,7 +195,9 @@ Public Class Atualizar
                     'Se o processo de UPDATE estiver a ser executado então termina as aplicações CYRELIN que poderão  estar abertas, 
                     'libertando o . EXE para ser substituído pelo novo
                     'Em Mono os programas .NET têm o nome do mono: aí o CYRELIN reconhece-se pela linha de comando (mono ... CYRELIN.exe)
-                    Dim Processos() As Process = Process.GetProcessesByName("CYRELIN").Concat(Process.GetProcesses().Where(Function(P) File.Exists("/proc/" & P.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & P.Id & "/cmdline").Split(ChrW(0)).Skip(1).Any(Function(A) Path.GetFileName(A) = "CYRELIN.exe"))).ToArray()
+                    Dim Processos() As Process = Process.GetProcessesByName("CYRELIN").Concat(Process.GetProcesses().Where(
+                        Function(P) File.Exists("/proc/" & P.Id & "/cmdline") AndAlso
+                            File.ReadAllText("/proc/" & P.Id & "/cmdline").Split(ChrW(0)).Skip(1).Any(Function(A) Path.GetFileName(A) = "CYRELIN.exe"))).ToArray()
                     For Each ndx In Processos
                         ndx.Kill()
                     Next
