@@ -19,8 +19,14 @@ _start() { # name, then the command
 }
 _start sql mono "$_stubs/SqlServer/bin/Release/net48/SqlServer.exe" "$CYRELIN_STATE/sql" 1433 CYRELIN=YOUR_DB_PASSWORD
 _start terminal mono "$_stubs/Terminal/bin/Release/net48/Terminal.exe" 127.0.0.1:7878 "$CYRELIN_STATE/terminal"
+# With nothing published yet, the firmware server offers the installed release (no update).
+_fw="${CYRELIN_FIRMWARE:-$CYRELIN_STATE/firmware}"
+if [ ! -f "$_fw/Cyrelin/CYRELIN.zip" ] && [ -f "$_stubs/../002_CYRELIN/src/bin/Release/net48/CYRELIN.exe" ]; then
+  mkdir -p "$_fw/Cyrelin"
+  (cd "$_stubs/../002_CYRELIN/src/bin/Release/net48" && zip -q "$_fw/Cyrelin/CYRELIN.zip" CYRELIN.exe)
+fi
 if [ -f "$_stubs/Firmware/bin/Release/net48/Firmware.exe" ]; then
-  _start firmware mono "$_stubs/Firmware/bin/Release/net48/Firmware.exe" 127.0.0.1:8079 "${CYRELIN_FIRMWARE:-$CYRELIN_STATE/firmware}"
+  _start firmware mono "$_stubs/Firmware/bin/Release/net48/Firmware.exe" 127.0.0.1:8079 "$_fw"
 fi
 if [ -z "${DISPLAY:-}" ]; then
   _d=99
@@ -36,4 +42,4 @@ for _i in $(seq 1 100); do
   (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && (exec 3<>/dev/tcp/127.0.0.1/7878) 2>/dev/null && break
   sleep 0.2
 done
-unset _i _stubs
+unset _i _stubs _fw

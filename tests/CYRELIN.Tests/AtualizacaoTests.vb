@@ -1,0 +1,143 @@
+Imports System.IO
+Imports System.IO.Compression
+
+''' <summary>
+''' The updater (OUTROS/UPDATE CYRELIN.exe) as FrmSplash runs it at every start: a copy of the program in a
+''' folder of its own is started as its own process (mono CYRELIN.exe); its splash starts the updater and
+''' waits for it; the firmware stand-in (stubs/Firmware, reached through http_proxy) serves the release from
+''' its folder. The updater replaces CYRELIN.exe only when the CYRELIN.exe in the zip is newer (later dated)
+''' than the installed one. Those processes' windows are found and answered with xdotool.
+''' </summary>
+<Collection("Programa")>
+Public Class AtualizacaoTests
+
+    ' Where the firmware stand-in serves http://firmware.example/Cyrelin/CYRELIN.zip from (stubs/start.sh).
+    Private Shared ReadOnly Lancamento As String = Path.Combine(If(Environment.GetEnvironmentVariable("CYRELIN_FIRMWARE"),
+        Path.Combine(Environment.GetEnvironmentVariable("CYRELIN_STATE"), "firmware")), "Cyrelin", "CYRELIN.zip")
+
+    <Fact>
+    Public Sub ArranqueComAVersaoInstaladaFazBackupESegueParaOLogin()
+        Dim pasta = Instalar()
+        Dim exe = Path.Combine(pasta, "CYRELIN.exe")
+        Dim data = File.GetLastWriteTime(exe)
+        Try
+            Publicar(exe, data)
+            Dim cyrelin = Iniciar(exe)
+            Assert.True(Programa.Esperar(Function() File.Exists(Path.Combine(pasta, "CYRELIN.ini")), 180), "login")
+
+            ' Nothing replaced: the same CYRELIN.exe, no _OLD, no zip left, the program that waited goes on.
+            Assert.Equal(data, File.GetLastWriteTime(exe))
+            Assert.Empty(Directory.GetFiles(pasta, "*_OLD"))
+            Assert.False(File.Exists(Path.Combine(pasta, "CYRELIN.zip")))
+            Assert.False(cyrelin.HasExited)
+            ' The database backup, zipped alone, and the splash's copy of it under Documents.
+            Dim zip = Assert.Single(Directory.GetFiles(Path.Combine(pasta, "BD", "BACKUPS")))
+            Using arquivo = ZipFile.OpenRead(zip)
+                Dim entrada = Assert.Single(arquivo.Entries)
+                Assert.Equal(Path.GetFileNameWithoutExtension(zip) & ".BAK", entrada.Name)
+                Assert.True(entrada.Length > 0)
+            End Using
+            Assert.True(File.Exists(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "CYRELIN", "BD", "BACKUPS", Path.GetFileName(zip))))
+        Finally
+            Terminar(pasta)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ArranqueComVersaoNovaSubstituiOCYRELINReiniciaUmaVezEChegaAoLogin()
+        Dim pasta = Instalar()
+        Dim exe = Path.Combine(pasta, "CYRELIN.exe")
+        Dim nova = File.GetLastWriteTime(exe).AddHours(1)
+        Try
+            ' The release: a CYRELIN.exe built an hour after the installed one.
+            Publicar(exe, nova)
+            Dim primeiro = Iniciar(exe)
+
+            ' Before its message the updater ended the CYRELIN that waited for it, kept the old exe beside
+            ' (CYRELIN.exe_<date>_OLD) and put the new one in place.
+            Assert.True(Programa.Esperar(Function() Janela("UPDATE CYRELIN") <> "", 180), "mensagem")
+            Assert.True(primeiro.WaitForExit(10000))
+            Assert.True(File.Exists(exe & "_" & Date.Now.ToString("yyyyMMdd") & "_OLD"))
+            Assert.True(Math.Abs((File.GetLastWriteTime(exe) - nova).TotalSeconds) <= 2)
+            Xdotool("windowfocus --sync " & Janela("UPDATE CYRELIN"))
+            Xdotool("key Return")
+
+            ' It starts CYRELIN again, once; that start's updater finds nothing newer (and clears the _OLD)
+            ' and the program reaches the login.
+            Assert.True(Programa.Esperar(Function() File.Exists(Path.Combine(pasta, "CYRELIN.ini")), 180), "login")
+            Assert.Single(Processos(Function(a) a = exe))
+            Assert.Empty(Directory.GetFiles(pasta, "*_OLD"))
+            Assert.True(Math.Abs((File.GetLastWriteTime(exe) - nova).TotalSeconds) <= 2)
+        Finally
+            Terminar(pasta)
+        End Try
+    End Sub
+
+    ''' <summary>A copy of the program as installed: CYRELIN.exe with what it loads, OUTROS with the updater,
+    ''' and BD\BACKUPS as an earlier start left it. The login (FrmLoginV2) writes CYRELIN.ini there as it opens.</summary>
+    Private Shared Function Instalar() As String
+        Dim pasta = Path.Combine(Path.GetTempPath(), "cyrelin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(pasta, "OUTROS"))
+        Directory.CreateDirectory(Path.Combine(pasta, "BD", "BACKUPS"))
+        For Each f In {"CYRELIN.exe", "CYRELIN.exe.config", "Microsoft.VisualBasic.PowerPacks.Vs.dll"}
+            File.Copy(Path.Combine(Application.StartupPath, f), Path.Combine(pasta, f))
+        Next
+        For Each f In Directory.GetFiles(Path.Combine(Application.StartupPath, "OUTROS"))
+            File.Copy(f, Path.Combine(pasta, "OUTROS", Path.GetFileName(f)))
+        Next
+        Return pasta
+    End Function
+
+    ''' <summary>Publishes a release on the firmware stand-in: a zip holding Exe as CYRELIN.exe, dated Data.</summary>
+    Private Shared Sub Publicar(Exe As String, Data As Date)
+        Directory.CreateDirectory(Path.GetDirectoryName(Lancamento))
+        File.Delete(Lancamento)
+        Using zip = ZipFile.Open(Lancamento, ZipArchiveMode.Create)
+            Dim entrada = zip.CreateEntry("CYRELIN.exe")
+            entrada.LastWriteTime = Data
+            Using destino = entrada.Open(), origem = File.OpenRead(Exe)
+                origem.CopyTo(destino)
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Iniciar(Exe As String) As Process
+        Return Process.Start(New ProcessStartInfo("mono", """" & Exe & """") With {.UseShellExecute = False, .WorkingDirectory = Path.GetDirectoryName(Exe)})
+    End Function
+
+    ''' <summary>Ends what runs from the copy, deletes it and publishes the installed release again.</summary>
+    Private Shared Sub Terminar(Pasta As String)
+        For Each p In Processos(Function(a) a.StartsWith(Pasta))
+            p.Kill()
+            p.WaitForExit(5000)
+        Next
+        Directory.Delete(Pasta, True)
+        Dim instalado = Path.Combine(Application.StartupPath, "CYRELIN.exe")
+        Publicar(instalado, File.GetLastWriteTime(instalado))
+    End Sub
+
+    ''' <summary>The processes with an argument that matches (mono runs a program as "mono ... CYRELIN.exe").</summary>
+    Private Shared Function Processos(Argumento As Func(Of String, Boolean)) As List(Of Process)
+        Dim lista As New List(Of Process)
+        For Each p In Process.GetProcesses()
+            Try
+                If File.ReadAllText("/proc/" & p.Id & "/cmdline").Split(ChrW(0)).Skip(1).Any(Argumento) Then lista.Add(p)
+            Catch ex As IOException
+            End Try
+        Next
+        Return lista
+    End Function
+
+    ''' <summary>The first visible window whose name holds Nome, or "".</summary>
+    Private Shared Function Janela(Nome As String) As String
+        Return Xdotool("search --onlyvisible --name """ & Nome & """").Split(ChrW(10)).First()
+    End Function
+
+    Private Shared Function Xdotool(Argumentos As String) As String
+        Using x = Process.Start(New ProcessStartInfo("xdotool", Argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim saida = x.StandardOutput.ReadToEnd()
+            x.WaitForExit()
+            Return saida.Trim()
+        End Using
+    End Function
+End Class
