@@ -108,11 +108,11 @@ Partial Public Class FrmLojasV2
                     Next
                 End If
 
-                ' Both branches build and show a new FrmEmpresasV2, whether or not one is already
-                ' open.
-                If FormIsOpen(Application.OpenForms, GetType(FrmEmpresasV2)) Then
+                ' Both branches build and show a new FrmLojasV2, the stores screen again, whether or not
+                ' one is already open.
+                If FormIsOpen(Application.OpenForms, GetType(FrmLojasV2)) Then
                     ' TopLevel must be False, or adding the form to a panel's Controls throws.
-                    Dim ALs As New FrmEmpresasV2() With {
+                    Dim ALs As New FrmLojasV2() With {
                         .TopLevel = False,
                         .AutoSize = True
                     }
@@ -120,7 +120,7 @@ Partial Public Class FrmLojasV2
                     FrmPrincipalV2.PnlGlobal.Controls.Add(ALs)
                     ALs.Show()
                 Else
-                    Dim ALs As New FrmEmpresasV2() With {
+                    Dim ALs As New FrmLojasV2() With {
                         .TopLevel = False,
                         .AutoSize = True
                     }
