@@ -216,14 +216,16 @@ Partial Public Class FrmLojasV2
     End Sub
 
     ''' <summary>
-    ''' Enter and Down move to the next field, Up to the previous one.
+    ''' Enter and Down move to the next field, Up to the previous one, in tab order. The move is made
+    ''' here and not with SendKeys, which under Mono only reaches an active window (none without a
+    ''' window manager).
     ''' </summary>
     Private Sub TxtCodigo_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtCodigo.KeyDown, TxtNomeLoja.KeyDown, TxtAno.KeyDown,
         TxtLocalizacao.KeyDown, TxtArmazem.KeyDown, TxtIp.KeyDown, TxtResponsavel.KeyDown, TxtTelefone.KeyDown, TxtEmail.KeyDown
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
-            SendKeys.Send("{TAB}")
+            SelectNextControl(CType(sender, Control), True, True, True, True)
         ElseIf e.KeyCode = Keys.Up Then
-            SendKeys.Send("+{TAB}")
+            SelectNextControl(CType(sender, Control), False, True, True, True)
         End If
     End Sub
 
