@@ -161,7 +161,7 @@ Partial Public Class FrmDepartamentosV2
             Dim nrow As DataGridViewRow = DGVDepartamentos.Rows(NumLinhas)
 
 
-            Dim ID As String = nrow.Cells("CASH_ID").Value.ToString
+            Dim ID As String = com.Parameters("Cash_ID").Value.ToString
             Dim NomeDep As String = ""
             Dim IDDep As String = ""
             Dim IPDep As String = ""
@@ -172,10 +172,10 @@ Partial Public Class FrmDepartamentosV2
             LigComando.ConnectionString = ClsLigacaoSql.StrQueryLig
             LigComando.Open()
 
-            ' The company comes from CurrentRow, which setting Selected does not move, while the
-            ' ID comes from nrow. The column is looked up by its translated name, so the
-            ' translation of "CODEMPRESA" must match the grid column name.
-            Dim Comando As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & DGVDepartamentos.CurrentRow.Cells(ClsIdioma.Traducoes("CODEMPRESA")).Value.ToString & " AND CASH_ID = @IDLinha ORDER BY CAST(CASH_ID AS NVARCHAR)"
+            ' The section just saved: the current company's, with the ID it was given. The grid lists
+            ' every company's sections, so neither its current row nor the row at NumLinhas need be
+            ' this one.
+            Dim Comando As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & NEmpresa() & " AND CASH_ID = @IDLinha ORDER BY CAST(CASH_ID AS NVARCHAR)"
             Dim cmddept As SqlCommand = New SqlCommand(Comando, LigComando)
             cmddept.Parameters.Add("@IDLinha", SqlDbType.VarChar).Value = ID
             Dim Readerdept As SqlDataReader = cmddept.ExecuteReader()
@@ -353,7 +353,7 @@ Partial Public Class FrmDepartamentosV2
             Dim nrow As DataGridViewRow = DGVDepartamentos.Rows(LinhaActual)
 
 
-            Dim ID As String = nrow.Cells("CASH_ID").Value.ToString
+            Dim ID As String = com.Parameters("@IDFiltro").Value.ToString
             Dim NomeDep As String = ""
             Dim IDDep As String = ""
             Dim IPDep As String = ""
@@ -364,7 +364,7 @@ Partial Public Class FrmDepartamentosV2
             LigComando.ConnectionString = ClsLigacaoSql.StrQueryLig
             LigComando.Open()
 
-            Dim Comando As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & DGVDepartamentos.CurrentRow.Cells(ClsIdioma.Traducoes("CODEMPRESA")).Value.ToString & " AND CASH_ID = @IDLinha ORDER BY CAST(CASH_ID AS NVARCHAR)"
+            Dim Comando As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & NEmpresa() & " AND CASH_ID = @IDLinha ORDER BY CAST(CASH_ID AS NVARCHAR)"
             Dim cmddept As SqlCommand = New SqlCommand(Comando, LigComando)
             cmddept.Parameters.Add("@IDLinha", SqlDbType.VarChar).Value = ID
             Dim Readerdept As SqlDataReader = cmddept.ExecuteReader()
