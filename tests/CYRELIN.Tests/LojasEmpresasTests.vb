@@ -1,0 +1,241 @@
+''' <summary>
+''' Companies (FrmEmpresasV2), stores (FrmLojasV2), sections (FrmDepartamentosV2), the org chart and
+''' the current company chosen in the main window's company combo. The store and section tests work
+''' in a company of their own, made current through that combo, so the FREE limit of one store per
+''' company and the other tests' rows don't meet.
+''' </summary>
+<Collection("Programa")>
+Public Class LojasEmpresasTests
+
+    Private Shared ReadOnly Sorte As New Random()
+
+    ''' <summary>A company code no row uses yet, numeric as the screens sort them.</summary>
+    Friend Shared Function CodigoLivre() As String
+        Do
+            Dim Codigo = CStr(Sorte.Next(9000, 10000))
+            If Programa.Consultar("SELECT 1 FROM EMPRESAS WHERE CODEMPRESA = @p0", Codigo).Rows.Count = 0 Then Return Codigo
+        Loop
+    End Function
+
+    Friend Shared Function EmpresaAtual() As String
+        Return CStr(Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS WHERE EMPRESAATUAL = 1").Rows(0)(0))
+    End Function
+
+    Private Shared Function Nome(Codigo As String) As String
+        Return CStr(Programa.Consultar("SELECT NOMEEMPRESA FROM EMPRESAS WHERE CODEMPRESA = @p0", Codigo).Rows(0)(0))
+    End Function
+
+    ''' <summary>Chooses the company called NomeEmpresa in the main window's combo, as the user does.</summary>
+    Private Shared Sub Escolher(Principal As CYRELIN.FrmPrincipalV2, NomeEmpresa As String)
+        Programa.Fazer(Sub() Principal.CmbEmpresas.SelectedItem = NomeEmpresa)
+    End Sub
+
+    ''' <summary>
+    ''' Adds the company Codigo and makes it current: a menu entry lists the companies again in the
+    ''' combo, where it is chosen. Returns the code of the company that was current.
+    ''' </summary>
+    Private Shared Function UsarNovaEmpresa(Principal As CYRELIN.FrmPrincipalV2, Codigo As String) As String
+        Dim Anterior = EmpresaAtual()
+        Programa.Executar("INSERT INTO EMPRESAS (CodEmpresa, NomeEmpresa, NCD, AnoAtual, TamCodArtigo, TamCodFamilia, EmpresaAtual) VALUES (@p0, @p1, '2', '2026', '5', '2', 0)",
+                          Codigo, "EMPRESA " & Codigo)
+        Programa.Fazer(Sub() Programa.Clicar(Principal.BtnLojas))
+        Escolher(Principal, "EMPRESA " & Codigo)
+        Return Anterior
+    End Function
+
+    ''' <summary>Makes Anterior current again and drops the company Codigo with its stores and sections.</summary>
+    Private Shared Sub Restaurar(Principal As CYRELIN.FrmPrincipalV2, Anterior As String, Codigo As String)
+        Escolher(Principal, Nome(Anterior))
+        For Each Tabela In {"EMPRESAS", "IP", "CAIXAIP"}
+            Programa.Executar("DELETE FROM " & Tabela & " WHERE CODEMPRESA = @p0", Codigo)
+        Next
+        Programa.Fazer(Sub() CYRELIN.MdlGeral.CEmpresas())
+    End Sub
+
+    ''' <summary>The screen of type T the main window shows in its panel (screens it has left may stay open, unseen).</summary>
+    Friend Shared Function Ecra(Of T As Form)(Principal As CYRELIN.FrmPrincipalV2) As T
+        Return Programa.Ler(Function() Principal.PnlGlobal.Controls.OfType(Of T)().SingleOrDefault())
+    End Function
+
+    ''' <summary>A control of a screen by its name, e.g. a card's "PBDelEmp3".</summary>
+    Private Shared Function Controlo(Ecra As Form, NomeControlo As String) As Control
+        Return Programa.Ler(Function() Ecra.Controls.Find(NomeControlo, True)(0))
+    End Function
+
+    ''' <summary>The card (1 to 18) whose code label shows Codigo, 0 when none does.</summary>
+    Private Shared Function Cartao(Ecra As Form, Codigo As String) As Integer
+        For i = 1 To 18
+            Dim Etiqueta = Controlo(Ecra, "LblCodEmpresa" & i)
+            If Programa.Ler(Function() Etiqueta.Text) = Codigo Then Return i
+        Next
+        Return 0
+    End Function
+
+    Private Shared Function Combo(Principal As CYRELIN.FrmPrincipalV2) As List(Of String)
+        Return Programa.Ler(Function() Principal.CmbEmpresas.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToList())
+    End Function
+
+    <Fact>
+    Public Sub EmpresaCriadaGravadaListadaEEliminadaPeloCartao()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Dim NomeNovo = "NOVA EMPRESA " & Codigo
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.PBEmpresa))
+            Dim Empresas = Ecra(Of CYRELIN.FrmEmpresasV2)(Principal)
+            ' The cards fill on opening, one per company in code order.
+            Dim Codigos = Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS ORDER BY CAST(CODEMPRESA AS INT)").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToList()
+            Assert.True(Programa.Ler(Function() Empresas.PnlEmpresas.Visible))
+            For i = 1 To Math.Min(Codigos.Count, 18)
+                Dim Etiqueta = Controlo(Empresas, "LblCodEmpresa" & i)
+                Assert.Equal(Codigos(i - 1), Programa.Ler(Function() Etiqueta.Text))
+            Next
+
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Empresas.LblNovo)
+                               Empresas.TxtCodigo.Text = Codigo
+                               Empresas.TxtDescricao.Text = NomeNovo
+                               Empresas.CmbArtigos.Text = "6"
+                               Empresas.CmbFamilias.Text = "3"
+                               Programa.Clicar(Empresas.PBGrava)
+                           End Sub)
+            Assert.Equal("Empresa inserida com sucesso!", Programa.UltimaMensagem())
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM EMPRESAS WHERE CODEMPRESA = @p0 AND NOMEEMPRESA = @p1 AND TAMCODARTIGO = '6' AND TAMCODFAMILIA = '3' AND EMPRESAATUAL = 0",
+                                               Codigo, NomeNovo).Rows.Count)
+
+            ' The screen opens again with the new company on a card, in the list and in the main window's combo.
+            Empresas = Ecra(Of CYRELIN.FrmEmpresasV2)(Principal)
+            Dim Novo = Cartao(Empresas, Codigo)
+            Assert.NotEqual(0, Novo)
+            Dim EtiquetaNome = Controlo(Empresas, "LblNomeEmpresa" & If(Novo = 1, "", CStr(Novo)))
+            Assert.Equal(NomeNovo, Programa.Ler(Function() EtiquetaNome.Text))
+            Assert.Contains(Codigo, Programa.Ler(Function() Empresas.DGVEmpresas.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("CodEmpresa").Value)).ToList()))
+            Assert.Contains(NomeNovo, Combo(Principal))
+
+            ' The company in use is refused; the new one's delete icon deletes it.
+            Dim Atual = EmpresaAtual()
+            Dim IconeAtual = Controlo(Empresas, "PBDelEmp" & Cartao(Empresas, Atual))
+            Programa.Fazer(Sub() Programa.Clicar(IconeAtual))
+            Assert.Equal("Não pode eliminar a empresa em uso", Programa.UltimaMensagem())
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM EMPRESAS WHERE CODEMPRESA = @p0", Atual).Rows.Count)
+
+            Dim IconeNovo = Controlo(Empresas, "PBDelEmp" & Novo)
+            Programa.Fazer(Sub() Programa.Clicar(IconeNovo))
+            Assert.Equal("Deseja Eliminar a Empresa ( " & Codigo & " - " & NomeNovo & " ) ?", Programa.UltimaMensagem())
+            Assert.Equal(0, Programa.Consultar("SELECT * FROM EMPRESAS WHERE CODEMPRESA = @p0", Codigo).Rows.Count)
+            Assert.DoesNotContain(NomeNovo, Combo(Principal))
+            Assert.Equal(0, Cartao(Ecra(Of CYRELIN.FrmEmpresasV2)(Principal), Codigo))
+        Finally
+            Programa.Executar("DELETE FROM EMPRESAS WHERE CODEMPRESA = @p0", Codigo)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EscolherEmpresaNoComboMarcaSoEssaComoAtual()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Try
+            Assert.Equal({Codigo}, Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS WHERE EMPRESAATUAL = 1").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+            Assert.NotNull(Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal))
+        Finally
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+        Assert.Equal({Anterior}, Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS WHERE EMPRESAATUAL = 1").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub LojaCriadaGravadaListadaEEliminadaPeloCartao()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Dim Loja = "Loja " & Codigo
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnLojas))
+            Dim Lojas = Ecra(Of CYRELIN.FrmLojasV2)(Principal)
+            Assert.Equal(0, Programa.Ler(Function() Lojas.DGVLojas.Rows.Count))
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Lojas.LblNovo)
+                               Lojas.TxtCodigo.Text = "3"
+                               Lojas.TxtNomeLoja.Text = Loja
+                               Lojas.TxtLocalizacao.Text = "Lisboa"
+                               Programa.Clicar(Lojas.PBGrava)
+                           End Sub)
+            Assert.Equal("Loja inserida com sucesso!", Programa.UltimaMensagem())
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM IP WHERE CODEMPRESA = @p0 AND POSTO = 3 AND NOMEPOSTO = @p1 AND LOCALIZACAO = 'Lisboa'", Codigo, Loja).Rows.Count)
+
+            ' The screen opens again and its list fills with the store, as its card does.
+            Lojas = Ecra(Of CYRELIN.FrmLojasV2)(Principal)
+            Assert.Equal({Loja}, Programa.Ler(Function() Lojas.DGVLojas.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("NomePosto").Value)).ToArray()))
+            Programa.Fazer(Sub() Programa.Clicar(Lojas.PBGrelha))
+            Assert.Equal("3", Programa.Ler(Function() Lojas.LblCodEmpresa1.Text))
+            Assert.Equal(Loja, Programa.Ler(Function() Lojas.LblNomeEmpresa.Text))
+
+            Programa.Fazer(Sub() Programa.Clicar(Lojas.PBDelEmp1))
+            Assert.Equal("Deseja Eliminar a Loja ( 3 - " & Loja & " ) ?", Programa.UltimaMensagem())
+            Assert.Equal(0, Programa.Consultar("SELECT * FROM IP WHERE CODEMPRESA = @p0", Codigo).Rows.Count)
+            ' The stores screen opens again, with no store left.
+            Lojas = Ecra(Of CYRELIN.FrmLojasV2)(Principal)
+            Assert.NotNull(Lojas)
+            Assert.Equal(0, Programa.Ler(Function() Lojas.DGVLojas.Rows.Count))
+        Finally
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SeccaoGravadaCarregadaNoEditorEMostradaNoOrganigrama()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Dim Loja = "Loja " & Codigo
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, @p1, 'Porto')", Codigo, Loja)
+        ' Other companies' sections share the list: the previous company's has the number the first
+        ' one saved here gets, and the first listed (company 0) has another.
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', @p1)", Anterior, "Outra " & Codigo)
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES ('0', '1', '7', @p0)", "Outra " & Codigo)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnDepartamentos))
+            Dim Seccoes = Ecra(Of CYRELIN.FrmDepartamentosV2)(Principal)
+            For Each Descricao In {"Talho", "Peixaria"}
+                Programa.Fazer(Sub()
+                                   Programa.Clicar(Seccoes.LblNovo)
+                                   Seccoes.TxtDescDep.Text = Descricao
+                                   Programa.Clicar(Seccoes.PBGrava)
+                               End Sub)
+                Assert.Equal("Secção inserida com sucesso!", Programa.UltimaMensagem())
+                ' The editor and the chosen row are the section saved.
+                Assert.Equal(Descricao, Programa.Ler(Function() Seccoes.TxtDescDep.Text))
+                Assert.Equal(Descricao, Programa.Ler(Function() CStr(Seccoes.DGVDepartamentos.CurrentRow.Cells("Cash_Desc").Value)))
+            Next
+            Assert.Equal({"1 Talho", "2 Peixaria"}, Programa.Consultar("SELECT CASH_ID, CASH_DESC FROM CAIXAIP WHERE CODEMPRESA = @p0 ORDER BY CASH_ID", Codigo).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)).ToArray())
+
+            ' Choosing Talho's row loads it into the editor.
+            Programa.Fazer(Sub()
+                               Dim Linha = Seccoes.DGVDepartamentos.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("CodEmpresa").Value) = Codigo AndAlso CStr(r.Cells("Cash_ID").Value) = "1")
+                               Seccoes.DGVDepartamentos.CurrentCell = Linha.Cells("Cash_Desc")
+                           End Sub)
+            Assert.Equal("Talho", Programa.Ler(Function() Seccoes.TxtDescDep.Text))
+            Assert.Equal("1", Programa.Ler(Function() Seccoes.TxtID.Text))
+            ' Saved again, it is changed and stays in the editor.
+            Programa.Fazer(Sub()
+                               Seccoes.TxtDescDep.Text = "Talho Norte"
+                               Programa.Clicar(Seccoes.PBGrava)
+                           End Sub)
+            Assert.Equal("Secção alterada com sucesso!", Programa.UltimaMensagem())
+            Assert.Equal("Talho Norte", Programa.Ler(Function() Seccoes.TxtDescDep.Text))
+
+            ' Back on the org chart: the store and its two sections.
+            Programa.Fazer(Sub() Programa.Clicar(Seccoes.LblCancelar))
+            Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Assert.Equal(Loja.ToUpper, Programa.Ler(Function() Organigrama.LblNLoja1.Text))
+            Assert.Equal({"Talho Norte", "Peixaria"}, Programa.Ler(Function() Organigrama.DGVDepartamentos.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Cash_Desc").Value)).ToArray()))
+        Finally
+            Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_DESC = @p0", "Outra " & Codigo)
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+End Class
