@@ -4,7 +4,7 @@
 # - the SQL Server stand-in (stubs/SqlServer) on 127.0.0.1:1433 with SQL Browser on UDP 1434,
 # - the shop terminal stand-in (stubs/Terminal) on 127.0.0.1:7878,
 # - the firmware server stand-in (stubs/Firmware) on 127.0.0.1:8079, reached through http_proxy,
-# - Xvfb on the first free display from :99 when there is no display.
+# - Xvfb on the first free display from :99, with the openbox window manager, when there is no display.
 # State (databases, terminal data, Kerberos realm) goes under $CYRELIN_STATE (default /tmp/cyrelin-stubs).
 _stubs="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
 . "$_stubs/krb5-env.sh"
@@ -34,6 +34,8 @@ if [ -z "${DISPLAY:-}" ]; then
   _start xvfb Xvfb :$_d -screen 0 1600x1000x24 -nolisten tcp
   export DISPLAY=:$_d
   for _i in $(seq 1 50); do [ -e /tmp/.X11-unix/X$_d ] && break; sleep 0.1; done
+  # A window manager, so that forms get activated and SendKeys reaches them.
+  _start wm openbox
   unset _d
 fi
 export MONO_IOMAP=all LANG=pt_PT.UTF-8 LC_ALL=pt_PT.UTF-8

@@ -1,6 +1,6 @@
 # Stops what stubs/start.sh started.
 . "$(dirname "$0")/krb5-env.sh"
-for n in sql terminal firmware xvfb; do
+for n in sql terminal firmware wm xvfb; do
   [ -f "$CYRELIN_STATE/$n.pid" ] && kill "$(cat "$CYRELIN_STATE/$n.pid")" 2>/dev/null && rm -f "$CYRELIN_STATE/$n.pid"
 done
 [ -f "$CYRELIN_STATE/krb5/kdc.pid" ] && kill "$(cat "$CYRELIN_STATE/krb5/kdc.pid")" 2>/dev/null && rm -f "$CYRELIN_STATE/krb5/kdc.pid"
