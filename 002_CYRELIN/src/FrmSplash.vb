@@ -17,6 +17,9 @@ Public Class FrmSplash
 
         Dim Prc As Process = Process.GetCurrentProcess()
         Dim running As Boolean = Process.GetProcessesByName(Prc.ProcessName).Any(Function(P) P.Id <> Prc.Id)
+        ' Under Mono the other programs are named after mono: there CYRELIN is known by its command line (mono ... CYRELIN.exe).
+        running = running OrElse Process.GetProcesses().Any(Function(P) P.Id <> Prc.Id AndAlso File.Exists("/proc/" & P.Id & "/cmdline") AndAlso
+            File.ReadAllText("/proc/" & P.Id & "/cmdline").Split(ChrW(0)).Skip(1).Any(Function(A) Path.GetFileName(A) = "CYRELIN.exe"))
 
         ' This is set to True on every load, so the database and table creation below runs on
         ' every start whose connection test passes.
