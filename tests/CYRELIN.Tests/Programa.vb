@@ -56,7 +56,7 @@ Public Class Programa
         Do Until r.IsCompleted
             If Date.Now > limite Then Throw New TimeoutException("A ação não terminou em " & Segundos & " s")
             Thread.Sleep(100)
-            Marcador.Invoke(Sub()
+            Ler(Function()
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                     If Not f.Visible OrElse tratados.Contains(f) Then Continue For
                                     Dim texto = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -73,7 +73,8 @@ Public Class Programa
                                         tratados.Add(f)
                                     End If
                                 Next
-                            End Sub)
+                                Return True
+                            End Function)
         Loop
         Marcador.EndInvoke(r)
         If erro IsNot Nothing Then Throw New Exception("Erro no programa: " & erro.Message, erro)
@@ -99,7 +100,10 @@ Public Class Programa
 
     ''' <summary>Reads a value on the program's UI thread.</summary>
     Public Shared Function Ler(Of T)(Funcao As Func(Of T)) As T
-        Return CType(Marcador.Invoke(Funcao), T)
+        ' The UI thread may be held (a modal loop the program waits in): give up rather than hang.
+        Dim r = Marcador.BeginInvoke(Funcao)
+        If Not r.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("O programa não respondeu em 120 s")
+        Return CType(Marcador.EndInvoke(r), T)
     End Function
 
     ''' <summary>The open form of type T: a top-level one, or one embedded in a panel of another.</summary>
