@@ -162,7 +162,10 @@ Public Class FrmEnviarTaxas2
             rowcolor = If(rowcolor = Color.White, Color.WhiteSmoke, Color.White)
         Next
 
-        DGVDepartamentos.Font = New Font("Segoe UI; 8pt; style=Bold", 8)
+        ' Mono repaints the grid for every new Font assigned, even an equal one, and each repaint
+        ' formats again, so the font is set only when it differs.
+        Dim FonteGrelha As New Font("Segoe UI; 8pt; style=Bold", 8)
+        If Not DGVDepartamentos.Font.Equals(FonteGrelha) Then DGVDepartamentos.Font = FonteGrelha
 
         If DGVDepartamentos.Rows.Count > 15 Then
             VScrollBarD.Width = 3

@@ -169,7 +169,10 @@ Public Class FrmEnviarUnidades2
             End If
         Next
 
-        DGVDepartamentos.Font = New Font("Segoe UI; 8pt; style=Bold", 8)
+        ' Mono repaints the grid for every new Font assigned, even an equal one, and each repaint
+        ' formats again, so the font is set only when it differs.
+        Dim FonteGrelha As New Font("Segoe UI; 8pt; style=Bold", 8)
+        If Not DGVDepartamentos.Font.Equals(FonteGrelha) Then DGVDepartamentos.Font = FonteGrelha
         ' The same scrollbar rule as in Load is reapplied here, so it still holds after the rows
         ' change.
         If DGVDepartamentos.Rows.Count > 15 Then
