@@ -5,9 +5,10 @@ Partial Public Class FrmArtigosV2
     Inherits System.Windows.Forms.Form
 
     Private Sub DGVArtigos_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVArtigos.CellClick
-        ' Column 1 is the delete column. Clicking it only opens the confirmation panel; the delete
-        ' itself runs in BtnSim_Click.
-        If e.ColumnIndex = 1 Then
+        ' Column1, the delete icon, is the delete column (found by name: its index depends on where
+        ' the runtime puts the bound columns, and Mono keeps the designer's order). Clicking it only
+        ' opens the confirmation panel; the delete itself runs in BtnSim_Click.
+        If e.ColumnIndex >= 0 AndAlso DGVArtigos.Columns(e.ColumnIndex).Name = "Column1" Then
             Dim vCod As String = DGVArtigos.CurrentRow.DataBoundItem("Codigo").ToString()
             Dim vDescricao As String = DGVArtigos.CurrentRow.DataBoundItem("Designacao").ToString()
             PnlMsg.Visible = True
@@ -26,11 +27,11 @@ Partial Public Class FrmArtigosV2
     End Sub
 
     ''' <summary>
-    ''' Keep this column index equal to the one in the CellClick handler so the hand cursor marks
-    ''' the column that acts.
+    ''' Keep this column equal to the one in the CellClick handler so the hand cursor marks the
+    ''' column that acts.
     ''' </summary>
     Private Sub DGVArtigos_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVArtigos.CellMouseEnter
-        If e.ColumnIndex = 1 Then
+        If e.ColumnIndex >= 0 AndAlso DGVArtigos.Columns(e.ColumnIndex).Name = "Column1" Then
             Me.Cursor = Cursors.Hand
         Else
             Me.Cursor = Cursors.Default

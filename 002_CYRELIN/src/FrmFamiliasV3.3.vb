@@ -171,8 +171,9 @@ Partial Public Class FrmFamiliasV3
     End Sub
 
     Private Sub DGVFamilias_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamilias.CellMouseEnter
-        ' Only column index 12 shows a hand cursor; every other cell restores the default cursor.
-        If e.ColumnIndex = 12 Then
+        ' Only the delete column (Column1) shows a hand cursor; every other cell restores the default
+        ' cursor.
+        If e.ColumnIndex >= 0 AndAlso DGVFamilias.Columns(e.ColumnIndex).Name = "Column1" Then
             Me.Cursor = Cursors.Hand
         Else
             Me.Cursor = Cursors.Default

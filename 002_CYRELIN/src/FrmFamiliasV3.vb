@@ -255,8 +255,9 @@ Partial Public Class FrmFamiliasV3
     ''' <param name="e"></param>
     Private Sub DGVFamilias_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamilias.CellClick
 
-        ' Column 12 is the delete column; this test depends on the column order in the grid.
-        If e.ColumnIndex = 12 Then
+        ' Column1, the delete icon, is the delete column. It is found by name: its index depends on
+        ' where the runtime puts the bound columns (Mono keeps the designer's order).
+        If e.ColumnIndex >= 0 AndAlso DGVFamilias.Columns(e.ColumnIndex).Name = "Column1" Then
 
             ' DataBoundItem is the bound DataRowView, read by column name; DataTable column lookup
             ' does not depend on case, so "CodFamilia" finds CODFAMILIA.
