@@ -249,7 +249,7 @@ Partial Public Class FrmArtigosV2
                                                   vartabela &
                                                   " SET Codigo = @Codigo, Codigo2 = @Codigo2, CodEmpresa = @CodEmpresa, Designacao = @Designacao, Designacao2 = @Designacao2," &
                                                   "Familia = @Familia, N_IVA = @N_IVA, Num_unidades = @Num_unidades, Unidades = @Unidades," &
-                                                  "Preco1 = @Preco1, Preco2 = @Preco2, Preco3 = @Preco3, Preco4 = @Preco4, Flg_preco = @Flg_preco, D_Alterado = @D_Alterado, Enviar = @Enviar, SelectedDet = @SelectedDet, SelectedPr = @SelectedPr WHERE Codigo = @Codigo", SQLVerigfica)
+                                                  "Preco1 = @Preco1, Preco2 = @Preco2, Preco3 = @Preco3, Preco4 = @Preco4, Flg_preco = @Flg_preco, D_Alterado = @D_Alterado, Enviar = @Enviar, SelectedDet = @SelectedDet, SelectedPr = @SelectedPr WHERE Codigo = @Codigo AND CodEmpresa = @CodEmpresa", SQLVerigfica)
             SQL_Update.Parameters.Add("@Codigo", SqlDbType.NVarChar).Value = TxtCodigo.Text
             SQL_Update.Parameters.Add("@Codigo2", SqlDbType.NVarChar).Value = TxtCodEAN.Text
             SQL_Update.Parameters.Add("@Enviar", SqlDbType.Int).Value = 1
