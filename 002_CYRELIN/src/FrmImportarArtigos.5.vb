@@ -502,7 +502,7 @@ Partial Public Class FrmImportarArtigos
                     ' a repeated code is inserted once and then updated by each later row, so the
                     ' last row wins.
                     Dim CmdString = "IF EXISTS(select * from Artigos where Codigo = @Codigo AND CODEMPRESA = @Empresa)
-                                             update Artigos set Unidades = @Unidade, Codigo2 = @EAN, Preco1 = @Preco, Designacao = @Designacao, Designacao2 = @Designacao2, Familia = @Familia, Iva = @Iva, Preco2 = @Preco2, Preco3 = @Preco3, Preco4 = @Preco4 where Codigo = @Codigo ELSE
+                                             update Artigos set Unidades = @Unidade, Codigo2 = @EAN, Preco1 = @Preco, Designacao = @Designacao, Designacao2 = @Designacao2, Familia = @Familia, Iva = @Iva, Preco2 = @Preco2, Preco3 = @Preco3, Preco4 = @Preco4 where Codigo = @Codigo AND CODEMPRESA = @Empresa ELSE
                                                insert into Artigos(Codigo,Unidades,Codigo2,Preco1,Designacao,Designacao2,Familia,Iva,Preco2,Preco3,Preco4,Codempresa) 
                                             values(@Codigo, @Unidade, @EAN, @Preco, @Designacao, @Designacao2, @Familia, @Iva, @Preco2, @Preco3, @Preco4, @Empresa);"
 
