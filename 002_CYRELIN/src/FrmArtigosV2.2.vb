@@ -443,7 +443,10 @@ Partial Public Class FrmArtigosV2
             CorDaLinha = If(CorDaLinha = Color.White, Color.WhiteSmoke, Color.White)
         Next
 
-        DGVArtigos.Font = New Font("Segoe UI; 8pt; style=Bold", 8)
+        ' Mono repaints the grid for every new Font assigned, even an equal one, and each repaint
+        ' formats again, so the font is set only when it differs.
+        Dim FonteGrelha As New Font("Segoe UI; 8pt; style=Bold", 8)
+        If Not DGVArtigos.Font.Equals(FonteGrelha) Then DGVArtigos.Font = FonteGrelha
 
         ' Atribui fonte ao DGVArtigos
         fonte = New Font(DGVArtigos.Font, FontStyle.Bold)
