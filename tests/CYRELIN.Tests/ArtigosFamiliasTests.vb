@@ -1,0 +1,193 @@
+Imports System.Reflection
+
+''' <summary>
+''' Families (FrmFamiliasV3), articles (FrmArtigosV2) and the families each terminal shows
+''' (FrmVisualizacao), opened from the main window's side menu. Each test works on rows of its own,
+''' with codes no row uses yet, in the current company.
+''' </summary>
+<Collection("Programa")>
+Public Class ArtigosFamiliasTests
+
+    Private Shared ReadOnly Sorte As New Random()
+    Private Shared ReadOnly Dados As New HashSet(Of String)
+
+    Friend Shared Function EmpresaAtual() As String
+        Return CStr(Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS WHERE EMPRESAATUAL = 1").Rows(0)(0))
+    End Function
+
+    ''' <summary>A five-digit code that no row of Tabela has in Coluna, nor given before in this run.</summary>
+    Friend Shared Function CodigoLivre(Tabela As String, Coluna As String) As String
+        Do
+            Dim Codigo = CStr(Sorte.Next(10000, 100000))
+            If Dados.Add(Codigo) AndAlso Programa.Consultar("SELECT 1 FROM " & Tabela & " WHERE " & Coluna & " = @p0", Codigo).Rows.Count = 0 Then Return Codigo
+        Loop
+    End Function
+
+    Private Shared Function Valores(Grelha As DataGridView, Coluna As String) As List(Of String)
+        Return Programa.Ler(Function() Grelha.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(Coluna).Value)).ToList())
+    End Function
+
+    ''' <summary>Makes the cell Celula of the row whose Coluna holds Valor the current one, as a click on it does (CellEnter).</summary>
+    Private Shared Sub Escolher(Grelha As DataGridView, Coluna As String, Valor As String, Celula As String)
+        Programa.Fazer(Sub() Grelha.CurrentCell = Grelha.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(Coluna).Value) = Valor).Cells(Celula))
+    End Sub
+
+    ''' <summary>Clicks the delete icon (column Column1) of the row whose Coluna holds Valor: the cell becomes current, then CellClick.</summary>
+    Private Shared Sub ClicarEliminar(Grelha As DataGridView, Coluna As String, Valor As String)
+        Escolher(Grelha, Coluna, Valor, "Column1")
+        Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha,
+                           New Object() {New DataGridViewCellEventArgs(Grelha.Columns("Column1").Index, Grelha.CurrentCell.RowIndex)}))
+    End Sub
+
+    <Fact>
+    Public Sub FamiliaListadaGravadaCarregadaNoEditorEEliminada()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Existente = CodigoLivre("FAMILIAS", "CODFAMILIA"), Nova = CodigoLivre("FAMILIAS", "CODFAMILIA")
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Descricao2, Tipo_produto, Categoria, Seccao) VALUES (@p0, @p1, 'Bebidas', 'Sumos', '2', '3', '4')", Existente, Empresa)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnFamilias))
+            Dim Familias = Programa.Aberto(Of CYRELIN.FrmFamiliasV3)()
+            ' The list fills on opening; Novo, the fields and Gravar add a family.
+            Assert.Contains(Existente, Valores(Familias.DGVFamilias, "CodFamilia"))
+
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Familias.LblNovo)
+                               Familias.TxtCodigo.Text = Nova
+                               Familias.TxtDescricao.Text = "Frutas"
+                               Familias.CmbTipo.SelectedItem = "1"
+                               Familias.CmbCategoria.SelectedItem = "2"
+                               Programa.Clicar(Familias.LblGravar)
+                           End Sub)
+            Assert.Equal("Família inserida com sucesso!", Programa.UltimaMensagem())
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM FAMILIAS WHERE CODFAMILIA = @p0 AND CODEMPRESA = @p1 AND NOMEFAMILIA = 'Frutas' AND TIPO_PRODUTO = '1' AND CATEGORIA = '2'",
+                                               Nova, Empresa).Rows.Count)
+            Assert.Contains(Nova, Valores(Familias.DGVFamilias, "CodFamilia"))
+
+            ' A chosen row goes into the editor, and its delete icon deletes it after asking.
+            Escolher(Familias.DGVFamilias, "CodFamilia", Existente, "NomeFamilia")
+            Assert.Equal({Existente, "Bebidas", "Sumos", "2", "3", "4"},
+                         Programa.Ler(Function() {Familias.TxtCodigo.Text, Familias.TxtDescricao.Text, Familias.TxtDescricao2.Text, Familias.CmbTipo.Text, Familias.CmbCategoria.Text, Familias.TxtSeccao.Text}))
+
+            ClicarEliminar(Familias.DGVFamilias, "CodFamilia", Existente)
+            Assert.Equal("Deseja Eliminar a Família ( " & Existente & " - Bebidas ) ?", Programa.Ler(Function() If(Familias.PnlMsg.Visible, Familias.lblMsg.Text, "")))
+            Programa.Fazer(Sub() Programa.Clicar(Familias.BtnSim))
+            Assert.Equal(0, Programa.Consultar("SELECT * FROM FAMILIAS WHERE CODFAMILIA = @p0", Existente).Rows.Count)
+            Assert.DoesNotContain(Existente, Valores(Familias.DGVFamilias, "CodFamilia"))
+            Assert.Contains(Nova, Valores(Familias.DGVFamilias, "CodFamilia"))
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", Existente, Nova)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ArtigoPedeFamiliaGravaCarregaNoEditorAlteraSoODaEmpresaEElimina()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA")
+        Dim Novo = CodigoLivre("ARTIGOS", "CODIGO"), Existente = CodigoLivre("ARTIGOS", "CODIGO")
+        Dim Outra = CodigoLivre("EMPRESAS", "CODEMPRESA")
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia) VALUES (@p0, @p1, 'Papelaria')", Familia, Empresa)
+        ' The same code in the current company and in another one.
+        For Each Dono In {Empresa, Outra}
+            Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Codigo2, Designacao, Familia, N_IVA, Num_Unidades, Unidades, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, '5601234', @p2, @p3, 0, 0, 'UN', '2,00', 1, 0)",
+                              Dono, Existente, "Lapis de " & Dono, Familia)
+        Next
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnArtigos))
+            Dim Artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+
+            ' Without a family nothing is saved; with one, the article is.
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Artigos.LblNovo)
+                               Artigos.TxtCodigo.Text = Novo
+                               Artigos.TxtDescricao.Text = "Caneta azul"
+                               Artigos.TxtPreco1.Text = "1,5"
+                               Programa.Clicar(Artigos.LblGravar)
+                           End Sub)
+            Assert.Equal("Indique a Família!", Programa.UltimaMensagem())
+            Assert.Equal(0, Programa.Consultar("SELECT * FROM ARTIGOS WHERE CODIGO = @p0", Novo).Rows.Count)
+            Programa.Fazer(Sub()
+                               Artigos.TxtFam.Text = Familia
+                               Programa.Clicar(Artigos.LblGravar)
+                           End Sub)
+            Assert.Equal("Artigo inserido com sucesso!", Programa.UltimaMensagem())
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1 AND DESIGNACAO = 'Caneta azul' AND FAMILIA = @p2",
+                                               Novo, Empresa, Familia).Rows.Count)
+
+            ' A chosen row goes into the editor, with its family's name.
+            Escolher(Artigos.DGVArtigos, "Codigo", Existente, "Designacao")
+            Assert.Equal({Existente, "5601234", "Lapis de " & Empresa, Familia, "Papelaria", "2,00"},
+                         Programa.Ler(Function() {Artigos.TxtCodigo.Text, Artigos.TxtCodEAN.Text, Artigos.TxtDescricao.Text, Artigos.TxtFam.Text, Artigos.TxtDescFamilia.Text, Artigos.TxtPreco1.Text}))
+            ' Saved again it is changed, and the other company's article with its code is not.
+            Programa.Fazer(Sub()
+                               Artigos.TxtDescricao.Text = "Lapis HB"
+                               Programa.Clicar(Artigos.LblGravar)
+                           End Sub)
+            Assert.Equal("Artigo alterado com sucesso!", Programa.UltimaMensagem())
+            For Each Dono In {Empresa, Outra}
+                Assert.Equal(If(Dono = Empresa, "Lapis HB", "Lapis de " & Outra),
+                             CStr(Programa.Consultar("SELECT DESIGNACAO FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Existente, Dono).Rows(0)(0)))
+            Next
+
+            ' The new article's delete icon deletes it after asking.
+            ClicarEliminar(Artigos.DGVArtigos, "Codigo", Novo)
+            Assert.Equal("Deseja Eliminar o Artigo ( " & Novo & " - Caneta azul ) ?", Programa.Ler(Function() If(Artigos.PnlMsg.Visible, Artigos.lblMsg.Text, "")))
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.BtnSim))
+            Assert.Equal(0, Programa.Consultar("SELECT * FROM ARTIGOS WHERE CODIGO = @p0", Novo).Rows.Count)
+            Assert.DoesNotContain(Novo, Valores(Artigos.DGVArtigos, "Codigo"))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", Novo, Existente)
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VisualizacaoLigaEDesligaUmaFamiliaNumTerminal()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Seccao = CodigoLivre("CAIXAIP", "CASH_ID")
+        Dim Servidor = "127.0.0.1:" & Seccao, Posto = "7"
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Blacklist) VALUES (@p0, @p1, 'Congelados', @p2)", Familia, Empresa, Convert.ToBase64String(New Byte(127) {}))
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, @p2)", Empresa, Seccao, "Talho " & Seccao)
+        Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, 'Balancas', '127.0.0.1', '7878', @p0, @p1, @p2)", Empresa, Servidor, Seccao)
+        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, @p1, @p2, 'Balanca 7', @p3, 0, 1)", Empresa, Posto, Seccao, Servidor)
+        ' The family's blacklist: byte n holds n while terminal n shows the family (n = 0: none does).
+        Dim Lista = Function(n As Integer)
+                        Dim Bytes(127) As Byte
+                        Bytes(n) = CByte(n)
+                        Return Convert.ToBase64String(Bytes)
+                    End Function
+        Dim Estado = Function() Programa.Consultar("SELECT P.ENVIAR, F.BLACKLIST FROM FAMILIAPOSTO P INNER JOIN FAMILIAS F ON F.CODFAMILIA = P.CODFAMILIA AND F.CODEMPRESA = P.CODEMPRESA WHERE P.CODEMPRESA = @p0 AND P.CODPOSTO = @p1 AND P.CODFAMILIA = @p2",
+                                                   Empresa, Posto, Familia).Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0)) & " " & CStr(r(1))).Single()
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
+            Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
+            ' The section, then its scale terminal, as the user clicks them.
+            Escolher(Ecra.DGVSeccoes, "ID", Seccao, "NomePosto")
+            Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVSeccoes, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+            Escolher(Ecra.DGVTerminais1, "Cash_ID", Seccao, "Cash_Desc")
+            Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVTerminais1,
+                               New Object() {New DataGridViewCellMouseEventArgs(Ecra.DGVTerminais1.CurrentCell.ColumnIndex, Ecra.DGVTerminais1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
+            Assert.Contains(Familia, Valores(Ecra.DGVFamiliasPosto, "CodFamilia"))
+            Assert.Equal("False " & Lista(0), Estado())
+
+            ' Entering the family's send cell turns it on for the terminal; entering it again, off.
+            For Each Ligada In {True, False}
+                Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+                Assert.Equal(Ligada & " " & Lista(If(Ligada, 7, 0)), Estado())
+                ' The screen reloads the terminal's families through its timer.
+                Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
+                Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "NomeFamilia")
+            Next
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAPOSTO WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODIGO = @p0", Servidor)
+        End Try
+    End Sub
+End Class
