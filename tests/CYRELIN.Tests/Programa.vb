@@ -19,6 +19,12 @@ Public Class Programa
     Public Sub New()
         SyncLock Bloqueio
             If Marcador IsNot Nothing Then Return
+            ' The runner reads its own .config, not CYRELIN.exe.config: the connection limit that file
+            ' gives the program (system.net/connectionManagement) is applied as the program gets it.
+            Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(CYRELIN.FrmSplash).Assembly.Location)
+            For Each limite As Net.Configuration.ConnectionManagementElement In CType(config.GetSection("system.net/connectionManagement"), Net.Configuration.ConnectionManagementSection).ConnectionManagement
+                If limite.Address = "*" Then Net.ServicePointManager.DefaultConnectionLimit = limite.MaxConnection
+            Next
             Dim pronto As New ManualResetEvent(False)
             Dim t As New Thread(Sub()
                                     Marcador = New Control()

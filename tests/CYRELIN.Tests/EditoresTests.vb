@@ -1,0 +1,80 @@
+Imports System.Reflection
+
+''' <summary>The rate and unit editors (FrmTaxasV2, FrmUnidadesV2): row loader, new, save and the delete prompt.</summary>
+<Collection("Programa")>
+Public Class EditoresTests
+
+    Private Shared Sub Celula(G As DataGridView, Linha As Integer, Coluna As String)
+        Programa.Fazer(Sub() G.CurrentCell = G.Rows(Linha).Cells(Coluna))
+    End Sub
+
+    Private Shared Sub CliqueCelula(G As DataGridView, Linha As Integer, Coluna As String)
+        Programa.Fazer(Sub()
+                           G.CurrentCell = G.Rows(Linha).Cells(Coluna)
+                           GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(G, New Object() {New DataGridViewCellEventArgs(G.Columns(Coluna).Index, Linha)})
+                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TaxasCarregaNovaGravaEElimina()
+        Dim principal = Programa.Entrar()
+        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, TipoServidorPOS, ServidorPOS, ID) VALUES (0, 'B', '127.0.0.1', '7878', @p0, '127.0.0.17878', 0, '', '1')", emp)
+        Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', '1', 'Normal', 23, 0, 0)", emp)
+        Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', '2', 'Intermedia', 13, 0, 0)", emp)
+        Programa.Limpar()
+        Programa.Fazer(Sub() Programa.Clicar(principal.BtnTaxas))
+        Dim f = Programa.Aberto(Of CYRELIN.FrmTaxasV2)()
+        Celula(f.DGVTaxas, 1, "Descricao")
+        Assert.Equal("2", Programa.Ler(Function() f.TxtCodigo.Text))
+        Assert.Equal("Intermedia", Programa.Ler(Function() f.TxtDescricao.Text))
+
+        Programa.Fazer(Sub() Programa.Clicar(f.LblNovo))
+        Assert.Equal("3", Programa.Ler(Function() f.TxtCodigo.Text))
+        Programa.Fazer(Sub()
+                           f.TxtDescricao.Text = "Reduzida"
+                           f.TxtValor.Text = "6"
+                       End Sub)
+        Programa.Fazer(Sub() Programa.Clicar(f.LblGravar))
+        Assert.Contains("Taxa inserida com sucesso!", Programa.Mensagens)
+        Assert.Equal("Reduzida", CStr(Programa.Consultar("SELECT DESCRICAO FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '3'", emp).Rows(0)(0)))
+
+        CliqueCelula(f.DGVTaxas, 0, "Column1")
+        Assert.True(Programa.Ler(Function() f.PnlMsg.Visible))
+        Assert.Equal("1", Programa.Ler(Function() f.TxtCodigo.Text))
+        Programa.Fazer(Sub() f.BtnSim.PerformClick())
+        Assert.Equal(0, Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '1'", emp).Rows.Count)
+        Assert.Equal(2, Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UnidadesCarregaNovaGravaEElimina()
+        Dim principal = Programa.Entrar()
+        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 2, 'UN', 0, 0, 0)", emp)
+        Programa.Limpar()
+        Programa.Fazer(Sub() Programa.Clicar(principal.BtnUnidades))
+        Dim f = Programa.Aberto(Of CYRELIN.FrmUnidadesV2)()
+        Celula(f.DGVUnidades, 0, "Descricao")
+        Assert.Equal("Kg", Programa.Ler(Function() f.TxtDescricao.Text))
+        Assert.Equal("3", Programa.Ler(Function() f.TxtCDecimais.Text))
+
+        Programa.Fazer(Sub() Programa.Clicar(f.LblNovo))
+        Assert.Equal("3", Programa.Ler(Function() f.TxtCodigo.Text))
+        Programa.Fazer(Sub()
+                           f.TxtDescricao.Text = "Lt"
+                           f.TxtCDecimais.Text = "2"
+                       End Sub)
+        Programa.Fazer(Sub() Programa.Clicar(f.LblGravar))
+        Assert.Equal("Lt", CStr(Programa.Consultar("SELECT DESCRICAO FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 3", emp).Rows(0)(0)))
+
+        CliqueCelula(f.DGVUnidades, 1, "Column1")
+        Assert.True(Programa.Ler(Function() f.PnlMsg.Visible))
+        Programa.Fazer(Sub() f.BtnSim.PerformClick())
+        Assert.Equal(0, Programa.Consultar("SELECT * FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 2", emp).Rows.Count)
+    End Sub
+End Class

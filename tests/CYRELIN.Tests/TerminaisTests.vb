@@ -1,0 +1,306 @@
+Imports System.IO
+Imports System.Net
+Imports System.Text
+Imports System.Text.RegularExpressions
+
+''' <summary>
+''' Sending to and receiving from the shop terminals (the stand-in stubs/Terminal on 127.0.0.1:7878):
+''' each job started from its own screen, through its wizard, checked in what the stand-in holds and
+''' in the program's tables.
+''' </summary>
+<Collection("Programa")>
+Public Class TerminaisTests
+
+    Private Const Terminal As String = "http://127.0.0.1:7878"
+
+    Private Shared Function Empresa() As String
+        Return Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+    End Function
+
+    ''' <summary>The current company's only server: the stand-in (or, with another port, nothing).</summary>
+    Private Shared Sub Servidor(Optional Porta As Integer = 7878)
+        Dim emp = Empresa()
+        Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, TipoServidorPOS, ServidorPOS, ID) " &
+                          "VALUES (0, 'Balança', '127.0.0.1', @p1, @p0, @p2, 0, '', '1')", emp, CStr(Porta), "127.0.0.1" & Porta)
+    End Sub
+
+    Private Shared Function Pedir(Metodo As String, Caminho As String, Optional Corpo As String = Nothing) As String
+        Dim r = CType(WebRequest.Create(Terminal & Caminho), HttpWebRequest)
+        r.Method = Metodo
+        r.Proxy = Nothing
+        If Corpo IsNot Nothing Then
+            Dim b = Encoding.UTF8.GetBytes(Corpo)
+            r.ContentType = "application/json; charset=utf-8"
+            r.ContentLength = b.Length
+            Using s = r.GetRequestStream()
+                s.Write(b, 0, b.Length)
+            End Using
+        End If
+        Using resp = r.GetResponse(), leitor As New StreamReader(resp.GetResponseStream(), Encoding.UTF8)
+            Return leitor.ReadToEnd()
+        End Using
+    End Function
+
+    ''' <summary>The values of one field over everything the stand-in holds in a table.</summary>
+    Private Shared Function NoTerminal(Tabela As String, Campo As String) As HashSet(Of String)
+        Dim texto = Pedir("GET", "/year/" & Tabela & "?limit=100000")
+        Dim valores As New HashSet(Of String)
+        For Each m As Match In Regex.Matches(texto, """" & Campo & """: ""?([^"",\n]*)""?")
+            valores.Add(m.Groups(1).Value.Trim())
+        Next
+        Return valores
+    End Function
+
+    Private Shared Sub Abrir(Botao As Control)
+        Console.WriteLine(Date.Now.ToString("HH:mm:ss") & " abrir " & Botao.Name)
+        Programa.Fazer(Sub() Programa.Clicar(Botao), Segundos:=150)
+    End Sub
+
+    ''' <summary>Lets the program run (answering its message boxes) until it has shown Texto.</summary>
+    Private Shared Sub EsperarMensagem(Texto As String, Optional Segundos As Integer = 120)
+        Dim limite = Date.Now.AddSeconds(Segundos)
+        Do
+            SyncLock Programa.Mensagens
+                If Programa.Mensagens.Contains(Texto) Then Return
+            End SyncLock
+            If Date.Now > limite Then
+                Assert.Fail("Sem a mensagem """ & Texto & """; mensagens: " & String.Join(" | ", Programa.Mensagens))
+            End If
+            Programa.Fazer(Sub() Application.DoEvents())
+            Threading.Thread.Sleep(200)
+        Loop
+    End Sub
+
+    Private Shared Function Contar(Sql As String, ParamArray Valores() As Object) As Integer
+        Return CInt(Programa.Consultar(Sql, Valores).Rows(0)(0))
+    End Function
+
+    <Fact>
+    Public Sub EnviaArtigosDoEcraDeArtigos()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Programa.Executar("DELETE FROM ARTIGOS WHERE CODEMPRESA = @p0", emp)
+        For i = 1 To 230
+            Programa.Executar("INSERT INTO ARTIGOS (CODIGO, CODEMPRESA, DESIGNACAO, FAMILIA, PRECO1, ENVIAR, SELECTEDDET, FLG_PRECO, SELECTEDPR) " &
+                              "VALUES (@p0, @p1, @p2, '1', 1.25, 1, 1, 0, 0)", "E" & i.ToString("000"), emp, "Artigo enviado " & i)
+        Next
+        Programa.Limpar()
+        Abrir(principal.BtnArtigos)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblEnviar)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarArtigos)().LblProximo)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarArtigos2)().LblEnviar)
+        EsperarMensagem("Artigos enviados com sucesso!")
+
+        Dim codigos = NoTerminal("artigos", "codigo")
+        For i = 1 To 230
+            Assert.Contains("E" & i.ToString("000"), codigos)
+        Next
+        Assert.Equal(0, Contar("SELECT COUNT(*) FROM ARTIGOS WHERE CODEMPRESA = @p0 AND (ENVIAR = 1 OR SELECTEDDET = 1 OR FLG_PRECO = 1 OR SELECTEDPR = 1)", emp))
+    End Sub
+
+    <Fact>
+    Public Sub RecebeArtigosPorPaginas()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Dim corpo As New StringBuilder
+        For i = 1 To 240
+            If corpo.Length > 0 Then corpo.Append(",")
+            corpo.Append("{""codigo"": ""R" & i.ToString("000") & """, ""designacao"": ""Recebido " & i & """, ""familia"": ""2"", ""preco1"": ""2.50"", ""n_iva"": ""1""}")
+        Next
+        Pedir("POST", "/year/artigos", "[" & corpo.ToString() & "]")
+        Programa.Executar("DELETE FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO LIKE 'R%'", emp)
+
+        Programa.Limpar()
+        Abrir(principal.BtnArtigos)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblReceber)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmReceberArtigos)().LblReceber)
+        EsperarMensagem("Artigos recebidos com sucesso!")
+
+        Assert.Equal(240, Contar("SELECT COUNT(*) FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO LIKE 'R%'", emp))
+        Assert.Equal("Recebido 137", CStr(Programa.Consultar("SELECT DESIGNACAO FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO = 'R137'", emp).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub EnviaFamiliasDoEcraDeFamilias()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Programa.Executar("DELETE FROM FAMILIAS WHERE CODEMPRESA = @p0", emp)
+        For i = 1 To 120
+            Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA, TIPO_PRODUTO, CATEGORIA, SECCAO, SECCAO2, BLACKLIST, ENVIAR, FAMILIASELECT) " &
+                              "VALUES (@p0, @p1, @p2, '0', '0', '1', '0', '', 1, 0)", CStr(100 + i), emp, "Família " & i)
+        Next
+        Programa.Limpar()
+        Abrir(principal.BtnFamilias)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)().LblEnviar)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarFamilias)().LblProximo)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarFamilias2)().LblEnviar)
+        EsperarMensagem("Familias enviadas com sucesso!")
+
+        Dim codigos = NoTerminal("familias", "codigo")
+        For i = 1 To 120
+            Assert.Contains(CStr(100 + i), codigos)
+        Next
+        Assert.Equal(0, Contar("SELECT COUNT(*) FROM FAMILIAS WHERE CODEMPRESA = @p0 AND (ENVIAR = 1 OR FAMILIASELECT = 1)", emp))
+    End Sub
+
+    <Fact>
+    Public Sub RecebeFamiliasPorPaginas()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Dim corpo As New StringBuilder
+        For i = 1 To 230
+            If corpo.Length > 0 Then corpo.Append(",")
+            corpo.Append("{""codigo"": """ & (500 + i) & """, ""descricao"": ""Recebida " & i & """, ""tipo"": ""0"", ""categoria"": ""0"", ""seccao"": 1, ""seccao2"": 0}")
+        Next
+        Pedir("POST", "/year/familias", "[" & corpo.ToString() & "]")
+        Programa.Executar("DELETE FROM FAMILIAS WHERE CODEMPRESA = @p0", emp)
+
+        Programa.Limpar()
+        Abrir(principal.BtnFamilias)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)().LblReceber)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmReceberFamilias)().LblReceber)
+        EsperarMensagem("Famílias recebidas com sucesso!")
+
+        Assert.Equal(230, Contar("SELECT COUNT(*) FROM FAMILIAS WHERE CODEMPRESA = @p0 AND CAST(CODFAMILIA AS INT) > 500", emp))
+        Assert.Equal("Recebida 230", CStr(Programa.Consultar("SELECT NOMEFAMILIA FROM FAMILIAS WHERE CODEMPRESA = @p0 AND CODFAMILIA = '730'", emp).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub EnviaTaxasDoEcraDeTaxas()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+        For i = 1 To 4
+            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', @p1, @p2, @p3, 1, 0)",
+                              emp, CStr(i), "Taxa " & i, {23D, 13D, 6D, 0D}(i - 1))
+        Next
+        Programa.Limpar()
+        Abrir(principal.BtnTaxas)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmTaxasV2)().LblEnviar)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarTaxas)().LblProximo)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarTaxas2)().LblEnviar)
+        EsperarMensagem("Taxas enviadas com sucesso!")
+
+        Dim descricoes = NoTerminal("ivas", "descricao")
+        For i = 1 To 4
+            Assert.Contains("Taxa " & i, descricoes)
+        Next
+        Assert.Equal(0, Contar("SELECT COUNT(*) FROM TAXAS WHERE CODEMPRESA = @p0 AND (ENVIAR = 1 OR SELECTED = 1)", emp))
+    End Sub
+
+    <Fact>
+    Public Sub RecebeTaxasDaZonaFiscalDoServidor()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Dim corpo As New StringBuilder
+        For i = 1 To 210
+            If corpo.Length > 0 Then corpo.Append(",")
+            corpo.Append("{""zona_fiscal"": 1, ""numero"": " & i & ", ""descricao"": ""Recebida " & i & """, ""taxa"": " & (i Mod 30) & ".5}")
+        Next
+        Pedir("POST", "/year/ivas", "[" & corpo.ToString() & "]")
+        Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+
+        Programa.Limpar()
+        Abrir(principal.BtnTaxas)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmTaxasV2)().LblReceber)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmReceberTaxas)().LblReceber)
+        EsperarMensagem("Taxas recebidas com sucesso!")
+
+        Assert.Equal("1", Programa.Ler(Function() CYRELIN.ClsReceberZonaFiscal.ZFiscal))
+        Assert.Equal(210, Contar("SELECT COUNT(*) FROM TAXAS WHERE CODEMPRESA = @p0 AND ZONA_FISCAL = '1'", emp))
+        Assert.Equal("Recebida 205", CStr(Programa.Consultar("SELECT DESCRICAO FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '205'", emp).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub EnviaUnidadesDoEcraDeUnidades()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
+        For i = 1 To 3
+            Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, @p1, @p2, @p3, 1, 0)",
+                              emp, i, {"Kg", "UN", "Lt"}(i - 1), {3, 0, 2}(i - 1))
+        Next
+        Programa.Limpar()
+        Abrir(principal.BtnUnidades)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmUnidadesV2)().LblEnviar)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarUnidades)().LblProximo)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarUnidades2)().LblEnviar)
+        EsperarMensagem("Unidades enviadas com sucesso!")
+
+        Dim numeros = NoTerminal("unidades", "numero")
+        For i = 1 To 3
+            Assert.Contains(CStr(i), numeros)
+        Next
+        Assert.Contains("Lt", NoTerminal("unidades", "descricao"))
+        Assert.Equal(0, Contar("SELECT COUNT(*) FROM UNIDADES WHERE CODEMPRESA = @p0 AND (ENVIAR = 1 OR SELECTED = 1)", emp))
+    End Sub
+
+    <Fact>
+    Public Sub EnviaERecebeOperadores()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME, PASSWORD, ADMIN, ALT_PRECOS, SEM_PRECO, REM_ARTLIST, NO_PARC_TRAN, FECHA_CONTAS, ENVIAR, SELECTED) " &
+                          "VALUES (@p0, 7, 'Operadora Sete', '7777', 1, 0, 1, '2', 0, 1, 1, 0)", emp)
+        Programa.Limpar()
+        Abrir(principal.LblOperadores)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmOperadoresV2)().LblEnviar)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarOperadores)().LblProximo)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmEnviarOperadores2)().LblEnviar)
+        EsperarMensagem("Operadores enviados com sucesso!")
+        Assert.Contains("Operadora Sete", NoTerminal("operadores", "nome"))
+        Assert.Contains("Nzc3Nw==", NoTerminal("operadores", "password"))
+        Assert.Equal(0, Contar("SELECT COUNT(*) FROM UTILIZADORES WHERE CODEMPRESA = @p0 AND (ENVIAR = 1 OR SELECTED = 1)", emp))
+
+        ' Back: 240 operators on the terminal (the one just sent among them) fill UTILIZADORES.
+        Dim corpo As New StringBuilder
+        For i = 10 To 248
+            If corpo.Length > 0 Then corpo.Append(",")
+            corpo.Append("{""numero"": """ & i & """, ""nome"": ""Operador " & i & """, ""password"": """ & Convert.ToBase64String(Encoding.ASCII.GetBytes("p" & i)) & """, ""admin"": ""0""}")
+        Next
+        Pedir("POST", "/site/operadores", "[" & corpo.ToString() & "]")
+        Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = @p0", emp)
+        Programa.Limpar()
+        Abrir(Programa.Aberto(Of CYRELIN.FrmOperadoresV2)().LblReceber)
+        EsperarMensagem("Operadores recebidos com sucesso!")
+        Assert.True(Contar("SELECT COUNT(*) FROM UTILIZADORES WHERE CODEMPRESA = @p0", emp) >= 240)
+        Assert.Equal("p123", CStr(Programa.Consultar("SELECT PASSWORD FROM UTILIZADORES WHERE CODEMPRESA = @p0 AND NUMERO = 123", emp).Rows(0)(0)))
+        Assert.Equal("Operadora Sete", CStr(Programa.Consultar("SELECT NOME FROM UTILIZADORES WHERE CODEMPRESA = @p0 AND NUMERO = 7", emp).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub TerminalParadoDaAMensagemDeLigacao()
+        Dim principal = Programa.Entrar()
+        Servidor(7879)
+        Programa.Limpar()
+        Abrir(principal.BtnFamilias)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)().LblReceber)
+        Abrir(Programa.Aberto(Of CYRELIN.FrmReceberFamilias)().LblReceber)
+        EsperarMensagem("Não é possível estabelecer ligação com servidor remoto!")
+        Assert.NotNull(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)())
+        Servidor()
+    End Sub
+
+    <Fact>
+    Public Sub TerminaisDoServidorFicamEmBM5CAIXAIP()
+        Programa.Entrar()
+        Dim emp = Empresa()
+        Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CODEMPRESA = @p0", emp)
+        Programa.Fazer(Sub() CYRELIN.ClsReceberTerminais.Recebe_pedido("127.0.0.1", 7878, "BM5CAIXAIP", "127.0.0.17878", "1"))
+        Assert.Equal("", Programa.Ler(Function() CYRELIN.ClsReceberTerminais.Controlo))
+        Dim linhas = Programa.Consultar("SELECT CASH_DESC, CASH_ID, ONOFF FROM BM5CAIXAIP WHERE CODEMPRESA = @p0 AND SERVIDOR = '127.0.0.17878' AND TIPOSERVIDOR = 1 ORDER BY CASH_ID", emp)
+        Assert.Equal(3, linhas.Rows.Count)
+        Assert.Equal("Caixa 1", CStr(linhas.Rows(0)("CASH_DESC")))
+        Programa.Fazer(Sub() CYRELIN.ClsReceberTerminais.Recebe_pedido("127.0.0.1", 7879, "BM5CAIXAIP", "127.0.0.17879", "1"))
+        Assert.NotEqual("", Programa.Ler(Function() CYRELIN.ClsReceberTerminais.Controlo))
+    End Sub
+End Class
