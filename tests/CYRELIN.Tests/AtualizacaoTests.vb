@@ -102,6 +102,9 @@ Public Class AtualizacaoTests
     End Sub
 
     Private Shared Function Iniciar(Exe As String) As Process
+        ' The splash stops at "already running" and the updater ends every CYRELIN it sees: another CYRELIN
+        ' on this machine (a run beside this one that shares its process list) makes the test meaningless.
+        Assert.False(Processos(Function(a) Path.GetFileName(a) = "CYRELIN.exe").Any(), "outro CYRELIN em execução nesta máquina")
         Return Process.Start(New ProcessStartInfo("mono", """" & Exe & """") With {.UseShellExecute = False, .WorkingDirectory = Path.GetDirectoryName(Exe)})
     End Function
 
