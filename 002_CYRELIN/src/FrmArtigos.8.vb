@@ -174,7 +174,7 @@ Partial Public Class FrmArtigos
                                                & "Descricao = @Descricao, " _
                                                & "Quantidade = @Quantidade, " _
                                                & "Enviar = @Enviar " _
-                                               & "WHERE ID = @ID", sqlConn)
+                                               & "WHERE ID = @ID AND CodEmpresa = @CodEmpresa", sqlConn)
 
             If TxtCodBarras.Text.Trim <> "" Then
                 sqlComm.Parameters.Add("@Data", SqlDbType.NVarChar).Value = TxtCodBarras.Text
@@ -189,8 +189,8 @@ Partial Public Class FrmArtigos
             sqlComm.Parameters.Add("@CodEmpresa", SqlDbType.NVarChar).Value = NEmpresa()
             sqlComm.Parameters.Add("@CodigoArtigo", SqlDbType.NVarChar).Value = TxtCodigo.Text
             ' The UPDATE matches rows on this ID, not on the barcode found by the lookup above.
-            ' TxtIDCBarras must therefore hold the ID of the row loaded for editing. The WHERE
-            ' clause uses ID alone.
+            ' TxtIDCBarras must therefore hold the ID of the row loaded for editing. IDs are
+            ' numbered per company, so the WHERE clause takes the current company too.
             sqlComm.Parameters.Add("@ID", SqlDbType.NVarChar).Value = TxtIDCBarras.Text
 
             sqlComm.Parameters.Add("@Descricao", SqlDbType.NVarChar).Value = TxtDescCodBarras.Text
