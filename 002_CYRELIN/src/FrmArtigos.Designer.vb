@@ -530,6 +530,7 @@ Partial Class FrmArtigos
         '
         'DGVArtigos
         '
+        Me.DGVArtigos.AllowUserToAddRows = False
         Me.DGVArtigos.BackgroundColor = System.Drawing.Color.White
         Me.DGVArtigos.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DGVArtigos.Dock = System.Windows.Forms.DockStyle.Fill

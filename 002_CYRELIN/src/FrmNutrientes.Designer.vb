@@ -186,6 +186,7 @@ Partial Class FrmNutrientes
         '
         'DGVNutrientes
         '
+        Me.DGVNutrientes.AllowUserToAddRows = False
         Me.DGVNutrientes.BackgroundColor = System.Drawing.Color.White
         Me.DGVNutrientes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DGVNutrientes.Dock = System.Windows.Forms.DockStyle.Fill
