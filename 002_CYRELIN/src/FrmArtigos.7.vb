@@ -452,4 +452,10 @@ Errado:
         End Using
         PictureBox2_Click(PictureBox2, Nothing)
     End Sub
+
+    ' The close icon closes the screen, as its siblings' (FrmFornecedores, FrmNutrientes) does.
+    Private Sub PBClose_Click(sender As Object, e As EventArgs) Handles PBClose.Click
+        Me.Close()
+        FrmPrincipal.PnlGlobal.Select()
+    End Sub
 End Class
