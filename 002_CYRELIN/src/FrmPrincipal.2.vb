@@ -33,6 +33,8 @@ Partial Public Class FrmPrincipal
 
     Private Sub FrmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        TimerTextoRolante.Enabled = True
+
         ' The fade-in runs on the UI thread: opacity goes from 0.1 to 0.9 in 9 steps of 50 ms,
         ' about 450 ms in all. Refresh repaints each step because Sleep blocks the message loop.
         For y As Integer = 10 To 90 Step 10

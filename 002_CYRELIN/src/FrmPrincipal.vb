@@ -50,6 +50,9 @@ Partial Public Class FrmPrincipal
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' The marquee's timer (20 ms, each tick reads the last backup from the database) starts in
+        ' FrmPrincipal_Load: the other screens reach this form's default instance without showing it.
+        TimerTextoRolante.Enabled = False
     End Sub
 
     'Form overrides dispose to clean up the component list.
