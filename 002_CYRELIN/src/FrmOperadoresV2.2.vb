@@ -3,6 +3,83 @@ Imports System.Data.SqlClient
 Partial Public Class FrmOperadoresV2
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Translates the screen and lists the current company's operators (UTILIZADORES), as
+    ''' FrmTaxasV2_Load does for tax rates. No permission covers operators, so nothing is gated.
+    ''' </summary>
+    Private Sub FrmOperadoresV2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Idioma = My.Settings.Linguagem
+
+        LblNome.Text = ClsIdioma.Traducoes("Operadores").ToUpper : LblOperadoresEsq.Text = ClsIdioma.Traducoes("Operadores")
+        LblCodigo.Text = ClsIdioma.Traducoes("Código") : LblCCodigo.Text = ClsIdioma.Traducoes("Código")
+        LblDescricao.Text = ClsIdioma.Traducoes("Nome") : LBLCDescricao.Text = ClsIdioma.Traducoes("Nome")
+        LblPassword.Text = ClsIdioma.Traducoes("Password") : LblRemoverArtigos.Text = ClsIdioma.Traducoes("Remover Artigos")
+        LblTexto.Text = ClsIdioma.Traducoes("Lista de Operadores")
+        LblIndicacao.Text = ClsIdioma.Traducoes("Selecione o operador para poder editar")
+        LblIndicaCampos.Text = ClsIdioma.Traducoes("Preencha os campos que se seguem para editar o operador")
+        LblNovo.Text = ClsIdioma.Traducoes("Novo").ToUpper : LblGravar.Text = ClsIdioma.Traducoes("Gravar").ToUpper : LblCancelar.Text = ClsIdioma.Traducoes("Voltar").ToUpper : LblReceber.Text = ClsIdioma.Traducoes("Receber").ToUpper : LblEnviar.Text = ClsIdioma.Traducoes("Enviar").ToUpper : LblCancela.Text = ClsIdioma.Traducoes("Cancelar").ToUpper
+        ChkAdministrador.Text = ClsIdioma.Traducoes("Administrador") : ChkAlterarPrecoseArtigos.Text = ClsIdioma.Traducoes("Alterar Preços e Artigos") : ChkRegistarArtigosSemPreco.Text = ClsIdioma.Traducoes("Registar Artigos sem Preço")
+        ChkMoverArtigos.Text = ClsIdioma.Traducoes("Mover Artigos") : ChkFecharConta.Text = ClsIdioma.Traducoes("Fechar Conta")
+        TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar")
+
+        ' LblGravar_Click writes Rem_artlist 1, 2 or 3 from these three choices (index 0, 1, 2);
+        ' CValue lets it put the saved choice back.
+        CmbRArtigos.Items.AddRange({ClsIdioma.Traducoes("Não depois do fecho"), ClsIdioma.Traducoes("Depois do fecho"), ClsIdioma.Traducoes("Da sua tabela")})
+        CmbRArtigos.SelectedIndex = 0
+        CValue = True
+
+        Dim Ligacao As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Ligacao.Open()
+        Dim Cmd As New SqlCommand("SELECT NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO As INT)", Ligacao)
+        Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Dim Ds As New DataSet
+        Dim DA As New SqlDataAdapter(Cmd)
+        DA.Fill(Ds, "UTILIZADORES")
+        Ligacao.Close()
+        Ligacao.Dispose()
+
+        DGVOperadores.DataSource = Ds.Tables("UTILIZADORES")
+        DGVOperadores.ReadOnly = True
+        DGVOperadores.ColumnHeadersVisible = False
+
+        Count = DGVOperadores.Rows.Count
+        LblContador.Text = ClsIdioma.Traducoes("Total") + " " + ClsIdioma.Traducoes("de") + " " + CStr(Count) + " " + ClsIdioma.Traducoes("Operadores")
+        BCancelar = False
+    End Sub
+
+    ''' <summary>
+    ''' Loads the chosen operator into the editor, as DGVTaxas_CellEnter does for tax rates. It reads
+    ''' the row from CurrentRow, never from e.
+    ''' </summary>
+    Private Sub DGVOperadores_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVOperadores.CellEnter
+        If DGVOperadores.CurrentRow Is Nothing Then Exit Sub
+        Try
+            Using con As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+                con.Open()
+                Dim Cmd As New SqlCommand("SELECT * FROM UTILIZADORES WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND NUMERO = @Numero", con)
+                Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                Cmd.Parameters.AddWithValue("@Numero", DGVOperadores.CurrentRow.Cells("Numero").Value.ToString)
+                Using Leitor As SqlDataReader = Cmd.ExecuteReader
+                    If Leitor.Read Then
+                        Dim Ligado = Function(Campo As String) Not IsDBNull(Leitor(Campo)) AndAlso CBool(Leitor(Campo))
+                        TxtCodigo.Text = Leitor("Numero").ToString
+                        TxtDescricao.Text = Leitor("Nome").ToString
+                        TxtPassword.Text = Leitor("Password").ToString
+                        ChkAdministrador.Checked = Ligado("Admin") : PBAdministrador.Visible = ChkAdministrador.Checked
+                        ChkAlterarPrecoseArtigos.Checked = Ligado("Alt_precos") : PBAlterarPrecoseArt.Visible = ChkAlterarPrecoseArtigos.Checked
+                        ChkRegistarArtigosSemPreco.Checked = Ligado("Sem_preco") : PBRegistarArtSemPreco.Visible = ChkRegistarArtigosSemPreco.Checked
+                        ChkMoverArtigos.Checked = Ligado("No_parc_tran") : PBMoverArtigos.Visible = ChkMoverArtigos.Checked
+                        ChkFecharConta.Checked = Ligado("Fecha_contas") : PBFecharConta.Visible = ChkFecharConta.Checked
+                        Dim Remover As Integer = Val(Leitor("Rem_artlist").ToString)
+                        CmbRArtigos.SelectedIndex = If(Remover >= 1 And Remover <= 3, Remover - 1, 0)
+                    End If
+                End Using
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
     Private Sub LblGravar_Click(sender As Object, e As EventArgs) Handles LblGravar.Click
 
         Dim StrConsulta As String
