@@ -107,9 +107,20 @@ Public Class Programa
     ''' <summary>Reads a value on the program's UI thread.</summary>
     Public Shared Function Ler(Of T)(Funcao As Func(Of T)) As T
         ' The UI thread may be held (a modal loop the program waits in): give up rather than hang.
-        Dim r = Marcador.BeginInvoke(Funcao)
+        ' An error is handed back here, so that it fails the test and not the program's UI thread.
+        Dim erro As Exception = Nothing
+        Dim r = Marcador.BeginInvoke(New Func(Of T)(Function()
+                                                        Try
+                                                            Return Funcao()
+                                                        Catch ex As Exception
+                                                            erro = ex
+                                                            Return Nothing
+                                                        End Try
+                                                    End Function))
         If Not r.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("O programa não respondeu em 120 s")
-        Return CType(Marcador.EndInvoke(r), T)
+        Dim valor = CType(Marcador.EndInvoke(r), T)
+        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
+        Return valor
     End Function
 
     ''' <summary>The open form of type T: a top-level one, or one embedded in a panel of another.</summary>
