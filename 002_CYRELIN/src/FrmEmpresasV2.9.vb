@@ -210,13 +210,14 @@ Partial Public Class FrmEmpresasV2
     End Sub
 
     ''' <summary>
-    ''' Empties the fields for a new company, in the red "Nova Empresa" look with Save shown.
-    ''' PBGravarBranco calls it with e = Nothing.
+    ''' Empties the fields for a new company, in the red "Nova Empresa" look with Save shown. The
+    ''' code box is disabled: it gets the next code. PBGravarBranco calls it with e = Nothing.
     ''' </summary>
     Private Sub LblNovo_Click(sender As Object, e As EventArgs) Handles LblNovo.Click
         ' The fields are emptied first: a box the user had changed raises ModifiedChanged here, and
-        ' the look set below must come after the edit look that brings.
-        TxtCodigo.Text = ""
+        ' the look set below must come after the edit look that brings. The code is the highest plus
+        ' one (MAX + 1, as the other screens' NOVO): the grid lists every company in code order.
+        TxtCodigo.Text = If(DGVEmpresas.RowCount > 0, Val(DGVEmpresas.Rows(DGVEmpresas.RowCount - 1).Cells("CodEmpresa").Value & ""), 0) + 1
         TxtDescricao.Text = ""
         TxtCDecimais.Text = ClsIdioma.NumberDecimalSeparator
         CmbArtigos.SelectedIndex = -1
