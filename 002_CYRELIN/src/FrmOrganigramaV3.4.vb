@@ -308,11 +308,12 @@ ErrMsg:
 
     End Sub
     Private Sub DGVDepartamentos_MouseClick(sender As Object, e As MouseEventArgs) Handles DGVDepartamentos.MouseClick
-        ' If SelectedCells has fewer than 12 entries, or the value cannot become a String,
-        ' execution jumps to ERRO and the server grid keeps its previous contents.
+        ' CodEmpresa takes the chosen section's ID (SERVIDORES.ID holds the section's CASH_ID). With
+        ' no row chosen, or a value that cannot become a String, execution jumps to ERRO and the
+        ' server grid keeps its previous contents.
         On Error GoTo ERRO
         Dim CodEmpresa As String
-        CodEmpresa = DGVDepartamentos.SelectedCells(11).Value
+        CodEmpresa = DGVDepartamentos.CurrentRow.Cells("Cash_ID").Value
 
         Dim cmd As SqlCommand
         Dim adp As SqlDataAdapter
