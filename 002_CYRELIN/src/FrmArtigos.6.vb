@@ -64,17 +64,17 @@ Partial Public Class FrmArtigos
                     Dim myConn As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
                     '*Comando SQL para: 
                     Dim strsql As String = "SELECT * FROM " & Nome & " WITH (NOLOCK) " &
-                               "WHERE CODEMPRESA = " & NEmpresa().ToString
+                               "WHERE CODEMPRESA = " & NEmpresa().ToString & " AND CODIGOARTIGO = @CodigoArtigo"
                     '*Ligar a BD
                     Dim SQLConnection1 As New SqlConnection(myConn)
                     'Abrir Com a BD
                     SQLConnection1.Open()
                     Dim objcmdsel As New SqlCommand(strsql, SQLConnection1)
+                    objcmdsel.Parameters.AddWithValue("@CodigoArtigo", TxtCodigo.Text)
                     Dim objDataAdapter As New SqlDataAdapter(objcmdsel)
                     Dim bu As New SqlCommandBuilder(objDataAdapter)
                     Dim dsSelect As New DataSet
-                    ' The reload takes every barcode of the company, not only this article's, so
-                    ' the count shown is company-wide.
+                    ' The reload takes the article's barcodes, as the article loader lists them.
                     objDataAdapter.Fill(dsSelect, Nome)
                     Dim DT As DataTable
                     DT = dsSelect.Tables(Nome)
@@ -123,12 +123,13 @@ Partial Public Class FrmArtigos
                     Dim myConn As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
                     '*Comando SQL para: 
                     Dim strsql As String = "SELECT * FROM " & Nome & " WITH (NOLOCK) " &
-                               "WHERE CODEMPRESA = " & NEmpresa().ToString
+                               "WHERE CODEMPRESA = " & NEmpresa().ToString & " AND CODIGOARTIGO = @CodigoArtigo"
                     '*Ligar a BD
                     Dim SQLConnection1 As New SqlConnection(myConn)
                     'Abrir Com a BD
                     SQLConnection1.Open()
                     Dim objcmdsel As New SqlCommand(strsql, SQLConnection1)
+                    objcmdsel.Parameters.AddWithValue("@CodigoArtigo", TxtCodigo.Text)
                     Dim objDataAdapter As New SqlDataAdapter(objcmdsel)
                     Dim bu As New SqlCommandBuilder(objDataAdapter)
                     Dim dsSelect As New DataSet

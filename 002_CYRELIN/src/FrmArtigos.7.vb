@@ -380,7 +380,7 @@ Errado:
     End Sub
     ''' <summary>
     ''' Marks every barcode of the current company to be sent, whatever article it belongs to, then
-    ''' reloads the barcode grid and its counter.
+    ''' reloads the barcode grid (the article's barcodes) and its counter.
     ''' </summary>
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
         Dim Tabela As String = "CODIGOBARRAS"
@@ -400,10 +400,11 @@ Errado:
         Dim DT As DataTable
         Dim Tab As String = "CODIGOBARRAS"
         Dim strDadosATT9 As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados & ""
-        Dim StrSQLATT9 As String = "SELECT * FROM " & Tab & " WITH (NOLOCK) WHERE CODEMPRESA = " & MdlGeral.NEmpresa.ToString & ""
+        Dim StrSQLATT9 As String = "SELECT * FROM " & Tab & " WITH (NOLOCK) WHERE CODEMPRESA = " & MdlGeral.NEmpresa.ToString & " AND CODIGOARTIGO = @CodigoArtigo"
         Dim conATT9 As SqlConnection = New SqlConnection(strDadosATT9)
         conATT9.Open()
         Cm = New SqlCommand(StrSQLATT9, conATT9)
+        Cm.Parameters.AddWithValue("@CodigoArtigo", TxtCodigo.Text)
         DA = New SqlDataAdapter(Cm)
         Builder = New SqlCommandBuilder(DA)
         DS = New DataSet
@@ -419,7 +420,7 @@ Errado:
         DGVCBarras.AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
         DGVCBarras.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
         DGVCBarras.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
-        ' The label shows how many barcode rows were loaded for the company.
+        ' The label shows how many barcode rows were loaded for the article.
         Dim TOTALCodBArtE As Integer = DGVCBarras.Rows.Count
         LblTotalCodBarras.Text = TOTALCodBArtE
     End Sub

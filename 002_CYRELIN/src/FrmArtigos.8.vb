@@ -32,12 +32,13 @@ Partial Public Class FrmArtigos
         Dim TabelaBarra As String = "CODIGOBARRAS"
         Dim sqlConnC3 As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
         ' NOLOCK reads can include rows from transactions that have not committed.
-        Dim sqlComandoC3 As String = "SELECT * FROM " & TabelaBarra & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString
+        Dim sqlComandoC3 As String = "SELECT * FROM " & TabelaBarra & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString & " AND CODIGOARTIGO = @CodigoArtigo"
 
         Dim conexao3 As New SqlConnection(sqlConnC3)
         conexao3.Open()
 
         Dim sqlCommandC3 As New SqlCommand(sqlComandoC3, conexao3)
+        sqlCommandC3.Parameters.AddWithValue("@CodigoArtigo", TxtCodigo.Text)
         Dim sqlDataAdapterC3 As New SqlDataAdapter(sqlCommandC3)
 
         'Inserir Grid
@@ -132,12 +133,13 @@ Partial Public Class FrmArtigos
 
             'Pesquisar Artigos
             Dim sqlConnC1 As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
-            Dim sqlComandoC1 As String = "SELECT * FROM " & TBTemp & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString
+            Dim sqlComandoC1 As String = "SELECT * FROM " & TBTemp & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString & " AND CODIGOARTIGO = @CodigoArtigo"
 
             Dim conexao As New SqlConnection(sqlConnC1)
             conexao.Open()
 
             Dim sqlCommandC1 As New SqlCommand(sqlComandoC1, conexao)
+            sqlCommandC1.Parameters.AddWithValue("@CodigoArtigo", TxtCodigo.Text)
             Dim sqlDataAdapterC1 As New SqlDataAdapter(sqlCommandC1)
 
             'Inserir Grid
@@ -212,12 +214,13 @@ Partial Public Class FrmArtigos
 
             'Pesquisar código Barras
             Dim sqlConnC4 As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
-            Dim sqlComandoC4 As String = "SELECT * FROM " & TBTemp & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString
+            Dim sqlComandoC4 As String = "SELECT * FROM " & TBTemp & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString & " AND CODIGOARTIGO = @CodigoArtigo"
 
             Dim conexao4 As New SqlConnection(sqlConnC4)
             conexao4.Open()
 
             Dim sqlCommandC4 As New SqlCommand(sqlComandoC4, conexao4)
+            sqlCommandC4.Parameters.AddWithValue("@CodigoArtigo", TxtCodigo.Text)
             Dim sqlDataAdapterC4 As New SqlDataAdapter(sqlCommandC4)
 
             'Inserir Grid
@@ -284,12 +287,13 @@ Partial Public Class FrmArtigos
                 'Pesquisar Cod Barras
                 Dim TabelaBarra As String = "CODIGOBARRAS"
                 Dim sqlConnC3 As String = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
-                Dim sqlComandoC3 As String = "SELECT * FROM " & TabelaBarra & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString
+                Dim sqlComandoC3 As String = "SELECT * FROM " & TabelaBarra & " WITH (NOLOCK) WHERE CODEMPRESA = " & NEmpresa.ToString & " AND CODIGOARTIGO = @CodigoArtigo"
 
                 Dim conexao3 As New SqlConnection(sqlConnC3)
                 conexao3.Open()
 
                 Dim sqlCommandC3 As New SqlCommand(sqlComandoC3, conexao3)
+                sqlCommandC3.Parameters.AddWithValue("@CodigoArtigo", TxtCodigo.Text)
                 Dim sqlDataAdapterC3 As New SqlDataAdapter(sqlCommandC3)
 
                 'Inserir Grid
