@@ -78,7 +78,8 @@ Public Class LojasEmpresasTests
     <Fact>
     Public Sub EmpresaCriadaGravadaListadaEEliminadaPeloCartao()
         Dim Principal = Programa.Entrar()
-        Dim Codigo = CodigoLivre()
+        ' The code box is disabled: NOVO gives the highest code plus one.
+        Dim Codigo = CStr(Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS").Rows.Cast(Of DataRow).Max(Function(r) CInt(r(0))) + 1)
         Dim NomeNovo = "NOVA EMPRESA " & Codigo
         Try
             Programa.Limpar()
@@ -92,9 +93,10 @@ Public Class LojasEmpresasTests
                 Assert.Equal(Codigos(i - 1), Programa.Ler(Function() Etiqueta.Text))
             Next
 
+            Assert.False(Programa.Ler(Function() Empresas.TxtCodigo.Enabled))
+            Programa.Fazer(Sub() Programa.Clicar(Empresas.LblNovo))
+            Assert.Equal(Codigo, Programa.Ler(Function() Empresas.TxtCodigo.Text))
             Programa.Fazer(Sub()
-                               Programa.Clicar(Empresas.LblNovo)
-                               Empresas.TxtCodigo.Text = Codigo
                                Empresas.TxtDescricao.Text = NomeNovo
                                Empresas.CmbArtigos.Text = "6"
                                Empresas.CmbFamilias.Text = "3"
@@ -235,6 +237,42 @@ Public Class LojasEmpresasTests
             Assert.Equal({"Talho Norte", "Peixaria"}, Programa.Ler(Function() Organigrama.DGVDepartamentos.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Cash_Desc").Value)).ToArray()))
         Finally
             Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_DESC = @p0", "Outra " & Codigo)
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    ''' <summary>Clicks a cell of a grid the way the pointer does: down, up and click at its middle.</summary>
+    Private Shared Sub ClicarCelula(Grelha As DataGridView, Celula As DataGridViewCell)
+        Dim Area = Grelha.GetCellDisplayRectangle(Celula.ColumnIndex, Celula.RowIndex, False)
+        Dim Rato As New MouseEventArgs(MouseButtons.Left, 1, Area.X + Area.Width \ 2, Area.Y + Area.Height \ 2, 0)
+        For Each Evento In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(Evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grelha, {Rato})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SeccaoClicadaNoOrganigramaListaOsSeusServidores()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja', 'Porto')", Codigo)
+        For Each Seccao In {"1 Talho", "2 Peixaria"}
+            Dim Id = Seccao.Split(" "c)(0)
+            Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, @p2)", Codigo, Id, Seccao.Split(" "c)(1))
+            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, @p0, '127.0.0.1', '7878', @p1, '127.0.0.17878', @p2)", "Balanca " & Seccao, Codigo, Id)
+        Next
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Try
+            Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Dim Servidores = Function() Programa.Ler(Function() Organigrama.DGVServersDep.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Nome").Value)).ToArray())
+            ' It opens on the first section, with its server; a click on the other lists the other's.
+            Assert.Equal({"Balanca 1 Talho"}, Servidores())
+            Programa.Fazer(Sub() ClicarCelula(Organigrama.DGVDepartamentos, Organigrama.DGVDepartamentos.Rows(1).Cells("Cash_Desc")))
+            Assert.Equal("Peixaria", Programa.Ler(Function() CStr(Organigrama.DGVDepartamentos.CurrentRow.Cells("Cash_Desc").Value)))
+            Assert.Equal({"Balanca 2 Peixaria"}, Servidores())
+            Assert.True(Programa.Ler(Function() Organigrama.DGVServersDep.Visible))
+            Assert.False(Programa.Ler(Function() Organigrama.LblSemServidores.Visible))
+        Finally
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", Codigo)
             Restaurar(Principal, Anterior, Codigo)
         End Try
     End Sub

@@ -288,6 +288,74 @@ Public Class OutrosTests
     End Sub
 
     ''' <summary>
+    ''' After each change to the chosen article's barcodes (save, add, delete, the send toggle of a
+    ''' double-click and the "select all" / "select none" menu) the barcode grid lists that article's
+    ''' barcodes only, as choosing the article does; another article's barcode stays with it.
+    ''' </summary>
+    <Fact>
+    Public Sub CodigosDeBarrasListadosSoDoArtigoEscolhidoDepoisDeCadaAlteracao()
+        Dim Principal = Programa.Entrar()
+        Dim A = "T" & Sufixo(), B = "T" & Sufixo(), A1 = "563" & Sufixo(), A2 = "564" & Sufixo(), B1 = "565" & Sufixo()
+        Dim Envio = Programa.Consultar("SELECT ID, ENVIAR FROM CODIGOBARRAS WHERE CODEMPRESA = @p0", Empresa())
+        Dim Artigos As CYRELIN.FrmArtigos = Nothing
+        Try
+            For Each Artigo In {A, B}
+                Programa.Executar("INSERT INTO ARTIGOS (CODIGO, CODEMPRESA, DESIGNACAO, ENVIAR, FLG_PRECO, PRECO1, N_IVA, NUM_UNIDADES, NUM_ISENCAO, NUM_BAL, NUM_ETQ) VALUES (@p0, @p1, 'Pao', 0, 0, '1', 0, 0, 0, 0, 0)", Artigo, Empresa())
+                Programa.Executar("INSERT INTO CODIGOBARRAS (CODEMPRESA, CODIGOARTIGO, ID, DATA, DESCRICAO, QUANTIDADE, ENVIAR) VALUES (@p0, @p1, @p2, @p3, 'Pao un', '1', 0)", Empresa(), Artigo, "I" & Artigo, If(Artigo = A, A1, B1))
+            Next
+            Artigos = Abrir(Of CYRELIN.FrmArtigos)(Principal, Function() Principal.LblCBarras)
+            Dim Grelha = Artigos.DGVCBarras
+            Dim Listados = Function() Coluna(Grelha, "Data").OrderBy(Function(c) c).ToArray()
+            Escolher(Artigos.DGVArtigos, 0, A)
+            Assert.Equal({A1}, Listados())
+
+            Escolher(Grelha, "Data", A1)
+            Programa.Limpar()
+            Programa.Fazer(Sub()
+                               Artigos.TxtDescCodBarras.Text = "Pao kg"
+                               Programa.Clicar(Botao(Artigos, "PBGuardarCBarras"))
+                           End Sub)
+            Assert.Equal({"Código de Barras alterado com sucesso!"}, Programa.Mensagens.ToArray())
+            Assert.Equal({A1}, Listados())
+
+            Escolher(Artigos.DGVArtigos, 0, A)
+            Programa.Limpar()
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Botao(Artigos, "PBAdicionarCBarras"))
+                               Artigos.TxtCodBarras.Text = A2
+                               Artigos.TxtDescCodBarras.Text = "Pao 2"
+                               Artigos.TxtQtdCodBarras.Text = "2"
+                               Programa.Clicar(Botao(Artigos, "PBGuardarCBarras"))
+                           End Sub)
+            Assert.Equal({"Código de Barras inserido com sucesso!"}, Programa.Mensagens.ToArray())
+            Assert.Equal({A1, A2}, Listados())
+
+            Escolher(Artigos.DGVArtigos, 0, A)
+            Escolher(Grelha, "Data", A2)
+            Programa.Limpar()
+            Clicar(Artigos, "PBEliminarCBarras")
+            Assert.Equal({"Deseja Eliminar o Código de Barras " & A2 & " ?"}, Programa.Mensagens.ToArray())
+            Assert.Equal({A1}, Listados())
+
+            Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)}))
+            Assert.Equal({"True"}, Valores("SELECT ENVIAR FROM CODIGOBARRAS WHERE DATA = @p0", A1))
+            Assert.Equal({A1}, Listados())
+            For Each Menu In {"ToolStripMenuItem3", "ToolStripMenuItem2"}
+                Programa.Fazer(Sub() Programa.Clicar(Botao(Artigos, Menu)))
+                Assert.Equal({A1}, Listados())
+            Next
+            Assert.Equal({B}, Valores("SELECT CODIGOARTIGO FROM CODIGOBARRAS WHERE DATA = @p0", B1))
+        Finally
+            Fechar(Principal, Artigos)
+            Programa.Executar("DELETE FROM CODIGOBARRAS WHERE CODIGOARTIGO IN (@p0, @p1)", A, B)
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", A, B)
+            For Each Linha As DataRow In Envio.Rows
+                Programa.Executar("UPDATE CODIGOBARRAS SET ENVIAR = @p0 WHERE ID = @p1 AND CODEMPRESA = @p2", Linha(1), Linha(0), Empresa())
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The same article code, barcode ID and ingredient number can exist in another company: they
     ''' are edited here (the UPDATEs once matched them in every company and failed on the primary
     ''' key), and the barcode deleted, leaving the other company's rows as they were.
