@@ -337,9 +337,12 @@ Public Class OutrosTests
             Assert.Equal({"Deseja Eliminar o Código de Barras " & A2 & " ?"}, Programa.Mensagens.ToArray())
             Assert.Equal({A1}, Listados())
 
-            Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)}))
-            Assert.Equal({"True"}, Valores("SELECT ENVIAR FROM CODIGOBARRAS WHERE DATA = @p0", A1))
-            Assert.Equal({A1}, Listados())
+            ' A double-click turns the send flag on, and the next one off.
+            For Each Enviar In {"True", "False"}
+                Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)}))
+                Assert.Equal({Enviar}, Valores("SELECT ENVIAR FROM CODIGOBARRAS WHERE DATA = @p0", A1))
+                Assert.Equal({A1}, Listados())
+            Next
             For Each Menu In {"ToolStripMenuItem3", "ToolStripMenuItem2"}
                 Programa.Fazer(Sub() Programa.Clicar(Botao(Artigos, Menu)))
                 Assert.Equal({A1}, Listados())
