@@ -80,7 +80,7 @@ Partial Public Class FrmOperadoresV2
         End Try
     End Sub
 
-    Private Sub LblGravar_Click(sender As Object, e As EventArgs) Handles LblGravar.Click
+    Private Sub LblGravar_Click(sender As Object, e As EventArgs) Handles LblGravar.Click, PBGrava.Click, RSGravar.Click
 
         Dim StrConsulta As String
         Dim strConsulta2 As String
@@ -198,14 +198,6 @@ Partial Public Class FrmOperadoresV2
             ConexaoSQL.Dispose()
 
 
-            LastRowIndex = Me.DGVOperadores.Rows.Count - 1
-
-            VSelecao = LastRowIndex
-
-            myRow = DGVOperadores.Rows.Item(LastRowIndex)
-
-            valores = myRow.Cells("Numero").Value.ToString
-
             'Atualização da data grid view com a data do SQL
 
             StrConsulta = ClsLigacaoSql.StrQueryLig
@@ -227,6 +219,15 @@ Partial Public Class FrmOperadoresV2
 
 
             DGVOperadores.DataSource = ds.Tables(StrTabela)
+
+            ' Read once the grid holds the new operator (a company's first had no row before).
+            LastRowIndex = Me.DGVOperadores.Rows.Count - 1
+
+            VSelecao = LastRowIndex
+
+            myRow = DGVOperadores.Rows.Item(LastRowIndex)
+
+            valores = myRow.Cells("Numero").Value.ToString
 
             DGVOperadores.ReadOnly = True
 
@@ -710,6 +711,39 @@ Partial Public Class FrmOperadoresV2
         DGVOperadores.Focus()
 
     End Function
+
+    ''' <summary>
+    ''' A box the user has changed puts the record in edit mode (GRAVAR shown), as in FrmTaxasV2 and
+    ''' FrmUnidadesV2; the box keeps the focus. Text set from code clears Modified, so it does not count.
+    ''' </summary>
+    Private Sub ValueChanged(sender As Object, e As EventArgs) Handles TxtCodigo.ModifiedChanged, TxtDescricao.ModifiedChanged, TxtPassword.ModifiedChanged
+        If DirectCast(sender, TextBox).Modified Then EditAllIn() : DirectCast(sender, Control).Focus()
+    End Sub
+
+    ''' <summary>
+    ''' NOVO, as in FrmTaxasV2 and FrmUnidadesV2: edit mode with the fields and rights emptied, the
+    ''' next free number offered and no grid row selected.
+    ''' </summary>
+    Private Sub LblNovo_Click(sender As Object, e As EventArgs) Handles LblNovo.Click, PBGravarBranco.Click
+        EditAllIn()
+        LblOperadoresEsq.Text = ClsIdioma.Traducoes("Novo Operador")
+        PBGravarBranco.Visible = False : PBGravarVermelho.Visible = True
+        ClsCores.CorTextos_Branco(LblNovo) : LblNovo.BackColor = Color.FromArgb(213, 37, 36)
+        TxtDescricao.Text = "" : TxtPassword.Text = "" : CmbRArtigos.SelectedIndex = 0
+        For Each Chk As CheckBox In {ChkAdministrador, ChkAlterarPrecoseArtigos, ChkRegistarArtigosSemPreco, ChkMoverArtigos, ChkFecharConta} : Chk.Checked = False : Next
+        For Each PB As PictureBox In {PBAdministrador, PBAlterarPrecoseArt, PBRegistarArtSemPreco, PBMoverArtigos, PBFecharConta} : PB.Visible = False : Next
+        TxtCodigo.Text = MAXOperadores() + 1
+        DGVOperadores.ClearSelection()
+        TxtDescricao.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The delete-all icon opens FrmEliminarTOperadores when the company has operators, as
+    ''' FrmUnidadesV2 opens FrmEliminarTUnidades.
+    ''' </summary>
+    Private Sub PBDelete_Click(sender As Object, e As EventArgs) Handles PBDelete.Click
+        If ToTalOperadorDEL() > 0 Then FrmEliminarTOperadores.ShowDialog()
+    End Sub
 
     ''' <summary>
     ''' Opens the send-operators wizard (FrmEnviarOperadores) in PnlGlobal, as FrmArtigosV2 does for
