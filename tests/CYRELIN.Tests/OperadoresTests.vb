@@ -1,17 +1,47 @@
-''' <summary>The terminal operators' screen (FrmOperadoresV2, table UTILIZADORES), behind the Outros panel.</summary>
+Imports System.IO
+Imports System.Net
+Imports System.Reflection
+
+''' <summary>
+''' The terminal operators' screen (FrmOperadoresV2, table UTILIZADORES), behind the Outros panel:
+''' reached the way OutrosTests does (BtnOutros shown for the test only) and used as a user does,
+''' typing into the boxes and clicking only what is shown. Each test keeps the company's operators
+''' (and servers) as it found them.
+''' </summary>
 <Collection("Programa")>
 Public Class OperadoresTests
 
-    <Fact>
-    Public Sub OperadoresListaGravaECarrega()
-        Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
-        Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = @p0 AND NUMERO IN (251, 252)", emp)
-        Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME, PASSWORD, ADMIN, ALT_PRECOS, SEM_PRECO, REM_ARTLIST, NO_PARC_TRAN, FECHA_CONTAS, ENVIAR, SELECTED) " &
-                          "VALUES (@p0, 251, 'Operador Lista', '1234', 0, 1, 0, '3', 0, 1, 0, 0)", emp)
-        Programa.Limpar()
+    Private Shared Function Empresa() As String
+        Return Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+    End Function
 
-        ' The Outros panel is hidden in the FREE version; it is shown here for the test only.
+    ''' <summary>The company's rows of a table, to put back with Repor.</summary>
+    Private Shared Function Guardar(Tabela As String) As DataTable
+        Return Programa.Consultar("SELECT * FROM " & Tabela & " WHERE CODEMPRESA = @p0", Empresa())
+    End Function
+
+    Private Shared Sub Repor(Tabela As String, Linhas As DataTable)
+        Programa.Executar("DELETE FROM " & Tabela & " WHERE CODEMPRESA = @p0", Empresa())
+        Dim Colunas = Linhas.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray()
+        For Each Linha As DataRow In Linhas.Rows
+            Programa.Executar("INSERT INTO " & Tabela & " (" & String.Join(", ", Colunas) & ") VALUES (" &
+                              String.Join(", ", Colunas.Select(Function(c, i) "@p" & i)) & ")", Linha.ItemArray)
+        Next
+    End Sub
+
+    ''' <summary>Empties the company's operators and adds the given ones (numero, nome, alt_precos and fecha_contas set).</summary>
+    Private Shared Sub Operadores(ParamArray Linhas() As Object)
+        Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = @p0", Empresa())
+        For i = 0 To Linhas.Length - 1 Step 2
+            Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME, PASSWORD, ADMIN, ALT_PRECOS, SEM_PRECO, REM_ARTLIST, NO_PARC_TRAN, FECHA_CONTAS, ENVIAR, SELECTED) " &
+                              "VALUES (@p0, @p1, @p2, '1234', 0, 1, 0, '3', 0, 1, 0, 0)", Empresa(), Linhas(i), Linhas(i + 1))
+        Next
+    End Sub
+
+    ''' <summary>Outros › Operadores, with BtnOutros shown for the test only and hidden again.</summary>
+    Private Shared Function Abrir() As CYRELIN.FrmOperadoresV2
+        Dim principal = Programa.Entrar()
+        Programa.Limpar()
         Assert.False(Programa.Ler(Function() principal.BtnOutros.Visible))
         Try
             Programa.Fazer(Sub()
@@ -22,25 +52,182 @@ Public Class OperadoresTests
         Finally
             Programa.Fazer(Sub() principal.BtnOutros.Visible = False)
         End Try
-        Dim f = Programa.Aberto(Of CYRELIN.FrmOperadoresV2)()
-        Dim Linha251 = Function() f.DGVOperadores.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CStr(r.Cells("Numero").Value) = "251")
-        Assert.Equal("Operador Lista", Programa.Ler(Function() CStr(Linha251()?.Cells("Nome").Value)))
+        Return Programa.Aberto(Of CYRELIN.FrmOperadoresV2)()
+    End Function
 
+    ''' <summary>Types Texto at the end of the box as the keyboard does: one WM_CHAR per character.</summary>
+    Private Shared Sub Escrever(Caixa As TextBox, Texto As String)
+        Dim WndProc = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
         Programa.Fazer(Sub()
-                           f.TxtCodigo.Text = "252"
-                           f.TxtDescricao.Text = "Operador Novo"
-                           f.TxtPassword.Text = "9999"
-                           f.ChkAdministrador.Checked = True
-                           f.CmbRArtigos.SelectedIndex = 1
-                           Programa.Clicar(f.LblGravar)
+                           Caixa.Focus()
+                           Caixa.Select(Caixa.TextLength, 0)
+                           For Each c In Texto
+                               WndProc.Invoke(Caixa, New Object() {Message.Create(Caixa.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                           Next
                        End Sub)
-        Assert.Contains("Operador inserido com sucesso!", Programa.Mensagens)
-        Dim Novo = Programa.Consultar("SELECT NOME, PASSWORD, ADMIN, REM_ARTLIST FROM UTILIZADORES WHERE CODEMPRESA = @p0 AND NUMERO = 252", emp).Rows(0)
-        Assert.Equal({"Operador Novo", "9999", "True", "2"}, {CStr(Novo(0)), CStr(Novo(1)), CStr(Novo(2)), CStr(Novo(3))})
+    End Sub
 
-        Programa.Fazer(Sub() f.DGVOperadores.CurrentCell = Linha251().Cells("Nome"))
-        Assert.Equal({"251", "Operador Lista", "1234"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtPassword.Text}))
-        Assert.Equal({False, True, True, 2}, Programa.Ler(Function() New Object() {f.ChkAdministrador.Checked, f.ChkAlterarPrecoseArtigos.Checked, f.ChkFecharConta.Checked, f.CmbRArtigos.SelectedIndex}))
-        Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = @p0 AND NUMERO IN (251, 252)", emp)
+    ''' <summary>Clicks a control the user can see (a hidden one cannot be clicked).</summary>
+    Private Shared Sub Clicar(Controlo As Control, Optional Dialogo As Func(Of Form, Boolean) = Nothing)
+        Assert.True(Programa.Ler(Function() Controlo.Visible), Controlo.Name & " não está à vista")
+        Programa.Fazer(Sub() Programa.Clicar(Controlo), Dialogo, 150)
+    End Sub
+
+    Private Shared Function Mostrou(Texto As String) As Boolean
+        SyncLock Programa.Mensagens
+            Return Programa.Mensagens.Contains(Texto)
+        End SyncLock
+    End Function
+
+    Private Shared Function Lista(f As CYRELIN.FrmOperadoresV2) As String()
+        Return Programa.Ler(Function() f.DGVOperadores.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Numero").Value & " " & r.Cells("Nome").Value)).ToArray())
+    End Function
+
+    Private Shared Function NaTabela() As String()
+        Return Programa.Consultar("SELECT NUMERO, NOME, PASSWORD, ADMIN FROM UTILIZADORES WHERE CODEMPRESA = @p0 ORDER BY CAST(NUMERO AS INT)", Empresa()).Rows.Cast(Of DataRow).
+            Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub NovoOfereceONumeroSeguinteEGravaDoisOperadores()
+        Dim Antes = Guardar("UTILIZADORES")
+        Try
+            Operadores(251, "Operador Lista")
+            Dim f = Abrir()
+            Assert.False(Programa.Ler(Function() f.LblGravar.Visible))
+
+            Clicar(f.LblNovo)
+            Assert.Equal({"252", "", ""}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtPassword.Text}))
+            Assert.Equal({False, False}, Programa.Ler(Function() {f.ChkAlterarPrecoseArtigos.Checked, f.ChkFecharConta.Checked}))
+            Escrever(f.TxtDescricao, "Operador Novo")
+            Escrever(f.TxtPassword, "9999")
+            Clicar(f.ChkAdministrador)
+            Clicar(f.LblGravar)
+            Assert.True(Mostrou("Operador inserido com sucesso!"))
+
+            Clicar(f.LblNovo)
+            Assert.Equal("253", Programa.Ler(Function() f.TxtCodigo.Text))
+            Escrever(f.TxtDescricao, "Operador Outro")
+            Clicar(f.LblGravar)
+
+            Assert.Equal({"251 Operador Lista 1234 False", "252 Operador Novo 9999 True", "253 Operador Outro  False"}, NaTabela())
+            Assert.Equal({"251 Operador Lista", "252 Operador Novo", "253 Operador Outro"}, Lista(f))
+            Assert.Equal("Total de 3 Operadores", Programa.Ler(Function() f.LblContador.Text))
+        Finally
+            Repor("UTILIZADORES", Antes)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EscreverNumOperadorMostraGravarEAltera()
+        Dim Antes = Guardar("UTILIZADORES")
+        Try
+            Operadores(251, "Operador Lista", 252, "Operador Dois")
+            Dim f = Abrir()
+            Programa.Fazer(Sub() f.DGVOperadores.CurrentCell = f.DGVOperadores.Rows(1).Cells("Nome"))
+            Assert.Equal({"252", "Operador Dois", "1234"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtPassword.Text}))
+            Assert.Equal({False, True, True, 2}, Programa.Ler(Function() New Object() {f.ChkAdministrador.Checked, f.ChkAlterarPrecoseArtigos.Checked, f.ChkFecharConta.Checked, f.CmbRArtigos.SelectedIndex}))
+            Assert.False(Programa.Ler(Function() f.LblGravar.Visible))
+
+            Escrever(f.TxtDescricao, " Editado")
+            Assert.Equal("Operador Dois Editado", Programa.Ler(Function() f.TxtDescricao.Text))
+            Assert.Same(f.TxtDescricao, Programa.Ler(Function() f.ActiveControl))
+            Clicar(f.PBGrava)
+            Assert.True(Mostrou("Operador alterado com sucesso!"))
+            Assert.Equal({"251 Operador Lista 1234 False", "252 Operador Dois Editado 1234 False"}, NaTabela())
+            Assert.Equal({"251 Operador Lista", "252 Operador Dois Editado"}, Lista(f))
+            Assert.Equal("Total de 2 Operadores", Programa.Ler(Function() f.LblContador.Text))
+        Finally
+            Repor("UTILIZADORES", Antes)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OPrimeiroOperadorDaEmpresaGravaSemErro()
+        Dim Antes = Guardar("UTILIZADORES")
+        Try
+            Operadores()
+            Dim f = Abrir()
+            Assert.Equal("Total de 0 Operadores", Programa.Ler(Function() f.LblContador.Text))
+            Clicar(f.LblNovo)
+            Assert.Equal("1", Programa.Ler(Function() f.TxtCodigo.Text))
+            Escrever(f.TxtDescricao, "Primeiro")
+            Clicar(f.LblGravar)
+            Assert.Equal({"Operador inserido com sucesso!"}, Programa.Mensagens)
+            Assert.Equal({"1 Primeiro  False"}, NaTabela())
+            Assert.Equal({"1 Primeiro"}, Lista(f))
+        Finally
+            Repor("UTILIZADORES", Antes)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EliminarTodosPerguntaAntesEEsvaziaSoAEmpresa()
+        Dim Antes = Guardar("UTILIZADORES")
+        Try
+            Operadores(251, "Operador Lista", 252, "Operador Dois")
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
+            Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME) VALUES ('ZZOP', 251, 'De Outra')")
+            Dim f = Abrir()
+            Dim Pergunta As String = Nothing
+            Dim Responder = Function(Botao As String) Function(d As Form)
+                                                           If TypeOf d IsNot CYRELIN.FrmEliminarTOperadores Then Return False
+                                                           Dim e = CType(d, CYRELIN.FrmEliminarTOperadores)
+                                                           Pergunta = e.lblMsg.Text
+                                                           Programa.Clicar(If(Botao = "Sim", e.BtnSim, e.BtnCancelar))
+                                                           Return True
+                                                       End Function
+
+            Clicar(f.PBDelete, Responder("Cancelar"))
+            Assert.Equal("Pretende realmente eliminar todos os Operadores?", Pergunta)
+            Assert.Equal(2, NaTabela().Length)
+
+            Clicar(f.PBDelete, Responder("Sim"))
+            Assert.Empty(NaTabela())
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'").Rows.Count)
+            Dim Novo = Programa.Aberto(Of CYRELIN.FrmOperadoresV2)()
+            Assert.NotSame(f, Novo)
+            Assert.Equal("Total de 0 Operadores", Programa.Ler(Function() Novo.LblContador.Text))
+        Finally
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
+            Repor("UTILIZADORES", Antes)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UmOperadorCriadoNoEcraVaiParaOTerminal()
+        Dim Antes = Guardar("UTILIZADORES"), Servidores = Guardar("SERVIDORES")
+        Try
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", Empresa())
+            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, TipoServidorPOS, ServidorPOS, ID) " &
+                              "VALUES (0, 'Balança', '127.0.0.1', '7878', @p0, '127.0.0.17878', 0, '', '1')", Empresa())
+            Operadores()
+            Dim f = Abrir()
+            Clicar(f.LblNovo)
+            Escrever(f.TxtDescricao, "Operador Do Ecra")
+            Escrever(f.TxtPassword, "4321")
+            Clicar(f.LblGravar)
+
+            Clicar(f.LblEnviar)
+            Clicar(Programa.Aberto(Of CYRELIN.FrmEnviarOperadores)().LblProximo)
+            Clicar(Programa.Aberto(Of CYRELIN.FrmEnviarOperadores2)().LblEnviar)
+            Dim Limite = Date.Now.AddSeconds(120)
+            Do Until Mostrou("Operadores enviados com sucesso!") OrElse Date.Now > Limite
+                Programa.Fazer(Sub() Application.DoEvents())
+                Threading.Thread.Sleep(200)
+            Loop
+
+            Dim Pedido = CType(WebRequest.Create("http://127.0.0.1:7878/year/operadores?limit=100000"), HttpWebRequest)
+            Pedido.Proxy = Nothing
+            Dim NoTerminal As String
+            Using Resposta = Pedido.GetResponse(), Leitor As New StreamReader(Resposta.GetResponseStream())
+                NoTerminal = Leitor.ReadToEnd()
+            End Using
+            Assert.Contains("""nome"": ""Operador Do Ecra""", NoTerminal)
+            Assert.Contains("""password"": ""NDMyMQ==""", NoTerminal)
+        Finally
+            Repor("SERVIDORES", Servidores)
+            Repor("UTILIZADORES", Antes)
+        End Try
     End Sub
 End Class
