@@ -310,7 +310,7 @@ Partial Public Class FrmOperadoresV2
             CmdEditar = New SqlCommand("UPDATE " + StrTabela + " SET CodEmpresa = @CodEmpresa, Numero = @Numero, Nome = @Nome, Password = @Password," +
            " BlackList = @BlackList, Admin = @Admin, Alt_precos = @Alt_precos, Sem_preco = @Sem_preco, Rem_artlist = @Rem_artlist," +
            " No_parc_tran = @No_parc_tran, Fecha_contas = @Fecha_contas, Enviar = @Enviar,  Selected = @Selected" _
-          + " WHERE Numero = @NumeroAtual", ConexaoSQL)
+          + " WHERE Numero = @NumeroAtual AND CODEMPRESA = @CodEmpresa", ConexaoSQL)
             CmdEditar.Parameters.AddWithValue("@NumeroAtual", Trim(TxtCodigo.Text))
 
             CmdEditar.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()

@@ -123,6 +123,9 @@ Public Class OperadoresTests
         Dim Antes = Guardar("UTILIZADORES")
         Try
             Operadores(251, "Operador Lista", 252, "Operador Dois")
+            ' Another company's operator with the same number is not touched by the edit.
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
+            Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME) VALUES ('ZZOP', 252, 'De Outra')")
             Dim f = Abrir()
             Programa.Fazer(Sub() f.DGVOperadores.CurrentCell = f.DGVOperadores.Rows(1).Cells("Nome"))
             Assert.Equal({"252", "Operador Dois", "1234"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtPassword.Text}))
@@ -137,7 +140,9 @@ Public Class OperadoresTests
             Assert.Equal({"251 Operador Lista 1234 False", "252 Operador Dois Editado 1234 False"}, NaTabela())
             Assert.Equal({"251 Operador Lista", "252 Operador Dois Editado"}, Lista(f))
             Assert.Equal("Total de 2 Operadores", Programa.Ler(Function() f.LblContador.Text))
+            Assert.Equal("De Outra", CStr(Programa.Consultar("SELECT NOME FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP' AND NUMERO = 252").Rows(0)(0)))
         Finally
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
             Repor("UTILIZADORES", Antes)
         End Try
     End Sub
