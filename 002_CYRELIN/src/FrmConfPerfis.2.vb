@@ -380,9 +380,9 @@ Partial Public Class FrmConfPerfis
 
     ' Delete Perfil
     Private Sub DGVPerfis_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVPerfis.CellContentClick
-        ' Column 0 is the delete column, and CellMouseEnter shows a hand cursor there. The name is
-        ' read from the bound row, not from TxtNome.
-        If e.ColumnIndex = 0 Then
+        ' Column1, the delete icon, is the delete column (found by name; column 0 is NomePerfil).
+        ' The name is read from the bound row, not from TxtNome.
+        If e.ColumnIndex >= 0 AndAlso DGVPerfis.Columns(e.ColumnIndex).Name = "Column1" Then
             Dim Valor As String = DGVPerfis.CurrentRow.DataBoundItem("NomePerfil").ToString()
             ' VValor keeps the clicked name for BtnSim_Click, which passes it to UpdateUsersPerfil
             ' after the delete.
@@ -505,7 +505,7 @@ Partial Public Class FrmConfPerfis
     End Sub
 
     Private Sub DGVPerfis_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVPerfis.CellMouseEnter
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex >= 0 AndAlso DGVPerfis.Columns(e.ColumnIndex).Name = "Column1" Then
             Cursor = Cursors.Hand
         Else
             Cursor = Cursors.Default

@@ -17,10 +17,10 @@ Public Class ConfiguracoesTests
         Programa.Fazer(Sub() Perfis.DGVPerfis.CurrentCell = Perfis.DGVPerfis.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("NomePerfil").Value) = Nome).Cells("NomePerfil"))
     End Sub
 
-    ''' <summary>Clicks the delete icon (column 0) of the current row, as the pointer does.</summary>
-    Private Shared Sub ClicarEliminar(Perfis As CYRELIN.FrmConfPerfis)
+    ''' <summary>Clicks the cell of the column Coluna in the current row, as the pointer does; the delete icon is Column1.</summary>
+    Private Shared Sub ClicarCelula(Perfis As CYRELIN.FrmConfPerfis, Optional Coluna As String = "Column1")
         Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Perfis.DGVPerfis,
-                                 New Object() {New DataGridViewCellEventArgs(0, Perfis.DGVPerfis.CurrentRow.Index)}))
+                                 New Object() {New DataGridViewCellEventArgs(Perfis.DGVPerfis.Columns(Coluna).Index, Perfis.DGVPerfis.CurrentRow.Index)}))
     End Sub
 
     Private Shared Function Perfil(Nome As String) As DataTable
@@ -60,17 +60,20 @@ Public Class ConfiguracoesTests
             Linha = Perfil(Nome).Rows.Cast(Of DataRow).Single()
             Assert.Equal({False, True, True}, {CBool(Linha("AlterarPrecos")), CBool(Linha("AlterarArtigos")), CBool(Linha("EnviarDados"))})
 
-            ' ADMIN is refused before the confirmation; the new profile is deleted after it.
+            ' ADMIN is refused before the confirmation; the new profile is deleted after it. A click on
+            ' the profile's name deletes nothing.
             Perfis = Programa.Aberto(Of CYRELIN.FrmConfPerfis)()
             Escolher(Perfis, "ADMIN")
             Programa.Limpar()
-            ClicarEliminar(Perfis)
+            ClicarCelula(Perfis, "NomePerfil")
+            Assert.Empty(Programa.Mensagens)
+            ClicarCelula(Perfis)
             Assert.Equal("Não pode eliminar este Perfil!", Programa.UltimaMensagem())
             Assert.False(Programa.Ler(Function() Perfis.PnlMsg.Visible))
             Assert.Equal(1, Perfil("ADMIN").Rows.Count)
 
             Escolher(Perfis, Nome)
-            ClicarEliminar(Perfis)
+            ClicarCelula(Perfis)
             Assert.Equal("Deseja eliminar o Perfil ( " & Nome & " ) ?", Programa.Ler(Function() Perfis.lblMsg.Text))
             Programa.Fazer(Sub() Programa.Clicar(Perfis.BtnSim))
             Assert.Equal(0, Perfil(Nome).Rows.Count)
