@@ -258,6 +258,65 @@ Partial Public Class FrmConfPerfis
             Novo.Show()
         End If
     End Sub
+    Private Sub LblConfig0_Click(sender As Object, e As EventArgs) Handles LblConfig0.Click
+        ' Same sequence as LblConfig1_Click: empty PnlGlobal, then embed the program users'
+        ' screen in it, as FrmConfBackupRestore's and FrmConfigPrecos' Utilizadores entries do.
+        FrmPrincipal.Close()
+        Call CEmpresas()
+
+        Dim Contr() As String = {""}
+        Dim i As Integer = 0
+        For Each screen As Object In FrmPrincipalV2.PnlGlobal.Controls
+            ReDim Preserve Contr(i)
+            Contr(i) = screen.name
+            i += 1
+        Next
+        If i > 0 Then
+            For i = LBound(Contr) To UBound(Contr)
+                If FrmPrincipalV2.PnlGlobal.Controls.Find(Contr(i), True).Length > 0 Then
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(Contr(i))
+                End If
+            Next
+        End If
+
+        Dim Novo As New FrmUtilizadoresV2 With {
+            .TopLevel = False,
+            .AutoSize = True
+        }
+        Novo.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(Novo)
+        Novo.Show()
+    End Sub
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click, PBCancel.Click
+        ' The label and the back icon go through the same handler as the picture box, as in
+        ' FrmConfBackupRestore.
+        PBCancelar_Click(PBCancelar, Nothing)
+    End Sub
+    Private Sub PBCancelar_Click(sender As Object, e As EventArgs) Handles PBCancelar.Click
+        ' VOLTAR leaves the settings as FrmConfBackupRestore's does: this screen closes, the org
+        ' chart is docked in PnlGlobal and the main menu gets its unselected look, home active.
+        Close()
+        Dim FrmFilho As New FrmOrganigramaV3 With {.TopLevel = False, .AutoSize = True}
+        FrmFilho.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(FrmFilho)
+        FrmFilho.Show()
+        FrmPrincipalV2.PnlGlobal.Select()
+
+        FrmPrincipalV2.BtnArtigos.BackgroundImage = My.Resources.artigos_menu_color_50x50
+        FrmPrincipalV2.BtnFamilias.BackgroundImage = My.Resources.familia_menu_color_50x50
+        FrmPrincipalV2.BtnLojas.BackgroundImage = My.Resources.loja_menu_color_50x50
+        FrmPrincipalV2.BtnUnidades.BackgroundImage = My.Resources.unidades_menu_color_50x50
+        FrmPrincipalV2.BtnTaxas.BackgroundImage = My.Resources.taxa_menu_color_50x50
+        FrmPrincipalV2.BtnUtilizadores.BackgroundImage = My.Resources.utilizadores_menu_color_50x50
+        For Each Botao As Button In {FrmPrincipalV2.BtnArtigos, FrmPrincipalV2.BtnFamilias, FrmPrincipalV2.BtnLojas, FrmPrincipalV2.BtnUnidades, FrmPrincipalV2.BtnTaxas, FrmPrincipalV2.BtnUtilizadores}
+            ClsCores.CorFundo_CinzaMenuLateral(Botao)
+            ClsCores.CorTextos_Branco(Botao)
+        Next
+        FrmPrincipalV2.PBHome.Image = My.Resources.home_white
+        ClsCores.CorFundo_Vermelho(FrmPrincipalV2.PBHome)
+        FrmPrincipalV2.PBConfig.Image = My.Resources.Config_dark
+        ClsCores.CorFundo_Cinza(FrmPrincipalV2.PBConfig)
+    End Sub
     Private Sub LblConfig2_Click(sender As Object, e As EventArgs) Handles LblConfig2.Click
 
     End Sub

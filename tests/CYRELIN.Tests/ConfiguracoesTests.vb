@@ -1,8 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The settings hub opened by the main window's gear: profiles (FrmConfPerfis) and backup and
-''' restore (FrmConfBackupRestore, with ClsBackup). Preços (FrmConfigPrecos) is disabled in FREE.
+''' The settings hub opened by the main window's gear: profiles (FrmConfPerfis), backup and
+''' restore (FrmConfBackupRestore, with ClsBackup) and VOLTAR. Preços (FrmConfigPrecos) is disabled
+''' in FREE; Utilizadores is in UtilizadoresTests.
 ''' </summary>
 <Collection("Programa")>
 Public Class ConfiguracoesTests
@@ -81,6 +82,15 @@ Public Class ConfiguracoesTests
         Finally
             Programa.Executar("DELETE FROM PERFIS WHERE NOMEPERFIL = @p0", Nome)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub VoltarDeixaAsConfiguracoes()
+        Dim Principal = Programa.Entrar()
+        Dim Perfis = AbrirPerfis(Principal)
+        Programa.Fazer(Sub() Programa.Clicar(Perfis.LblCancelar))
+        ' The screens dropped from PnlGlobal stay open forms, so PnlGlobal is read.
+        Assert.Equal({GetType(CYRELIN.FrmOrganigramaV3)}, Programa.Ler(Function() Principal.PnlGlobal.Controls.Cast(Of Control).Select(Function(c) c.GetType()).ToArray()))
     End Sub
 
     <Fact>
