@@ -1,8 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The settings hub opened by the main window's gear: profiles (FrmConfPerfis) and backup and
-''' restore (FrmConfBackupRestore, with ClsBackup). Preços (FrmConfigPrecos) is disabled in FREE.
+''' The settings hub opened by the main window's gear: profiles (FrmConfPerfis), backup and
+''' restore (FrmConfBackupRestore, with ClsBackup) and VOLTAR. Preços (FrmConfigPrecos) is disabled
+''' in FREE; Utilizadores is in UtilizadoresTests.
 ''' </summary>
 <Collection("Programa")>
 Public Class ConfiguracoesTests
@@ -17,10 +18,10 @@ Public Class ConfiguracoesTests
         Programa.Fazer(Sub() Perfis.DGVPerfis.CurrentCell = Perfis.DGVPerfis.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("NomePerfil").Value) = Nome).Cells("NomePerfil"))
     End Sub
 
-    ''' <summary>Clicks the delete icon (column 0) of the current row, as the pointer does.</summary>
-    Private Shared Sub ClicarEliminar(Perfis As CYRELIN.FrmConfPerfis)
+    ''' <summary>Clicks the cell of the column Coluna in the current row, as the pointer does; the delete icon is Column1.</summary>
+    Private Shared Sub ClicarCelula(Perfis As CYRELIN.FrmConfPerfis, Optional Coluna As String = "Column1")
         Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Perfis.DGVPerfis,
-                                 New Object() {New DataGridViewCellEventArgs(0, Perfis.DGVPerfis.CurrentRow.Index)}))
+                                 New Object() {New DataGridViewCellEventArgs(Perfis.DGVPerfis.Columns(Coluna).Index, Perfis.DGVPerfis.CurrentRow.Index)}))
     End Sub
 
     Private Shared Function Perfil(Nome As String) As DataTable
@@ -60,17 +61,20 @@ Public Class ConfiguracoesTests
             Linha = Perfil(Nome).Rows.Cast(Of DataRow).Single()
             Assert.Equal({False, True, True}, {CBool(Linha("AlterarPrecos")), CBool(Linha("AlterarArtigos")), CBool(Linha("EnviarDados"))})
 
-            ' ADMIN is refused before the confirmation; the new profile is deleted after it.
+            ' ADMIN is refused before the confirmation; the new profile is deleted after it. A click on
+            ' the profile's name deletes nothing.
             Perfis = Programa.Aberto(Of CYRELIN.FrmConfPerfis)()
             Escolher(Perfis, "ADMIN")
             Programa.Limpar()
-            ClicarEliminar(Perfis)
+            ClicarCelula(Perfis, "NomePerfil")
+            Assert.Empty(Programa.Mensagens)
+            ClicarCelula(Perfis)
             Assert.Equal("Não pode eliminar este Perfil!", Programa.UltimaMensagem())
             Assert.False(Programa.Ler(Function() Perfis.PnlMsg.Visible))
             Assert.Equal(1, Perfil("ADMIN").Rows.Count)
 
             Escolher(Perfis, Nome)
-            ClicarEliminar(Perfis)
+            ClicarCelula(Perfis)
             Assert.Equal("Deseja eliminar o Perfil ( " & Nome & " ) ?", Programa.Ler(Function() Perfis.lblMsg.Text))
             Programa.Fazer(Sub() Programa.Clicar(Perfis.BtnSim))
             Assert.Equal(0, Perfil(Nome).Rows.Count)
@@ -78,6 +82,15 @@ Public Class ConfiguracoesTests
         Finally
             Programa.Executar("DELETE FROM PERFIS WHERE NOMEPERFIL = @p0", Nome)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub VoltarDeixaAsConfiguracoes()
+        Dim Principal = Programa.Entrar()
+        Dim Perfis = AbrirPerfis(Principal)
+        Programa.Fazer(Sub() Programa.Clicar(Perfis.LblCancelar))
+        ' The screens dropped from PnlGlobal stay open forms, so PnlGlobal is read.
+        Assert.Equal({GetType(CYRELIN.FrmOrganigramaV3)}, Programa.Ler(Function() Principal.PnlGlobal.Controls.Cast(Of Control).Select(Function(c) c.GetType()).ToArray()))
     End Sub
 
     <Fact>
