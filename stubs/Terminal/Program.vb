@@ -1,7 +1,7 @@
 ' Shop terminal stand-in: stands in for the scales (Balança) and POS servers that CYRELIN sends its
-' articles, families, VAT rates, units and operators to, and receives them, its fiscal zone and its
-' cash desks from, over HTTP on port 7878. It keeps what it is sent and serves it back in the
-' layouts CYRELIN's receive classes parse.
+' articles, families, VAT rates, units and operators to, and receives them, its fiscal zone, its
+' cash desks and its payment modes from, over HTTP on port 7878. It keeps what it is sent and
+' serves it back in the layouts CYRELIN's receive classes parse.
 '
 ' Start: mono Terminal.exe [address:port] [data folder]
 '        (defaults 127.0.0.1:7878 and the folder "data" beside Terminal.exe)
@@ -13,9 +13,9 @@
 ' POST or PUT /year/<table> or /site/<table>
 '   Body: objects joined by "," with or without the enclosing [ ], values as the senders write
 '   them (not JSON-escaped). Each object is stored under its "codigo", else "numero", else
-'   "cash_id"; its fields replace those of the object already stored under that key (fields it
-'   does not carry are kept). Reply 200 OK {"status":"OK","count":<objects stored>}; 400 when the
-'   body cannot be read.
+'   "cash_id", else "mpay_number"; its fields replace those of the object already stored under
+'   that key (fields it does not carry are kept). Reply 200 OK {"status":"OK","count":<objects
+'   stored>}; 400 when the body cannot be read.
 '
 ' GET /year/<table>[?seek={"<key>":"<last key>"}&limit=<n>]
 '   The stored objects in key order whose key is after the seek value (none given: from the first),
@@ -50,6 +50,9 @@
 '                 ClsReceberTerminais: GET /year/caixas (also answered as /year/BM5CAIXAIP and
 '                 /year/terminais); one object per cash desk, for the BM5CAIXAIP columns Posto,
 '                 CASH_ID, CASH_IP, CASH_DESC, OnOff (onoff 1 = on, 0 = off)
+'     modospagamento  mpay_number "descricao" type                          (paged by mpay_number)
+'                 ClsReceberModosPagamento: GET /year/modospagamento, for the MODOSPAGAMENTO
+'                 columns Mpay_number, Descricao, Type (0 Entrada/Saída, 1 Entrada, 2 Oculto)
 '     unidades and any other table: its stored fields only, quoted as they were sent.
 
 Module Program
@@ -65,9 +68,10 @@ Module Program
         {"operadores", {"#numero", "nome", "password", "rem_artlist", "#admin", "#alt_precos", "#sem_preco",
                         "#fecha_contas", "#no_parc_tran"}},
         {"empresas", {"#codigo", "nome", "#zona_fiscal"}},
-        {"caixas", {"posto", "cash_id", "cash_ip", "cash_desc", "#onoff"}}}
+        {"caixas", {"posto", "cash_id", "cash_ip", "cash_desc", "#onoff"}},
+        {"modospagamento", {"#mpay_number", "descricao", "#type"}}}
 
-    ReadOnly KeyFields As String() = {"codigo", "numero", "cash_id"}
+    ReadOnly KeyFields As String() = {"codigo", "numero", "cash_id", "mpay_number"}
     ReadOnly Utf8 As New UTF8Encoding(False)
 
     Sub Main(args As String())
