@@ -27,7 +27,8 @@ Public Class FrmReceberModosPagamento
 
         'CARREGAR GRID
         Dim Adaptador As SqlClient.SqlDataAdapter
-        Dim TabelaG As String = "MODOSPAGAMENTO"
+        ' The shops to receive from are the cash desks (CAIXAIP), as in FrmReceberTaxas.
+        Dim TabelaG As String = "CAIXAIP"
         Dim Conector As String = ClsLigacaoSql.StrQueryLig
         ' The three empty columns a, B and T are placeholders with no data behind them. ABS sorts
         ' IDs by magnitude, so an ID of -3 comes after 2 and before 5. Only rows of the current
