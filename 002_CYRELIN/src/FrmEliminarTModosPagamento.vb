@@ -129,16 +129,17 @@ Public Class FrmEliminarTModosPagamento
             Next
         End If
 
-        If FormIsOpen(Application.OpenForms, GetType(FrmTaxasV2)) Then
+        ' The payment modes screen the dialog was opened from comes back, emptied.
+        If FormIsOpen(Application.OpenForms, GetType(FrmModosPagamentoV2)) Then
             ' TopLevel must be False before adding a form to a panel's Controls, otherwise Add
             ' throws.
-            Dim f2 As New FrmTaxasV2 With {.TopLevel = False, .AutoSize = True}
+            Dim f2 As New FrmModosPagamentoV2 With {.TopLevel = False, .AutoSize = True}
             f2.Dock = DockStyle.Fill
             FrmPrincipalV2.PnlGlobal.Controls.Add(f2)
             f2.Show()
 
         Else
-            Dim f2 As New FrmTaxasV2 With {.TopLevel = False, .AutoSize = True}
+            Dim f2 As New FrmModosPagamentoV2 With {.TopLevel = False, .AutoSize = True}
             f2.Dock = DockStyle.Fill
             FrmPrincipalV2.PnlGlobal.Controls.Add(f2)
             f2.Show()
