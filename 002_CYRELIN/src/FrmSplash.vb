@@ -57,8 +57,12 @@ Public Class FrmSplash
         End If
 
         If running Then
+            ' A second copy does nothing else: the designer's timers (all in components) would tick under the
+            ' message and open its login, and the rest of this Load would run the updater and the backups.
+            components.Dispose()
             MsgBox(ClsIdioma.Traducoes("O Software CYRELIN já está em execução!"), MsgBoxStyle.Information, ClsIdioma.Traducoes("INFORMAÇÃO"))
             Me.Close()
+            Exit Sub
         Else
         End If
 
