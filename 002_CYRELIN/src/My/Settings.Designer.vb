@@ -41,9 +41,9 @@ Namespace My
         End Property
         
         'Mono's LocalFileSettingsProvider writes every setting it has loaded, and one still at its default
-        '(not yet given a value) as an empty value, which a string then reads back: the first Save would
-        'leave PortaLigacao, NomeLogin ... empty in user.config. Each loaded setting is given its own value
-        'first, so its default is written.
+        '(read or not, but never given a value) as an empty value, which a string then reads back: the first
+        'Save left PortaLigacao, NomeLogin, ApagarCopias ... empty in user.config. Each loaded setting is
+        'given its own value first, so its default is written.
         Public Overrides Sub Save()
             For Each Valor As Global.System.Configuration.SettingsPropertyValue In PropertyValues
                 Valor.PropertyValue = Valor.PropertyValue
