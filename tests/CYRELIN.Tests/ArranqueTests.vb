@@ -1,3 +1,5 @@
+Imports System.IO
+
 ''' <summary>The program's start (FrmSplash, its database and tables) and the login of FrmLoginV2.</summary>
 <Collection("Programa")>
 Public Class ArranqueTests
@@ -35,4 +37,44 @@ Public Class ArranqueTests
         Assert.NotNull(aberto)
         Assert.NotNull(Programa.Aberto(Of CYRELIN.FrmOrganigramaV3)())
     End Sub
+
+    ''' <summary>
+    ''' A second copy of the program, started beside one that runs (both real processes from a folder of their
+    ''' own, as in AtualizacaoTests): it says so and ends, and leaves alone the first one, the backups in
+    ''' BD\BACKUPS and the firmware server (its updater does not run).
+    ''' </summary>
+    <Fact>
+    Public Sub SegundaCopiaAvisaQueJaEstaEmExecucaoETermina()
+        Dim pasta = AtualizacaoTests.Instalar()
+        Dim exe = Path.Combine(pasta, "CYRELIN.exe")
+        Dim backups = Path.Combine(pasta, "BD", "BACKUPS")
+        Dim pedidos = Path.Combine(Environment.GetEnvironmentVariable("CYRELIN_STATE"), "firmware.log")
+        Try
+            AtualizacaoTests.Publicar(exe, File.GetLastWriteTime(exe))
+            Dim primeiro = AtualizacaoTests.Iniciar(exe)
+            Assert.True(Programa.Esperar(Function() File.Exists(Path.Combine(pasta, "CYRELIN.ini")), 180), "login")
+            File.WriteAllText(Path.Combine(backups, "CYRELIN_20240101_000000.zip"), "")
+            Dim copias = Directory.GetFiles(backups)
+            Dim antes = Janelas("CYRELIN - V")
+            Dim nPedidos = File.ReadAllLines(pedidos).Length
+
+            Dim segundo = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .WorkingDirectory = pasta})
+            Assert.True(Programa.Esperar(Function() AtualizacaoTests.Janela("INFORMA") <> "", 60), "mensagem")
+            ' Under the message its splash opens no login.
+            Assert.False(Programa.Esperar(Function() Janelas("CYRELIN - V").Except(antes).Any(), 5), "login da segunda")
+            AtualizacaoTests.Xdotool("windowfocus --sync " & AtualizacaoTests.Janela("INFORMA"))
+            AtualizacaoTests.Xdotool("key Return")
+
+            Assert.True(segundo.WaitForExit(20000), "segunda em execução")
+            Assert.False(primeiro.HasExited)
+            Assert.Equal(copias, Directory.GetFiles(backups))
+            Assert.Equal(nPedidos, File.ReadAllLines(pedidos).Length)
+        Finally
+            AtualizacaoTests.Terminar(pasta)
+        End Try
+    End Sub
+
+    Private Shared Function Janelas(Nome As String) As String()
+        Return AtualizacaoTests.Xdotool("search --onlyvisible --name """ & Nome & """").Split(ChrW(10)).Where(Function(j) j <> "").ToArray()
+    End Function
 End Class

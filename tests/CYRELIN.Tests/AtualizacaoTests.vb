@@ -75,7 +75,7 @@ Public Class AtualizacaoTests
 
     ''' <summary>A copy of the program as installed: CYRELIN.exe with what it loads, OUTROS with the updater,
     ''' and BD\BACKUPS as an earlier start left it. The login (FrmLoginV2) writes CYRELIN.ini there as it opens.</summary>
-    Private Shared Function Instalar() As String
+    Friend Shared Function Instalar() As String
         Dim pasta = Path.Combine(Path.GetTempPath(), "cyrelin-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(pasta, "OUTROS"))
         Directory.CreateDirectory(Path.Combine(pasta, "BD", "BACKUPS"))
@@ -89,7 +89,7 @@ Public Class AtualizacaoTests
     End Function
 
     ''' <summary>Publishes a release on the firmware stand-in: a zip holding Exe as CYRELIN.exe, dated Data.</summary>
-    Private Shared Sub Publicar(Exe As String, Data As Date)
+    Friend Shared Sub Publicar(Exe As String, Data As Date)
         Directory.CreateDirectory(Path.GetDirectoryName(Lancamento))
         File.Delete(Lancamento)
         Using zip = ZipFile.Open(Lancamento, ZipArchiveMode.Create)
@@ -101,7 +101,7 @@ Public Class AtualizacaoTests
         End Using
     End Sub
 
-    Private Shared Function Iniciar(Exe As String) As Process
+    Friend Shared Function Iniciar(Exe As String) As Process
         ' The splash stops at "already running" and the updater ends every CYRELIN it sees: another CYRELIN
         ' on this machine (a run beside this one that shares its process list) makes the test meaningless.
         Assert.False(Processos(Function(a) Path.GetFileName(a) = "CYRELIN.exe").Any(), "outro CYRELIN em execução nesta máquina")
@@ -109,7 +109,7 @@ Public Class AtualizacaoTests
     End Function
 
     ''' <summary>Ends what runs from the copy, deletes it and publishes the installed release again.</summary>
-    Private Shared Sub Terminar(Pasta As String)
+    Friend Shared Sub Terminar(Pasta As String)
         For Each p In Processos(Function(a) a.StartsWith(Pasta))
             p.Kill()
             p.WaitForExit(5000)
@@ -132,11 +132,11 @@ Public Class AtualizacaoTests
     End Function
 
     ''' <summary>The first visible window whose name holds Nome, or "".</summary>
-    Private Shared Function Janela(Nome As String) As String
+    Friend Shared Function Janela(Nome As String) As String
         Return Xdotool("search --onlyvisible --name """ & Nome & """").Split(ChrW(10)).First()
     End Function
 
-    Private Shared Function Xdotool(Argumentos As String) As String
+    Friend Shared Function Xdotool(Argumentos As String) As String
         Using x = Process.Start(New ProcessStartInfo("xdotool", Argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             Dim saida = x.StandardOutput.ReadToEnd()
             x.WaitForExit()
