@@ -39,6 +39,21 @@ if [ -z "${DISPLAY:-}" ]; then
   unset _d
 fi
 export MONO_IOMAP=all LANG=pt_PT.UTF-8 LC_ALL=pt_PT.UTF-8
+# The forms are laid out in Microsoft Sans Serif and Segoe UI (AutoScaleMode.Font, 6x13). Debian has
+# neither and would give DejaVu Sans (7x14), so every form would grow by about 7/6. They are aliased
+# to Liberation Sans (fonts-liberation, Arial's metrics, 6x13 again) on top of the system's fonts.conf.
+cat >"$CYRELIN_STATE/fonts.conf" <<'EOF'
+<?xml version="1.0"?>
+<!DOCTYPE fontconfig SYSTEM "urn:fontconfig:fonts.dtd">
+<fontconfig>
+  <include ignore_missing="yes">/etc/fonts/fonts.conf</include>
+  <alias binding="same"><family>Microsoft Sans Serif</family><prefer><family>Liberation Sans</family></prefer></alias>
+  <alias binding="same"><family>Segoe UI</family><prefer><family>Liberation Sans</family></prefer></alias>
+  <alias binding="same"><family>Segoe UI Semibold</family><prefer><family>Liberation Sans</family></prefer></alias>
+  <alias binding="same"><family>Segoe UI Black</family><prefer><family>Liberation Sans</family></prefer></alias>
+</fontconfig>
+EOF
+export FONTCONFIG_FILE="$CYRELIN_STATE/fonts.conf"
 export http_proxy=http://127.0.0.1:8079 no_proxy=127.0.0.1,localhost
 for _i in $(seq 1 100); do
   (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && (exec 3<>/dev/tcp/127.0.0.1/7878) 2>/dev/null && break
