@@ -41,5 +41,13 @@ Partial Public Class FrmPrincipalV2
 
     Friend Shared MyInstance As FrmPrincipalV2
 
+    ''' <summary>
+    ''' The openers put each screen in PnlGlobal with Dock = Fill and AutoSize = True. Windows keeps a
+    ''' docked form to the docked bounds; Mono grows an AutoSize form to its preferred size, so its
+    ''' right-anchored controls fell outside the window. A form put here is kept to PnlGlobal.
+    ''' </summary>
+    Private Sub PnlGlobal_ControlAdded(sender As Object, e As ControlEventArgs) Handles PnlGlobal.ControlAdded
+        If TypeOf e.Control Is Form Then e.Control.AutoSize = False
+    End Sub
 
 End Class
