@@ -44,10 +44,12 @@ Partial Public Class FrmPrincipalV2
     ''' <summary>
     ''' The openers put each screen in PnlGlobal with Dock = Fill and AutoSize = True. Windows keeps a
     ''' docked form to the docked bounds; Mono grows an AutoSize form to its preferred size, so its
-    ''' right-anchored controls fell outside the window. A form put here is kept to PnlGlobal.
+    ''' right-anchored controls fell outside the window. A form put here is kept to PnlGlobal once it is
+    ''' shown: shrunk before, Mono would leave its hidden right-anchored controls (GRAVAR until NOVO) where
+    ''' the designer put them.
     ''' </summary>
     Private Sub PnlGlobal_ControlAdded(sender As Object, e As ControlEventArgs) Handles PnlGlobal.ControlAdded
-        If TypeOf e.Control Is Form Then e.Control.AutoSize = False
+        If TypeOf e.Control Is Form Then AddHandler CType(e.Control, Form).Shown, Sub(f, a) CType(f, Form).AutoSize = False
     End Sub
 
 End Class

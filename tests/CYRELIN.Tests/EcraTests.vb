@@ -6,24 +6,38 @@
 <Collection("Programa")>
 Public Class EcraTests
 
-    ''' <summary>The screens in the panel that lie outside it, or whose controls (docked panels,
-    ''' anchored buttons) do.</summary>
+    ''' <summary>The visible controls of the screens in the panel that are laid out to their container's
+    ''' right edge (docked or anchored right) and end past it: the screen past PnlGlobal, a docked panel
+    ''' past the screen, a button past its panel. A separator drawn from left of its container overflows
+    ''' by design.</summary>
     Private Shared Function Fora(Painel As Panel) As String()
-        Dim Area = Painel.ClientRectangle
-        Return Painel.Controls.OfType(Of Form).Where(Function(f) f.Visible).
-            SelectMany(Function(f) f.Controls.Cast(Of Control).Where(Function(c) c.Visible).Select(Function(c) New With {.Nome = f.Name & "." & c.Name, .Limites = New Rectangle(f.Left + c.Left, f.Top + c.Top, c.Width, c.Height)}).
-                           Concat({New With {.Nome = f.Name, .Limites = f.Bounds}})).
-            Where(Function(c) Not Area.Contains(c.Limites)).Select(Function(c) c.Nome & " " & c.Limites.ToString()).ToArray()
+        Dim Lista As New List(Of String)
+        Dim Ver As Action(Of Control) = Sub(c)
+                                            If Not c.Visible Then Return
+                                            Dim Area = c.Parent.ClientRectangle
+                                            If (c.Dock <> DockStyle.None OrElse (c.Anchor And AnchorStyles.Right) <> 0) AndAlso c.Left >= 0 AndAlso (c.Right > Area.Width OrElse c.Bottom > Area.Height) Then
+                                                Lista.Add(c.Parent.Name & "." & c.Name & " " & c.Bounds.ToString() & " em " & Area.Size.ToString())
+                                            End If
+                                            For Each Filho As Control In c.Controls
+                                                Ver(Filho)
+                                            Next
+                                        End Sub
+        For Each Ecra In Painel.Controls.OfType(Of Form)()
+            Ver(Ecra)
+        Next
+        Return Lista.ToArray()
     End Function
 
     <Fact>
     Public Sub EcrasAbertosDosMenusCabemNoPnlGlobal()
         Dim Principal = Programa.Entrar()
-        ' The side menu, home (the org chart) and its Adicionar Loja, the gear, and Outros > Modo de Pagamento.
+        ' The side menu, home (the org chart), its Adicionar Loja and there NOVO (which shows GRAVAR),
+        ' the gear, and Outros > Modo de Pagamento.
         Dim Entradas As New List(Of Func(Of Object)) From {
             Function() Principal.BtnArtigos, Function() Principal.BtnFamilias, Function() Principal.BtnUnidades,
             Function() Principal.BtnTaxas, Function() Principal.BtnVisualizacao, Function() Principal.BtnImportacaoArtigos,
             Function() Principal.PBHome, Function() Principal.PnlGlobal.Controls.OfType(Of CYRELIN.FrmOrganigramaV3).Last().LblAddLoja,
+            Function() Principal.PnlGlobal.Controls.OfType(Of CYRELIN.FrmLojasV2).Single().LblNovo,
             Function() Principal.PBConfig, Function() Principal.BtnOutros, Function() Principal.LblModoPagamento}
         Try
             Programa.Fazer(Sub() Principal.BtnOutros.Visible = True)
