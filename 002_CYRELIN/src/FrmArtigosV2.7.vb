@@ -273,10 +273,10 @@ Partial Public Class FrmArtigosV2
     Private Sub DGVFamiliasEscolha_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamiliasEscolha.CellEnter
         Try
             If Me.DGVFamiliasEscolha.RowCount > 0 Then
-                ' This relies on the first and second selected cells being CODFAMILIA and
-                ' NOMEFAMILIA, in the order the query returns them.
-                TxtControloF2.Text = Me.DGVFamiliasEscolha.SelectedCells.Item(0).Value
-                TxtControloFNome2.Text = Me.DGVFamiliasEscolha.SelectedCells.Item(1).Value
+                ' The current row's code and name, read by column name from its bound row (the
+                ' order of the selected cells is the runtime's: under Mono the name came first).
+                TxtControloF2.Text = Me.DGVFamiliasEscolha.CurrentRow.DataBoundItem("CodFamilia").ToString()
+                TxtControloFNome2.Text = Me.DGVFamiliasEscolha.CurrentRow.DataBoundItem("NomeFamilia").ToString()
                 Dim selecao As Integer = Me.DGVFamiliasEscolha.CurrentCell.RowIndex
                 VSelecao2 = selecao
             Else

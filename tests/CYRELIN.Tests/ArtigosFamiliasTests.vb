@@ -144,6 +144,50 @@ Public Class ArtigosFamiliasTests
         End Try
     End Sub
 
+    ''' <summary>A click on a grid that makes no other cell current (the row clicked is current already): its MouseClick only.</summary>
+    Private Shared Sub ClicarGrelha(Grelha As DataGridView)
+        Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+    End Sub
+
+    <Fact>
+    Public Sub EscolhaDeFamiliaDaAoArtigoOCodigoEAFamiliaListaO()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Artigo = CodigoLivre("ARTIGOS", "CODIGO")
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia) VALUES (@p0, @p1, @p2)", Familia, Empresa, "Talho " & Familia)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnArtigos))
+            Dim Artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Artigos.LblNovo)
+                               Artigos.TxtCodigo.Text = Artigo
+                               Artigos.TxtDescricao.Text = "Bife"
+                               Artigos.TxtPreco1.Text = "9,5"
+                               Programa.Clicar(Artigos.PBFamVer)
+                           End Sub)
+            ' A click on the picker's first row, current since it opened, gives the article that family's code and name.
+            Dim Primeira = Programa.Ler(Function() {CStr(Artigos.DGVFamiliasEscolha.Rows(0).DataBoundItem("CodFamilia")), CStr(Artigos.DGVFamiliasEscolha.Rows(0).DataBoundItem("NomeFamilia"))})
+            ClicarGrelha(Artigos.DGVFamiliasEscolha)
+            Assert.Equal(Primeira, Programa.Ler(Function() {Artigos.TxtFam.Text, Artigos.TxtDescFamilia.Text}))
+
+            ' Another row, clicked: its code goes with the saved article, and the family's entry in the list lists it.
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.PBFamVer))
+            Escolher(Artigos.DGVFamiliasEscolha, "DataGridViewTextBoxColumn2", Familia, "DataGridViewTextBoxColumn1")
+            ClicarGrelha(Artigos.DGVFamiliasEscolha)
+            Assert.Equal({Familia, "Talho " & Familia}, Programa.Ler(Function() {Artigos.TxtFam.Text, Artigos.TxtDescFamilia.Text}))
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.LblGravar))
+            Assert.Equal("Artigo inserido com sucesso!", Programa.UltimaMensagem())
+            Assert.Equal(Familia, CStr(Programa.Consultar("SELECT FAMILIA FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)(0)))
+            Escolher(Artigos.DGVFamilias, "CodFamilia", Familia, "NomeFamilia")
+            ClicarGrelha(Artigos.DGVFamilias)
+            Assert.Equal({Artigo}, Valores(Artigos.DGVArtigos, "Codigo"))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub VisualizacaoLigaEDesligaUmaFamiliaNumTerminal()
         Dim Principal = Programa.Entrar()
