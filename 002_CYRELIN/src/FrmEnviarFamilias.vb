@@ -825,10 +825,10 @@ Public Class FrmEnviarFamilias
 
     Private Sub DGVFamilias_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamilias.CellClick
 
-        ' Index 2 is the column that toggles the tick. DGVFamilias_CellMouseEnter uses the same
-        ' index for the hand cursor, so both must change together if the grid's column order
-        ' changes.
-        If e.ColumnIndex = 2 Then
+        ' The tick column (FAMILIASELECT) toggles the tick. It is found by name: its index depends
+        ' on where the runtime puts the bound columns (under Mono index 2 is the hidden CodEmpresa).
+        ' DGVFamilias_CellMouseEnter tests the same column for the hand cursor.
+        If e.ColumnIndex >= 0 AndAlso DGVFamilias.Columns(e.ColumnIndex).Name = "FAMILIASELECT" Then
 
             ' A DBNull in FAMILIASELECT gives an empty string here, and CBool("") throws. "True",
             ' "False" and numeric strings convert.
@@ -992,11 +992,11 @@ Public Class FrmEnviarFamilias
     End Sub
 
     ''' <summary>
-    ''' The hand cursor shows only over index 2, the column DGVFamilias_CellClick treats as the
-    ''' toggle.
+    ''' The hand cursor shows only over the tick column (FAMILIASELECT), the column
+    ''' DGVFamilias_CellClick treats as the toggle.
     ''' </summary>
     Private Sub DGVFamilias_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamilias.CellMouseEnter
-        If e.ColumnIndex = 2 Then
+        If e.ColumnIndex >= 0 AndAlso DGVFamilias.Columns(e.ColumnIndex).Name = "FAMILIASELECT" Then
             Cursor = Cursors.Hand
         Else
             Cursor = Cursors.Default

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Net
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -75,6 +76,43 @@ Public Class TerminaisTests
     Private Shared Function Contar(Sql As String, ParamArray Valores() As Object) As Integer
         Return CInt(Programa.Consultar(Sql, Valores).Rows(0)(0))
     End Function
+
+    ''' <summary>A click on a grid cell: the cell becomes current, then CellClick.</summary>
+    Private Shared Sub ClicarCelula(Grelha As DataGridView, Linha As DataGridViewRow, Coluna As String)
+        Programa.Fazer(Sub()
+                           Grelha.CurrentCell = Linha.Cells(Coluna)
+                           GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, New Object() {New DataGridViewCellEventArgs(Grelha.Columns(Coluna).Index, Linha.Index)})
+                       End Sub)
+    End Sub
+
+    Private Shared Function Linha(Grelha As DataGridView, Coluna As String, Valor As String) As DataGridViewRow
+        Return Programa.Ler(Function() Grelha.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(Coluna).Value) = Valor))
+    End Function
+
+    <Fact>
+    Public Sub EnviarFamiliasMarcaUmaFamilia()
+        Dim principal = Programa.Entrar()
+        Dim emp = Empresa()
+        Dim familias = {ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA"), ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA")}
+        For Each f In familias
+            Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA, ENVIAR, FAMILIASELECT) VALUES (@p0, @p1, @p2, 1, 0)", f, emp, "Editada " & f)
+        Next
+        Dim marcadas = Function() Programa.Consultar("SELECT CODFAMILIA FROM FAMILIAS WHERE CODEMPRESA = @p0 AND CODFAMILIA IN (@p1, @p2) AND FAMILIASELECT = 1", emp, familias(0), familias(1)).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnFamilias)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)().LblEnviar)
+            Dim ecra = Programa.Aberto(Of CYRELIN.FrmEnviarFamilias)()
+            ' The family's own tick marks it, and it alone; a second click unmarks it.
+            ClicarCelula(ecra.DGVFamilias, Linha(ecra.DGVFamilias, "CodFamilia", familias(1)), "FAMILIASELECT")
+            Assert.Equal({familias(1)}, marcadas())
+            ClicarCelula(ecra.DGVFamilias, Linha(ecra.DGVFamilias, "CodFamilia", familias(1)), "FAMILIASELECT")
+            Assert.Empty(marcadas())
+            Programa.Fazer(Sub() Programa.Clicar(ecra.LblVoltar))
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", familias(0), familias(1))
+        End Try
+    End Sub
 
     <Fact>
     Public Sub EnviaArtigosDoEcraDeArtigos()
