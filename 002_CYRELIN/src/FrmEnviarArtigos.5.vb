@@ -304,13 +304,13 @@ Partial Public Class FrmEnviarArtigos
 
 #Region "Acçao aquando clique na celula 'ENVIAR'"
     ''' <summary>
-    ''' Only column indexes 6 and 8 get the hand cursor; adding, removing or reordering grid columns
-    ''' changes which cells this matches.
+    ''' Only the Details and Prices ticks (SelectedDet, SelectedPr), the columns
+    ''' DGVArtigos_CellClick toggles, get the hand cursor; they are found by name.
     ''' </summary>
     Private Sub DGVArtigos_CellMouseEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVArtigos.CellMouseEnter
 
         'Para saber qual é a Coluna
-        If e.ColumnIndex = 6 Or e.ColumnIndex = 8 Then
+        If e.ColumnIndex >= 0 AndAlso (DGVArtigos.Columns(e.ColumnIndex).Name = "SelectedDet" Or DGVArtigos.Columns(e.ColumnIndex).Name = "SelectedPr") Then
             Cursor = Cursors.Hand
         Else
             Cursor = Cursors.Default

@@ -114,12 +114,13 @@ Partial Public Class FrmEnviarArtigos
     '**************************************************************************
 
     Private Sub DGVArtigos_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVArtigos.CellClick
-        ' A click in column 6 toggles SELECTEDDET and a click in column 8 toggles SELECTEDPR. This
-        ' empty branch keeps column 8 out of the ElseIf, so only the second block below handles
-        ' it. Any other column does nothing. The indexes count from zero and follow the grid's
-        ' column order, so reordering columns changes which flag a click writes.
-        If e.ColumnIndex = 8 Then
-        ElseIf e.ColumnIndex = 6 Then
+        ' A click in the Details tick (SelectedDet) toggles SELECTEDDET and a click in the Prices
+        ' tick (SelectedPr) toggles SELECTEDPR. This empty branch keeps SelectedPr out of the
+        ' ElseIf, so only the second block below handles it. Any other column does nothing. The
+        ' columns are found by name: their indexes depend on where the runtime puts the bound
+        ' columns (under Mono 6 and 8 are Flg_Preco and the filler Column2).
+        If e.ColumnIndex >= 0 AndAlso DGVArtigos.Columns(e.ColumnIndex).Name = "SelectedPr" Then
+        ElseIf e.ColumnIndex >= 0 AndAlso DGVArtigos.Columns(e.ColumnIndex).Name = "SelectedDet" Then
             ' CBool works on the cell text, so "True"/"False" and numeric text such as "0" or "1"
             ' both convert. A DBNull cell gives "" and CBool then throws, so this flag must never
             ' be NULL for an item shown in the grid.
@@ -165,9 +166,10 @@ Partial Public Class FrmEnviarArtigos
                 MyCnnRefreshDet.Open()
                 MySqlCmdDet = New SqlCommand(StrQueryDet, MyCnnRefreshDet)
                 MySqlCmdDet.Parameters.AddWithValue("@CodEmpresa", MdlGeral.NEmpresa())
-                ' @Familia is filled from the clicked item's CODIGO. This column 6 reload filters
-                ' by FAMILIA, while the column 8 reload below loads the whole company.
-                MySqlCmdDet.Parameters.AddWithValue("@Familia", If(Codigo, String.Empty))
+                ' @Familia is the family chosen in DGVFamilias (TxtControloF). This SelectedDet
+                ' reload filters by FAMILIA, while the SelectedPr reload below loads the whole
+                ' company.
+                MySqlCmdDet.Parameters.AddWithValue("@Familia", TxtControloF.Text)
                 MySqlDAdapterDet = New SqlDataAdapter(MySqlCmdDet)
                 MySqlCBDet = New SqlCommandBuilder(MySqlDAdapterDet)
 
@@ -217,9 +219,11 @@ Partial Public Class FrmEnviarArtigos
                             & ClsIdioma.Traducoes("Seleccionados") & " " & ClsIdioma.Traducoes("de") & " " & MdlGeral.TGlobalArtigos() & " " & ClsIdioma.Traducoes("Artigos")
                 End If
 
-                ' Called last, after the grid and counter are rebuilt. It passes Nothing as the
-                ' event argument, so that handler must not read its mouse arguments.
-                DGVFamilias_MouseDoubleClick(DGVFamilias, Nothing)
+                ' Called last, after the grid and counter are rebuilt: the list is read again as
+                ' the screen shows it (its view, search and chosen family), so it is kept. The
+                ' family click handler would filter on DGVFamilias' current row, the first one
+                ' when no family was chosen.
+                FilterDataA(TxtProcurarArtigos.Text)
             Else
                 Dim MyCnnUpd = New SqlConnection(ClsLigacaoSql.StrQueryLig)
                 Dim MySqlCmdUpd = New SqlCommand("UPDATE ARTIGOS SET SELECTEDDET = 1 WHERE CODEMPRESA = @CodEmpresa AND CODIGO = @Codigo", MyCnnUpd)
@@ -249,7 +253,7 @@ Partial Public Class FrmEnviarArtigos
                 MyCnnRefreshDet.Open()
                 MySqlCmdDet = New SqlCommand(StrQueryDet, MyCnnRefreshDet)
                 MySqlCmdDet.Parameters.AddWithValue("@CodEmpresa", MdlGeral.NEmpresa())
-                MySqlCmdDet.Parameters.AddWithValue("@Familia", If(Codigo, String.Empty))
+                MySqlCmdDet.Parameters.AddWithValue("@Familia", TxtControloF.Text)
                 MySqlDAdapterDet = New SqlDataAdapter(MySqlCmdDet)
                 MySqlCBDet = New SqlCommandBuilder(MySqlDAdapterDet)
 
@@ -286,14 +290,14 @@ Partial Public Class FrmEnviarArtigos
                             & ClsIdioma.Traducoes("Seleccionados") & " " & ClsIdioma.Traducoes("de") & " " & MdlGeral.TGlobalArtigos() & " " & ClsIdioma.Traducoes("Artigos")
                 End If
 
-                DGVFamilias_MouseDoubleClick(DGVFamilias, Nothing)
+                FilterDataA(TxtProcurarArtigos.Text)
             End If
         End If
 
-        If e.ColumnIndex = 8 Then
-            ' This is the same toggle as column 6, applied to SELECTEDPR. The reload in this block
-            ' has no FAMILIA filter, so the grid lists every item of the company that matches the
-            ' current view.
+        If e.ColumnIndex >= 0 AndAlso DGVArtigos.Columns(e.ColumnIndex).Name = "SelectedPr" Then
+            ' This is the same toggle as SelectedDet's, applied to SELECTEDPR. The reload in this
+            ' block has no FAMILIA filter, so the grid lists every item of the company that matches
+            ' the current view, until FilterDataA reads the list as the screen shows it.
             Dim IsSelectedPr As Boolean = CBool(DGVArtigos.CurrentRow.Cells("SELECTEDPR").Value.ToString())
             Dim Codigo As String = DGVArtigos.CurrentRow.Cells("CODIGO").Value
             If IsSelectedPr = True Then
@@ -361,7 +365,7 @@ Partial Public Class FrmEnviarArtigos
                             & ClsIdioma.Traducoes("Seleccionados") & " " & ClsIdioma.Traducoes("de") & " " & MdlGeral.TGlobalArtigos() & " " & ClsIdioma.Traducoes("Artigos")
                 End If
 
-                DGVFamilias_MouseDoubleClick(DGVFamilias, Nothing)
+                FilterDataA(TxtProcurarArtigos.Text)
             Else
                 Dim MyCnnUpd = New SqlConnection(ClsLigacaoSql.StrQueryLig)
                 Dim MySqlCmdUpd = New SqlCommand("UPDATE ARTIGOS SET SELECTEDPR = 1 WHERE CODEMPRESA = @CodEmpresa AND CODIGO = @Codigo", MyCnnUpd)
@@ -427,7 +431,7 @@ Partial Public Class FrmEnviarArtigos
                             & ClsIdioma.Traducoes("Seleccionados") & " " & ClsIdioma.Traducoes("de") & " " & MdlGeral.TGlobalArtigos() & " " & ClsIdioma.Traducoes("Artigos")
                 End If
 
-                DGVFamilias_MouseDoubleClick(DGVFamilias, Nothing)
+                FilterDataA(TxtProcurarArtigos.Text)
             End If
         End If
     End Sub

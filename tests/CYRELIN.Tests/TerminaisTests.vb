@@ -115,6 +115,46 @@ Public Class TerminaisTests
     End Sub
 
     <Fact>
+    Public Sub EnviarArtigosMarcaDetalhesEPrecosDeUmArtigoEGuardaALista()
+        Dim principal = Programa.Entrar()
+        Dim emp = Empresa()
+        ' Two families: the articles are in the second, so it is not the families list's first row.
+        Dim familias = {ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA"), ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA")}
+        Dim artigos = {ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO"), ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")}
+        For Each f In familias
+            Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA) VALUES (@p0, @p1, @p2)", f, emp, "Familia " & f)
+        Next
+        For Each a In artigos
+            Programa.Executar("INSERT INTO ARTIGOS (CODIGO, CODEMPRESA, DESIGNACAO, FAMILIA, PRECO1, ENVIAR, SELECTEDDET, FLG_PRECO, SELECTEDPR) VALUES (@p0, @p1, @p2, @p3, 1.5, 1, 0, 0, 0)",
+                              a, emp, "Marcar " & familias(1) & " " & a, familias(1))
+        Next
+        Dim marcas = Function(a As String) Programa.Consultar("SELECT SELECTEDDET, SELECTEDPR FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO = @p1", emp, a).Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0)) & " " & CBool(r(1))).Single()
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnArtigos)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblEnviar)
+            Dim ecra = Programa.Aberto(Of CYRELIN.FrmEnviarArtigos)()
+            ' The edited articles, searched for by their names.
+            Programa.Fazer(Sub() ecra.TxtProcurarArtigos.Text = "Marcar " & familias(1))
+            Dim lista = Function() Programa.Ler(Function() ecra.DGVArtigos.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Codigo").Value)).OrderBy(Function(c) c).ToArray())
+            Dim antes = lista()
+            Assert.Equal(artigos.OrderBy(Function(c) c).ToArray(), antes)
+
+            ' The first article's Details tick, then the second's Prices tick: each marks its own flag, and the list stays.
+            ClicarCelula(ecra.DGVArtigos, Linha(ecra.DGVArtigos, "Codigo", artigos(0)), "SelectedDet")
+            Assert.Equal({"True False", "False False"}, {marcas(artigos(0)), marcas(artigos(1))})
+            Assert.Equal(antes, lista())
+            ClicarCelula(ecra.DGVArtigos, Linha(ecra.DGVArtigos, "Codigo", artigos(1)), "SelectedPr")
+            Assert.Equal({"True False", "False True"}, {marcas(artigos(0)), marcas(artigos(1))})
+            Assert.Equal(antes, lista())
+            Programa.Fazer(Sub() Programa.Clicar(ecra.LblVoltar))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", artigos(0), artigos(1))
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", familias(0), familias(1))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EnviaArtigosDoEcraDeArtigos()
         Dim principal = Programa.Entrar()
         Servidor()
