@@ -73,11 +73,14 @@ Partial Public Class FrmFamiliasV3
 
                 LigacaoProdFornAlt.Close()
                 LigacaoProdFornAlt.Dispose()
+                ' As in the update branch, the edits are saved: binding the grid again below moves
+                ' its current cell, and CellEnter would ask to discard them.
+                BCancelar = False
 
                 Dim CountTotRegistos As Integer
-                ' The row count before reloading becomes the index of the new family after
-                ' reloading. This holds only when the new code sorts after every existing code, as
-                ' a MAXFamilias + 1 code does.
+                ' The row count before reloading is the index of the new family after reloading
+                ' only when its code sorts after every other; the family is therefore read back by
+                ' its code below, and SelecaoGrid selects its row.
                 CountTotRegistos = DGVFamilias.Rows.Count
 
                 '''''''''''''''''''''''''''''''' RECARREGA DGVFAMILIAS
@@ -189,15 +192,16 @@ Partial Public Class FrmFamiliasV3
                 PBCategoria.Visible = True
 
                 DGVFamilias.ClearSelection()
-                ' This index is the row count taken before the reload. It selects the new family
-                ' only if that family sorted last.
+                ' This index is the row count taken before the reload. It is the new family's row
+                ' only if that family sorted last; SelecaoGrid, after the message, selects the
+                ' saved one.
                 DGVFamilias.Rows(CountTotRegistos).Selected = True
 
 
                 Dim ROWDGV As DataGridViewRow = DGVFamilias.Rows(CountTotRegistos)
-                ' The grid holds only code and name, so the full record is read back from the
-                ' database by this code.
-                Dim NumeroCodFamilia As String = ROWDGV.Cells("CodFamilia").Value.ToString
+                ' The grid holds only code and name, so the full record of the family just saved is
+                ' read back from the database by its code, as the sections screen does.
+                Dim NumeroCodFamilia As String = CodFamiliaNova
                 Dim Codigo As String = ""
                 Dim Descricao As String = ""
                 Dim Descricao2 As String = ""

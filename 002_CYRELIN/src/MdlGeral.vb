@@ -742,11 +742,12 @@ Public Module MdlGeral
             Dim Codigo As String = If(Caixas.Length > 0, Caixas(0).Text.Trim, "")
             If Codigo <> "" Then
                 ' A grid listing several companies' rows (the sections) has the record among the
-                ' current company's.
+                ' current company's. A CodEmpresa column its query leaves empty (families, units)
+                ' lists no company.
                 Dim ColEmpresa = DGV.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(c) String.Equals(c.Name, "CodEmpresa", StringComparison.OrdinalIgnoreCase))
                 Dim Empresa As String = If(ColEmpresa Is Nothing, "", NEmpresa())
                 For Each Row As DataGridViewRow In DGV.Rows
-                    If ColEmpresa IsNot Nothing AndAlso (Row.Cells(ColEmpresa.Index).Value & "").Trim <> Empresa Then Continue For
+                    If ColEmpresa IsNot Nothing AndAlso (Row.Cells(ColEmpresa.Index).Value & "").Trim <> "" AndAlso (Row.Cells(ColEmpresa.Index).Value & "").Trim <> Empresa Then Continue For
                     For Each Celula As DataGridViewCell In Row.Cells
                         If Celula.Visible AndAlso Celula.Value IsNot Nothing AndAlso Celula.Value.ToString.Trim = Codigo Then Linha = Row
                     Next

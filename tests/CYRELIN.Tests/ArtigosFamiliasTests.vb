@@ -189,6 +189,38 @@ Public Class ArtigosFamiliasTests
     End Sub
 
     <Fact>
+    Public Sub FamiliaNovaGravadaDaEdicaoSemPerguntaEMostradaNoEditor()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        ' The new family's code sorts between two others', so it is neither the first nor the last row of the reloaded list.
+        Dim Codigos = {CodigoLivre("FAMILIAS", "CODFAMILIA"), CodigoLivre("FAMILIAS", "CODFAMILIA"), CodigoLivre("FAMILIAS", "CODFAMILIA")}.OrderBy(Function(c) CInt(c)).ToArray()
+        Dim Primeira = Codigos(0), Nova = Codigos(1), Existente = Codigos(2)
+        For Each c In {Primeira, Existente}
+            Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Tipo_produto, Categoria) VALUES (@p0, @p1, 'Bebidas', '2', '3')", c, Empresa)
+        Next
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnFamilias))
+            Dim Familias = Programa.Aberto(Of CYRELIN.FrmFamiliasV3)()
+            ' A family in the editor, given another code and name as the user types them: saved as a new family.
+            Escolher(Familias.DGVFamilias, "CodFamilia", Existente, "NomeFamilia")
+            Programa.Fazer(Sub()
+                               Familias.TxtCodigo.Text = Nova
+                               Familias.TxtCodigo.Modified = True
+                               Familias.TxtDescricao.Text = "Frutas"
+                               Familias.TxtDescricao.Modified = True
+                               Programa.Clicar(Familias.LblGravar)
+                           End Sub)
+            Assert.Equal({"Família inserida com sucesso!"}, Programa.Mensagens)
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM FAMILIAS WHERE CODFAMILIA = @p0 AND CODEMPRESA = @p1 AND NOMEFAMILIA = 'Frutas'", Nova, Empresa).Rows.Count)
+            Assert.Equal({Nova, "Frutas"}, Programa.Ler(Function() {Familias.TxtCodigo.Text, Familias.TxtDescricao.Text}))
+            Assert.Equal(Nova, Programa.Ler(Function() CStr(Familias.DGVFamilias.CurrentRow.Cells("CodFamilia").Value)))
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1, @p2)", Primeira, Nova, Existente)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VisualizacaoLigaEDesligaUmaFamiliaNumTerminal()
         Dim Principal = Programa.Entrar()
         Dim Empresa = EmpresaAtual()
