@@ -65,6 +65,9 @@ Partial Public Class FrmUnidadesV2
             cmd.ExecuteNonQuery()
             Sql.Close()
             Sql.Dispose()
+            ' As when editing, the edits are saved: binding the grid again below moves its current
+            ' cell, and CellEnter would ask to discard them.
+            BCancelar = False
 
             '**********************************************************************************************************
             'Prencher DataGridView Unidades

@@ -77,4 +77,26 @@ Public Class EditoresTests
         Programa.Fazer(Sub() f.BtnSim.PerformClick())
         Assert.Equal(0, Programa.Consultar("SELECT * FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 2", emp).Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub UnidadeNovaGravadaDaEdicaoSemPergunta()
+        Dim principal = Programa.Entrar()
+        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
+        Programa.Limpar()
+        Programa.Fazer(Sub() Programa.Clicar(principal.BtnUnidades))
+        Dim f = Programa.Aberto(Of CYRELIN.FrmUnidadesV2)()
+        ' A unit in the editor, given another code and name as the user types them: saved as a new unit.
+        Celula(f.DGVUnidades, 0, "Descricao")
+        Programa.Fazer(Sub()
+                           f.TxtCodigo.Text = "5"
+                           f.TxtCodigo.Modified = True
+                           f.TxtDescricao.Text = "Cx"
+                           f.TxtDescricao.Modified = True
+                           Programa.Clicar(f.LblGravar)
+                       End Sub)
+        Assert.Equal({"Unidade inserida com sucesso!"}, Programa.Mensagens)
+        Assert.Equal("Cx", CStr(Programa.Consultar("SELECT DESCRICAO FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 5", emp).Rows(0)(0)))
+    End Sub
 End Class
