@@ -456,10 +456,10 @@ Partial Public Class FrmArtigosV2
             If DGVArtigos.Columns(e.ColumnIndex).Name = "Enviar" Then
                 If e.Value IsNot Nothing Then
                     ' With the comparison below, True converts to -1, so only a stored -1 shows
-                    ' the dot. A 0, or any other number, gets a 1x1 bitmap so the cell shows no
-                    ' image rather than the number. Selected rows use the _Bra image and other
-                    ' rows the _Ver image.
-                    If CInt(e.Value) = True Then
+                    ' the dot. A 0, any other number or a NULL flag (articles received as new rows
+                    ' have none) gets a 1x1 bitmap so the cell shows no image rather than the
+                    ' number. Selected rows use the _Bra image and other rows the _Ver image.
+                    If Not IsDBNull(e.Value) AndAlso CInt(e.Value) = True Then
                         e.Value = My.Resources.circulo_5x5_Bra
                     Else
                         e.Value = New Bitmap(1, 1)
@@ -468,7 +468,7 @@ Partial Public Class FrmArtigosV2
             End If
             If DGVArtigos.Columns(e.ColumnIndex).Name = "Flg_Preco" Then
                 If e.Value IsNot Nothing Then
-                    If CInt(e.Value) = True Then
+                    If Not IsDBNull(e.Value) AndAlso CInt(e.Value) = True Then
                         e.Value = My.Resources.circulo_5x5_Bra
                     Else
                         e.Value = New Bitmap(1, 1)
@@ -479,7 +479,7 @@ Partial Public Class FrmArtigosV2
             fonte = New Font(DGVArtigos.Font, FontStyle.Bold)
             If DGVArtigos.Columns(e.ColumnIndex).Name = "Enviar" Then
                 If e.Value IsNot Nothing Then
-                    If CInt(e.Value) = True Then
+                    If Not IsDBNull(e.Value) AndAlso CInt(e.Value) = True Then
                         e.Value = My.Resources.circulo_5x5_Ver
                     Else
                         e.Value = New Bitmap(1, 1)
@@ -488,7 +488,7 @@ Partial Public Class FrmArtigosV2
             End If
             If DGVArtigos.Columns(e.ColumnIndex).Name = "Flg_Preco" Then
                 If e.Value IsNot Nothing Then
-                    If CInt(e.Value) = True Then
+                    If Not IsDBNull(e.Value) AndAlso CInt(e.Value) = True Then
                         e.Value = My.Resources.circulo_5x5_Ver
                     Else
                         e.Value = New Bitmap(1, 1)

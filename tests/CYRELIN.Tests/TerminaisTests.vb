@@ -90,6 +90,34 @@ Public Class TerminaisTests
     End Function
 
     <Fact>
+    Public Sub ArtigosRecebidosNovosListadosNoEcraDeArtigos()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Dim codigos = {ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO"), ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")}
+        Pedir("POST", "/year/artigos", "[" & String.Join(",", codigos.Select(Function(c) "{""codigo"": """ & c & """, ""designacao"": ""Novo " & c & """, ""familia"": ""2"", ""preco1"": ""3.10"", ""n_iva"": ""1""}")) & "]")
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnArtigos)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblReceber)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmReceberArtigos)().LblReceber)
+            EsperarMensagem("Artigos recebidos com sucesso!")
+            ' New rows: the MERGE leaves their flags NULL.
+            Assert.Equal(2, Contar("SELECT COUNT(*) FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO IN (@p1, @p2) AND FLG_PRECO IS NULL", emp, codigos(0), codigos(1)))
+            Abrir(Programa.Aberto(Of CYRELIN.FrmReceberArtigos2)().LblConcluir)
+
+            ' The articles screen lists them, their flags drawn as not set.
+            Dim artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            For Each c In codigos
+                Dim r = Linha(artigos.DGVArtigos, "Codigo", c)
+                Assert.Equal({1, 1}, Programa.Ler(Function() {CType(r.Cells("Enviar").FormattedValue, Image).Width, CType(r.Cells("Flg_Preco").FormattedValue, Image).Width}))
+            Next
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", codigos(0), codigos(1))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EnviarFamiliasMarcaUmaFamilia()
         Dim principal = Programa.Entrar()
         Dim emp = Empresa()
