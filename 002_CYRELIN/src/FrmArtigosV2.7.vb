@@ -118,6 +118,9 @@ Partial Public Class FrmArtigosV2
             ' Only the text after the last "-" is kept, including any space that follows the dash.
             ' Text with no "-" passes through whole.
             veloridos = veloridos.Split("-").Last
+            ' A description of "%" alone (TxtIVA_Leave on a code TAXAS lacks) leaves no rate, and
+            ' an empty rate is no number for TAXA: it searches for 0, as no description does.
+            If veloridos.Trim() = "" Then veloridos = "0"
         Else
             ' With no description, the lookup searches for a rate of 0.
             veloridos = "0"
@@ -509,8 +512,9 @@ Partial Public Class FrmArtigosV2
         If TxtDescIva.Text.Trim() <> "" Then
             veloridos = TxtDescIva.Text.Replace(",", ".")
             ' Only the trailing "%" is removed and there is no split on "-", so any text before
-            ' the rate is sent to @Taxa as well.
+            ' the rate is sent to @Taxa as well. A "%" alone leaves no rate: 0 is searched for.
             veloridos = veloridos.Substring(0, veloridos.Length - 1)
+            If veloridos.Trim() = "" Then veloridos = "0"
         Else
             veloridos = "0"
         End If

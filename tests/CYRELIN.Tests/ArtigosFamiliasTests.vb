@@ -221,6 +221,40 @@ Public Class ArtigosFamiliasTests
     End Sub
 
     <Fact>
+    Public Sub EscolhaDeIvaPreencheUmArtigoSemIva()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO"), Taxa = CodigoLivre("TAXAS", "NUMERO")
+        Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', @p1, @p2, 23, 0, 0)", Empresa, Taxa, "Normal " & Taxa)
+        ' No rate has the article's number 0.
+        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Sal', '1', 0, '1,00', 0, 0)", Empresa, Artigo)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnArtigos))
+            Dim Artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            Escolher(Artigos.DGVArtigos, "Codigo", Artigo, "Designacao")
+            ' Leaving the rate's box checks its number: unknown, the description becomes "%".
+            Programa.Fazer(Sub() GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Artigos.TxtIva, New Object() {EventArgs.Empty}))
+            Assert.Equal({"0", "%"}, Programa.Ler(Function() {Artigos.TxtIva.Text, Artigos.TxtDescIva.Text}))
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.PBIVAGrey))
+            Assert.True(Programa.Ler(Function() Artigos.PnlIVASEscolha.Visible))
+            Programa.Fazer(Sub() Artigos.CmbIVAS.SelectedIndex = Artigos.CmbIVAS.Items.Cast(Of Object).ToList().FindIndex(Function(i) CStr(i).StartsWith("Normal " & Taxa & " (")))
+            Assert.Equal({Taxa, "Normal " & Taxa & " - 23,00 %"}, Programa.Ler(Function() {Artigos.TxtIva.Text, Artigos.TxtDescIva.Text}))
+            ' In edit mode the picker is the other icon: with the number put back to 0 and left, it opens as well.
+            Programa.Fazer(Sub()
+                               Artigos.TxtIva.Text = "0"
+                               GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Artigos.TxtIva, New Object() {EventArgs.Empty})
+                           End Sub)
+            Assert.Equal("%", Programa.Ler(Function() Artigos.TxtDescIva.Text))
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.PBIVAVer))
+            Assert.True(Programa.Ler(Function() Artigos.PBIVAVer.Visible AndAlso Artigos.PnlIVASEscolha.Visible))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
+            Programa.Executar("DELETE FROM TAXAS WHERE NUMERO = @p0", Taxa)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VisualizacaoLigaEDesligaUmaFamiliaNumTerminal()
         Dim Principal = Programa.Entrar()
         Dim Empresa = EmpresaAtual()
