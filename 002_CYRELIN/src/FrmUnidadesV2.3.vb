@@ -439,12 +439,14 @@ Partial Public Class FrmUnidadesV2
             Sql2.Close()
 
             'Preencher a tabela com os nomes corretos e obedencia á Condição
+            ' CASASDECIMAIS too: the boxes are refilled from the current row below, decimals
+            ' included (the grid's CasasDecimais column is hidden).
             Dim DS As DataSet
             Dim SDA As SqlClient.SqlDataAdapter
             Dim SCB As SqlClient.SqlCommandBuilder
             Dim Sqlcom As SqlClient.SqlCommand
             Dim Str As String = StrQueryLig
-            Dim SqlStr As String = "SELECT NUMERO, DESCRICAO FROM " & SQLTabela & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
+            Dim SqlStr As String = "SELECT NUMERO, DESCRICAO, CASASDECIMAIS FROM " & SQLTabela & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
             Dim SqlCon = New SqlClient.SqlConnection(Str)
             Dim DT As DataTable
 

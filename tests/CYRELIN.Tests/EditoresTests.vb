@@ -99,4 +99,20 @@ Public Class EditoresTests
         Assert.Equal({"Unidade inserida com sucesso!"}, Programa.Mensagens)
         Assert.Equal("Cx", CStr(Programa.Consultar("SELECT DESCRICAO FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 5", emp).Rows(0)(0)))
     End Sub
+
+    <Fact>
+    Public Sub UnidadeEliminadaDeixaASeguinteComAsCasasDecimais()
+        Dim principal = Programa.Entrar()
+        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 2, 'Lt', 2, 0, 0)", emp)
+        Programa.Limpar()
+        Programa.Fazer(Sub() Programa.Clicar(principal.BtnUnidades))
+        Dim f = Programa.Aberto(Of CYRELIN.FrmUnidadesV2)()
+        CliqueCelula(f.DGVUnidades, 0, "Column1")
+        Programa.Fazer(Sub() f.BtnSim.PerformClick())
+        Assert.Equal(0, Programa.Consultar("SELECT * FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 1", emp).Rows.Count)
+        Assert.Equal({"2", "Lt", "2"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtCDecimais.Text}))
+    End Sub
 End Class
