@@ -118,6 +118,9 @@ Partial Public Class FrmArtigosV2
             ' Only the text after the last "-" is kept, including any space that follows the dash.
             ' Text with no "-" passes through whole.
             veloridos = veloridos.Split("-").Last
+            ' A description of "%" alone (TxtIVA_Leave on a code TAXAS lacks) leaves no rate, and
+            ' an empty rate is no number for TAXA: it searches for 0, as no description does.
+            If veloridos.Trim() = "" Then veloridos = "0"
         Else
             ' With no description, the lookup searches for a rate of 0.
             veloridos = "0"
@@ -273,10 +276,10 @@ Partial Public Class FrmArtigosV2
     Private Sub DGVFamiliasEscolha_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamiliasEscolha.CellEnter
         Try
             If Me.DGVFamiliasEscolha.RowCount > 0 Then
-                ' This relies on the first and second selected cells being CODFAMILIA and
-                ' NOMEFAMILIA, in the order the query returns them.
-                TxtControloF2.Text = Me.DGVFamiliasEscolha.SelectedCells.Item(0).Value
-                TxtControloFNome2.Text = Me.DGVFamiliasEscolha.SelectedCells.Item(1).Value
+                ' The current row's code and name, read by column name from its bound row (the
+                ' order of the selected cells is the runtime's: under Mono the name came first).
+                TxtControloF2.Text = Me.DGVFamiliasEscolha.CurrentRow.DataBoundItem("CodFamilia").ToString()
+                TxtControloFNome2.Text = Me.DGVFamiliasEscolha.CurrentRow.DataBoundItem("NomeFamilia").ToString()
                 Dim selecao As Integer = Me.DGVFamiliasEscolha.CurrentCell.RowIndex
                 VSelecao2 = selecao
             Else
@@ -509,8 +512,9 @@ Partial Public Class FrmArtigosV2
         If TxtDescIva.Text.Trim() <> "" Then
             veloridos = TxtDescIva.Text.Replace(",", ".")
             ' Only the trailing "%" is removed and there is no split on "-", so any text before
-            ' the rate is sent to @Taxa as well.
+            ' the rate is sent to @Taxa as well. A "%" alone leaves no rate: 0 is searched for.
             veloridos = veloridos.Substring(0, veloridos.Length - 1)
+            If veloridos.Trim() = "" Then veloridos = "0"
         Else
             veloridos = "0"
         End If

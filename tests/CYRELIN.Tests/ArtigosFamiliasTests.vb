@@ -144,6 +144,116 @@ Public Class ArtigosFamiliasTests
         End Try
     End Sub
 
+    ''' <summary>A click on a grid that makes no other cell current (the row clicked is current already): its MouseClick only.</summary>
+    Private Shared Sub ClicarGrelha(Grelha As DataGridView)
+        Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+    End Sub
+
+    <Fact>
+    Public Sub EscolhaDeFamiliaDaAoArtigoOCodigoEAFamiliaListaO()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Artigo = CodigoLivre("ARTIGOS", "CODIGO")
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia) VALUES (@p0, @p1, @p2)", Familia, Empresa, "Talho " & Familia)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnArtigos))
+            Dim Artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Artigos.LblNovo)
+                               Artigos.TxtCodigo.Text = Artigo
+                               Artigos.TxtDescricao.Text = "Bife"
+                               Artigos.TxtPreco1.Text = "9,5"
+                               Programa.Clicar(Artigos.PBFamVer)
+                           End Sub)
+            ' A click on the picker's first row, current since it opened, gives the article that family's code and name.
+            Dim Primeira = Programa.Ler(Function() {CStr(Artigos.DGVFamiliasEscolha.Rows(0).DataBoundItem("CodFamilia")), CStr(Artigos.DGVFamiliasEscolha.Rows(0).DataBoundItem("NomeFamilia"))})
+            ClicarGrelha(Artigos.DGVFamiliasEscolha)
+            Assert.Equal(Primeira, Programa.Ler(Function() {Artigos.TxtFam.Text, Artigos.TxtDescFamilia.Text}))
+
+            ' Another row, clicked: its code goes with the saved article, and the family's entry in the list lists it.
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.PBFamVer))
+            Escolher(Artigos.DGVFamiliasEscolha, "DataGridViewTextBoxColumn2", Familia, "DataGridViewTextBoxColumn1")
+            ClicarGrelha(Artigos.DGVFamiliasEscolha)
+            Assert.Equal({Familia, "Talho " & Familia}, Programa.Ler(Function() {Artigos.TxtFam.Text, Artigos.TxtDescFamilia.Text}))
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.LblGravar))
+            Assert.Equal("Artigo inserido com sucesso!", Programa.UltimaMensagem())
+            Assert.Equal(Familia, CStr(Programa.Consultar("SELECT FAMILIA FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)(0)))
+            Escolher(Artigos.DGVFamilias, "CodFamilia", Familia, "NomeFamilia")
+            ClicarGrelha(Artigos.DGVFamilias)
+            Assert.Equal({Artigo}, Valores(Artigos.DGVArtigos, "Codigo"))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FamiliaNovaGravadaDaEdicaoSemPerguntaEMostradaNoEditor()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        ' The new family's code sorts between two others', so it is neither the first nor the last row of the reloaded list.
+        Dim Codigos = {CodigoLivre("FAMILIAS", "CODFAMILIA"), CodigoLivre("FAMILIAS", "CODFAMILIA"), CodigoLivre("FAMILIAS", "CODFAMILIA")}.OrderBy(Function(c) CInt(c)).ToArray()
+        Dim Primeira = Codigos(0), Nova = Codigos(1), Existente = Codigos(2)
+        For Each c In {Primeira, Existente}
+            Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Tipo_produto, Categoria) VALUES (@p0, @p1, 'Bebidas', '2', '3')", c, Empresa)
+        Next
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnFamilias))
+            Dim Familias = Programa.Aberto(Of CYRELIN.FrmFamiliasV3)()
+            ' A family in the editor, given another code and name as the user types them: saved as a new family.
+            Escolher(Familias.DGVFamilias, "CodFamilia", Existente, "NomeFamilia")
+            Programa.Fazer(Sub()
+                               Familias.TxtCodigo.Text = Nova
+                               Familias.TxtCodigo.Modified = True
+                               Familias.TxtDescricao.Text = "Frutas"
+                               Familias.TxtDescricao.Modified = True
+                               Programa.Clicar(Familias.LblGravar)
+                           End Sub)
+            Assert.Equal({"Família inserida com sucesso!"}, Programa.Mensagens)
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM FAMILIAS WHERE CODFAMILIA = @p0 AND CODEMPRESA = @p1 AND NOMEFAMILIA = 'Frutas'", Nova, Empresa).Rows.Count)
+            Assert.Equal({Nova, "Frutas"}, Programa.Ler(Function() {Familias.TxtCodigo.Text, Familias.TxtDescricao.Text}))
+            Assert.Equal(Nova, Programa.Ler(Function() CStr(Familias.DGVFamilias.CurrentRow.Cells("CodFamilia").Value)))
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1, @p2)", Primeira, Nova, Existente)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EscolhaDeIvaPreencheUmArtigoSemIva()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO"), Taxa = CodigoLivre("TAXAS", "NUMERO")
+        Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', @p1, @p2, 23, 0, 0)", Empresa, Taxa, "Normal " & Taxa)
+        ' No rate has the article's number 0.
+        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Sal', '1', 0, '1,00', 0, 0)", Empresa, Artigo)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnArtigos))
+            Dim Artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            Escolher(Artigos.DGVArtigos, "Codigo", Artigo, "Designacao")
+            ' Leaving the rate's box checks its number: unknown, the description becomes "%".
+            Programa.Fazer(Sub() GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Artigos.TxtIva, New Object() {EventArgs.Empty}))
+            Assert.Equal({"0", "%"}, Programa.Ler(Function() {Artigos.TxtIva.Text, Artigos.TxtDescIva.Text}))
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.PBIVAGrey))
+            Assert.True(Programa.Ler(Function() Artigos.PnlIVASEscolha.Visible))
+            Programa.Fazer(Sub() Artigos.CmbIVAS.SelectedIndex = Artigos.CmbIVAS.Items.Cast(Of Object).ToList().FindIndex(Function(i) CStr(i).StartsWith("Normal " & Taxa & " (")))
+            Assert.Equal({Taxa, "Normal " & Taxa & " - 23,00 %"}, Programa.Ler(Function() {Artigos.TxtIva.Text, Artigos.TxtDescIva.Text}))
+            ' In edit mode the picker is the other icon: with the number put back to 0 and left, it opens as well.
+            Programa.Fazer(Sub()
+                               Artigos.TxtIva.Text = "0"
+                               GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Artigos.TxtIva, New Object() {EventArgs.Empty})
+                           End Sub)
+            Assert.Equal("%", Programa.Ler(Function() Artigos.TxtDescIva.Text))
+            Programa.Fazer(Sub() Programa.Clicar(Artigos.PBIVAVer))
+            Assert.True(Programa.Ler(Function() Artigos.PBIVAVer.Visible AndAlso Artigos.PnlIVASEscolha.Visible))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
+            Programa.Executar("DELETE FROM TAXAS WHERE NUMERO = @p0", Taxa)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub VisualizacaoLigaEDesligaUmaFamiliaNumTerminal()
         Dim Principal = Programa.Entrar()

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Net
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -75,6 +76,111 @@ Public Class TerminaisTests
     Private Shared Function Contar(Sql As String, ParamArray Valores() As Object) As Integer
         Return CInt(Programa.Consultar(Sql, Valores).Rows(0)(0))
     End Function
+
+    ''' <summary>A click on a grid cell: the cell becomes current, then CellClick.</summary>
+    Private Shared Sub ClicarCelula(Grelha As DataGridView, Linha As DataGridViewRow, Coluna As String)
+        Programa.Fazer(Sub()
+                           Grelha.CurrentCell = Linha.Cells(Coluna)
+                           GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, New Object() {New DataGridViewCellEventArgs(Grelha.Columns(Coluna).Index, Linha.Index)})
+                       End Sub)
+    End Sub
+
+    Private Shared Function Linha(Grelha As DataGridView, Coluna As String, Valor As String) As DataGridViewRow
+        Return Programa.Ler(Function() Grelha.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(Coluna).Value) = Valor))
+    End Function
+
+    <Fact>
+    Public Sub ArtigosRecebidosNovosListadosNoEcraDeArtigos()
+        Dim principal = Programa.Entrar()
+        Servidor()
+        Dim emp = Empresa()
+        Dim codigos = {ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO"), ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")}
+        Pedir("POST", "/year/artigos", "[" & String.Join(",", codigos.Select(Function(c) "{""codigo"": """ & c & """, ""designacao"": ""Novo " & c & """, ""familia"": ""2"", ""preco1"": ""3.10"", ""n_iva"": ""1""}")) & "]")
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnArtigos)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblReceber)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmReceberArtigos)().LblReceber)
+            EsperarMensagem("Artigos recebidos com sucesso!")
+            ' New rows: the MERGE leaves their flags NULL.
+            Assert.Equal(2, Contar("SELECT COUNT(*) FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO IN (@p1, @p2) AND FLG_PRECO IS NULL", emp, codigos(0), codigos(1)))
+            Abrir(Programa.Aberto(Of CYRELIN.FrmReceberArtigos2)().LblConcluir)
+
+            ' The articles screen lists them, their flags drawn as not set.
+            Dim artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            For Each c In codigos
+                Dim r = Linha(artigos.DGVArtigos, "Codigo", c)
+                Assert.Equal({1, 1}, Programa.Ler(Function() {CType(r.Cells("Enviar").FormattedValue, Image).Width, CType(r.Cells("Flg_Preco").FormattedValue, Image).Width}))
+            Next
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", codigos(0), codigos(1))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EnviarFamiliasMarcaUmaFamilia()
+        Dim principal = Programa.Entrar()
+        Dim emp = Empresa()
+        Dim familias = {ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA"), ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA")}
+        For Each f In familias
+            Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA, ENVIAR, FAMILIASELECT) VALUES (@p0, @p1, @p2, 1, 0)", f, emp, "Editada " & f)
+        Next
+        Dim marcadas = Function() Programa.Consultar("SELECT CODFAMILIA FROM FAMILIAS WHERE CODEMPRESA = @p0 AND CODFAMILIA IN (@p1, @p2) AND FAMILIASELECT = 1", emp, familias(0), familias(1)).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnFamilias)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)().LblEnviar)
+            Dim ecra = Programa.Aberto(Of CYRELIN.FrmEnviarFamilias)()
+            ' The family's own tick marks it, and it alone; a second click unmarks it.
+            ClicarCelula(ecra.DGVFamilias, Linha(ecra.DGVFamilias, "CodFamilia", familias(1)), "FAMILIASELECT")
+            Assert.Equal({familias(1)}, marcadas())
+            ClicarCelula(ecra.DGVFamilias, Linha(ecra.DGVFamilias, "CodFamilia", familias(1)), "FAMILIASELECT")
+            Assert.Empty(marcadas())
+            Programa.Fazer(Sub() Programa.Clicar(ecra.LblVoltar))
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", familias(0), familias(1))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EnviarArtigosMarcaDetalhesEPrecosDeUmArtigoEGuardaALista()
+        Dim principal = Programa.Entrar()
+        Dim emp = Empresa()
+        ' Two families: the articles are in the second, so it is not the families list's first row.
+        Dim familias = {ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA"), ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA")}
+        Dim artigos = {ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO"), ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")}
+        For Each f In familias
+            Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA) VALUES (@p0, @p1, @p2)", f, emp, "Familia " & f)
+        Next
+        For Each a In artigos
+            Programa.Executar("INSERT INTO ARTIGOS (CODIGO, CODEMPRESA, DESIGNACAO, FAMILIA, PRECO1, ENVIAR, SELECTEDDET, FLG_PRECO, SELECTEDPR) VALUES (@p0, @p1, @p2, @p3, 1.5, 1, 0, 0, 0)",
+                              a, emp, "Marcar " & familias(1) & " " & a, familias(1))
+        Next
+        Dim marcas = Function(a As String) Programa.Consultar("SELECT SELECTEDDET, SELECTEDPR FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO = @p1", emp, a).Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0)) & " " & CBool(r(1))).Single()
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnArtigos)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblEnviar)
+            Dim ecra = Programa.Aberto(Of CYRELIN.FrmEnviarArtigos)()
+            ' The edited articles, searched for by their names.
+            Programa.Fazer(Sub() ecra.TxtProcurarArtigos.Text = "Marcar " & familias(1))
+            Dim lista = Function() Programa.Ler(Function() ecra.DGVArtigos.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Codigo").Value)).OrderBy(Function(c) c).ToArray())
+            Dim antes = lista()
+            Assert.Equal(artigos.OrderBy(Function(c) c).ToArray(), antes)
+
+            ' The first article's Details tick, then the second's Prices tick: each marks its own flag, and the list stays.
+            ClicarCelula(ecra.DGVArtigos, Linha(ecra.DGVArtigos, "Codigo", artigos(0)), "SelectedDet")
+            Assert.Equal({"True False", "False False"}, {marcas(artigos(0)), marcas(artigos(1))})
+            Assert.Equal(antes, lista())
+            ClicarCelula(ecra.DGVArtigos, Linha(ecra.DGVArtigos, "Codigo", artigos(1)), "SelectedPr")
+            Assert.Equal({"True False", "False True"}, {marcas(artigos(0)), marcas(artigos(1))})
+            Assert.Equal(antes, lista())
+            Programa.Fazer(Sub() Programa.Clicar(ecra.LblVoltar))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", artigos(0), artigos(1))
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", familias(0), familias(1))
+        End Try
+    End Sub
 
     <Fact>
     Public Sub EnviaArtigosDoEcraDeArtigos()
