@@ -74,9 +74,8 @@ Partial Public Class FrmUnidadesV2
             '**********************************************************************************************************
             Dim contador As Integer
             ' Taken before the reload, the old row count is the index the new unit gets once the
-            ' list is refilled, provided its code sorts last. With 5 units at indexes 0 to 4, the
-            ' new one lands at index 5. A code that sorts earlier gets a different row selected
-            ' below.
+            ' list is refilled only when its code sorts last: the saved unit is therefore read back
+            ' by its code below, and SelecaoGrid selects its row.
             contador = DGVUnidades.Rows.Count
             Dim DSUnidades As DataSet
             Dim SDAUnidades As SqlClient.SqlDataAdapter
@@ -171,9 +170,9 @@ Partial Public Class FrmUnidadesV2
             ' must hold at least one more row than before the insert.
             DGVUnidades.Rows(contador).Selected = True
             Dim RowSelecionada As DataGridViewRow = Me.DGVUnidades.Rows.Item(contador)
-            ' The unit is read back from the table because the grid only carries NUMERO and
+            ' The saved unit is read back from the table because the grid only carries NUMERO and
             ' DESCRICAO, and CasasDecimais is needed to refill its box.
-            Dim Nr As String = RowSelecionada.Cells("Numero").Value.ToString()
+            Dim Nr As String = cmd.Parameters("Numero").Value.ToString()
             Dim Dsc As String = ""
             Dim Cduc As String = ""
             Dim Ctr As String = ""

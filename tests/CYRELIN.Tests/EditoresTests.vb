@@ -83,11 +83,12 @@ Public Class EditoresTests
         Dim principal = Programa.Entrar()
         Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
         Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
-        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 7, 'Kg', 3, 0, 0)", emp)
         Programa.Limpar()
         Programa.Fazer(Sub() Programa.Clicar(principal.BtnUnidades))
         Dim f = Programa.Aberto(Of CYRELIN.FrmUnidadesV2)()
-        ' A unit in the editor, given another code and name as the user types them: saved as a new unit.
+        ' A unit in the editor, given another code and name as the user types them: saved as a new unit,
+        ' which the editor then shows although its code sorts first.
         Celula(f.DGVUnidades, 0, "Descricao")
         Programa.Fazer(Sub()
                            f.TxtCodigo.Text = "5"
@@ -98,6 +99,7 @@ Public Class EditoresTests
                        End Sub)
         Assert.Equal({"Unidade inserida com sucesso!"}, Programa.Mensagens)
         Assert.Equal("Cx", CStr(Programa.Consultar("SELECT DESCRICAO FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 5", emp).Rows(0)(0)))
+        Assert.Equal({"5", "Cx"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text}))
     End Sub
 
     <Fact>
