@@ -51,11 +51,13 @@ Public Class ArranqueTests
         Dim pedidos = Path.Combine(Environment.GetEnvironmentVariable("CYRELIN_STATE"), "firmware.log")
         Try
             AtualizacaoTests.Publicar(exe, File.GetLastWriteTime(exe))
+            Dim antes = Janelas("CYRELIN - V")
             Dim primeiro = AtualizacaoTests.Iniciar(exe)
-            Assert.True(Programa.Esperar(Function() File.Exists(Path.Combine(pasta, "CYRELIN.ini")), 180), "login")
+            ' The first copy is at its login: its window is shown.
+            Assert.True(Programa.Esperar(Function() Janelas("CYRELIN - V").Except(antes).Any(), 180), "login")
             File.WriteAllText(Path.Combine(backups, "CYRELIN_20240101_000000.zip"), "")
             Dim copias = Directory.GetFiles(backups)
-            Dim antes = Janelas("CYRELIN - V")
+            antes = Janelas("CYRELIN - V")
             Dim nPedidos = File.ReadAllLines(pedidos).Length
 
             Dim segundo = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .WorkingDirectory = pasta})
