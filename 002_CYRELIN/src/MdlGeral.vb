@@ -265,13 +265,14 @@ Public Module MdlGeral
     End Sub
 
     ''' <summary>
-    ''' Operators with no picture (IMAGEM NULL) get an empty one, which the login reads as "no photo".
+    ''' Operators with no picture (IMAGEM NULL or empty) get the login's "no photo" picture, so that the
+    ''' grids showing operators' pictures (the login's users list) can draw it.
     ''' </summary>
     Public Sub UpdateNullImage()
         Try
             Using Con As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-                Using Cmd As New SqlCommand("UPDATE OPERADORES SET IMAGEM = @Imagem WHERE IMAGEM IS NULL", Con)
-                    Cmd.Parameters.Add("@Imagem", SqlDbType.Image).Value = New Byte() {}
+                Using Cmd As New SqlCommand("UPDATE OPERADORES SET IMAGEM = @Imagem WHERE IMAGEM IS NULL OR DATALENGTH(IMAGEM) = 0", Con)
+                    Cmd.Parameters.Add("@Imagem", SqlDbType.Image).Value = New ImageConverter().ConvertTo(My.Resources.UserSemFotoUsers, GetType(Byte()))
                     Con.Open()
                     Cmd.ExecuteNonQuery()
                 End Using

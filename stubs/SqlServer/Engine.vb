@@ -60,6 +60,7 @@ Public Module Databases
         SqliteFunction.RegisterFunction(GetType(ToNumFunction))
         SqliteFunction.RegisterFunction(GetType(GetDateFunction))
         SqliteFunction.RegisterFunction(GetType(LenFunction))
+        SqliteFunction.RegisterFunction(GetType(DataLengthFunction))
         If FileOf("master") Is Nothing Then Open(Path.Combine(DataDir, "master.db")).Dispose()
     End Sub
 

@@ -378,3 +378,14 @@ Public Class LenFunction
         Return CLng(Convert.ToString(args(0), CultureInfo.InvariantCulture).TrimEnd(" "c).Length)
     End Function
 End Class
+
+' DATALENGTH(value): its size in bytes; text is nvarchar here, two bytes a character.
+<SqliteFunction(Name:="DATALENGTH", Arguments:=1, FuncType:=FunctionType.Scalar)>
+Public Class DataLengthFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args As Object()) As Object
+        If TypeOf args(0) Is DBNull Then Return DBNull.Value
+        If TypeOf args(0) Is Byte() Then Return CLng(CType(args(0), Byte()).Length)
+        Return 2L * Convert.ToString(args(0), CultureInfo.InvariantCulture).Length
+    End Function
+End Class
