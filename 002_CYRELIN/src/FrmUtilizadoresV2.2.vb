@@ -363,6 +363,8 @@ Partial Public Class FrmUtilizadoresV2
             Sqlcmd.Parameters.Add("@Perfil", SqlDbType.NVarChar).Value = "" & CmbPerfis.SelectedItem
             Sqlcmd.ExecuteNonQuery()
             CneClient.Close()
+            ' A user saved without a photo gets the no-photo picture, as the login gives its users.
+            UpdateNullImage()
 
             ' The list is read again and the saved user shown in the editor.
             BCancelar = False

@@ -133,6 +133,8 @@ Public Class UtilizadoresTests
             Assert.Equal({"Utilizador alterado com sucesso!"}, Programa.Mensagens.ToArray())
             Dim Editado = Operador(Nome).Rows(0)
             Assert.Equal({"nova", "es_ES", "ADMIN", "0"}, {CStr(Editado("PassOP")), CStr(Editado("Idioma")), CStr(Editado("Perfil")), CStr(Editado("ActivoOP"))})
+            ' Saved without a photo, the user has the no-photo picture, which the login's list can draw.
+            Image.FromStream(New MemoryStream(CType(Editado("Imagem"), Byte()))).Dispose()
 
             ' A new user can't take an existing user's name: ADMIN keeps its password.
             Programa.Limpar()
