@@ -40,17 +40,20 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 export MONO_IOMAP=all LANG=pt_PT.UTF-8 LC_ALL=pt_PT.UTF-8
 # The forms are laid out in Microsoft Sans Serif and Segoe UI (AutoScaleMode.Font, 6x13). Debian has
-# neither and would give DejaVu Sans (7x14), so every form would grow by about 7/6. They are aliased
-# to Liberation Sans (fonts-liberation, Arial's metrics, 6x13 again) on top of the system's fonts.conf.
+# neither and would give DejaVu Sans (7x14), so every form would grow by about 7/6. Microsoft Sans Serif,
+# the forms' own font, is aliased to Liberation Sans (fonts-liberation, Arial's metrics, 6x13 again).
+# Segoe UI, the labels' font, to FreeSans (fonts-freefont-ttf, Helvetica's widths): Mono's Label draws
+# nothing when its first line is taller than the label, and a FreeSans line fits the labels' designed
+# heights where a Liberation Sans one does not (Segoe UI 14.25 in the 22-px titles: 20 px against 23).
 cat >"$CYRELIN_STATE/fonts.conf" <<'EOF'
 <?xml version="1.0"?>
 <!DOCTYPE fontconfig SYSTEM "urn:fontconfig:fonts.dtd">
 <fontconfig>
   <include ignore_missing="yes">/etc/fonts/fonts.conf</include>
   <alias binding="same"><family>Microsoft Sans Serif</family><prefer><family>Liberation Sans</family></prefer></alias>
-  <alias binding="same"><family>Segoe UI</family><prefer><family>Liberation Sans</family></prefer></alias>
-  <alias binding="same"><family>Segoe UI Semibold</family><prefer><family>Liberation Sans</family></prefer></alias>
-  <alias binding="same"><family>Segoe UI Black</family><prefer><family>Liberation Sans</family></prefer></alias>
+  <alias binding="same"><family>Segoe UI</family><prefer><family>FreeSans</family></prefer></alias>
+  <alias binding="same"><family>Segoe UI Semibold</family><prefer><family>FreeSans</family></prefer></alias>
+  <alias binding="same"><family>Segoe UI Black</family><prefer><family>FreeSans</family></prefer></alias>
 </fontconfig>
 EOF
 export FONTCONFIG_FILE="$CYRELIN_STATE/fonts.conf"
