@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The screens the main window puts in PnlGlobal (issue 16): the openers embed them with Dock = Fill
 ''' and AutoSize = True; each must stay inside PnlGlobal, or its right-hand buttons (GRAVAR, ENVIAR,
-''' Adicionar Loja, NOVO) lie outside the window.
+''' Adicionar Loja, NOVO) lie outside the window; and their labels must show their text.
 ''' </summary>
 <Collection("Programa")>
 Public Class EcraTests
@@ -28,6 +28,32 @@ Public Class EcraTests
         Return Lista.ToArray()
     End Function
 
+    ''' <summary>The visible labels of the main window and its screens whose text Mono draws nothing of:
+    ''' its Label draws with LineLimit, and libgdiplus then drops a first line taller than the label, where
+    ''' Windows draws it clipped (a title in Segoe UI 14.25 bold is 22 px high). MeasureString with LineLimit
+    ''' in the label's client area fills no line for those. A run of dashes in a 10-px label is a separator
+    ''' no font's line fits.</summary>
+    Private Shared Function Mudas(Janela As Control) As String()
+        Dim Lista As New List(Of String)
+        Dim Formato As New StringFormat(StringFormatFlags.LineLimit)
+        Using g = Janela.CreateGraphics()
+            Dim Ver As Action(Of Control) = Sub(c)
+                                                If Not c.Visible Then Return
+                                                Dim Etiqueta = TryCast(c, Label)
+                                                If Etiqueta IsNot Nothing AndAlso Etiqueta.Text.Trim(" "c, "-"c) <> "" Then
+                                                    Dim Caracteres, Linhas As Integer
+                                                    g.MeasureString(Etiqueta.Text, Etiqueta.Font, New SizeF(Etiqueta.ClientSize.Width - Etiqueta.Padding.Horizontal, Etiqueta.ClientSize.Height - Etiqueta.Padding.Vertical), Formato, Caracteres, Linhas)
+                                                    If Linhas = 0 Then Lista.Add(c.Parent.Name & "." & c.Name & " """ & Etiqueta.Text & """ " & Etiqueta.Font.Name & " " & Etiqueta.Font.Size & " em " & Etiqueta.ClientSize.ToString())
+                                                End If
+                                                For Each Filho As Control In c.Controls
+                                                    Ver(Filho)
+                                                Next
+                                            End Sub
+            Ver(Janela)
+        End Using
+        Return Lista.ToArray()
+    End Function
+
     <Fact>
     Public Sub EcrasAbertosDosMenusCabemNoPnlGlobal()
         Dim Principal = Programa.Entrar()
@@ -46,6 +72,7 @@ Public Class EcraTests
                 Programa.Fazer(Sub() Programa.Clicar(Entrada()))
                 Assert.True(Programa.Ler(Function() Principal.PnlGlobal.Controls.OfType(Of Form).Any(Function(f) f.Visible)))
                 Assert.Empty(Programa.Ler(Function() Fora(Principal.PnlGlobal)))
+                Assert.Empty(Programa.Ler(Function() Mudas(Principal)))
             Next
         Finally
             Programa.Fazer(Sub()
