@@ -2,6 +2,7 @@ Public Class FrmModosPagamentoV2
     Public Idioma As String
     Public Count As Integer = 0
     Private BCancelar As Boolean
+    Private NumeroEliminar As String
 #Region "Carregamento"
     Private Sub FrmModosPagamentoV2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Idioma = My.Settings.Linguagem
@@ -436,6 +437,91 @@ Public Class FrmModosPagamentoV2
 
     Private Sub BtnCancelar_Click(sender As Object, e As EventArgs) Handles BtnCancelar.Click
         PnlMsg.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The delete icon (Column1, found by name) asks in PnlMsg whether to delete the row's payment
+    ''' mode, as FrmTaxasV2.DGVTaxas_CellClick; BtnSim_Click deletes the number kept here.
+    ''' </summary>
+    Private Sub DGVModosPaga_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVModosPaga.CellClick
+        If e.RowIndex >= 0 And DGVModosPaga.Columns(e.ColumnIndex).Name = "Column1" Then
+            NumeroEliminar = DGVModosPaga.Rows(e.RowIndex).Cells("Numero").Value.ToString
+            Dim Nome As String = DGVModosPaga.Rows(e.RowIndex).Cells("Descricao").Value.ToString
+            PnlMsg.Visible = True
+            lblSuperior.Text = ClsIdioma.Traducoes("Eliminar Modo de pagamento") + "?"
+            lblMsg.Text = (ClsIdioma.Traducoes("Deseja Eliminar o Modo de pagamento ") + "( " + NumeroEliminar + " - " + Nome + " ) ?")
+            BtnCancelar.Text = "       " + ClsIdioma.Traducoes("Cancelar").ToUpper
+            BtnSim.Text = "       " + ClsIdioma.Traducoes("Eliminar").ToUpper
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ELIMINAR deletes the payment mode the panel named, of the current company only, and lists
+    ''' them all again with the counter and the search placeholder, as FrmTaxasV2.BtnSim_Click.
+    ''' </summary>
+    Private Sub BtnSim_Click(sender As Object, e As EventArgs) Handles BtnSim.Click
+        Dim Ligacao As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Dim Cmd As New SqlClient.SqlCommand("DELETE FROM MODOSPAGAMENTO WHERE Mpay_number = @Numero AND CODEMPRESA = @CodEmpresa", Ligacao)
+        Cmd.Parameters.AddWithValue("@Numero", NumeroEliminar)
+        Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Ligacao.Open()
+        Cmd.ExecuteNonQuery()
+        Ligacao.Close()
+        Ligacao.Dispose()
+
+        PnlMsg.Visible = False
+        BCancelar = False
+        TxtProcurarTaxas.Text = ClsIdioma.Traducoes("Pesquisar")
+        CarregarModos()
+        If Count = 0 Then
+            TxtCodigo.Text = ""
+            TxtDescricao.Text = ""
+        End If
+    End Sub
+
+    Private Sub TxtProcurarTaxas_Enter(sender As Object, e As EventArgs) Handles TxtProcurarTaxas.Enter
+        If TxtProcurarTaxas.Text = ClsIdioma.Traducoes("Pesquisar") Then
+            TxtProcurarTaxas.Text = ""
+        End If
+    End Sub
+
+    Private Sub TxtProcurarTaxas_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarTaxas.TextChanged
+        FilterData(TxtProcurarTaxas.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Rebinds the grid to the current company's payment modes whose number or name holds the
+    ''' search text, or to all of them when the box is empty or shows the placeholder, as
+    ''' FrmTaxasV2.FilterData.
+    ''' </summary>
+    Private Sub FilterData(ByVal ValoraProcurar As String)
+        Dim Sql As String
+        If TxtProcurarTaxas.Text <> ClsIdioma.Traducoes("Pesquisar") And TxtProcurarTaxas.Text.Length > 0 Then
+            Sql = "SELECT CODEMPRESA, Mpay_number AS NUMERO, DESCRICAO FROM MODOSPAGAMENTO WITH (NOLOCK) WHERE (DESCRICAO LIKE '%' + @Procurar + '%' OR Mpay_number LIKE '%' + @Procurar + '%') AND CODEMPRESA = @CodEmpresa ORDER BY Cast(Mpay_number AS INT)"
+            PBApagarPesquisa.Visible = True
+        Else
+            Sql = "SELECT CODEMPRESA, Mpay_number AS NUMERO, DESCRICAO FROM MODOSPAGAMENTO WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(Mpay_number AS INT)"
+            PBApagarPesquisa.Visible = False
+        End If
+
+        Dim Ligacao As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Dim Cmd As New SqlClient.SqlCommand(Sql, Ligacao)
+        Cmd.Parameters.AddWithValue("@Procurar", If(ValoraProcurar, ""))
+        Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Dim Adaptador As New SqlClient.SqlDataAdapter(Cmd)
+        Dim Tabela As New DataTable
+        Adaptador.Fill(Tabela)
+        Ligacao.Dispose()
+
+        DGVModosPaga.DataSource = Tabela
+        For i As Integer = 0 To DGVModosPaga.Rows.Count - 1
+            DGVModosPaga.Rows(i).Height = 30
+        Next
+    End Sub
+
+    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisa.Click
+        TxtProcurarTaxas.Text = ClsIdioma.Traducoes("Pesquisar")
+        DGVModosPaga.Focus()
     End Sub
 
     Private Sub DGVModosPaga_KeyDown(sender As Object, e As KeyEventArgs) Handles DGVModosPaga.KeyDown

@@ -155,6 +155,62 @@ Public Class ModosPagamentoTests
     End Sub
 
     <Fact>
+    Public Sub IconeDaLinhaPedeEEliminaSoEsseModo()
+        Dim Principal = Programa.Entrar()
+        Dim Emp = Empresa()
+        Dim Outra = "X" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Programa.Executar("DELETE FROM MODOSPAGAMENTO WHERE CODEMPRESA = @p0", Emp)
+        For Each Modo In {New With {.Emp = Emp, .Num = "1", .Nome = "Numerário"}, New With {.Emp = Emp, .Num = "2", .Nome = "Vale"}, New With {.Emp = Outra, .Num = "1", .Nome = "Outra"}}
+            Programa.Executar("INSERT INTO MODOSPAGAMENTO (CODEMPRESA, MPAY_NUMBER, DESCRICAO, TYPE) VALUES (@p0, @p1, @p2, 0)", Modo.Emp, Modo.Num, Modo.Nome)
+        Next
+        Try
+            Dim Ecra = Abrir(Principal)
+            ' A click on the first row's delete icon: the cell becomes current, then CellClick.
+            Programa.Fazer(Sub()
+                               Dim Grelha = Ecra.DGVModosPaga
+                               Grelha.CurrentCell = Grelha.Rows(0).Cells("Column1")
+                               GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, New Object() {New DataGridViewCellEventArgs(Grelha.Columns("Column1").Index, 0)})
+                           End Sub)
+            Assert.True(Programa.Ler(Function() Ecra.PnlMsg.Visible))
+            Assert.Equal("Deseja Eliminar o Modo de pagamento ( 1 - Numerário ) ?", Programa.Ler(Function() Ecra.lblMsg.Text))
+            Programa.Fazer(Sub() Programa.Clicar(Ecra.BtnSim))
+            Assert.Equal({"2 Vale 0"}, Modos(Emp))
+            Assert.Single(Modos(Outra))
+            Assert.Equal({"2"}, Numeros(Ecra))
+            Assert.Equal("Total de 1 Modos de pagamento", Programa.Ler(Function() Ecra.LblContador.Text))
+            Assert.False(Programa.Ler(Function() Ecra.PnlMsg.Visible))
+        Finally
+            Fechar(Principal)
+            Programa.Executar("DELETE FROM MODOSPAGAMENTO WHERE CODEMPRESA IN (@p0, @p1)", Emp, Outra)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PesquisaPorNumeroOuNomeELimpa()
+        Dim Principal = Programa.Entrar()
+        Dim Emp = Empresa()
+        Dim Outra = "X" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Programa.Executar("DELETE FROM MODOSPAGAMENTO WHERE CODEMPRESA = @p0", Emp)
+        For Each Modo In {New With {.Emp = Emp, .Num = "1", .Nome = "Numerário"}, New With {.Emp = Emp, .Num = "2", .Nome = "Multibanco"}, New With {.Emp = Emp, .Num = "12", .Nome = "Vale"}, New With {.Emp = Outra, .Num = "3", .Nome = "Multibanco"}}
+            Programa.Executar("INSERT INTO MODOSPAGAMENTO (CODEMPRESA, MPAY_NUMBER, DESCRICAO, TYPE) VALUES (@p0, @p1, @p2, 0)", Modo.Emp, Modo.Num, Modo.Nome)
+        Next
+        Try
+            Dim Ecra = Abrir(Principal)
+            ' The box lists the company's modes whose number or name holds the text; its clear icon lists them all.
+            Programa.Fazer(Sub() Ecra.TxtProcurarTaxas.Text = "2")
+            Assert.Equal({"2", "12"}, Numeros(Ecra))
+            Programa.Fazer(Sub() Ecra.TxtProcurarTaxas.Text = "banco")
+            Assert.Equal({"2"}, Numeros(Ecra))
+            Programa.Fazer(Sub() Programa.Clicar(Ecra.PBApagarPesquisa))
+            Assert.Equal({"1", "2", "12"}, Numeros(Ecra))
+            Assert.Equal("Pesquisar", Programa.Ler(Function() Ecra.TxtProcurarTaxas.Text))
+        Finally
+            Fechar(Principal)
+            Programa.Executar("DELETE FROM MODOSPAGAMENTO WHERE CODEMPRESA IN (@p0, @p1)", Emp, Outra)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RecebeModosDoTerminalPorPaginas()
         Dim Principal = Programa.Entrar()
         Dim Emp = Empresa()
