@@ -385,8 +385,8 @@ Partial Public Class FrmUtilizadoresV2
     End Sub
 
     ' Delete User
-    Private Sub DGVUtilizadores_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVUtilizadores.CellContentClick
-        ' Column1, the delete icon, found by name.
+    Private Sub DGVUtilizadores_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVUtilizadores.CellClick
+        ' Column1, the delete icon, found by name; CellClick, as in FrmTaxasV2, takes a click anywhere in its cell.
         If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso DGVUtilizadores.Columns(e.ColumnIndex).Name = "Column1" Then
             Dim Valor As String = "" & DGVUtilizadores.Rows(e.RowIndex).Cells("CodOp").Value
             ' The initial administrator, which FrmEliminarTUtilizadores keeps too, is refused

@@ -24,10 +24,18 @@ Public Class UtilizadoresTests
         Return Programa.Ler(Function() Grelha.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("CodOp").Value)).ToList())
     End Function
 
-    ''' <summary>Clicks the delete icon (Column1) of the user's row, as the pointer does.</summary>
+    ''' <summary>
+    ''' Clicks the delete icon's cell (Column1) of the user's row as the pointer does: down, up and click
+    ''' near the cell's corner, away from the icon's art in its middle.
+    ''' </summary>
     Private Shared Sub ClicarEliminar(Utilizadores As CYRELIN.FrmUtilizadoresV2, Codigo As String)
-        Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Utilizadores.DGVUtilizadores,
-                                 New Object() {New DataGridViewCellEventArgs(Utilizadores.DGVUtilizadores.Columns("Column1").Index, Linha(Utilizadores, Codigo).Index)}))
+        Programa.Fazer(Sub()
+                           Dim Grelha = Utilizadores.DGVUtilizadores
+                           Dim Area = Grelha.GetCellDisplayRectangle(Grelha.Columns("Column1").Index, Linha(Utilizadores, Codigo).Index, False)
+                           For Each Evento In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                               GetType(DataGridView).GetMethod(Evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, {New MouseEventArgs(MouseButtons.Left, 1, Area.X + 2, Area.Y + 2, 0)})
+                           Next
+                       End Sub)
     End Sub
 
     ''' <summary>True when a screen of type T is in the main window's PnlGlobal (screens it dropped stay open forms).</summary>
