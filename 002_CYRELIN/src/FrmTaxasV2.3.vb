@@ -491,8 +491,9 @@ Partial Public Class FrmTaxasV2
             conSQLDELETE.Close()
             '------------------ CARREGA NO GRIDVIEW ----------------------------
             Dim strConnString As String = StrQueryLig
-            ' Same reload query as the save path, so the same integer rule applies to every code.
-            Dim strsql As String = "SELECT NUMERO, DESCRICAO FROM " & Familia & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
+            ' The save path's reload query with TAXA too: the boxes are refilled from the current row
+            ' below, value included (the grid's Taxa column is hidden).
+            Dim strsql As String = "SELECT NUMERO, DESCRICAO, TAXA FROM " & Familia & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
 
             Dim conns As New SqlConnection(strConnString)
             conns.Open()

@@ -117,4 +117,30 @@ Public Class EditoresTests
         Assert.Equal(0, Programa.Consultar("SELECT * FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 1", emp).Rows.Count)
         Assert.Equal({"2", "Lt", "2"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtCDecimais.Text}))
     End Sub
+
+    <Fact>
+    Public Sub TaxaEliminadaDeixaASeguinteComOSeuValor()
+        Dim principal = Programa.Entrar()
+        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Dim Antes = Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+        Try
+            Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', '1', 'Isenta', 0, 0, 0)", emp)
+            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', '2', 'Normal', 22, 0, 0)", emp)
+            Programa.Fazer(Sub() Programa.Clicar(principal.BtnTaxas))
+            Dim f = Programa.Aberto(Of CYRELIN.FrmTaxasV2)()
+            CliqueCelula(f.DGVTaxas, 0, "Column1")
+            Programa.Fazer(Sub() f.BtnSim.PerformClick())
+            ' The next rate shows with its own value, and saving it keeps that value.
+            Assert.Equal({"2", "Normal", "22,00"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtValor.Text}))
+            Programa.Fazer(Sub() Programa.Clicar(f.LblGravar))
+            Assert.Equal(22D, CDec(Programa.Consultar("SELECT TAXA FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '2'", emp).Rows(0)(0)))
+        Finally
+            Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+            For Each Linha As DataRow In Antes.Rows
+                Programa.Executar("INSERT INTO TAXAS (" & String.Join(", ", Antes.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & ") VALUES (" &
+                                  String.Join(", ", Antes.Columns.Cast(Of DataColumn).Select(Function(c, i) "@p" & i)) & ")", Linha.ItemArray)
+            Next
+        End Try
+    End Sub
 End Class
