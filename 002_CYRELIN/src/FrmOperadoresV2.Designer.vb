@@ -87,7 +87,7 @@ Partial Class FrmOperadoresV2
         Me.ChkMoverArtigos = New System.Windows.Forms.CheckBox()
         Me.ChkRegistarArtigosSemPreco = New System.Windows.Forms.CheckBox()
         Me.ChkAdministrador = New System.Windows.Forms.CheckBox()
-        Me.TxtPassword = New System.Windows.Forms.TextBox()
+        Me.TxtPassword = New CYRELIN.CaixaTexto()
         Me.LblPassword = New System.Windows.Forms.Label()
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.TxtCodigo = New System.Windows.Forms.TextBox()

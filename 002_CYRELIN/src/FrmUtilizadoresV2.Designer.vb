@@ -84,7 +84,7 @@ Partial Class FrmUtilizadoresV2
         Me.PBMostrarIdiomas = New System.Windows.Forms.PictureBox()
         Me.CmbIdiomas = New System.Windows.Forms.ComboBox()
         Me.LblPassword = New System.Windows.Forms.Label()
-        Me.TxtPassword = New System.Windows.Forms.TextBox()
+        Me.TxtPassword = New CYRELIN.CaixaTexto()
         Me.TxtNome = New System.Windows.Forms.TextBox()
         Me.LblIdioma = New System.Windows.Forms.Label()
         Me.LblNomeUser = New System.Windows.Forms.Label()
