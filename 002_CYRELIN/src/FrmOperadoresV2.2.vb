@@ -291,9 +291,11 @@ Partial Public Class FrmOperadoresV2
             EditAllIn()
 
             Me.DGVOperadores.ClearSelection()
-            Me.DGVOperadores.Rows(VSelecao2).Selected = True
-            MsgBox(ClsIdioma.Traducoes("Operador inserido com sucesso") + "!", vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            ' Binding the list again loaded its first row into the editor: the number just saved is
+            ' put back, so SelecaoGrid selects that operator and CellEnter loads it.
+            TxtCodigo.Text = CmdGravar.Parameters("Numero").Value
             SelecaoGrid(DGVOperadores)
+            MsgBox(ClsIdioma.Traducoes("Operador inserido com sucesso") + "!", vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
 
 
             BCancelar = False

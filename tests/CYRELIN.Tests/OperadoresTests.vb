@@ -104,6 +104,7 @@ Public Class OperadoresTests
             Clicar(f.ChkAdministrador)
             Clicar(f.LblGravar)
             Assert.True(Mostrou("Operador inserido com sucesso!"))
+            Assert.Equal({"252", "Operador Novo"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text}))
 
             Clicar(f.LblNovo)
             Assert.Equal("253", Programa.Ler(Function() f.TxtCodigo.Text))
