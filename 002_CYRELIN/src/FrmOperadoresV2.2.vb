@@ -846,4 +846,44 @@ Partial Public Class FrmOperadoresV2
         LblReceber_Click(LblReceber, Nothing)
     End Sub
 
+    Private Sub TxtProcurarOperadores_Enter(sender As Object, e As EventArgs) Handles TxtProcurarOperadores.Enter
+        If TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar") Then TxtProcurarOperadores.Text = ""
+    End Sub
+
+    Private Sub TxtProcurarOperadores_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarOperadores.TextChanged
+        FilterData(TxtProcurarOperadores.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the current company's operators whose number or name holds the search text, or all of
+    ''' them when the box is empty or shows the placeholder, as FrmTaxasV2.FilterData.
+    ''' </summary>
+    Public Sub FilterData(ByVal ValoraProcurar As String)
+        Dim Sql As String
+        If TxtProcurarOperadores.Text <> ClsIdioma.Traducoes("Pesquisar") And TxtProcurarOperadores.Text.Length > 0 Then
+            Sql = "SELECT NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) WHERE (NOME LIKE '%' + @Procurar + '%' OR NUMERO LIKE '%' + @Procurar + '%') AND CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO As INT)"
+            PBApagarPesquisa.Visible = True
+        Else
+            Sql = "SELECT NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO As INT)"
+            PBApagarPesquisa.Visible = False
+        End If
+
+        Dim Ligacao As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Dim Cmd As New SqlCommand(Sql, Ligacao)
+        Cmd.Parameters.AddWithValue("@Procurar", If(ValoraProcurar, ""))
+        Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Dim Tabela As New DataTable
+        Dim Adaptador As New SqlDataAdapter(Cmd)
+        Adaptador.Fill(Tabela)
+        Ligacao.Dispose()
+
+        DGVOperadores.DataSource = Tabela
+    End Sub
+
+    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisa.Click
+        TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar")
+        FilterData(TxtProcurarOperadores.Text)
+        DGVOperadores.Focus()
+    End Sub
+
 End Class

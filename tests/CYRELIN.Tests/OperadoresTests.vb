@@ -201,6 +201,26 @@ Public Class OperadoresTests
     End Sub
 
     <Fact>
+    Public Sub PesquisarFiltraPorNumeroOuNomeEOIconeMostraTodos()
+        Dim Antes = Guardar("UTILIZADORES")
+        Try
+            Operadores(251, "Ana", 252, "Rui", 253, "Caixa 252")
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
+            Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME) VALUES ('ZZOP', 252, 'De Outra')")
+            Dim f = Abrir()
+            Escrever(f.TxtProcurarOperadores, "252")
+            Assert.Equal({"252 Rui", "253 Caixa 252"}, Lista(f))
+
+            Clicar(f.PBApagarPesquisa)
+            Assert.Equal("Pesquisar", Programa.Ler(Function() f.TxtProcurarOperadores.Text))
+            Assert.Equal({"251 Ana", "252 Rui", "253 Caixa 252"}, Lista(f))
+        Finally
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
+            Repor("UTILIZADORES", Antes)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UmOperadorCriadoNoEcraVaiParaOTerminal()
         Dim Antes = Guardar("UTILIZADORES"), Servidores = Guardar("SERVIDORES")
         Try
