@@ -846,6 +846,53 @@ Partial Public Class FrmOperadoresV2
         LblReceber_Click(LblReceber, Nothing)
     End Sub
 
+    ''' <summary>
+    ''' A click on the delete icon column (Column1) asks, in PnlMsg, whether to delete the row's
+    ''' operator, as DGVTaxas_CellClick does; BtnSim_Click then deletes it.
+    ''' </summary>
+    Private Sub DGVOperadores_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVOperadores.CellClick
+        If e.RowIndex >= 0 And DGVOperadores.Columns(e.ColumnIndex).Name = "Column1" Then
+            Dim Codigo As String = DGVOperadores.CurrentRow.Cells("Numero").Value.ToString
+            Dim Nome As String = DGVOperadores.CurrentRow.Cells("Nome").Value.ToString
+            PnlMsg.Visible = True
+            lblSuperior.Text = ClsIdioma.Traducoes("Eliminar Operador") + "?"
+            lblMsg.Text = (ClsIdioma.Traducoes("Deseja Eliminar o Operador ") + "( " + Codigo + " - " + Nome + " ) ?")
+            BtnCancelar.Text = "       " + ClsIdioma.Traducoes("Cancelar").ToUpper
+            BtnSim.Text = "       " + ClsIdioma.Traducoes("Eliminar").ToUpper
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ELIMINAR deletes the asked operator (the current row's) from the current company's
+    ''' UTILIZADORES, then lists the company's operators again with their count, as
+    ''' FrmTaxasV2.BtnSim_Click does.
+    ''' </summary>
+    Private Sub BtnSim_Click(sender As Object, e As EventArgs) Handles BtnSim.Click
+        Try
+            Using Ligacao As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+                Ligacao.Open()
+                Dim Cmd As New SqlCommand("DELETE FROM UTILIZADORES WHERE NUMERO = @Numero AND CODEMPRESA = @CodEmpresa", Ligacao)
+                Cmd.Parameters.AddWithValue("@Numero", DGVOperadores.CurrentRow.Cells("Numero").Value.ToString)
+                Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                Cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+        PnlMsg.Visible = False
+        ' The whole list comes back, as after FrmTaxasV2's delete.
+        TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar")
+        FilterData(TxtProcurarOperadores.Text)
+        Count = DGVOperadores.Rows.Count
+        LblContador.Text = ClsIdioma.Traducoes("Total") + " " + ClsIdioma.Traducoes("de") + " " + CStr(Count) + " " + ClsIdioma.Traducoes("Operadores")
+        If Count = 0 Then TxtCodigo.Text = "" : TxtDescricao.Text = "" : TxtPassword.Text = ""
+    End Sub
+
+    Private Sub BtnCancelar_Click(sender As Object, e As EventArgs) Handles BtnCancelar.Click, PBClose.Click
+        ' The panel closes and nothing is deleted.
+        PnlMsg.Visible = False
+    End Sub
+
     Private Sub TxtProcurarOperadores_Enter(sender As Object, e As EventArgs) Handles TxtProcurarOperadores.Enter
         If TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar") Then TxtProcurarOperadores.Text = ""
     End Sub

@@ -382,6 +382,7 @@ Partial Class FrmOperadoresV2
         'DGVOperadores
         '
         Me.DGVOperadores.AllowUserToAddRows = False
+        Me.DGVOperadores.AllowUserToDeleteRows = False
         Me.DGVOperadores.AllowUserToResizeColumns = False
         Me.DGVOperadores.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

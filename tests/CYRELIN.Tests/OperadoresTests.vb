@@ -73,6 +73,14 @@ Public Class OperadoresTests
         Programa.Fazer(Sub() Programa.Clicar(Controlo), Dialogo, 150)
     End Sub
 
+    ''' <summary>Clicks the delete icon (Column1) of the grid's row Linha, as the pointer does: the cell becomes current, then CellClick.</summary>
+    Private Shared Sub ClicarEliminar(f As CYRELIN.FrmOperadoresV2, Linha As Integer)
+        Programa.Fazer(Sub()
+                           f.DGVOperadores.CurrentCell = f.DGVOperadores.Rows(Linha).Cells("Column1")
+                           GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DGVOperadores, New Object() {New DataGridViewCellEventArgs(f.Column1.Index, Linha)})
+                       End Sub)
+    End Sub
+
     Private Shared Function Mostrou(Texto As String) As Boolean
         SyncLock Programa.Mensagens
             Return Programa.Mensagens.Contains(Texto)
@@ -194,6 +202,38 @@ Public Class OperadoresTests
             Dim Novo = Programa.Aberto(Of CYRELIN.FrmOperadoresV2)()
             Assert.NotSame(f, Novo)
             Assert.Equal("Total de 0 Operadores", Programa.Ler(Function() Novo.LblContador.Text))
+        Finally
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
+            Repor("UTILIZADORES", Antes)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OIconeDaLinhaPerguntaEEliminaSoEsseOperador()
+        Dim Antes = Guardar("UTILIZADORES")
+        Try
+            Operadores(251, "Operador Lista", 252, "Operador Dois")
+            Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
+            Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME) VALUES ('ZZOP', 252, 'De Outra')")
+            Dim f = Abrir()
+            ' The Delete key, as the keyboard sends it, takes no row out of the list.
+            Programa.Fazer(Sub() GetType(DataGridView).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DGVOperadores,
+                               New Object() {Message.Create(f.DGVOperadores.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)}))
+            Assert.Equal({"251 Operador Lista", "252 Operador Dois"}, Lista(f))
+
+            ClicarEliminar(f, 1)
+            Assert.Equal("Deseja Eliminar o Operador ( 252 - Operador Dois ) ?", Programa.Ler(Function() f.lblMsg.Text))
+            Clicar(f.BtnCancelar)
+            Assert.False(Programa.Ler(Function() f.PnlMsg.Visible))
+            Assert.Equal(2, NaTabela().Length)
+
+            ClicarEliminar(f, 1)
+            Clicar(f.BtnSim)
+            Assert.False(Programa.Ler(Function() f.PnlMsg.Visible))
+            Assert.Equal({"251 Operador Lista 1234 False"}, NaTabela())
+            Assert.Equal({"251 Operador Lista"}, Lista(f))
+            Assert.Equal("Total de 1 Operadores", Programa.Ler(Function() f.LblContador.Text))
+            Assert.Equal(1, Programa.Consultar("SELECT * FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'").Rows.Count)
         Finally
             Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
             Repor("UTILIZADORES", Antes)
