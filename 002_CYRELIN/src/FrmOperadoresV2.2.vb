@@ -897,8 +897,13 @@ Partial Public Class FrmOperadoresV2
         If TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar") Then TxtProcurarOperadores.Text = ""
     End Sub
 
+    ''' <summary>
+    ''' Filters as the text changes. The designer and the Load put the placeholder in before the Load
+    ''' fills the remove-articles choices (CValue): a list bound then would load its first row into
+    ''' an editor without them, so the Load lists the operators itself.
+    ''' </summary>
     Private Sub TxtProcurarOperadores_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarOperadores.TextChanged
-        FilterData(TxtProcurarOperadores.Text)
+        If CValue Then FilterData(TxtProcurarOperadores.Text)
     End Sub
 
     ''' <summary>

@@ -635,6 +635,7 @@ Partial Class FrmOperadoresV2
         Me.TxtProcurarOperadores.Name = "TxtProcurarOperadores"
         Me.TxtProcurarOperadores.Size = New System.Drawing.Size(97, 16)
         Me.TxtProcurarOperadores.TabIndex = 94
+        Me.TxtProcurarOperadores.TabStop = False
         Me.TxtProcurarOperadores.Text = "Pesquisar"
         '
         'LblIndicacao

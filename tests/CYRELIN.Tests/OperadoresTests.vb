@@ -248,6 +248,7 @@ Public Class OperadoresTests
             Programa.Executar("DELETE FROM UTILIZADORES WHERE CODEMPRESA = 'ZZOP'")
             Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME) VALUES ('ZZOP', 252, 'De Outra')")
             Dim f = Abrir()
+            Assert.Empty(Programa.Mensagens)
             Escrever(f.TxtProcurarOperadores, "252")
             Assert.Equal({"252 Rui", "253 Caixa 252"}, Lista(f))
 
