@@ -679,7 +679,8 @@ Partial Public Class FrmOperadoresV2
 
     ''' <summary>
     ''' Puts the operator record into edit mode, as FrmLojasV2.EditAllIn does for shops: red
-    ''' header, save control shown, cancel controls hidden, white boxes and the edit outlines.
+    ''' header, save and cancel controls shown (as FrmTaxasV2.VerificaAlteracoes), white boxes and
+    ''' the edit outlines.
     ''' </summary>
     Private Function EditAllIn()
         LblOperadoresEsq.Text = ClsIdioma.Traducoes("Editar")
@@ -704,11 +705,11 @@ Partial Public Class FrmOperadoresV2
         RSPassword2.Visible = True
         RectangleShape5.Visible = True
 
-        RSCancelar.Visible = False
-        PBCancela.Visible = False
-        LblCancela.Visible = False
-        PictureBox1.Visible = False
-        ClsCores.CorTextos_Branco(LblCancela)
+        RSCancelar.Visible = True
+        PBCancela.Visible = True
+        LblCancela.Visible = True
+        PictureBox1.Visible = True
+        ClsCores.CorTextos_Preto(LblCancela)
 
         DGVOperadores.Focus()
 
@@ -844,6 +845,55 @@ Partial Public Class FrmOperadoresV2
 
     Private Sub PBReceber_Click(sender As Object, e As EventArgs) Handles PBReceber.Click
         LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' CANCELAR, as FrmTaxasV2's: the edit is dropped (the editor's look as the screen opens: GRAVAR
+    ''' and CANCELAR hidden, grey boxes) and the current row is loaded into the editor again.
+    ''' </summary>
+    Private Sub LblCancela_Click(sender As Object, e As EventArgs) Handles LblCancela.Click, PBCancela.Click, RSCancelar.Click
+        LblOperadoresEsq.Text = ClsIdioma.Traducoes("Operadores") : ClsCores.CorFundo_Vermelho(LblOperadoresEsq)
+        For Each Caixa As TextBox In {TxtCodigo, TxtDescricao, TxtPassword} : Caixa.BackColor = Color.WhiteSmoke : Next
+        For Each Forma In {RSCodigo, RSDescricao, RSPassword, RectangleShape1} : Forma.Visible = True : Next
+        For Each Forma In {RSCodigo2, RSDescricao2, RSPassword2, RectangleShape5, RSGravar, RSCancelar} : Forma.Visible = False : Next
+        For Each Ctl As Control In {PBGrava, LblGravar, PBCancela, LblCancela, PictureBox1, PBGravarVermelho} : Ctl.Visible = False : Next
+        PBGravarBranco.Visible = True : ClsCores.CorTextos_Preto(LblNovo) : ClsCores.CorFundo_Branco(LblNovo)
+        DGVOperadores_CellEnter(DGVOperadores, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' VOLTAR: the screen closes and the organisation chart takes its place, as in FrmTaxasV2.
+    ''' </summary>
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click, PBCancelar.Click, PictureBox4.Click
+        Close()
+        Dim subMenu As New FrmOrganigramaV3 With {.TopLevel = False, .AutoSize = True}
+        subMenu.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(subMenu)
+        subMenu.Show()
+        FrmPrincipalV2.PnlGlobal.Select()
+        FrmPrincipalV2.BtnArtigos.BackgroundImage = My.Resources.artigos_menu_color_50x50
+        FrmPrincipalV2.BtnFamilias.BackgroundImage = My.Resources.familia_menu_color_50x50
+        FrmPrincipalV2.BtnLojas.BackgroundImage = My.Resources.loja_menu_color_50x50
+        FrmPrincipalV2.BtnDepartamentos.BackgroundImage = My.Resources.departamento_menu_color_50x50
+        FrmPrincipalV2.BtnUnidades.BackgroundImage = My.Resources.unidades_menu_color_50x50
+        FrmPrincipalV2.BtnTaxas.BackgroundImage = My.Resources.taxa_menu_color_50x50
+        FrmPrincipalV2.BtnUtilizadores.BackgroundImage = My.Resources.utilizadores_menu_color_50x50
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUtilizadores)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUtilizadores)
+        FrmPrincipalV2.PBHome.Image = My.Resources.home_white
+        ClsCores.CorFundo_Vermelho(FrmPrincipalV2.PBHome)
     End Sub
 
     ''' <summary>
