@@ -291,9 +291,11 @@ Partial Public Class FrmOperadoresV2
             EditAllIn()
 
             Me.DGVOperadores.ClearSelection()
-            Me.DGVOperadores.Rows(VSelecao2).Selected = True
-            MsgBox(ClsIdioma.Traducoes("Operador inserido com sucesso") + "!", vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            ' Binding the list again loaded its first row into the editor: the number just saved is
+            ' put back, so SelecaoGrid selects that operator and CellEnter loads it.
+            TxtCodigo.Text = CmdGravar.Parameters("Numero").Value
             SelecaoGrid(DGVOperadores)
+            MsgBox(ClsIdioma.Traducoes("Operador inserido com sucesso") + "!", vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
 
 
             BCancelar = False
@@ -677,7 +679,8 @@ Partial Public Class FrmOperadoresV2
 
     ''' <summary>
     ''' Puts the operator record into edit mode, as FrmLojasV2.EditAllIn does for shops: red
-    ''' header, save control shown, cancel controls hidden, white boxes and the edit outlines.
+    ''' header, save and cancel controls shown (as FrmTaxasV2.VerificaAlteracoes), white boxes and
+    ''' the edit outlines.
     ''' </summary>
     Private Function EditAllIn()
         LblOperadoresEsq.Text = ClsIdioma.Traducoes("Editar")
@@ -702,11 +705,11 @@ Partial Public Class FrmOperadoresV2
         RSPassword2.Visible = True
         RectangleShape5.Visible = True
 
-        RSCancelar.Visible = False
-        PBCancela.Visible = False
-        LblCancela.Visible = False
-        PictureBox1.Visible = False
-        ClsCores.CorTextos_Branco(LblCancela)
+        RSCancelar.Visible = True
+        PBCancela.Visible = True
+        LblCancela.Visible = True
+        PictureBox1.Visible = True
+        ClsCores.CorTextos_Preto(LblCancela)
 
         DGVOperadores.Focus()
 
@@ -842,6 +845,147 @@ Partial Public Class FrmOperadoresV2
 
     Private Sub PBReceber_Click(sender As Object, e As EventArgs) Handles PBReceber.Click
         LblReceber_Click(LblReceber, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' CANCELAR, as FrmTaxasV2's: the edit is dropped (the editor's look as the screen opens: GRAVAR
+    ''' and CANCELAR hidden, grey boxes) and the current row is loaded into the editor again.
+    ''' </summary>
+    Private Sub LblCancela_Click(sender As Object, e As EventArgs) Handles LblCancela.Click, PBCancela.Click, RSCancelar.Click
+        LblOperadoresEsq.Text = ClsIdioma.Traducoes("Operadores") : ClsCores.CorFundo_Vermelho(LblOperadoresEsq)
+        For Each Caixa As TextBox In {TxtCodigo, TxtDescricao, TxtPassword} : Caixa.BackColor = Color.WhiteSmoke : Next
+        For Each Forma In {RSCodigo, RSDescricao, RSPassword, RectangleShape1} : Forma.Visible = True : Next
+        For Each Forma In {RSCodigo2, RSDescricao2, RSPassword2, RectangleShape5, RSGravar, RSCancelar} : Forma.Visible = False : Next
+        For Each Ctl As Control In {PBGrava, LblGravar, PBCancela, LblCancela, PictureBox1, PBGravarVermelho} : Ctl.Visible = False : Next
+        PBGravarBranco.Visible = True : ClsCores.CorTextos_Preto(LblNovo) : ClsCores.CorFundo_Branco(LblNovo)
+        DGVOperadores_CellEnter(DGVOperadores, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' VOLTAR: the screen closes and the organisation chart takes its place, as in FrmTaxasV2.
+    ''' </summary>
+    Private Sub LblCancelar_Click(sender As Object, e As EventArgs) Handles LblCancelar.Click, PBCancelar.Click, PictureBox4.Click
+        Close()
+        Dim subMenu As New FrmOrganigramaV3 With {.TopLevel = False, .AutoSize = True}
+        subMenu.Dock = DockStyle.Fill
+        FrmPrincipalV2.PnlGlobal.Controls.Add(subMenu)
+        subMenu.Show()
+        FrmPrincipalV2.PnlGlobal.Select()
+        FrmPrincipalV2.BtnArtigos.BackgroundImage = My.Resources.artigos_menu_color_50x50
+        FrmPrincipalV2.BtnFamilias.BackgroundImage = My.Resources.familia_menu_color_50x50
+        FrmPrincipalV2.BtnLojas.BackgroundImage = My.Resources.loja_menu_color_50x50
+        FrmPrincipalV2.BtnDepartamentos.BackgroundImage = My.Resources.departamento_menu_color_50x50
+        FrmPrincipalV2.BtnUnidades.BackgroundImage = My.Resources.unidades_menu_color_50x50
+        FrmPrincipalV2.BtnTaxas.BackgroundImage = My.Resources.taxa_menu_color_50x50
+        FrmPrincipalV2.BtnUtilizadores.BackgroundImage = My.Resources.utilizadores_menu_color_50x50
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorFundo_CinzaMenuLateral(FrmPrincipalV2.BtnUtilizadores)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnArtigos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnFamilias)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnLojas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnDepartamentos)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUnidades)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnTaxas)
+        ClsCores.CorTextos_Branco(FrmPrincipalV2.BtnUtilizadores)
+        FrmPrincipalV2.PBHome.Image = My.Resources.home_white
+        ClsCores.CorFundo_Vermelho(FrmPrincipalV2.PBHome)
+    End Sub
+
+    ''' <summary>
+    ''' A click on the delete icon column (Column1) asks, in PnlMsg, whether to delete the row's
+    ''' operator, as DGVTaxas_CellClick does; BtnSim_Click then deletes it.
+    ''' </summary>
+    Private Sub DGVOperadores_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVOperadores.CellClick
+        If e.RowIndex >= 0 And DGVOperadores.Columns(e.ColumnIndex).Name = "Column1" Then
+            Dim Codigo As String = DGVOperadores.CurrentRow.Cells("Numero").Value.ToString
+            Dim Nome As String = DGVOperadores.CurrentRow.Cells("Nome").Value.ToString
+            PnlMsg.Visible = True
+            lblSuperior.Text = ClsIdioma.Traducoes("Eliminar Operador") + "?"
+            lblMsg.Text = (ClsIdioma.Traducoes("Deseja Eliminar o Operador ") + "( " + Codigo + " - " + Nome + " ) ?")
+            BtnCancelar.Text = "       " + ClsIdioma.Traducoes("Cancelar").ToUpper
+            BtnSim.Text = "       " + ClsIdioma.Traducoes("Eliminar").ToUpper
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ELIMINAR deletes the asked operator (the current row's) from the current company's
+    ''' UTILIZADORES, then lists the company's operators again with their count, as
+    ''' FrmTaxasV2.BtnSim_Click does.
+    ''' </summary>
+    Private Sub BtnSim_Click(sender As Object, e As EventArgs) Handles BtnSim.Click
+        Try
+            Using Ligacao As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+                Ligacao.Open()
+                Dim Cmd As New SqlCommand("DELETE FROM UTILIZADORES WHERE NUMERO = @Numero AND CODEMPRESA = @CodEmpresa", Ligacao)
+                Cmd.Parameters.AddWithValue("@Numero", DGVOperadores.CurrentRow.Cells("Numero").Value.ToString)
+                Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                Cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+        PnlMsg.Visible = False
+        ' The whole list comes back, as after FrmTaxasV2's delete.
+        TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar")
+        FilterData(TxtProcurarOperadores.Text)
+        Count = DGVOperadores.Rows.Count
+        LblContador.Text = ClsIdioma.Traducoes("Total") + " " + ClsIdioma.Traducoes("de") + " " + CStr(Count) + " " + ClsIdioma.Traducoes("Operadores")
+        If Count = 0 Then TxtCodigo.Text = "" : TxtDescricao.Text = "" : TxtPassword.Text = ""
+    End Sub
+
+    Private Sub BtnCancelar_Click(sender As Object, e As EventArgs) Handles BtnCancelar.Click, PBClose.Click
+        ' The panel closes and nothing is deleted.
+        PnlMsg.Visible = False
+    End Sub
+
+    Private Sub TxtProcurarOperadores_Enter(sender As Object, e As EventArgs) Handles TxtProcurarOperadores.Enter
+        If TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar") Then TxtProcurarOperadores.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Filters as the text changes. The designer and the Load put the placeholder in before the Load
+    ''' fills the remove-articles choices (CValue): a list bound then would load its first row into
+    ''' an editor without them, so the Load lists the operators itself.
+    ''' </summary>
+    Private Sub TxtProcurarOperadores_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarOperadores.TextChanged
+        If CValue Then FilterData(TxtProcurarOperadores.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the current company's operators whose number or name holds the search text, or all of
+    ''' them when the box is empty or shows the placeholder, as FrmTaxasV2.FilterData.
+    ''' </summary>
+    Public Sub FilterData(ByVal ValoraProcurar As String)
+        Dim Sql As String
+        If TxtProcurarOperadores.Text <> ClsIdioma.Traducoes("Pesquisar") And TxtProcurarOperadores.Text.Length > 0 Then
+            Sql = "SELECT NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) WHERE (NOME LIKE '%' + @Procurar + '%' OR NUMERO LIKE '%' + @Procurar + '%') AND CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO As INT)"
+            PBApagarPesquisa.Visible = True
+        Else
+            Sql = "SELECT NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO As INT)"
+            PBApagarPesquisa.Visible = False
+        End If
+
+        Dim Ligacao As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Dim Cmd As New SqlCommand(Sql, Ligacao)
+        Cmd.Parameters.AddWithValue("@Procurar", If(ValoraProcurar, ""))
+        Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+        Dim Tabela As New DataTable
+        Dim Adaptador As New SqlDataAdapter(Cmd)
+        Adaptador.Fill(Tabela)
+        Ligacao.Dispose()
+
+        DGVOperadores.DataSource = Tabela
+    End Sub
+
+    Private Sub PBApagarPesquisa_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisa.Click
+        TxtProcurarOperadores.Text = ClsIdioma.Traducoes("Pesquisar")
+        FilterData(TxtProcurarOperadores.Text)
+        DGVOperadores.Focus()
     End Sub
 
 End Class

@@ -382,6 +382,7 @@ Partial Class FrmOperadoresV2
         'DGVOperadores
         '
         Me.DGVOperadores.AllowUserToAddRows = False
+        Me.DGVOperadores.AllowUserToDeleteRows = False
         Me.DGVOperadores.AllowUserToResizeColumns = False
         Me.DGVOperadores.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -634,6 +635,7 @@ Partial Class FrmOperadoresV2
         Me.TxtProcurarOperadores.Name = "TxtProcurarOperadores"
         Me.TxtProcurarOperadores.Size = New System.Drawing.Size(97, 16)
         Me.TxtProcurarOperadores.TabIndex = 94
+        Me.TxtProcurarOperadores.TabStop = False
         Me.TxtProcurarOperadores.Text = "Pesquisar"
         '
         'LblIndicacao
