@@ -111,9 +111,11 @@ Partial Public Class FrmOrganigramaV3
 
     Private Sub DGVDepartamentos_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles _
         DGVDepartamentos.CellMouseEnter, DGVDepartamentos.CellContentClick
-        ' Columns 1, 3 and 5 are the icon columns (servers, edit, delete). CellClick reacts to 3
-        ' and 5.
-        If e.ColumnIndex = 1 Or e.ColumnIndex = 3 Or e.ColumnIndex = 5 Then
+        ' The icon columns (servers, edit, delete) are found by name: Column1, Column2 and Column3
+        ' (under Mono indices 1, 3 and 5 are Cash_Desc, the hidden Cash_ID and the spacer Vazio1).
+        ' CellClick reacts to Column2 and Column3.
+        Dim Coluna As String = If(e.ColumnIndex >= 0, DGVDepartamentos.Columns(e.ColumnIndex).Name, "")
+        If Coluna = "Column1" Or Coluna = "Column2" Or Coluna = "Column3" Then
             Cursor = Cursors.Hand
 
             ' A header cell has RowIndex -1, so Rows() raises an argument error (Err 5) and the
@@ -122,12 +124,12 @@ Partial Public Class FrmOrganigramaV3
             Dim NewCell As DataGridViewCell
             NewCell = CType(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex)
 
-            Select Case e.ColumnIndex
-                Case 1
+            Select Case Coluna
+                Case "Column1"
                     NewCell.ToolTipText = ClsIdioma.Traducoes("Servidores")
-                Case 3
+                Case "Column2"
                     NewCell.ToolTipText = ClsIdioma.Traducoes("Editar")
-                Case 5
+                Case "Column3"
                     NewCell.ToolTipText = ClsIdioma.Traducoes("Eliminar")
                 Case Else
                     Cursor = Cursors.Default
@@ -150,7 +152,7 @@ ErrMsg:
     ''' the clicked row.
     ''' </summary>
     Private Sub DGVDepartamentos_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVDepartamentos.CellClick
-        If e.ColumnIndex = 3 Then
+        If e.ColumnIndex >= 0 AndAlso DGVDepartamentos.Columns(e.ColumnIndex).Name = "Column2" Then
             EditDep = True
             ' NDoDep is saved to My.Settings before PnlGlobal is cleared and FrmDepartamentosV2 is
             ' created.
@@ -212,7 +214,7 @@ ErrMsg:
             ClsCores.CorFundo_Cinza(FrmPrincipalV2.PBHome)
         End If
 
-        If e.ColumnIndex = 5 Then
+        If e.ColumnIndex >= 0 AndAlso DGVDepartamentos.Columns(e.ColumnIndex).Name = "Column3" Then
             Delete_Departamento()
         End If
     End Sub
