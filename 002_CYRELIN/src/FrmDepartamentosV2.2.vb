@@ -372,6 +372,22 @@ Partial Public Class FrmDepartamentosV2
     End Sub
 
     ''' <summary>
+    ''' A click on the delete icon column (Column1) asks, in PnlMsg, whether to delete the section;
+    ''' BtnSim_Click then deletes the current row's section.
+    ''' </summary>
+    Private Sub DGVDepartamentos_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVDepartamentos.CellClick
+        If e.RowIndex >= 0 AndAlso DGVDepartamentos.Columns(e.ColumnIndex).Name = "Column1" Then
+            Dim Codigo As String = DGVDepartamentos.CurrentRow.Cells("Cash_ID").Value.ToString
+            Dim Nome As String = DGVDepartamentos.CurrentRow.Cells("Cash_Desc").Value.ToString
+            PnlMsg.Visible = True
+            lblSuperior.Text = ClsIdioma.Traducoes("Eliminar Secção") + "?"
+            lblMsg.Text = (ClsIdioma.Traducoes("Deseja Eliminar a Secção ") + "( " + Codigo + " - " + Nome + " ) ?")
+            BtnCancelar.Text = "       " + ClsIdioma.Traducoes("Cancelar").ToUpper
+            BtnSim.Text = "       " + ClsIdioma.Traducoes("Eliminar").ToUpper
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Handles MouseClick, so a single click on a store reloads both grids. Loja comes from
     ''' TxtControloF, which DGVLojas_CellEnter fills from the current row before the click
     ''' completes.

@@ -303,4 +303,29 @@ Public Class LojasEmpresasTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SeccaoEliminadaPeloIconeDaLista()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho'), (@p0, '1', '2', 'Peixaria')", Codigo)
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Dim Seccoes = Function() Programa.Consultar("SELECT CASH_DESC FROM CAIXAIP WHERE CODEMPRESA = @p0 ORDER BY CASH_ID", Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnDepartamentos))
+            Dim Editor = Ecra(Of CYRELIN.FrmDepartamentosV2)(Principal)
+            Dim Icone = Sub() Programa.Fazer(Sub() ClicarCelula(Editor.DGVDepartamentos, Editor.DGVDepartamentos.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("CodEmpresa").Value) = Codigo AndAlso CStr(r.Cells("Cash_ID").Value) = "2").Cells("Column1")))
+            ' The delete icon asks in the panel; CANCELAR keeps the section.
+            Icone()
+            Assert.Equal("Deseja Eliminar a Secção ( 2 - Peixaria ) ?", Programa.Ler(Function() If(Editor.PnlMsg.Visible, Editor.lblMsg.Text, "")))
+            Programa.Fazer(Sub() Programa.Clicar(Editor.BtnCancelar))
+            Assert.False(Programa.Ler(Function() Editor.PnlMsg.Visible))
+            Assert.Equal({"Talho", "Peixaria"}, Seccoes())
+            ' ELIMINAR deletes that section only.
+            Icone()
+            Programa.Fazer(Sub() Programa.Clicar(Editor.BtnSim))
+            Assert.Equal({"Talho"}, Seccoes())
+        Finally
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
 End Class
