@@ -276,4 +276,56 @@ Public Class LojasEmpresasTests
             Restaurar(Principal, Anterior, Codigo)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SeccaoEliminadaEEditadaPelosIconesDoOrganigrama()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja', 'Porto')", Codigo)
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho'), (@p0, '1', '3', 'Charcutaria')", Codigo)
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Try
+            ' The delete icon asks about its own row and, answered Yes, deletes it.
+            Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Programa.Limpar()
+            Programa.Fazer(Sub() ClicarCelula(Organigrama.DGVDepartamentos, Organigrama.DGVDepartamentos.Rows(1).Cells("Column3")))
+            Assert.Equal("Deseja Eliminar a Secção ( 3 - Charcutaria ) ?", Programa.UltimaMensagem())
+            Assert.Equal({"Talho"}, Programa.Consultar("SELECT CASH_DESC FROM CAIXAIP WHERE CODEMPRESA = @p0", Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+
+            ' The edit icon opens the sections screen with its section.
+            Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Programa.Fazer(Sub() ClicarCelula(Organigrama.DGVDepartamentos, Organigrama.DGVDepartamentos.Rows(0).Cells("Column2")))
+            Assert.NotNull(Ecra(Of CYRELIN.FrmDepartamentosV2)(Principal))
+            Assert.Equal("Talho", Programa.Ler(Function() CYRELIN.My.MySettings.Default.DepLoja))
+        Finally
+            Programa.Fazer(Sub() CYRELIN.FrmOrganigramaV3.EditDep = False)
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SeccaoEliminadaPeloIconeDaLista()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho'), (@p0, '1', '2', 'Peixaria')", Codigo)
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Dim Seccoes = Function() Programa.Consultar("SELECT CASH_DESC FROM CAIXAIP WHERE CODEMPRESA = @p0 ORDER BY CASH_ID", Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnDepartamentos))
+            Dim Editor = Ecra(Of CYRELIN.FrmDepartamentosV2)(Principal)
+            Dim Icone = Sub() Programa.Fazer(Sub() ClicarCelula(Editor.DGVDepartamentos, Editor.DGVDepartamentos.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("CodEmpresa").Value) = Codigo AndAlso CStr(r.Cells("Cash_ID").Value) = "2").Cells("Column1")))
+            ' The delete icon asks in the panel; CANCELAR keeps the section.
+            Icone()
+            Assert.Equal("Deseja Eliminar a Secção ( 2 - Peixaria ) ?", Programa.Ler(Function() If(Editor.PnlMsg.Visible, Editor.lblMsg.Text, "")))
+            Programa.Fazer(Sub() Programa.Clicar(Editor.BtnCancelar))
+            Assert.False(Programa.Ler(Function() Editor.PnlMsg.Visible))
+            Assert.Equal({"Talho", "Peixaria"}, Seccoes())
+            ' ELIMINAR deletes that section only.
+            Icone()
+            Programa.Fazer(Sub() Programa.Clicar(Editor.BtnSim))
+            Assert.Equal({"Talho"}, Seccoes())
+        Finally
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
 End Class
