@@ -112,7 +112,7 @@ Partial Public Class FrmOrganigramaV3
     Private Sub DGVDepartamentos_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles _
         DGVDepartamentos.CellMouseEnter, DGVDepartamentos.CellContentClick
         ' The icon columns (servers, edit, delete) are found by name: Column1, Column2 and Column3
-        ' (under Mono indices 1, 3 and 5 are Cash_Desc, the hidden Cash_ID and the spacer Vazio1).
+        ' (in the designer's order indices 1, 3 and 5 are Cash_Desc, the hidden Cash_ID and the spacer Vazio1).
         ' CellClick reacts to Column2 and Column3.
         Dim Coluna As String = If(e.ColumnIndex >= 0, DGVDepartamentos.Columns(e.ColumnIndex).Name, "")
         If Coluna = "Column1" Or Coluna = "Column2" Or Coluna = "Column3" Then
