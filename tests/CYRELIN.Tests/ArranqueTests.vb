@@ -60,7 +60,7 @@ Public Class ArranqueTests
             antes = Janelas("CYRELIN - V")
             Dim nPedidos = File.ReadAllLines(pedidos).Length
 
-            Dim segundo = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .WorkingDirectory = pasta})
+            Dim segundo = Process.Start(AtualizacaoTests.Arranque(exe))
             Assert.True(Programa.Esperar(Function() AtualizacaoTests.Janela("INFORMA") <> "", 60), "mensagem")
             ' Under the message its splash opens no login.
             Assert.False(Programa.Esperar(Function() Janelas("CYRELIN - V").Except(antes).Any(), 5), "login da segunda")

@@ -105,7 +105,19 @@ Public Class AtualizacaoTests
         ' The splash stops at "already running" and the updater ends every CYRELIN it sees: another CYRELIN
         ' on this machine (a run beside this one that shares its process list) makes the test meaningless.
         Assert.False(Processos(Function(a) Path.GetFileName(a) = "CYRELIN.exe").Any(), "outro CYRELIN em execução nesta máquina")
-        Return Process.Start(New ProcessStartInfo("mono", """" & Exe & """") With {.UseShellExecute = False, .WorkingDirectory = Path.GetDirectoryName(Exe)})
+        Return Process.Start(Arranque(Exe))
+    End Function
+
+    ' The display kept for the copies started as processes of their own (CYRELIN_PROCESSOS, see .ci/run), where
+    ' there is one: Mono's pointer query (the forms' tooltip timers) grabs the X server and never ends when a
+    ' window under the pointer goes with a process that ends meanwhile, so the runner's own forms stay apart.
+    Private Shared ReadOnly Ecra As String = Environment.GetEnvironmentVariable("CYRELIN_PROCESSOS")
+
+    ''' <summary>mono CYRELIN.exe from its folder, on that display.</summary>
+    Friend Shared Function Arranque(Exe As String) As ProcessStartInfo
+        Dim info As New ProcessStartInfo("mono", """" & Exe & """") With {.UseShellExecute = False, .WorkingDirectory = Path.GetDirectoryName(Exe)}
+        If Ecra <> "" Then info.EnvironmentVariables("DISPLAY") = Ecra
+        Return info
     End Function
 
     ''' <summary>Ends what runs from the copy, deletes it and publishes the installed release again.</summary>
@@ -137,7 +149,9 @@ Public Class AtualizacaoTests
     End Function
 
     Friend Shared Function Xdotool(Argumentos As String) As String
-        Using x = Process.Start(New ProcessStartInfo("xdotool", Argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim info As New ProcessStartInfo("xdotool", Argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        If Ecra <> "" Then info.EnvironmentVariables("DISPLAY") = Ecra
+        Using x = Process.Start(info)
             Dim saida = x.StandardOutput.ReadToEnd()
             x.WaitForExit()
             Return saida.Trim()
