@@ -95,8 +95,10 @@ Public Class FrmSplash
 
             Dim startInfo As New ProcessStartInfo(UpdateCYRELIN)
 
-            startInfo.RedirectStandardError = True
-            startInfo.RedirectStandardOutput = True
+            ' Not redirected: nothing reads the updater's output, and the CYRELIN it starts after an update inherits it
+            ' under Mono; with this program (the reader) ended by the updater, that start's first write ended it.
+            startInfo.RedirectStandardError = False
+            startInfo.RedirectStandardOutput = False
             startInfo.CreateNoWindow = False
             startInfo.WindowStyle = ProcessWindowStyle.Hidden
             startInfo.UseShellExecute = False
