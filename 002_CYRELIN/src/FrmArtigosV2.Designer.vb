@@ -559,6 +559,7 @@ Partial Class FrmArtigosV2
         'DGVFamilias
         '
         Me.DGVFamilias.AllowUserToAddRows = False
+        Me.DGVFamilias.AllowUserToDeleteRows = False
         Me.DGVFamilias.AllowUserToResizeColumns = False
         Me.DGVFamilias.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -820,6 +821,7 @@ Partial Class FrmArtigosV2
         'DGVArtigos
         '
         Me.DGVArtigos.AllowUserToAddRows = False
+        Me.DGVArtigos.AllowUserToDeleteRows = False
         Me.DGVArtigos.AllowUserToResizeColumns = False
         Me.DGVArtigos.AllowUserToResizeRows = False
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -1007,6 +1007,7 @@ Partial Class FrmConfPerfis
         'DGVPerfis
         '
         Me.DGVPerfis.AllowUserToAddRows = False
+        Me.DGVPerfis.AllowUserToDeleteRows = False
         Me.DGVPerfis.AllowUserToResizeColumns = False
         Me.DGVPerfis.AllowUserToResizeRows = False
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -399,6 +399,7 @@ Partial Class FrmDepartamentosV2
         'DGVLojas
         '
         Me.DGVLojas.AllowUserToAddRows = False
+        Me.DGVLojas.AllowUserToDeleteRows = False
         Me.DGVLojas.AllowUserToResizeColumns = False
         Me.DGVLojas.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -645,6 +646,7 @@ Partial Class FrmDepartamentosV2
         'DGVDepartamentos
         '
         Me.DGVDepartamentos.AllowUserToAddRows = False
+        Me.DGVDepartamentos.AllowUserToDeleteRows = False
         Me.DGVDepartamentos.AllowUserToResizeColumns = False
         Me.DGVDepartamentos.AllowUserToResizeRows = False
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -2139,6 +2139,7 @@ Partial Class FrmEmpresasV2
         'DGVEmpresas
         '
         Me.DGVEmpresas.AllowUserToAddRows = False
+        Me.DGVEmpresas.AllowUserToDeleteRows = False
         Me.DGVEmpresas.AllowUserToResizeColumns = False
         Me.DGVEmpresas.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -993,6 +993,7 @@ Partial Class FrmEnviarArtigos
         'DGVFamilias
         '
         Me.DGVFamilias.AllowUserToAddRows = False
+        Me.DGVFamilias.AllowUserToDeleteRows = False
         Me.DGVFamilias.AllowUserToResizeColumns = False
         Me.DGVFamilias.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1074,6 +1075,7 @@ Partial Class FrmEnviarArtigos
         'DGVArtigos
         '
         Me.DGVArtigos.AllowUserToAddRows = False
+        Me.DGVArtigos.AllowUserToDeleteRows = False
         Me.DGVArtigos.AllowUserToResizeColumns = False
         Me.DGVArtigos.AllowUserToResizeRows = False
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

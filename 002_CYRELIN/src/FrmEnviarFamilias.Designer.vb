@@ -617,6 +617,7 @@ Partial Class FrmEnviarFamilias
         'DGVFamilias
         '
         Me.DGVFamilias.AllowUserToAddRows = False
+        Me.DGVFamilias.AllowUserToDeleteRows = False
         Me.DGVFamilias.AllowUserToResizeColumns = False
         Me.DGVFamilias.AllowUserToResizeRows = False
         DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

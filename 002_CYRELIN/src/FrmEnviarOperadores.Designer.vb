@@ -123,6 +123,7 @@ Partial Class FrmEnviarOperadores
         'DGVOperadores
         '
         Me.DGVOperadores.AllowUserToAddRows = False
+        Me.DGVOperadores.AllowUserToDeleteRows = False
         Me.DGVOperadores.AllowUserToResizeColumns = False
         Me.DGVOperadores.AllowUserToResizeRows = False
         DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

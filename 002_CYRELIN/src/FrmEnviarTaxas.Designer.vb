@@ -633,6 +633,7 @@ Partial Class FrmEnviarTaxas
         'DGVTaxas
         '
         Me.DGVTaxas.AllowUserToAddRows = False
+        Me.DGVTaxas.AllowUserToDeleteRows = False
         Me.DGVTaxas.AllowUserToResizeColumns = False
         Me.DGVTaxas.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -622,6 +622,7 @@ Partial Class FrmEnviarUnidades
         'DGVUnidades
         '
         Me.DGVUnidades.AllowUserToAddRows = False
+        Me.DGVUnidades.AllowUserToDeleteRows = False
         Me.DGVUnidades.AllowUserToResizeColumns = False
         Me.DGVUnidades.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

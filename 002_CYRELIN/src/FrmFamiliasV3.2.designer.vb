@@ -1614,6 +1614,7 @@ Partial Class FrmFamiliasV3
         'DGVFamilias
         '
         Me.DGVFamilias.AllowUserToAddRows = False
+        Me.DGVFamilias.AllowUserToDeleteRows = False
         Me.DGVFamilias.AllowUserToResizeColumns = False
         Me.DGVFamilias.AllowUserToResizeRows = False
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

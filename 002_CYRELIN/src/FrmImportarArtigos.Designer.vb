@@ -1768,6 +1768,7 @@ Partial Class FrmImportarArtigos
         'DGVArtigos
         '
         Me.DGVArtigos.AllowUserToAddRows = False
+        Me.DGVArtigos.AllowUserToDeleteRows = False
         Me.DGVArtigos.AllowUserToResizeColumns = False
         Me.DGVArtigos.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

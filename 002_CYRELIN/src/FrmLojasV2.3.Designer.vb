@@ -447,6 +447,7 @@ Partial Class FrmLojasV2
         'DGVLojas
         '
         Me.DGVLojas.AllowUserToAddRows = False
+        Me.DGVLojas.AllowUserToDeleteRows = False
         Me.DGVLojas.AllowUserToResizeColumns = False
         Me.DGVLojas.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

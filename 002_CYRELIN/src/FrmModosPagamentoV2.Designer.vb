@@ -323,6 +323,7 @@ Partial Class FrmModosPagamentoV2
         'DGVModosPaga
         '
         Me.DGVModosPaga.AllowUserToAddRows = False
+        Me.DGVModosPaga.AllowUserToDeleteRows = False
         Me.DGVModosPaga.AllowUserToResizeColumns = False
         Me.DGVModosPaga.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

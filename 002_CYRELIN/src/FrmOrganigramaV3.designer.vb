@@ -456,6 +456,7 @@ Partial Class FrmOrganigramaV3
         'DGVServersDep
         '
         Me.DGVServersDep.AllowUserToAddRows = False
+        Me.DGVServersDep.AllowUserToDeleteRows = False
         Me.DGVServersDep.AllowUserToResizeColumns = False
         Me.DGVServersDep.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -686,6 +687,7 @@ Partial Class FrmOrganigramaV3
         'DGVDepartamentos
         '
         Me.DGVDepartamentos.AllowUserToAddRows = False
+        Me.DGVDepartamentos.AllowUserToDeleteRows = False
         Me.DGVDepartamentos.AllowUserToResizeColumns = False
         Me.DGVDepartamentos.AllowUserToResizeRows = False
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -364,6 +364,7 @@ Partial Class FrmTaxasV2
         'DGVTaxas
         '
         Me.DGVTaxas.AllowUserToAddRows = False
+        Me.DGVTaxas.AllowUserToDeleteRows = False
         Me.DGVTaxas.AllowUserToResizeColumns = False
         Me.DGVTaxas.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -324,6 +324,7 @@ Partial Class FrmUnidadesV2
         Me.PnlEsquerdo.TabIndex = 159
         'DGVUnidades
         Me.DGVUnidades.AllowUserToAddRows = False
+        Me.DGVUnidades.AllowUserToDeleteRows = False
         Me.DGVUnidades.AllowUserToResizeColumns = False
         Me.DGVUnidades.AllowUserToResizeRows = False
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
