@@ -184,7 +184,8 @@ ErrMsg:
             If FormIsOpen(Application.OpenForms, GetType(FrmDepartamentosV2)) Then
                 Dim F2 As New FrmDepartamentosV2() With {
                         .TopLevel = False,
-                        .AutoSize = True
+                        .AutoSize = True,
+                        .ControloInterno = True
                     }
                 F2.Dock = DockStyle.Fill
                 Dim oFrm = F2
@@ -193,7 +194,8 @@ ErrMsg:
             Else
                 Dim F2 As New FrmDepartamentosV2() With {
                         .TopLevel = False,
-                        .AutoSize = True
+                        .AutoSize = True,
+                        .ControloInterno = True
                     }
                 F2.Dock = DockStyle.Fill
                 Dim oFrm = F2

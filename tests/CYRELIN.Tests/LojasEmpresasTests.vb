@@ -282,21 +282,21 @@ Public Class LojasEmpresasTests
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()
         Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja', 'Porto')", Codigo)
-        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho'), (@p0, '1', '3', 'Charcutaria')", Codigo)
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho'), (@p0, '1', '2', 'Peixaria'), (@p0, '1', '3', 'Charcutaria')", Codigo)
         Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
         Try
             ' The delete icon asks about its own row and, answered Yes, deletes it.
             Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
             Programa.Limpar()
-            Programa.Fazer(Sub() ClicarCelula(Organigrama.DGVDepartamentos, Organigrama.DGVDepartamentos.Rows(1).Cells("Column3")))
+            Programa.Fazer(Sub() ClicarCelula(Organigrama.DGVDepartamentos, Organigrama.DGVDepartamentos.Rows(2).Cells("Column3")))
             Assert.Equal("Deseja Eliminar a Secção ( 3 - Charcutaria ) ?", Programa.UltimaMensagem())
-            Assert.Equal({"Talho"}, Programa.Consultar("SELECT CASH_DESC FROM CAIXAIP WHERE CODEMPRESA = @p0", Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+            Assert.Equal({"Talho", "Peixaria"}, Programa.Consultar("SELECT CASH_DESC FROM CAIXAIP WHERE CODEMPRESA = @p0 ORDER BY CASH_ID", Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
 
-            ' The edit icon opens the sections screen with its section.
+            ' The edit icon opens the sections screen on its section: searched for and in the editor.
             Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
-            Programa.Fazer(Sub() ClicarCelula(Organigrama.DGVDepartamentos, Organigrama.DGVDepartamentos.Rows(0).Cells("Column2")))
-            Assert.NotNull(Ecra(Of CYRELIN.FrmDepartamentosV2)(Principal))
-            Assert.Equal("Talho", Programa.Ler(Function() CYRELIN.My.MySettings.Default.DepLoja))
+            Programa.Fazer(Sub() ClicarCelula(Organigrama.DGVDepartamentos, Organigrama.DGVDepartamentos.Rows(1).Cells("Column2")))
+            Dim Seccoes = Ecra(Of CYRELIN.FrmDepartamentosV2)(Principal)
+            Assert.Equal({"Peixaria", "Peixaria", "2"}, Programa.Ler(Function() {Seccoes.TxtProcurarDep.Text, Seccoes.TxtDescDep.Text, Seccoes.TxtID.Text}))
         Finally
             Programa.Fazer(Sub() CYRELIN.FrmOrganigramaV3.EditDep = False)
             Restaurar(Principal, Anterior, Codigo)
