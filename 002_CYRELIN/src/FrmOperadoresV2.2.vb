@@ -717,8 +717,8 @@ Partial Public Class FrmOperadoresV2
 
     ''' <summary>
     ''' A box the user has changed puts the record in edit mode (GRAVAR shown), as in FrmTaxasV2 and
-    ''' FrmUnidadesV2; the box keeps the focus. Only the password box (CaixaTexto) has Modified cleared
-    ''' when its Text is set from code; under Mono the other boxes keep it.
+    ''' FrmUnidadesV2; the box keeps the focus. The three boxes are CaixaTexto, whose Text set from code
+    ''' clears Modified, so a loaded value does not count.
     ''' </summary>
     Private Sub ValueChanged(sender As Object, e As EventArgs) Handles TxtCodigo.ModifiedChanged, TxtDescricao.ModifiedChanged, TxtPassword.ModifiedChanged
         If DirectCast(sender, TextBox).Modified Then EditAllIn() : DirectCast(sender, Control).Focus()

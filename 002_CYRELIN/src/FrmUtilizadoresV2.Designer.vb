@@ -85,7 +85,7 @@ Partial Class FrmUtilizadoresV2
         Me.CmbIdiomas = New System.Windows.Forms.ComboBox()
         Me.LblPassword = New System.Windows.Forms.Label()
         Me.TxtPassword = New CYRELIN.CaixaTexto()
-        Me.TxtNome = New System.Windows.Forms.TextBox()
+        Me.TxtNome = New CYRELIN.CaixaTexto()
         Me.LblIdioma = New System.Windows.Forms.Label()
         Me.LblNomeUser = New System.Windows.Forms.Label()
         Me.LblIndicaCampos = New System.Windows.Forms.Label()

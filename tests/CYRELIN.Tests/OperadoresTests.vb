@@ -141,6 +141,9 @@ Public Class OperadoresTests
             Assert.Equal({False, True, True, 2}, Programa.Ler(Function() New Object() {f.ChkAdministrador.Checked, f.ChkAlterarPrecoseArtigos.Checked, f.ChkFecharConta.Checked, f.CmbRArtigos.SelectedIndex}))
             Assert.False(Programa.Ler(Function() f.LblGravar.Visible))
 
+            ' An edit dropped with CANCELAR leaves the box to show GRAVAR when typed in again.
+            Escrever(f.TxtDescricao, "X")
+            Clicar(f.LblCancela)
             Escrever(f.TxtDescricao, " Editado")
             Assert.Equal("Operador Dois Editado", Programa.Ler(Function() f.TxtDescricao.Text))
             Assert.Same(f.TxtDescricao, Programa.Ler(Function() f.ActiveControl))

@@ -67,6 +67,18 @@ Public Class UtilizadoresTests
         Return True
     End Function
 
+    ''' <summary>Types Texto at the end of the box as the keyboard does: one WM_CHAR per character.</summary>
+    Private Shared Sub Escrever(Caixa As TextBox, Texto As String)
+        Dim WndProc = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Programa.Fazer(Sub()
+                           Caixa.Focus()
+                           Caixa.Select(Caixa.TextLength, 0)
+                           For Each c In Texto
+                               WndProc.Invoke(Caixa, New Object() {Message.Create(Caixa.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                           Next
+                       End Sub)
+    End Sub
+
     <Fact>
     Public Sub UtilizadorNovoComFotoApareceNoLoginEEntraComASuaPassword()
         Dim Principal = Programa.Entrar()
@@ -176,6 +188,31 @@ Public Class UtilizadoresTests
             Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblCancelar))
         Finally
             Programa.Executar("DELETE FROM OPERADORES WHERE CODOP = @p0", Nome)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NomeEscritoDepoisDeOutroNomeMostraGravarEGrava()
+        Dim Principal = Programa.Entrar()
+        Dim Nome = "N" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        NovoOperador(Nome & "A", "")
+        Try
+            Dim Utilizadores = AbrirUtilizadores(Principal)
+            ' A new user's name is typed and saved, then another user's name is typed in the same box.
+            Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblNovo))
+            Escrever(Utilizadores.TxtNome, Nome & "R")
+            Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblGravar))
+            Programa.Fazer(Sub() Utilizadores.DGVUtilizadores.CurrentCell = Linha(Utilizadores, Nome & "A").Cells("CodOp"))
+            Assert.False(Programa.Ler(Function() Utilizadores.LblGravar.Visible))
+            Escrever(Utilizadores.TxtNome, "X")
+            Assert.True(Programa.Ler(Function() Utilizadores.LblGravar.Visible))
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblGravar))
+            Assert.Equal({"Utilizador inserido com sucesso!"}, Programa.Mensagens.ToArray())
+            Assert.Equal(1, Operador(Nome & "AX").Rows.Count)
+            Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblCancelar))
+        Finally
+            Programa.Executar("DELETE FROM OPERADORES WHERE CODOP LIKE @p0", Nome & "%")
         End Try
     End Sub
 
