@@ -79,6 +79,24 @@ Public Class EditoresTests
     End Sub
 
     <Fact>
+    Public Sub UnidadesATeclaDeleteDeixaALinha()
+        Dim principal = Programa.Entrar()
+        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 2, 'UN', 0, 0, 0)", emp)
+        Programa.Fazer(Sub() Programa.Clicar(principal.BtnUnidades))
+        Dim f = Programa.Aberto(Of CYRELIN.FrmUnidadesV2)()
+        Celula(f.DGVUnidades, 1, "Descricao")
+        ' The Delete key, as the keyboard sends it to the grid, takes no unit out of the list.
+        Programa.Fazer(Sub() GetType(DataGridView).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DGVUnidades,
+                           New Object() {Message.Create(f.DGVUnidades.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)}))
+        Assert.Equal({"Kg", "UN"}, Programa.Ler(Function() f.DGVUnidades.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Descricao").Value)).ToArray()))
+        Assert.Equal("Total de 2 Unidades", Programa.Ler(Function() f.LblContador.Text))
+        Assert.Equal(2, Programa.Consultar("SELECT * FROM UNIDADES WHERE CODEMPRESA = @p0", emp).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub UnidadeNovaGravadaDaEdicaoSemPergunta()
         Dim principal = Programa.Entrar()
         Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
