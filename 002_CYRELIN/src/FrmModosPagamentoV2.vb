@@ -278,8 +278,8 @@ Public Class FrmModosPagamentoV2
 
     ''' <summary>
     ''' A box the user has changed, or a Tipo the user has chosen, switches the editor into edit
-    ''' mode. Text or a selection set from code does neither (it clears Modified and raises no
-    ''' SelectionChangeCommitted).
+    ''' mode. Text or a selection set from code does neither (it sets no Modified and raises no
+    ''' SelectionChangeCommitted); a box typed in again also reaches VerificaAlteracoes by its KeyPress.
     ''' </summary>
     Private Sub ValueChanged(sender As Object, e As EventArgs) Handles TxtCodigo.ModifiedChanged, TxtDescricao.ModifiedChanged
         If DirectCast(sender, TextBox).Modified Then VerificaAlteracoes()

@@ -193,13 +193,6 @@ Public Class LojasEmpresasTests
         Dim Codigo = CodigoLivre()
         Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
         Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja', 'Porto')", Codigo)
-        ' A character typed as the keyboard does: one WM_CHAR.
-        Dim WndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim Escrever = Sub(Caixa As TextBox) Programa.Fazer(Sub()
-                                                                  Caixa.Focus()
-                                                                  Caixa.Select(Caixa.TextLength, 0)
-                                                                  WndProc.Invoke(Caixa, New Object() {Message.Create(Caixa.Handle, &H102, New IntPtr(AscW("x"c)), IntPtr.Zero)})
-                                                              End Sub)
         Try
             Programa.Limpar()
             Programa.Fazer(Sub() Programa.Clicar(Principal.BtnLojas))
@@ -208,14 +201,14 @@ Public Class LojasEmpresasTests
             For Each Vez In {1, 2}
                 For Each Caixa In {Lojas.TxtNomeLoja, Lojas.TxtLocalizacao, Lojas.TxtArmazem, Lojas.TxtIp, Lojas.TxtResponsavel, Lojas.TxtEmail}
                     Assert.False(Programa.Ler(Function() Lojas.LblCancela.Visible))
-                    Escrever(Caixa)
+                    Programa.Escrever(Caixa, "x")
                     Assert.True(Programa.Ler(Function() Lojas.LblCancela.Visible), Caixa.Name & " " & Vez)
                     Programa.Fazer(Sub() Programa.Clicar(Lojas.LblCancela))
                 Next
             Next
             Assert.Equal("Porto", CStr(Programa.Consultar("SELECT LOCALIZACAO FROM IP WHERE CODEMPRESA = @p0", Codigo).Rows(0)(0)))
             ' Typed in once more, it is saved.
-            Escrever(Lojas.TxtLocalizacao)
+            Programa.Escrever(Lojas.TxtLocalizacao, "x")
             Programa.Fazer(Sub() Programa.Clicar(Lojas.LblGravar))
             Assert.Equal("Loja alterada com sucesso!", Programa.UltimaMensagem())
             Assert.Equal("Portox", CStr(Programa.Consultar("SELECT LOCALIZACAO FROM IP WHERE CODEMPRESA = @p0", Codigo).Rows(0)(0)))

@@ -55,18 +55,6 @@ Public Class OperadoresTests
         Return Programa.Aberto(Of CYRELIN.FrmOperadoresV2)()
     End Function
 
-    ''' <summary>Types Texto at the end of the box as the keyboard does: one WM_CHAR per character.</summary>
-    Private Shared Sub Escrever(Caixa As TextBox, Texto As String)
-        Dim WndProc = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Programa.Fazer(Sub()
-                           Caixa.Focus()
-                           Caixa.Select(Caixa.TextLength, 0)
-                           For Each c In Texto
-                               WndProc.Invoke(Caixa, New Object() {Message.Create(Caixa.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-                           Next
-                       End Sub)
-    End Sub
-
     ''' <summary>Clicks a control the user can see (a hidden one cannot be clicked).</summary>
     Private Shared Sub Clicar(Controlo As Control, Optional Dialogo As Func(Of Form, Boolean) = Nothing)
         Assert.True(Programa.Ler(Function() Controlo.Visible), Controlo.Name & " não está à vista")
@@ -107,8 +95,8 @@ Public Class OperadoresTests
             Clicar(f.LblNovo)
             Assert.Equal({"252", "", ""}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtPassword.Text}))
             Assert.Equal({False, False}, Programa.Ler(Function() {f.ChkAlterarPrecoseArtigos.Checked, f.ChkFecharConta.Checked}))
-            Escrever(f.TxtDescricao, "Operador Novo")
-            Escrever(f.TxtPassword, "9999")
+            Programa.Escrever(f.TxtDescricao, "Operador Novo")
+            Programa.Escrever(f.TxtPassword, "9999")
             Clicar(f.ChkAdministrador)
             Clicar(f.LblGravar)
             Assert.True(Mostrou("Operador inserido com sucesso!"))
@@ -116,7 +104,7 @@ Public Class OperadoresTests
 
             Clicar(f.LblNovo)
             Assert.Equal("253", Programa.Ler(Function() f.TxtCodigo.Text))
-            Escrever(f.TxtDescricao, "Operador Outro")
+            Programa.Escrever(f.TxtDescricao, "Operador Outro")
             Clicar(f.LblGravar)
 
             Assert.Equal({"251 Operador Lista 1234 False", "252 Operador Novo 9999 True", "253 Operador Outro  False"}, NaTabela())
@@ -142,9 +130,9 @@ Public Class OperadoresTests
             Assert.False(Programa.Ler(Function() f.LblGravar.Visible))
 
             ' An edit dropped with CANCELAR leaves the box to show GRAVAR when typed in again.
-            Escrever(f.TxtDescricao, "X")
+            Programa.Escrever(f.TxtDescricao, "X")
             Clicar(f.LblCancela)
-            Escrever(f.TxtDescricao, " Editado")
+            Programa.Escrever(f.TxtDescricao, " Editado")
             Assert.Equal("Operador Dois Editado", Programa.Ler(Function() f.TxtDescricao.Text))
             Assert.Same(f.TxtDescricao, Programa.Ler(Function() f.ActiveControl))
             Clicar(f.PBGrava)
@@ -168,7 +156,7 @@ Public Class OperadoresTests
             Assert.Equal("Total de 0 Operadores", Programa.Ler(Function() f.LblContador.Text))
             Clicar(f.LblNovo)
             Assert.Equal("1", Programa.Ler(Function() f.TxtCodigo.Text))
-            Escrever(f.TxtDescricao, "Primeiro")
+            Programa.Escrever(f.TxtDescricao, "Primeiro")
             Clicar(f.LblGravar)
             Assert.Equal({"Operador inserido com sucesso!"}, Programa.Mensagens)
             Assert.Equal({"1 Primeiro  False"}, NaTabela())
@@ -252,7 +240,7 @@ Public Class OperadoresTests
             Programa.Executar("INSERT INTO UTILIZADORES (CODEMPRESA, NUMERO, NOME) VALUES ('ZZOP', 252, 'De Outra')")
             Dim f = Abrir()
             Assert.Empty(Programa.Mensagens)
-            Escrever(f.TxtProcurarOperadores, "252")
+            Programa.Escrever(f.TxtProcurarOperadores, "252")
             Assert.Equal({"252 Rui", "253 Caixa 252"}, Lista(f))
 
             Clicar(f.PBApagarPesquisa)
@@ -274,8 +262,8 @@ Public Class OperadoresTests
             Operadores()
             Dim f = Abrir()
             Clicar(f.LblNovo)
-            Escrever(f.TxtDescricao, "Operador Do Ecra")
-            Escrever(f.TxtPassword, "4321")
+            Programa.Escrever(f.TxtDescricao, "Operador Do Ecra")
+            Programa.Escrever(f.TxtPassword, "4321")
             Clicar(f.LblGravar)
 
             Clicar(f.LblEnviar)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' A password changed alone, in the password boxes of Utilizadores and Operadores (PasswordChar set):
 ''' the box's ModifiedChanged shows GRAVAR each time a loaded user's password is typed in, not only
@@ -7,18 +5,6 @@ Imports System.Reflection
 ''' </summary>
 <Collection("Programa")>
 Public Class PasswordsTests
-
-    ''' <summary>Types Texto at the end of the box as the keyboard does: one WM_CHAR per character.</summary>
-    Private Shared Sub Escrever(Caixa As TextBox, Texto As String)
-        Dim WndProc = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Programa.Fazer(Sub()
-                           Caixa.Focus()
-                           Caixa.Select(Caixa.TextLength, 0)
-                           For Each c In Texto
-                               WndProc.Invoke(Caixa, New Object() {Message.Create(Caixa.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-                           Next
-                       End Sub)
-    End Sub
 
     <Fact>
     Public Sub PasswordMudadaSoElaMostraGravarEEntraComEla()
@@ -38,7 +24,7 @@ Public Class PasswordsTests
             ' save, shows GRAVAR again.
             For Each Tecla In {"nova", "2"}
                 Assert.False(Programa.Ler(Function() Utilizadores.LblGravar.Visible))
-                Escrever(Utilizadores.TxtPassword, Tecla)
+                Programa.Escrever(Utilizadores.TxtPassword, Tecla)
                 Assert.True(Programa.Ler(Function() Utilizadores.LblGravar.Visible), "GRAVAR depois de " & Tecla)
                 Programa.Limpar()
                 Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblGravar))

@@ -104,6 +104,18 @@ Public Class Programa
         End If
     End Sub
 
+    ''' <summary>Types Texto at the end of the box as the keyboard does: one WM_CHAR per character.</summary>
+    Public Shared Sub Escrever(Caixa As TextBox, Texto As String)
+        Dim WndProc = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Fazer(Sub()
+                  Caixa.Focus()
+                  Caixa.Select(Caixa.TextLength, 0)
+                  For Each c In Texto
+                      WndProc.Invoke(Caixa, New Object() {Message.Create(Caixa.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                  Next
+              End Sub)
+    End Sub
+
     ''' <summary>Reads a value on the program's UI thread.</summary>
     Public Shared Function Ler(Of T)(Funcao As Func(Of T)) As T
         ' The UI thread may be held (a modal loop the program waits in): give up rather than hang.

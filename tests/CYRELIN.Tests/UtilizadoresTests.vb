@@ -67,18 +67,6 @@ Public Class UtilizadoresTests
         Return True
     End Function
 
-    ''' <summary>Types Texto at the end of the box as the keyboard does: one WM_CHAR per character.</summary>
-    Private Shared Sub Escrever(Caixa As TextBox, Texto As String)
-        Dim WndProc = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Programa.Fazer(Sub()
-                           Caixa.Focus()
-                           Caixa.Select(Caixa.TextLength, 0)
-                           For Each c In Texto
-                               WndProc.Invoke(Caixa, New Object() {Message.Create(Caixa.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-                           Next
-                       End Sub)
-    End Sub
-
     <Fact>
     Public Sub UtilizadorNovoComFotoApareceNoLoginEEntraComASuaPassword()
         Dim Principal = Programa.Entrar()
@@ -200,11 +188,11 @@ Public Class UtilizadoresTests
             Dim Utilizadores = AbrirUtilizadores(Principal)
             ' A new user's name is typed and saved, then another user's name is typed in the same box.
             Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblNovo))
-            Escrever(Utilizadores.TxtNome, Nome & "R")
+            Programa.Escrever(Utilizadores.TxtNome, Nome & "R")
             Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblGravar))
             Programa.Fazer(Sub() Utilizadores.DGVUtilizadores.CurrentCell = Linha(Utilizadores, Nome & "A").Cells("CodOp"))
             Assert.False(Programa.Ler(Function() Utilizadores.LblGravar.Visible))
-            Escrever(Utilizadores.TxtNome, "X")
+            Programa.Escrever(Utilizadores.TxtNome, "X")
             Assert.True(Programa.Ler(Function() Utilizadores.LblGravar.Visible))
             Programa.Limpar()
             Programa.Fazer(Sub() Programa.Clicar(Utilizadores.LblGravar))
