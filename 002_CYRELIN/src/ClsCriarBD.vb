@@ -29,10 +29,11 @@ Partial Public Class ClsCriarBD
         Try
             cmd.Connection.Open()
             cmd.ExecuteNonQuery()
-            cmd.Connection.Close()
-            cmd.Connection.Dispose()
         Catch ex As Exception
 
+        Finally
+            cmd.Connection.Close()
+            cmd.Connection.Dispose()
         End Try
 
     End Sub
