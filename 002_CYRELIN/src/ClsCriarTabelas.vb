@@ -297,13 +297,12 @@ Public Class ClsCriarTabelas
             StrQuerySearch = ""
 
             StrQuerySearch = "IF NOT EXISTS (SELECT * FROM sys.objects WHERE object_id = OBJECT_ID(N'[dbo].[" & NomTabFamiliaPosto & "]') AND type in (N'U')) "
-            ' CodFamilia is nvarchar(10) here but nvarchar(30) in Familias, so a family code
-            ' longer than ten characters cannot get a per-station row. The key allows one row
+            ' CodFamilia is nvarchar(30), the same as in Familias. The key allows one row
             ' per company, station and family.
             StrQuerySearch = StrQuerySearch & " CREATE TABLE " & NomTabFamiliaPosto & " (" &
                 "CodEmpresa nvarchar(10) NOT NULL, " &
                 " CodPosto nvarchar(10) NOT NULL, " &
-                " CodFamilia nvarchar(10) NOT NULL, " &
+                " CodFamilia nvarchar(30) NOT NULL, " &
                 " Blacklist nvarchar(500) NULL, " &
                 " NomeFamilia nvarchar(100) NULL, " &
                 " Enviar BIT NULL, " &
@@ -1033,7 +1032,7 @@ Public Class ClsCriarTabelas
                 "CodEmpresa nvarchar(10) NOT NULL, " &
                 " Numero SmallInt NOT NULL, " &
                 " Nome nvarchar(50) NULL, " &
-                " Telefone SmallInt NULL, " &
+                " Telefone INT NULL, " &
                 " Email nvarchar(150) NULL, " &
                 " Obs nvarchar(150) NULL, " &
                 " Niss nvarchar(30) NULL, " &
@@ -1274,11 +1273,11 @@ Public Class ClsCriarTabelas
 
             ' Aqui insere a empresa DEMO caso não exista 
 
-            Dim DataHoraAtual As String = Date.Now.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim DataHoraAtual As String = Date.Now.ToString("yyyyMMdd HH:mm:ss", CultureInfo.InvariantCulture)
             ' This is a second, separate read of the clock. After minute rounding in
             ' SMALLDATETIME it normally equals DataHoraAtual, but two reads that fall on
             ' either side of a rounding boundary store different creation and change times.
-            Dim DataHoraInsert As String = Date.Now.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim DataHoraInsert As String = Date.Now.ToString("yyyyMMdd HH:mm:ss", CultureInfo.InvariantCulture)
             ' Year(Now) returns an Integer. Here it is held as its four-digit text, which is
             ' what the nvarchar(10) AnoAtual column of the demo company receives.
             Dim AnoActual As String = Year(Now)
@@ -1722,7 +1721,7 @@ Public Class ClsCriarTabelas
             ' Any failing step jumps here, and all later steps are skipped. Whatever was
             ' created before the failure stays in place; because every step is guarded, a
             ' rerun passes over those and retries from the step that failed.
-            MsgBox(ClsIdioma.Traducoes("Erro na criação de tabelas!"), MsgBoxStyle.Critical, ClsIdioma.Traducoes("ATENÇÃO"))
+            MsgBox(ClsIdioma.Traducoes("Erro na criação de tabelas!") & vbCrLf & ex.Message, MsgBoxStyle.Critical, ClsIdioma.Traducoes("ATENÇÃO"))
             ' Closes the connection that the failing step opened, since that step never
             ' reached its own Close.
             CmdCri.Connection.Close()
