@@ -105,22 +105,22 @@ Public Class ClsEnviarFamilias
                     End If
 
                     ' Every value, the code included, goes out as a quoted JSON string.
-                    Json = Json & Chr(34) & "codigo" & Chr(34) & ": " & Chr(34) & CodFamilia & Chr(34)
-                    Json2 = DescFamilia
+                    Json = Json & Chr(34) & "codigo" & Chr(34) & ": " & Chr(34) & EscJson(CodFamilia) & Chr(34)
+                    Json2 = EscJson(DescFamilia)
                     Json = Json & "," & Chr(34) & "descricao" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
-                    Json2 = Descricao2
+                    Json2 = EscJson(Descricao2)
                     Json = Json & "," & Chr(34) & "descricao2" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
-                    Json2 = TipoProduto
+                    Json2 = EscJson(TipoProduto)
                     Json = Json & "," & Chr(34) & "tipo" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
-                    Json2 = Categoria
+                    Json2 = EscJson(Categoria)
                     Json = Json & "," & Chr(34) & "categoria" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
-                    Json2 = Seccao
+                    Json2 = EscJson(Seccao)
                     Json = Json & "," & Chr(34) & "seccao" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
-                    Json2 = Seccao2
+                    Json2 = EscJson(Seccao2)
                     Json = Json & "," & Chr(34) & "seccao2" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
-                    Json2 = img
+                    Json2 = EscJson(img)
                     Json = Json & "," & Chr(34) & "img" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
-                    Json2 = BlackList
+                    Json2 = EscJson(BlackList)
                     Json = Json & "," & Chr(34) & "blacklist" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
 
                     Json = Json & "}"
@@ -148,6 +148,7 @@ Public Class ClsEnviarFamilias
                         ' sent.
                         If status = "-100" Or status = "-200" Then
                             Controlo = status
+                            Sqlconn_Enviar.Close()
                             Exit Sub
                         End If
                         contador = 0
@@ -177,9 +178,11 @@ Trata_erro_3:
 
             If status = "-100" Or status = "-200" Then
                 Controlo = status
+                Sqlconn_Enviar.Close()
                 Exit Sub
             End If
             If xstatus <> "OK" Then
+                Sqlconn_Enviar.Close()
                 Exit Sub
 
             End If
@@ -195,6 +198,7 @@ Trata_erro_4:
 trataerro:
 
         MsgBox(Err.Description, MsgBoxStyle.Exclamation, "INFORMAÇÃO")
+        If Sqlconn_Enviar IsNot Nothing Then Sqlconn_Enviar.Close()
         Exit Sub
 
 Trata_erro_2:
@@ -206,9 +210,14 @@ Trata_erro_2:
         End If
 
         MsgBox(Err.Description, MsgBoxStyle.Exclamation, "INFORMAÇÃO")
+        Sqlconn_Enviar.Close()
 
 
     End Sub
+
+    Private Shared Function EscJson(ByVal s As String) As String
+        Return s.Replace("\", "\\").Replace(Chr(34), "\" & Chr(34))
+    End Function
 
 
 End Class

@@ -52,10 +52,11 @@ Public Module Json
     End Function
 
     ''' <summary>
-    ''' Reads one JSON value. With literally = True (request bodies) strings are taken as they stand,
-    ''' because CYRELIN's senders do not escape values: a backslash is kept, and a quote ends the
+    ''' Reads one JSON value. With literally = True (request bodies of the senders that do not escape
+    ''' values) strings are taken as they stand: a backslash is kept, and a quote ends the
     ''' string only where JSON can go on after it (before ":", "}", "]", the end, or a "," that is
-    ''' followed by the next key or object). Otherwise (the seed and data files) escapes are decoded.
+    ''' followed by the next key or object). Otherwise (escaped bodies, the seed and data files)
+    ''' escapes are decoded.
     ''' </summary>
     Public Function Parse(text As String, literally As Boolean) As Object
         Dim r As New Reader With {.S = text, .Literally = literally}

@@ -12,10 +12,10 @@
 '
 ' POST or PUT /year/<table> or /site/<table>
 '   Body: objects joined by "," with or without the enclosing [ ], values as the senders write
-'   them (not JSON-escaped). Each object is stored under its "codigo", else "numero", else
-'   "cash_id", else "mpay_number"; its fields replace those of the object already stored under
-'   that key (fields it does not carry are kept). Reply 200 OK {"status":"OK","count":<objects
-'   stored>}; 400 when the body cannot be read.
+'   them: JSON-escaped for familias and ivas, not escaped for the other tables. Each object is
+'   stored under its "codigo", else "numero", else "cash_id", else "mpay_number"; its fields
+'   replace those of the object already stored under that key (fields it does not carry are kept).
+'   Reply 200 OK {"status":"OK","count":<objects stored>}; 400 when the body cannot be read.
 '
 ' GET /year/<table>[?seek={"<key>":"<last key>"}&limit=<n>]
 '   The stored objects in key order whose key is after the seek value (none given: from the first),
@@ -72,6 +72,8 @@ Module Program
         {"modospagamento", {"#mpay_number", "descricao", "#type"}}}
 
     ReadOnly KeyFields As String() = {"codigo", "numero", "cash_id", "mpay_number"}
+    ' The tables whose senders (ClsEnviarFamilias, ClsEnviarIvas) escape " and \ in their values.
+    ReadOnly Escaped As String() = {"familias", "ivas"}
     ReadOnly Utf8 As New UTF8Encoding(False)
 
     Sub Main(args As String())
@@ -163,7 +165,7 @@ Module Program
         Try
             text = text.Trim()
             If Not text.StartsWith("[") Then text = "[" & text & "]"
-            items = DirectCast(Json.Parse(text, True), List(Of Object))
+            items = DirectCast(Json.Parse(text, Not Escaped.Contains(table)), List(Of Object))
         Catch ex As Exception
             status = 400
             Return "{""status"":" & Json.Quote("unreadable body: " & ex.Message) & "}"
