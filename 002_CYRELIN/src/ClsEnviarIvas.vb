@@ -105,7 +105,7 @@ Public Class ClsEnviarIvas
                     Json = Json & Chr(34) & "zona_fiscal" & Chr(34) & ": " & "" & Zona_fiscal & ""
                     Json2 = numero
                     Json = Json & "," & Chr(34) & "numero" & Chr(34) & ": " & "" & Json2 & ""
-                    Json2 = DescricaoIva
+                    Json2 = Replace(Replace(DescricaoIva, "\", "\\"), Chr(34), "\" & Chr(34))
                     Json = Json & "," & Chr(34) & "descricao" & Chr(34) & ": " & Chr(34) & Json2 & Chr(34)
                     Json2 = Taxa
                     Json = Json & "," & Chr(34) & "taxa" & Chr(34) & ": " & "" & Replace(Json2, ",", ".") & ""
@@ -135,7 +135,7 @@ Public Class ClsEnviarIvas
 
                         If status = "-100" Or status = "-200" Then
                             Controlo = status
-                            Exit Sub
+                            GoTo Trata_erro_4
                         End If
 
                         Json = ""
@@ -167,10 +167,10 @@ Trata_erro_3:
 
             If status = "-100" Or status = "-200" Then
                 Controlo = status
-                Exit Sub
+                GoTo Trata_erro_4
             End If
             If xstatus <> "OK" Then
-                Exit Sub
+                GoTo Trata_erro_4
 
             End If
         End If
@@ -184,6 +184,7 @@ Trata_erro_4:
 trataerro:
 
         MsgBox(Err.Description, MsgBoxStyle.Exclamation, "INFORMAÇÃO")
+        If Sqlconn_Enviar IsNot Nothing Then Sqlconn_Enviar.Close()
         Exit Sub
 
 Trata_erro_2:
@@ -195,6 +196,7 @@ Trata_erro_2:
         End If
 
         MsgBox(Err.Description, MsgBoxStyle.Exclamation, "INFORMAÇÃO")
+        Sqlconn_Enviar.Close()
 
 
     End Sub
