@@ -98,10 +98,12 @@ Public Class ClsReceberArtigos
         Dim flg_assoc_tot As Boolean
         Dim flg_menu_tot As Boolean
         Dim ContaReg As Long = 0
+        Dim SqLConson As SqlClient.SqlConnection = Nothing
+        Dim SqLConson2 As SqlClient.SqlConnection = Nothing
 
 
 
-        ' Grows by 100 per merged page and is the value the form shows.
+        ' Grows by the rows merged from each page and is the value the form shows.
         Dim Count As Long = 0
         Dim CountMax As Long = 0
 
@@ -171,10 +173,11 @@ BEGIN:
 
             response = System.Text.Encoding.UTF8.GetString(resultado.ToArray())
 
-            ' Removes every "]" from the text. That covers the array's closing bracket and also
-            ' any "]" inside a value. The closing bracket is appended back when the text is passed
+            ' Removes the array's closing "]" at the end of the text; any "]" inside a value is
+            ' kept. The closing bracket is appended back when the text is passed
             ' to SQL, so the JSON array stays well formed.
-            response = Replace(System.Text.Encoding.UTF8.GetString(resultado.ToArray()), "]", "")
+            response = response.TrimEnd()
+            If response.EndsWith("]") Then response = response.Substring(0, response.Length - 1)
 
             ' Any "}" means the page holds at least one object. An empty array, now just "[", has
             ' none.
@@ -197,7 +200,7 @@ BEGIN:
                                             Codigo nvarchar(30) '$.codigo'
                                             );"
 
-                    Dim SqLConson As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+                    SqLConson = New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
                     Dim sqlcmd As New SqlClient.SqlCommand(StrSQL, SqLConson)
                     ' Single quotes in any value are replaced by spaces and stored that way. The
                     ' page text goes in as a parameter and is not spliced into the SQL.
@@ -221,8 +224,8 @@ BEGIN:
                     ' One MERGE per page, keyed on Codigo plus CodEmpresa, so equal codes under
                     ' other companies are left alone. Being a single statement, a page is applied
                     ' whole or not at all. Existing rows get every field overwritten, and a date
-                    ' of "0000-00-00" becomes 1990-01-01. New rows always get 1990-01-01 in all
-                    ' three dates, whatever the page holds. If a page repeats a code that already
+                    ' of "0000-00-00" becomes 1990-01-01. New rows take their three dates the same
+                    ' way. If a page repeats a code that already
                     ' exists for this company, MERGE raises an error, because a target row may be
                     ' changed only once per statement.
                     StrSQL = "Declare @json NVARCHAR(MAX) " &
@@ -528,9 +531,12 @@ BEGIN:
 	                                        s.iva_compra,
 	                                        s.stock_minimo,
 	                                        s.stock,
-                                            CONVERT(smalldatetime,'1990-01-01'),
-	                                        CONVERT(smalldatetime,'1990-01-01'),
-	                                        CONVERT(smalldatetime,'1990-01-01'),
+                                            case when s.d_entrada ='0000-00-00' then CONVERT(smalldatetime,'1990-01-01')
+	                                        else CONVERT(smalldatetime,s.d_entrada) end,
+	                                        case when s.d_saida ='0000-00-00' then CONVERT(smalldatetime,'1990-01-01')
+	                                        else CONVERT(smalldatetime,s.d_saida) end,
+	                                        case when s.d_alterado ='0000-00-00' then CONVERT(smalldatetime,'1990-01-01')
+	                                        else CONVERT(smalldatetime,s.d_alterado) end,
 	                                        s.baixa_stock,
 	                                        s.flg_rast,
 	                                        s.flg_mov_val,
@@ -570,7 +576,7 @@ BEGIN:
 
                     ' Each statement uses its own connection. Both are closed before the next
                     ' request.
-                    Dim SqLConson2 As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+                    SqLConson2 = New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
                     Dim sqlcmd2 As New SqlClient.SqlCommand(StrSQL, SqLConson2)
                     ' Uses the same text the MAX query got, so the seek key and the merged rows
                     ' come from one identical page.
@@ -579,13 +585,12 @@ BEGIN:
                     ' inserted and updated row.
                     sqlcmd2.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
                     SqLConson2.Open()
-                    sqlcmd2.ExecuteNonQuery()
+                    ContaReg = sqlcmd2.ExecuteNonQuery()
                     SqLConson2.Close()
                     SqLConson2.Dispose()
 
-                    ' Adds 100 per page whatever the real row count: three pages holding 250 items
-                    ' in all show 300.
-                    Count = (Count + 100)
+                    ' Adds the number of rows the MERGE inserted or updated for this page.
+                    Count = (Count + ContaReg)
                     ' Writes straight to the open form instance. The DoEvents calls in the loops
                     ' let the new value repaint before the next page finishes.
                     FrmReceberArtigos2.MyInstance.TxtLoja1OK.Text = Count
@@ -613,6 +618,8 @@ BEGIN:
 ' Reached from any runtime error. No Resume runs, so the method ends after the message and the
 ' download stops at the page that failed.
 PROBLEMA:
+        If SqLConson IsNot Nothing Then SqLConson.Dispose()
+        If SqLConson2 IsNot Nothing Then SqLConson2.Dispose()
 
         ' Number 5 gets the translated connection message, and any other number shows the raw
         ' error description. Both branches store the description in Controlo.
