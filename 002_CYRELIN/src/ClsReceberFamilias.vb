@@ -50,6 +50,8 @@ Public Class ClsReceberFamilias
         Dim TamanhoLinha1 As Long = 0
         Dim TamanhoLinha2 As Long = 0
         Dim totalReg As Long = 0
+        Dim pUltimoCodigo As String = ""
+        Dim ConAtual As SqlConnection = Nothing
         ' Any run-time error from here on jumps to ErroLinha, on any page and in any database
         ' call. Rows written before the error are kept, since nothing runs in a transaction.
         On Error GoTo ErroLinha
@@ -84,7 +86,7 @@ RetryPac:
         'TRATAMENTO DA MENSAGEM COM OS VALORES OBTIDOS
         'OBTENÇÃO DOS VALORES PARA UTILIZAR NAS FAMILIAS 
         StrFamilia = Replace((Encoding.UTF8.GetString(chunks.ToArray())), "[", "")
-        StrFamilia = Replace((Encoding.UTF8.GetString(chunks.ToArray())), "]", "")
+        StrFamilia = Replace(StrFamilia, "]", "")
         pPosicao = InStr(1, StrFamilia, "}")
         ' Each pass takes the text up to and including the next "}" as one object, so an object
         ' must not contain nested braces or a "}" inside a value.
@@ -113,9 +115,10 @@ RetryPac:
                 ' LF, the colon is at 9 and the LF at 16, so Mid(pAtual, 12, 2) gives AB.
                 pCodfamilia = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
                 ' An object with an empty code is skipped without touching the database. It still
-                ' counts toward the 100 that trigger the next page, but the paging check below is
-                ' skipped for it.
-                If Trim(pCodfamilia) = "" Then pAtual = "" : GoTo ProximoVolta
+                ' counts toward the 100 that trigger the next page, and the paging check below
+                ' still runs for it.
+                If Trim(pCodfamilia) = "" Then pAtual = "" : GoTo VerificaPagina
+                pUltimoCodigo = pCodfamilia
                 ' Descricao
                 pPosicao = InStr(1, pAtual, Chr(34) & "descricao" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pNomefamilia = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
@@ -161,6 +164,7 @@ RetryPac:
                 ' A new connection is made per object. It is opened for the existence check,
                 ' closed, then reopened for the write.
                 Dim ConProcedimentos As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+                ConAtual = ConProcedimentos
                 'INSERT OS PARAMETROS NA QUERY
                 Dim StrQueryProcedimentos As String = "SELECT TOP 1 * FROM " & Tabela & " WITH(NOLOCK) " &
                                                       "WHERE CODFAMILIA = @CodFamilia " &
@@ -287,11 +291,14 @@ RetryPac:
                 pCodfamilia = ""
                 pcont = pcont
             End If
+VerificaPagina:
             'QUANDO EXISTIR MAIS QUE 100 familiaS PARA IMPORTAR
             While pcont = 100
-                pAllLimit = "?seek={""codigo"":""" & pCodfamilia & """}&limit=100"
+                pAllLimit = "?seek={""codigo"":""" & pUltimoCodigo & """}&limit=100"
                 pcont = 0
                 totalReg = totalReg + TamanhoLinha1
+                responseStream.Close()
+                response.Close()
                 GoTo RetryPac
             End While
 ProximoVolta:
@@ -313,6 +320,9 @@ ErroLinha:
             MsgBox(Err().Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "INFORMAÇÃO")
             ClsReceberFamilias.Controlo = Err().Description
         End If
+        If ConAtual IsNot Nothing Then ConAtual.Dispose()
+        If responseStream IsNot Nothing Then responseStream.Close()
+        If response IsNot Nothing Then response.Close()
     End Sub
 
 End Class

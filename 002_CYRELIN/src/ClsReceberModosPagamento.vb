@@ -34,6 +34,7 @@ Public Class ClsReceberModosPagamento
         Dim pAllLimit As String = ""
         Dim pcont As Long = 0
         Dim TamanhoLinha2 As Long = 0
+        Dim pUltimoNumero As String = ""
         ' Every run-time error, whatever its cause, ends at RetKO with the connection message. The
         ' real cause is kept only in Controlo.
         On Error GoTo RetKO
@@ -71,6 +72,7 @@ RetryPac:
                 pNumero = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' A record with an empty number is skipped before any database call.
                 If Trim(pNumero) = "" Then GoTo ProximoVolta
+                pUltimoNumero = pNumero
                 ' Descricao
                 pPosicao = InStr(1, pAtual, Chr(34) & "descricao" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(CInt(pPosicao), pAtual, Chr(10))
                 pDescricao = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
@@ -101,14 +103,15 @@ RetryPac:
             Else
                 StrModos = ""
             End If
+ProximoVolta:
             'QUANDO EXISTIR MAIS QUE 100 modos PARA IMPORTAR
             If pcont = 100 Then
-                ' The next page seeks from the last number read and asks for up to 100 records.
-                pAllLimit = "?seek={""mpay_number"":""" & pNumero & """}&limit=100"
+                ' The next page seeks from the last non-empty number read and asks for up to 100
+                ' records.
+                pAllLimit = "?seek={""mpay_number"":""" & pUltimoNumero & """}&limit=100"
                 pcont = 0
                 GoTo RetryPac
             End If
-ProximoVolta:
         End While
         ' Shows the rows written across all pages. Reached only after the last page has been read
         ' without error.

@@ -17,6 +17,7 @@ Public Class ClsReceberOperadores
         Dim contlote As Long = 0
         Dim contlote1 As Long = 0
         Dim Numero_Dev As String = ""
+        Dim UltimoNumero As String = ""
         Dim Nome As String = ""
         Dim password As String = ""
         Dim rem_artlist As String = ""
@@ -48,7 +49,7 @@ SICRONIZA_Operadores:
             count = responseStream.Read(buffer, 0, buffer.Length)
         Loop
         LerUtChave = Replace(System.Text.Encoding.UTF8.GetString(bytes.ToArray()), "[", "")
-        LerUtChave = Replace(System.Text.Encoding.UTF8.GetString(bytes.ToArray()), "]", "")
+        LerUtChave = Replace(LerUtChave, "]", "")
         PosAux = InStr(1, LerUtChave, "}")
 
         ' Inicio do ciclo de leitura
@@ -71,6 +72,7 @@ SICRONIZA_Operadores:
                         TextoSelecionado = ""
                         GoTo 1
                     Else
+                        UltimoNumero = Numero_Dev
                         PosAux1 = InStr(1, TextoSelecionado, Chr(34) & "nome" & Chr(34) & ":")
                         PosAux1 = InStr(CInt(PosAux1), TextoSelecionado, ":")
                         PosAux = InStr(PosAux1, TextoSelecionado, Chr(10))
@@ -200,8 +202,9 @@ SICRONIZA_Operadores:
             End Select
 
             'Processo de verificar para continuar a ler mais dados do registro || 100 é o limite de registro definido no query do servidor
+1:
             Do While TotalRegOperadores = 100
-                Seek_art = "?seek={" & Chr(34) & "numero" & Chr(34) & ":" & Chr(34) & Numero_Dev & Chr(34) & "}&limit=100"
+                Seek_art = "?seek={" & Chr(34) & "numero" & Chr(34) & ":" & Chr(34) & UltimoNumero & Chr(34) & "}&limit=100"
                 TotalRegOperadores = 0
                 contlote = contlote + SharpNumero
                 GoTo SICRONIZA_Operadores
@@ -209,7 +212,6 @@ SICRONIZA_Operadores:
             Loop
 
             '----------------------------------------------------------------------
-1:
         End While
 
 SAIR:

@@ -32,6 +32,7 @@ Public Class ClsReceberTerminais
         Dim pCashIP As String = ""
         Dim pCashDesc As String = ""
         Dim pOnOff As String = ""
+        Dim pUltimaCaixa As String = ""
         Dim pAllLimit As String = ""
         Dim pcont As Long = 0
         Dim Apagado As Boolean = False
@@ -79,6 +80,7 @@ RetryPac:
             pOnOff = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
 
             If pCashID <> "" Then
+                pUltimaCaixa = pCashID
                 Dim ConCaixa As New SqlConnection(ClsLigacaoSql.StrQueryLig)
                 Dim CmdExiste As New SqlCommand("SELECT COUNT(*) FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND POSTO = @Posto AND CASH_ID = @CashID", ConCaixa)
                 CmdExiste.Parameters.AddWithValue("@CodEmpresa", MdlGeral.NEmpresa())
@@ -109,9 +111,9 @@ RetryPac:
             pPosicao = InStr(1, StrCaixas, "}")
         End While
 
-        ' Uma página cheia (100) pede a seguinte a partir da última caixa lida.
+        ' Uma página cheia (100) pede a seguinte a partir da última caixa lida com cash_id.
         If pcont = 100 Then
-            pAllLimit = "?seek={""cash_id"":""" & pCashID & """}&limit=100"
+            pAllLimit = "?seek={""cash_id"":""" & pUltimaCaixa & """}&limit=100"
             GoTo RetryPac
         End If
         Exit Sub
