@@ -39,6 +39,7 @@ Public Class ClsReceberIVAS
         Dim TamanhoLinha1 As Long = 0
         Dim TamanhoLinha2 As Long = 0
         Dim totalReg As Long = 0
+        Dim pUltimoNumero As String = ""
         ' Every run-time error, whatever its cause, ends at RetKO with the connection message. The
         ' real cause is kept only in Controlo.
         On Error GoTo RetKO
@@ -61,10 +62,12 @@ RetryPac:
             Next i
             byte_number = responseStream.Read(my_byte, 0, my_byte.Length)
         End While
+        responseStream.Close()
+        response.Close()
         'APOS OBTERMOS OS DADOS SEPARADOS POR OBJETOS
         'TRATAMENTO DA MENSAGEM COM OS VALORES OBTIDOS
         StrZfiscal = Replace((Encoding.UTF8.GetString(chunks.ToArray())), "[", "")
-        StrZfiscal = Replace((Encoding.UTF8.GetString(chunks.ToArray())), "]", "")
+        StrZfiscal = Replace(StrZfiscal, "]", "")
         pPosicao = InStr(1, StrZfiscal, "}")
         While StrZfiscal <> ""
             pPosicao = InStr(1, StrZfiscal, "}")
@@ -87,6 +90,7 @@ RetryPac:
                 pNumero = Trim(Mid(pAtual, pPosicao + 1, pTamanho - pPosicao - 2))
                 ' A record with an empty number is skipped before any database call.
                 If Trim(pNumero) = "" Then pAtual = "" : GoTo ProximoVolta
+                pUltimoNumero = pNumero
                 ' Descricao
                 pPosicao = InStr(1, pAtual, Chr(34) & "descricao" & Chr(34) & ":") : pPosicao = InStr(CInt(pPosicao), pAtual, ":") : pTamanho = InStr(pPosicao, pAtual, Chr(10))
                 pDescricao = Trim(Mid(pAtual, pPosicao + 3, pTamanho - pPosicao - 5))
@@ -109,21 +113,23 @@ RetryPac:
                 'QUERY A EXECUTAR
                 If cmdprocedimentos.ExecuteScalar() <> 0 Then
                     ' Records for any zone other than ClsReceberZonaFiscal.ZFiscal are skipped in
-                    ' both branches. They still count toward pcont, but the paging check below is
-                    ' skipped for them.
-                    If pZonaFiscal <> ClsReceberZonaFiscal.ZFiscal Then GoTo ProximoVolta
+                    ' both branches. They still count toward pcont, and the paging check below
+                    ' still runs for them.
+                    If pZonaFiscal <> ClsReceberZonaFiscal.ZFiscal Then ConProcedimentos.Close() : ConProcedimentos.Dispose() : GoTo ProximoVolta
                     ConProcedimentos.Close()
                     Dim cmdSqlInsert As New SqlCommand("UPDATE TAXAS SET " &
                                                         "CodEmpresa = @CodEmpresa" &
                                                         " ,Descricao = @Descricao" &
                                                         " ,Taxa = @Taxa" &
                                                         " WHERE Numero = @Numero" &
-                                                        " AND CODEMPRESA = @CodEmpresa",
+                                                        " AND CODEMPRESA = @CodEmpresa" &
+                                                        " AND ZONA_FISCAL = @ZonaFiscal",
                                                     ConProcedimentos)
                     cmdSqlInsert.Parameters.AddWithValue("@CodEmpresa", MdlGeral.NEmpresa())
                     cmdSqlInsert.Parameters.AddWithValue("@Descricao", pDescricao)
                     cmdSqlInsert.Parameters.AddWithValue("@Taxa", pTaxa)
                     cmdSqlInsert.Parameters.AddWithValue("@Numero", pNumero)
+                    cmdSqlInsert.Parameters.AddWithValue("@ZonaFiscal", pZonaFiscal)
                     ConProcedimentos.Open()
                     'EXECUTA A QUERY 
                     cmdSqlInsert.ExecuteNonQuery()
@@ -132,7 +138,7 @@ RetryPac:
                     TamanhoLinha2 = TamanhoLinha2 + 1
 
                 Else
-                    If pZonaFiscal <> ClsReceberZonaFiscal.ZFiscal Then GoTo ProximoVolta
+                    If pZonaFiscal <> ClsReceberZonaFiscal.ZFiscal Then ConProcedimentos.Close() : ConProcedimentos.Dispose() : GoTo ProximoVolta
                     ConProcedimentos.Close()
                     ' The zone inserted is the one received, which at this point equals ZFiscal.
                     Dim cmdSqlInsert As New SqlCommand("INSERT INTO TAXAS(" &
@@ -165,15 +171,16 @@ RetryPac:
                 pNumero = ""
                 pcont = pcont
             End If
+ProximoVolta:
             'QUANDO EXISTIR MAIS QUE 100 taxas PARA IMPORTAR
             While pcont = 100
-                ' The next page seeks from the last number read and asks for up to 100 records.
-                pAllLimit = "?seek={""numero"":""" & pNumero & """}&limit=100"
+                ' The next page seeks from the last non-empty number read and asks for up to 100
+                ' records.
+                pAllLimit = "?seek={""numero"":""" & pUltimoNumero & """}&limit=100"
                 pcont = 0
                 totalReg = totalReg + TamanhoLinha1
                 GoTo RetryPac
             End While
-ProximoVolta:
         End While
         ' Shows the rows written across all pages. Reached only after the last page has been read
         ' without error.
@@ -182,6 +189,7 @@ ProximoVolta:
         responseStream.Close()
         Exit Sub
 RetKO:
+        If response IsNot Nothing Then response.Close()
         MsgBox(ClsIdioma.Traducoes("Não é possível estabelecer ligação com servidor remoto!"), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "INFORMAÇÃO")
         ClsReceberIVAS.Controlo = Err().Description
     End Sub
