@@ -111,7 +111,7 @@ Partial Public Class FrmArtigos
                 ' Pooling=False makes every Open create a new physical connection, and one cell
                 ' entry can open up to six. The later database= keyword overrides Initial
                 ' Catalog=master, so the queries run in BaseDados.
-                Dim SQLConnection As New SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" + BaseDados)
+                Using SQLConnection As New SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" + BaseDados)
 
                 SQLConnection.Open()
                 ' The table name is a fixed local; only the company and the code go in as
@@ -366,6 +366,7 @@ Partial Public Class FrmArtigos
                 ' Closing the connection also ends the reader. Every value needed has already been
                 ' copied into locals.
                 SQLConnection.Close()
+                End Using
 
                 TxtCodigo.Text = Codigo
                 TxtNome.Text = Designacao
@@ -454,6 +455,7 @@ Partial Public Class FrmArtigos
 
                 SQLconnectionCB = New SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" + BaseDados)
 
+                Using SQLconnectionCB
                 SQLconnectionCB.Open()
 
                 'Preenche Tabela Ativa
@@ -498,7 +500,7 @@ Partial Public Class FrmArtigos
                     Dim ExpressaoSql As String = "SELECT * FROM " + TabelaCB + " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND CODIGOARTIGO = @CodigoArtigo"
 
                     'Conexão à Base de Dados
-                    Dim ConexaoSql As New SqlConnection(StringConexao)
+                    Using ConexaoSql As New SqlConnection(StringConexao)
 
                     'Abre Conexão
                     ConexaoSql.Open()
@@ -540,6 +542,7 @@ Partial Public Class FrmArtigos
                     nr = DGVCBarras.Rows.Count
 
                     LblTotalCodBarras.Text = nr
+                    End Using
                 Else
                     TxtCodBarras.Text = ""
                     TxtDescCodBarras.Text = ""
@@ -560,7 +563,7 @@ Partial Public Class FrmArtigos
                     Dim ExpressaoSql As String = "SELECT * FROM " + TabelaCB + " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa AND CODIGOARTIGO = @CodigoArtigo"
 
                     'Conexão à Base de Dados
-                    Dim ConexaoSql As New SqlConnection(StringConexao)
+                    Using ConexaoSql As New SqlConnection(StringConexao)
 
                     'Abre Conexão
                     ConexaoSql.Open()
@@ -600,11 +603,13 @@ Partial Public Class FrmArtigos
                     nr = DGVCBarras.Rows.Count
 
                     LblTotalCodBarras.Text = nr
+                    End Using
                 End If
                 ' The first barcode reader stays open on SQLconnectionCB until this Close. Without
                 ' MARS, a connection with an open reader cannot run another command, so the grid
                 ' fill above must use a connection of its own.
                 SQLconnectionCB.Close()
+                End Using
 
 
                 'Colocar o Nome de acordo com o Código da Familia
@@ -615,6 +620,7 @@ Partial Public Class FrmArtigos
                 Dim SQLdatareaderx2 As SqlDataReader
                 SQLconnectionx2 = New SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" + BaseDados)
 
+                Using SQLconnectionx2
                 SQLconnectionx2.Open()
                 strSQLx2 = "SELECT * FROM " & Tabela_Familias & " WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa And CODFAMILIA = @CodFamilia"
                 SqlCommandx2 = New SqlCommand(strSQLx2, SQLconnectionx2)
@@ -628,6 +634,7 @@ Partial Public Class FrmArtigos
                     Familiax2 = SQLdatareaderx2("NomeFamilia")
                 End If
                 SQLconnectionx2.Close()
+                End Using
                 TxtDescFamilia.Text = Familiax2
 
 
@@ -639,6 +646,7 @@ Partial Public Class FrmArtigos
                 Dim SQLdatareaderx3 As SqlDataReader
                 SQLconnectionx3 = New SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" + BaseDados)
 
+                Using SQLconnectionx3
                 SQLconnectionx3.Open()
                 strSQLx3 = "SELECT * FROM " & Tabela_Taxas & " WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa And NUMERO = @Numero"
                 SqlCommandx3 = New SqlCommand(strSQLx3, SQLconnectionx3)
@@ -655,6 +663,7 @@ Partial Public Class FrmArtigos
                     Taxa = SQLdatareaderx3("Taxa")
                 End If
                 SQLconnectionx3.Close()
+                End Using
                 LblValorIva.Text = Taxa
 
 
@@ -666,6 +675,7 @@ Partial Public Class FrmArtigos
                 Dim SQLdatareaderx4 As SqlDataReader
                 SQLconnectionx4 = New SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" + BaseDados)
 
+                Using SQLconnectionx4
                 SQLconnectionx4.Open()
                 strSQLx4 = "SELECT * FROM " & Tabela_Unidades & " WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa And NUMERO = @Numero"
                 SqlCommandx4 = New SqlCommand(strSQLx4, SQLconnectionx4)
@@ -681,6 +691,7 @@ Partial Public Class FrmArtigos
                     UnidadeDesc = SQLdatareaderx4("Descricao")
                 End If
                 SQLconnectionx4.Close()
+                End Using
                 LblUN.Text = UnidadeDesc
 
                 'Mostrar Imagem
@@ -692,10 +703,12 @@ Partial Public Class FrmArtigos
                     ' "a.jpg" give "D:\ETPOS\a.jpg".
                     Dim nomeFicheiro As String = Path.Combine(My.Settings.DiscoETPOS & "\" & TxtImagem.Text)
                     ' A missing picture file raises FileNotFoundException, which sets Err.Number
-                    ' to 53, so the first Catch ends the handler with no message and PBFoto keeps
-                    ' the previous picture. While a picture is shown, Image.FromFile keeps its
+                    ' to 53, so the first Catch ends the handler with no message and clears
+                    ' PBFoto. While a picture is shown, Image.FromFile keeps its
                     ' file locked.
+                    Dim fotoAnterior As Image = PBFoto.Image
                     PBFoto.Image = Image.FromFile(nomeFicheiro)
+                    If fotoAnterior IsNot Nothing Then fotoAnterior.Dispose()
                 Else
                     PBFoto.Image = Nothing
                 End If
@@ -763,6 +776,7 @@ Partial Public Class FrmArtigos
                 ChkEnviarCBarras.Checked = False
             End If
         Catch ex1 As Exception When Err.Number = 53
+            PBFoto.Image = Nothing
         Catch ex As Exception
             ' Any other error only shows its message. Controls set before the failure keep their
             ' new values, and the rest still show the previous article.
