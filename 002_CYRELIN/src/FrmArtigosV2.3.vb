@@ -324,10 +324,13 @@ Partial Public Class FrmArtigosV2
         commandBuilderAgenda = New SqlCommandBuilder(adapterAgenda)
         dsAgenda = New DataSet
 
-        adapterAgenda.Fill(dsAgenda, sTableNameAgenda)
+        Try
+            adapterAgenda.Fill(dsAgenda, sTableNameAgenda)
+        Finally
+            connectionAgenda.Close()
+            connectionAgenda.Dispose()
+        End Try
         Dim tableAgenda As DataTable = dsAgenda.Tables(sTableNameAgenda)
-        connectionAgenda.Close()
-        connectionAgenda.Dispose()
         DGVFamilias.DataSource = dsAgenda.Tables(sTableNameAgenda)
         DGVFamilias.ReadOnly = True
         DGVFamilias.SelectionMode = DataGridViewSelectionMode.FullRowSelect
@@ -369,10 +372,13 @@ Partial Public Class FrmArtigosV2
         commandBuilderAgenda2 = New SqlCommandBuilder(adapterAgenda2)
         dsAgenda2 = New DataSet
 
-        adapterAgenda2.Fill(dsAgenda2, sTableNameAgenda2)
+        Try
+            adapterAgenda2.Fill(dsAgenda2, sTableNameAgenda2)
+        Finally
+            connectionAgenda2.Close()
+            connectionAgenda2.Dispose()
+        End Try
         Dim tableAgenda2 As DataTable = dsAgenda2.Tables(sTableNameAgenda2)
-        connectionAgenda2.Close()
-        connectionAgenda2.Dispose()
         DGVArtigos.DataSource = dsAgenda2.Tables(sTableNameAgenda2)
         DGVArtigos.ReadOnly = True
         DGVArtigos.SelectionMode = DataGridViewSelectionMode.FullRowSelect
