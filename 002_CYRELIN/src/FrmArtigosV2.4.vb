@@ -6,15 +6,15 @@ Partial Public Class FrmArtigosV2
 
     ''' <summary>
     ''' On leaving, the text is parsed and rewritten with the configured number of decimals. Empty
-    ''' text counts as 0, so it is shown as zero. For example, 12,5 with two decimals becomes 12,50
-    ''' under the current culture.
+    ''' text, or text that does not parse such as a lone comma, counts as 0, so it is shown as zero.
+    ''' For example, 12,5 with two decimals becomes 12,50 under the current culture.
     ''' </summary>
     Private Sub TxtPreco3_Leave(sender As Object, e As EventArgs) Handles TxtPreco3.Leave
         Dim v_preco As Double = 0
         If Not TxtPreco3.Text = "" Then
-            ' Dots become commas before parsing, so either key works as the decimal mark where the
-            ' culture uses a comma.
-            v_preco = Convert.ToDouble(TxtPreco3.Text.Replace(".", ","))
+            ' A dot becomes the culture's decimal mark when the text has none, so 12.5 reads as
+            ' 12,5 where the culture uses a comma and stays 12.5 where it uses a dot.
+            Double.TryParse(TextoPreco(TxtPreco3.Text), v_preco)
         End If
 
         ' Values of 999 or more keep the text as typed. A NumberDecimalSeparator outside 0 to 5
@@ -107,7 +107,7 @@ Partial Public Class FrmArtigosV2
         Dim TxtPreco As Control = CType(sender, Control)
         Dim v_preco As Double = 0
         If Not TxtPreco.Text = "" Then
-            v_preco = Convert.ToDouble(TxtPreco.Text.Replace(".", ","))
+            Double.TryParse(TextoPreco(TxtPreco.Text), v_preco)
         End If
 
         If v_preco < 999 Then
@@ -159,7 +159,7 @@ Partial Public Class FrmArtigosV2
     Private Sub TxtPreco4_Leave(sender As Object, e As EventArgs) Handles TxtPreco4.Leave
         Dim v_preco As Double = 0
         If Not TxtPreco4.Text = "" Then
-            v_preco = Convert.ToDouble(TxtPreco4.Text.Replace(".", ","))
+            Double.TryParse(TextoPreco(TxtPreco4.Text), v_preco)
         End If
 
         If v_preco < 999 Then
@@ -179,5 +179,11 @@ Partial Public Class FrmArtigosV2
             End Select
         End If
     End Sub
+
+    Private Shared Function TextoPreco(texto As String) As String
+        Dim vsep As String = Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator
+        If Not texto.Contains(vsep) Then texto = texto.Replace(".", vsep)
+        Return texto
+    End Function
 
 End Class
