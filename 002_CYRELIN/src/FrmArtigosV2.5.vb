@@ -93,16 +93,16 @@ Partial Public Class FrmArtigosV2
             Dim vpreco4 As Double = 0
 
             If TxtPreco1.Text <> "" Then
-                vpreco1 = Convert.ToDouble(TxtPreco1.Text.Replace(".", ","))
+                vpreco1 = LerPreco(TxtPreco1.Text)
             End If
             If TxtPreco2.Text <> "" Then
-                vpreco2 = Convert.ToDouble(TxtPreco2.Text.Replace(".", ","))
+                vpreco2 = LerPreco(TxtPreco2.Text)
             End If
             If TxtPreco3.Text <> "" Then
-                vpreco3 = Convert.ToDouble(TxtPreco3.Text.Replace(".", ","))
+                vpreco3 = LerPreco(TxtPreco3.Text)
             End If
             If TxtPreco4.Text <> "" Then
-                vpreco4 = Convert.ToDouble(TxtPreco4.Text.Replace(".", ","))
+                vpreco4 = LerPreco(TxtPreco4.Text)
             End If
 
 
@@ -170,8 +170,9 @@ Partial Public Class FrmArtigosV2
             SQLVerigfica.Close()
             SQLVerigfica.Dispose()
 
-            ' The saved index is the old row count. For example, 10 rows before the insert gives
-            ' index 10, which is the eleventh row once the list reloads.
+            ' The saved index starts as the old row count. For example, 10 rows before the insert gives
+            ' index 10, which is the eleventh row once the list reloads; the row holding the new code
+            ' replaces it below.
             Dim V_Selecao As Integer = DGVArtigos.Rows.Count
             VSelecao = V_Selecao
 
@@ -229,6 +230,9 @@ Partial Public Class FrmArtigosV2
             ValorFam = TxtControloF2.Text
             DGVFamilias_MouseDoubleClick(DGVFamilias, Nothing)
             ValorFam = ""
+            For I = 0 To DGVArtigos.Rows.Count - 1
+                If Convert.ToString(DGVArtigos.Rows(I).Cells("Codigo").Value) = Convert.ToString(cmdinsert.Parameters("Codigo").Value) Then VSelecao = I
+            Next
             DGVArtigos.ClearSelection()
             DGVArtigos.Rows(CInt(VSelecao)).Selected = True
             DGVFamilias.Rows(CInt(VSelecao2)).Selected = True
@@ -258,8 +262,8 @@ Partial Public Class FrmArtigosV2
             SQL_Update.Parameters.Add("@Designacao", SqlDbType.NVarChar).Value = TxtDescricao.Text
             SQL_Update.Parameters.Add("@Designacao2", SqlDbType.NVarChar).Value = TxtDescricao2.Text
             SQL_Update.Parameters.Add("@Familia", SqlDbType.NVarChar).Value = TxtFam.Text
-            SQL_Update.Parameters.Add("@N_Iva", SqlDbType.TinyInt).Value = TxtIva.Text
-            SQL_Update.Parameters.Add("@Num_unidades", SqlDbType.TinyInt).Value = TxtUnidades.Text
+            SQL_Update.Parameters.Add("@N_Iva", SqlDbType.TinyInt).Value = IIf(TxtIva.Text <> "", TxtIva.Text, 0)
+            SQL_Update.Parameters.Add("@Num_unidades", SqlDbType.TinyInt).Value = IIf(TxtUnidades.Text <> "", TxtUnidades.Text, 0)
             SQL_Update.Parameters.Add("@Unidades", SqlDbType.NVarChar).Value = TxtDescUnidades.Text
 
 
@@ -270,16 +274,16 @@ Partial Public Class FrmArtigosV2
 
 
             If TxtPreco1.Text <> "" Then
-                vpreco1 = Convert.ToDouble(TxtPreco1.Text.Replace(".", ","))
+                vpreco1 = LerPreco(TxtPreco1.Text)
             End If
             If TxtPreco2.Text <> "" Then
-                vpreco2 = Convert.ToDouble(TxtPreco2.Text.Replace(".", ","))
+                vpreco2 = LerPreco(TxtPreco2.Text)
             End If
             If TxtPreco3.Text <> "" Then
-                vpreco3 = Convert.ToDouble(TxtPreco3.Text.Replace(".", ","))
+                vpreco3 = LerPreco(TxtPreco3.Text)
             End If
             If TxtPreco4.Text <> "" Then
-                vpreco4 = Convert.ToDouble(TxtPreco4.Text.Replace(".", ","))
+                vpreco4 = LerPreco(TxtPreco4.Text)
             End If
 
 
@@ -573,6 +577,7 @@ Partial Public Class FrmArtigosV2
                 ' When a match exists, the description from UNIDADES replaces the Unidades text
                 ' read from the item, and that description is what TxtDescUnidades shows.
                 V_cdUnidades = DRuni.Item("Descricao")
+                conn6.Close()
             Else
                 conn6.Close()
             End If
@@ -656,9 +661,16 @@ Erro:
             Resume Next
         End If
 
+        SQLVerigfica.Dispose()
         MsgBox(Err.Number & " " & Err.Description)
 
     End Sub
+
+    Private Shared Function LerPreco(texto As String) As Double
+        Dim vsep As String = System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator
+        If Not texto.Contains(vsep) Then texto = texto.Replace(".", vsep)
+        Return Convert.ToDouble(texto)
+    End Function
 
 
 
