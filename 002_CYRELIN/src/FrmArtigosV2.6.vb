@@ -73,11 +73,11 @@ Partial Public Class FrmArtigosV2
 
     ''' <summary>
     ''' This handles MouseClick, so it runs on every single click in the family grid. Any exception
-    ''' in the Try is caught and dropped, so a failed connection or query stops the remaining steps
-    ''' without any message.
+    ''' in the Try is caught, the connection is closed and the error is shown in a message.
     ''' </summary>
     Private Sub DGVFamilias_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles DGVFamilias.MouseClick
         Dim strNameTable As String = "ARTIGOS"
+        Dim conn2 As SqlConnection = Nothing
         'ENTRAR AUTOMATICAMENTE NA FAMILIA (CONTROLO)
         Try
 
@@ -100,7 +100,6 @@ Partial Public Class FrmArtigosV2
                 Dim vMoeda As String = "'€'"
                 Dim data2Source2 As SqlDataAdapter
                 Dim builder As SqlCommandBuilder
-                Dim conn2 As SqlConnection
                 Dim cmd2 As SqlCommand
                 Dim ds As DataSet
                 Dim mapeamento As DataTable
@@ -166,7 +165,8 @@ Partial Public Class FrmArtigosV2
             DGVFamilias_CellClick(DGVFamilias, Nothing)
 
         Catch ex As Exception
-
+            If conn2 IsNot Nothing Then conn2.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -386,7 +386,7 @@ Partial Public Class FrmArtigosV2
             Mycmd1.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
             Myconn1.Open()
             Mycmd1.ExecuteNonQuery()
-            conn.Close()
+            Myconn1.Close()
 
             Dim cmd2 As SqlCommand
             Dim data2Source2 As SqlDataAdapter
@@ -612,6 +612,8 @@ Partial Public Class FrmArtigosV2
                     If drC.HasRows Then
                         drC.Read()
                         DescUnidades = drC.Item("Descricao")
+                        connC.Close()
+                        CmdC.Dispose()
                     Else
                         connC.Close()
                         CmdC.Dispose()
@@ -665,6 +667,7 @@ Partial Public Class FrmArtigosV2
         Else
             ' No matching product: the header colours are reset and the panel is closed before the
             ' message is shown.
+            conn.Close()
             LblArtigoEsq.BackColor = Color.Silver
             CorFundo_VermelhoEditar(PnlSuperiorArtigo)
             CorTextos_Branco(LblArtigoEsq)
@@ -709,7 +712,7 @@ Partial Public Class FrmArtigosV2
         If TxtFam.Text <> "" Then
             Dim nome As String
             Dim nome1 As String
-            nome = 0
+            nome = ""
             nome1 = ""
             Dim strNameTable As String = "FAMILIAS"
             Dim conn As SqlConnection
