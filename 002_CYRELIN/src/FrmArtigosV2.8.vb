@@ -27,7 +27,9 @@ Partial Public Class FrmArtigosV2
                     ' RemoveByKey removes only the first direct child with that name. Two children
                     ' that share a name appear twice in the list, so each entry removes one of
                     ' them.
+                    Dim oldCtl As Control = FrmPrincipalV2.PnlGlobal.Controls(cntList(cnt))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(cntList(cnt))
+                    If TypeOf oldCtl Is Form AndAlso oldCtl IsNot Me Then oldCtl.Dispose()
                 End If
             Next
         End If
@@ -81,7 +83,9 @@ Partial Public Class FrmArtigosV2
         If cnt > 0 Then
             For cnt = LBound(cntList) To UBound(cntList)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(cntList(cnt), True).Length > 0 Then
+                    Dim oldCtl As Control = FrmPrincipalV2.PnlGlobal.Controls(cntList(cnt))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(cntList(cnt))
+                    If TypeOf oldCtl Is Form AndAlso oldCtl IsNot Me Then oldCtl.Dispose()
                 End If
             Next
         End If
@@ -278,10 +282,10 @@ Partial Public Class FrmArtigosV2
     End Sub
 
     Private Sub RSCancelarVer_MouseHover(sender As Object, e As EventArgs) Handles RSCancelarVer.MouseHover
-        ClsCores.CorBorder_Vermelho(RSReceberVer)
+        ClsCores.CorBorder_Vermelho(RSCancelarVer)
 
-        RSReceberVer.Visible = True
-        PBReceber.Visible = False
+        RSCancelarVer.Visible = True
+        PBCancelar.Visible = False
     End Sub
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
