@@ -23,6 +23,7 @@ Partial Public Class FrmArtigosV2
                 " ORDER BY CAST(CODIGO AS NVARCHAR)"
 
             Dim sqlConnection1 As New SqlConnection(ConnString)
+            Try
             sqlConnection1.Open()
             cmd = New SqlCommand(Sql, sqlConnection1)
             cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
@@ -31,10 +32,12 @@ Partial Public Class FrmArtigosV2
             DS = New DataSet
             SDA.Fill(DS, ArtigosTable)
             table = DS.Tables(ArtigosTable)
+            Finally
             ' Fill leaves an opened connection open, so it is closed here; the grid keeps the
             ' filled DataSet.
             sqlConnection1.Close()
             sqlConnection1.Dispose()
+            End Try
             DGVArtigos.DataSource = DS.Tables(ArtigosTable)
             DGVArtigos.ReadOnly = True
             DGVArtigos.SelectionMode = DataGridViewSelectionMode.FullRowSelect
@@ -65,6 +68,7 @@ Partial Public Class FrmArtigosV2
                 "WHERE CODEMPRESA = @CodEmpresa"
 
             Dim sqlConnection1 As New SqlConnection(ConnString)
+            Try
             sqlConnection1.Open()
             cmd = New SqlCommand(Sql, sqlConnection1)
             cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
@@ -73,8 +77,10 @@ Partial Public Class FrmArtigosV2
             DS = New DataSet
             SDA.Fill(DS, FamiliasTable)
             table = DS.Tables(FamiliasTable)
+            Finally
             sqlConnection1.Close()
             sqlConnection1.Dispose()
+            End Try
             DGVFamilias.DataSource = DS.Tables(FamiliasTable)
             DGVFamilias.ReadOnly = True
             DGVFamilias.SelectionMode = DataGridViewSelectionMode.FullRowSelect
