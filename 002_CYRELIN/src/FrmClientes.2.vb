@@ -32,10 +32,9 @@ Partial Public Class FrmClientes
             conexao_com_BaseDados.Close()
             Dim SQL As New SqlClient.SqlCommand("INSERT INTO " & Tabela & " (Codigo,CodEmpresa,Nome,Nome2,Morada,Localidade,CodPostal,Concelho,Profissao,Obs,Num_classe,Des_classe,Telemovel, Contribuinte,Telefone,Fax,Email,Num_cond_pag,Cond_pag,Prazo,Desconto,Linha_precos,Saldo,Plafond,Codprod1,Codprod2,Codprod3,Valor_Cartao,Desativo,CliDate,Enviar) Values (@Codigo,@CodEmpresa,@Nome,@Nome2,@Morada,@Localidade,@CodPostal,@Concelho,@Profissao,@Obs,@Num_classe,@Des_classe,@Telemovel,@Contribuinte,@Telefone,@Fax,@Email,@Num_cond_pag,@Cond_pag,@Prazo,@Desconto,@Linha_precos,@Saldo,@Plafond,@Codprod1,@Codprod2,@Codprod3,@Valor_Cartao,@Desativo,@CliDate,@Enviar)", conexao_com_BaseDados)
 
-            ' A non-blank code is stored as typed, not in the trimmed, upper-cased form the lookup
-            ' used.
+            ' A non-blank code is stored in the same trimmed, upper-cased form the lookup used.
             If TxtCodigo.Text.Trim <> "" Then
-                SQL.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = TxtCodigo.Text
+                SQL.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text).ToUpper
             Else
                 ' A blank code gets MAXClientes() plus one, stored as text. For example, 41
                 ' becomes "42".
@@ -124,10 +123,13 @@ Partial Public Class FrmClientes
 
             ' Reopened here because the lookup's connection was closed above. Pooling=False in the
             ' connection string means every Open starts a new physical connection.
-            conexao_com_BaseDados.Open()
-            SQL.ExecuteNonQuery()
-            conexao_com_BaseDados.Close()
-            conexao_com_BaseDados.Dispose()
+            Try
+                conexao_com_BaseDados.Open()
+                SQL.ExecuteNonQuery()
+            Finally
+                conexao_com_BaseDados.Close()
+                conexao_com_BaseDados.Dispose()
+            End Try
 
             Dim vCommand As SqlClient.SqlCommand
             Dim vDataAdapter As SqlClient.SqlDataAdapter
@@ -177,15 +179,14 @@ Partial Public Class FrmClientes
 
             'Update 
             conexao_com_BaseDados.Close()
-            ' Codigo and CodEmpresa are rewritten too, so the update can rename the code. The row
-            ' is located by @CodigoAtual, the trimmed code, together with the company.
+            ' Codigo and CodEmpresa are rewritten too. The row is located by @CodigoAtual, the
+            ' trimmed, upper-cased code the lookup found, together with the company.
             Dim SQL As New SqlClient.SqlCommand("UPDATE " & Tabela & " SET Codigo = @Codigo, CodEmpresa = @CodEmpresa, Nome = @Nome , Nome2 = @Nome2 , Morada = @Morada, Localidade = @Localidade, CodPostal = @CodPostal , Concelho = @Concelho, Profissao = @Profissao, Obs = @Obs, Num_classe = @Num_classe, Des_classe = @Des_classe, Telemovel = @Telemovel, Contribuinte = @Contribuinte, Telefone = @Telefone, Fax = @Fax, Email = @Email, Num_cond_pag = @Num_cond_pag, Cond_pag = @Cond_pag, Prazo = @Prazo, Desconto = @Desconto, Linha_precos = @Linha_precos, Saldo = @Saldo, Plafond = @Plafond, Codprod1 = @Codprod1, Codprod2 = @Codprod2, Codprod3 = @Codprod3, Valor_Cartao = @Valor_Cartao, Desativo = @Desativo, CliDate = @CliDate, Enviar = @Enviar" &
                                                 " WHERE CODIGO = @CodigoAtual AND CODEMPRESA = @CodEmpresa", conexao_com_BaseDados)
-            ' This value is trimmed but not upper-cased, unlike the value the lookup used.
-            SQL.Parameters.AddWithValue("@CodigoAtual", Trim(TxtCodigo.Text))
+            SQL.Parameters.AddWithValue("@CodigoAtual", Trim(TxtCodigo.Text).ToUpper)
 
             If TxtCodigo.Text <> "" Then
-                SQL.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = TxtCodigo.Text
+                SQL.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text).ToUpper
             Else
                 SQL.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = (MAXClientes() + 1)
             End If
@@ -264,10 +265,13 @@ Partial Public Class FrmClientes
             End If
             SQL.Parameters.Add("@Enviar", SqlDbType.Int).Value = NEnviado
 
-            conexao_com_BaseDados.Open()
-            SQL.ExecuteNonQuery()
-            conexao_com_BaseDados.Close()
-            conexao_com_BaseDados.Dispose()
+            Try
+                conexao_com_BaseDados.Open()
+                SQL.ExecuteNonQuery()
+            Finally
+                conexao_com_BaseDados.Close()
+                conexao_com_BaseDados.Dispose()
+            End Try
 
 
             Dim vCommand As SqlClient.SqlCommand
