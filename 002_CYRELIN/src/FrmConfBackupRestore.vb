@@ -151,9 +151,12 @@ Public Class FrmConfBackupRestore
             ' Count is reused here as the index, running over every collected name.
             For Count = LBound(MontaChars) To UBound(MontaChars)
                 ' Find searches nested controls too. Only names still present are passed to
-                ' RemoveByKey.
+                ' RemoveByKey. Each removed control is disposed except this form, whose handler is
+                ' still running.
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(MontaChars(Count), True).Length > 0 Then
+                    Dim Filho As Control = FrmPrincipalV2.PnlGlobal.Controls(MontaChars(Count))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(MontaChars(Count))
+                    If TypeOf Filho Is Form AndAlso Filho IsNot Me Then Filho.Dispose()
                 End If
             Next
         End If
@@ -246,7 +249,9 @@ Public Class FrmConfBackupRestore
         If Count > 0 Then
             For Count = LBound(MontaChars) To UBound(MontaChars)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(MontaChars(Count), True).Length > 0 Then
+                    Dim Filho As Control = FrmPrincipalV2.PnlGlobal.Controls(MontaChars(Count))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(MontaChars(Count))
+                    If TypeOf Filho Is Form AndAlso Filho IsNot Me Then Filho.Dispose()
                 End If
             Next
         End If
@@ -282,7 +287,9 @@ Public Class FrmConfBackupRestore
         If Count > 0 Then
             For Count = LBound(MontaChars) To UBound(MontaChars)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(MontaChars(Count), True).Length > 0 Then
+                    Dim Filho As Control = FrmPrincipalV2.PnlGlobal.Controls(MontaChars(Count))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(MontaChars(Count))
+                    If TypeOf Filho Is Form AndAlso Filho IsNot Me Then Filho.Dispose()
                 End If
             Next
         End If
@@ -464,6 +471,7 @@ Public Class FrmConfBackupRestore
             Exit Sub
 ErroSQL:
             MsgBox(Err.Number & " " & Err.Description)
+            Call Con.Dispose()
 
         End If
 
