@@ -167,7 +167,8 @@ Partial Public Class FrmConfPerfis
 
             ' Collects the name of every control in PnlGlobal, this form included, so the panel
             ' can be emptied and a new FrmConfPerfis loaded with the saved data. arrFiles starts
-            ' as one empty entry, and J stays 0 only when the panel has no controls.
+            ' as one empty entry, and J stays 0 only when the panel has no controls. Each removed
+            ' control is disposed except this form, whose handler is still running.
             Dim arrFiles As String() = {""}
             Dim J As Integer = 0
             For Each ctrl In FrmPrincipalV2.PnlGlobal.Controls
@@ -179,7 +180,9 @@ Partial Public Class FrmConfPerfis
             If J > 0 Then
                 For a As Integer = LBound(arrFiles) To UBound(arrFiles)
                     If FrmPrincipalV2.PnlGlobal.Controls.Find(arrFiles(a), True).Length > 0 Then
+                        Dim ctlRem As Control = FrmPrincipalV2.PnlGlobal.Controls(arrFiles(a))
                         FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(arrFiles(a))
+                        If TypeOf ctlRem Is Form AndAlso ctlRem IsNot Me Then ctlRem.Dispose()
                     End If
                 Next
             End If
@@ -209,7 +212,7 @@ Partial Public Class FrmConfPerfis
             ' Editing an existing profile clears the cancel flag before the update is built.
             BCancelar = False
             CneClient.Close()
-            Dim Sqlcmd As New SqlCommand("UPDATE " + TableSql + " SET CodEmpresa = @CodEmpresa, NomePerfil = @NomePerfil, Ativo = @Ativo, SelectAll = @SelectAll, CriarEditarPerfis = @CriarEditarPerfis, CriarEditarUtilizadores = @CriarEditarUtilizadores, AlterarPrecos = @AlterarPrecos, AlterarArtigos = @AlterarArtigos, AlterarTaxas = @AlterarTaxas, AlterarUnidades = @AlterarUnidades, AlterarFamilias = @AlterarFamilias, EnviarDados = @EnviarDados, ReceberDados = @ReceberDados, ImportarDocumentos = @ImportarDocumentos, ImportarTabelas = @ImportarTabelas, AlterarBaseDados = @AlterarBaseDados, VerPrecosCusto = @VerPrecosCusto, Admin = @Admin WHERE NOMEPERFIL = @NomeAtual", CneClient)
+            Dim Sqlcmd As New SqlCommand("UPDATE " + TableSql + " SET CodEmpresa = @CodEmpresa, NomePerfil = @NomePerfil, Ativo = @Ativo, SelectAll = @SelectAll, CriarEditarPerfis = @CriarEditarPerfis, CriarEditarUtilizadores = @CriarEditarUtilizadores, AlterarPrecos = @AlterarPrecos, AlterarArtigos = @AlterarArtigos, AlterarTaxas = @AlterarTaxas, AlterarUnidades = @AlterarUnidades, AlterarFamilias = @AlterarFamilias, EnviarDados = @EnviarDados, ReceberDados = @ReceberDados, ImportarDocumentos = @ImportarDocumentos, ImportarTabelas = @ImportarTabelas, AlterarBaseDados = @AlterarBaseDados, VerPrecosCusto = @VerPrecosCusto, Admin = @Admin WHERE NOMEPERFIL = @NomeAtual AND CODEMPRESA = @CodEmpresa", CneClient)
             Sqlcmd.Parameters.Add("@NomeAtual", SqlDbType.VarChar).Value = TxtNome.Text
             Sqlcmd.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
             ' Same blank-name rule as the insert path: the update is built but never run.
@@ -350,7 +353,9 @@ Partial Public Class FrmConfPerfis
             If J > 0 Then
                 For a As Integer = LBound(arrFiles) To UBound(arrFiles)
                     If FrmPrincipalV2.PnlGlobal.Controls.Find(arrFiles(a), True).Length > 0 Then
+                        Dim ctlRem As Control = FrmPrincipalV2.PnlGlobal.Controls(arrFiles(a))
                         FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(arrFiles(a))
+                        If TypeOf ctlRem Is Form AndAlso ctlRem IsNot Me Then ctlRem.Dispose()
                     End If
                 Next
             End If
@@ -434,7 +439,7 @@ Partial Public Class FrmConfPerfis
             Sqlcmd.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
             CneClient1.Open()
             Sqlcmd.ExecuteNonQuery()
-            CneClient.Close()
+            CneClient1.Close()
 
             ' Update data on form
             Dim CSTRlog As String = StrQueryLig
@@ -483,6 +488,8 @@ Partial Public Class FrmConfPerfis
             Next
             DGVPerfis.AllowUserToResizeRows = False
         Else
+            Dr1.Close()
+            CneClient.Close()
             ' With no matching row, the header colours are set back and the panel is closed, while
             ' the grid data stays as it was.
             LblPerfisEsq.BackColor = Color.Silver
