@@ -88,6 +88,9 @@ Public Class FrmConfigPrecos
             ChkMargemCompra.Checked = True
         End If
 
+        ' Restoring the stored options above is not a change made by the user.
+        VControlo = False
+
 
     End Sub
 
@@ -342,8 +345,8 @@ Public Class FrmConfigPrecos
     End Sub
 
     ''' <summary>
-    ''' This is the only handler that marks the form as changed, so it alone decides whether Voltar
-    ''' asks before discarding. It also runs when Load restores a stored True.
+    ''' Each option handler marks the form as changed, which decides whether Voltar
+    ''' asks before discarding. It also runs when Load restores a stored True, and Load clears the mark afterwards.
     ''' </summary>
     Private Sub ChkPreco2_CheckedChanged(sender As Object, e As EventArgs) Handles ChkPreco2.CheckedChanged
         If ChkPreco2.Checked = True Then
@@ -360,6 +363,7 @@ Public Class FrmConfigPrecos
         Else
             PBChkVer3.Visible = False
         End If
+        VControlo = True
     End Sub
 
     Private Sub ChkPreco4_CheckedChanged(sender As Object, e As EventArgs) Handles ChkPreco4.CheckedChanged
@@ -368,6 +372,7 @@ Public Class FrmConfigPrecos
         Else
             PBChkVer4.Visible = False
         End If
+        VControlo = True
     End Sub
 
     Private Sub ChkPrecoCusto_CheckedChanged(sender As Object, e As EventArgs) Handles ChkPrecoCusto.CheckedChanged
@@ -376,6 +381,7 @@ Public Class FrmConfigPrecos
         Else
             PBChkVerPCusto.Visible = False
         End If
+        VControlo = True
     End Sub
 
     Private Sub ChkMargemVenda_CheckedChanged(sender As Object, e As EventArgs) Handles ChkMargemVenda.CheckedChanged
@@ -384,6 +390,7 @@ Public Class FrmConfigPrecos
         Else
             PBChkVerMargemVenda.Visible = False
         End If
+        VControlo = True
     End Sub
 
     Private Sub ChkMargemCompra_CheckedChanged(sender As Object, e As EventArgs) Handles ChkMargemCompra.CheckedChanged
@@ -392,6 +399,7 @@ Public Class FrmConfigPrecos
         Else
             PBChkVerMargemCompra.Visible = False
         End If
+        VControlo = True
 
     End Sub
 
