@@ -112,9 +112,12 @@ Public Class FrmConfiguracoesV2
         If cont > 0 Then
             For tt As Integer = LBound(nomes_forms) To UBound(nomes_forms)
                 ' Find searches nested children too (True). RemoveByKey then removes only the
-                ' first direct child with that name.
+                ' first direct child with that name, which is disposed unless it is this form,
+                ' whose handler is still running.
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(nomes_forms(tt), True).Length > 0 Then
+                    Dim removido As Control = FrmPrincipalV2.PnlGlobal.Controls(nomes_forms(tt))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(nomes_forms(tt))
+                    If TypeOf removido Is Form AndAlso removido IsNot Me Then removido.Dispose()
                 End If
 
             Next
@@ -221,7 +224,9 @@ Public Class FrmConfiguracoesV2
         If cont > 0 Then
             For tt As Integer = LBound(nomes_forms) To UBound(nomes_forms)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(nomes_forms(tt), True).Length > 0 Then
+                    Dim removido As Control = FrmPrincipalV2.PnlGlobal.Controls(nomes_forms(tt))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(nomes_forms(tt))
+                    If TypeOf removido Is Form AndAlso removido IsNot Me Then removido.Dispose()
                 End If
 
             Next
@@ -257,7 +262,9 @@ Public Class FrmConfiguracoesV2
         If cont > 0 Then
             For tt As Integer = LBound(nomes_forms) To UBound(nomes_forms)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(nomes_forms(tt), True).Length > 0 Then
+                    Dim removido As Control = FrmPrincipalV2.PnlGlobal.Controls(nomes_forms(tt))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(nomes_forms(tt))
+                    If TypeOf removido Is Form AndAlso removido IsNot Me Then removido.Dispose()
                 End If
 
             Next
