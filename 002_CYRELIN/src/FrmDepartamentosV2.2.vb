@@ -3,6 +3,13 @@ Partial Public Class FrmDepartamentosV2
     Inherits System.Windows.Forms.Form
 
     Public WithEvents PBAllEmpresas As PictureBox
+    Private fontLojasB As Font
+    Private fontDepB As Font
+
+    Private Sub FrmDepartamentosV2_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If fontLojasB IsNot Nothing Then fontLojasB.Dispose()
+        If fontDepB IsNot Nothing Then fontDepB.Dispose()
+    End Sub
 
     ''' <summary>
     ''' Loads the translated labels, then the store list for the current company and the register
@@ -194,13 +201,14 @@ Partial Public Class FrmDepartamentosV2
         Else
             VScrollBarL.Visible = False
         End If
-        Dim fontB As Font = New Font(DGVLojas.Font, FontStyle.Bold)
+        If fontLojasB Is Nothing Then fontLojasB = New Font(DGVLojas.Font, FontStyle.Bold)
+        Dim fontB As Font = fontLojasB
         ' Only cells of selected rows get the bold font. The Else branch leaves e.CellStyle
         ' untouched, so other rows keep the grid font.
         If DGVLojas.Rows(e.RowIndex).Selected = True Then
             e.CellStyle.Font = fontB
         Else
-            fontB = New Font(DGVLojas.Font, FontStyle.Bold)
+            fontB = fontLojasB
         End If
     End Sub
     Private Sub DGVDepartamentos_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGVDepartamentos.CellFormatting
@@ -223,7 +231,8 @@ Partial Public Class FrmDepartamentosV2
             VScrollBarD.Visible = False
         End If
 
-        Dim fontBD As Font = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+        If fontDepB Is Nothing Then fontDepB = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+        Dim fontBD As Font = fontDepB
         If DGVDepartamentos.Rows(e.RowIndex).Selected = True Then
             e.CellStyle.Font = fontBD
             ' In the selected row, a non-empty "Column1" cell shows the white 12x12 delete icon
@@ -238,7 +247,7 @@ Partial Public Class FrmDepartamentosV2
 
 
         Else
-            fontBD = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+            fontBD = fontDepB
         End If
 
         If FrmOrganigramaV3.EditDep = True Then
@@ -402,14 +411,14 @@ Partial Public Class FrmDepartamentosV2
         Dim DataSetL As DataSet
         Dim DataTableL As DataTable
 
-        Dim LigacaoL As SqlConnection
+        Dim LigacaoL As SqlConnection = Nothing
 
         Dim CommandD As SqlCommand
         Dim DataAdapterD As SqlDataAdapter
         Dim SqlBuilderD As SqlCommandBuilder
         Dim DataSetD As DataSet
         Dim DataTableD As DataTable
-        Dim LigacaoD As SqlConnection
+        Dim LigacaoD As SqlConnection = Nothing
         Dim Loja As String = TxtControloF.Text
         Dim Nome As String = TxtControloFNome.Text
         Dim Linha As Integer
@@ -502,6 +511,9 @@ Partial Public Class FrmDepartamentosV2
             ' Any failure in the reload, including opening the connection, is shown as an
             ' information box and not rethrown.
             MsgBox(ex.Message, MsgBoxStyle.Information)
+        Finally
+            If LigacaoL IsNot Nothing Then LigacaoL.Dispose()
+            If LigacaoD IsNot Nothing Then LigacaoD.Dispose()
         End Try
 
     End Sub
