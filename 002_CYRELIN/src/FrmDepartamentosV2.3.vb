@@ -263,7 +263,7 @@ Partial Public Class FrmDepartamentosV2
             Liga2.Open()
             cmd2.ExecuteNonQuery()
 
-            Liga.Close()
+            Liga2.Close()
 
             Dim queryString As String = ClsLigacaoSql.StrQueryLig
             ' CAST to int sorts numerically, so Cash_ID "2" comes before "10". Every CodEmpresa
@@ -326,6 +326,8 @@ Partial Public Class FrmDepartamentosV2
                 VScrollBarD.Visible = False
             End If
         Else
+            dpdreader.Close()
+            Liga.Close()
             ClsCores.CorFundo_Vermelho(LblDepartamentoEsq)
             ClsCores.CorFundo_Vermelho(PnlSuperiorDepart)
             ClsCores.CorTextos_Branco(LblDepartamentoEsq)
