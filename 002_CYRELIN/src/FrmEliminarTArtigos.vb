@@ -71,23 +71,25 @@ Public Class FrmEliminarTArtigos
     Private Sub BtnSim_Click(sender As Object, e As EventArgs) Handles BtnSim.Click
 
         'CRIAR UMA LIGAÇÃO SQL
-        Dim ligacao As SqlConnection = New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Using ligacao As SqlConnection = New SqlConnection(ClsLigacaoSql.StrQueryLig)
 
-        'CRIA UM OBJETO COMMAND QUE IRÁ UTILIZAR A QUERY SQL E A LIGAÇÃO PARA SE COMUNICAR COM A DB
-        Dim cmd As SqlCommand = New SqlCommand("DELETE FROM ARTIGOS WHERE CODEMPRESA = @CodEmpresa", ligacao)
-        ' Only rows whose CODEMPRESA equals NEmpresa() are deleted; other companies keep their
-        ' articles.
-        cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            'CRIA UM OBJETO COMMAND QUE IRÁ UTILIZAR A QUERY SQL E A LIGAÇÃO PARA SE COMUNICAR COM A DB
+            Using cmd As SqlCommand = New SqlCommand("DELETE FROM ARTIGOS WHERE CODEMPRESA = @CodEmpresa", ligacao)
+                ' Only rows whose CODEMPRESA equals NEmpresa() are deleted; other companies keep their
+                ' articles.
+                cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
 
-        'ABRE A LIGAÇÃO
-        ligacao.Open()
+                'ABRE A LIGAÇÃO
+                ligacao.Open()
 
-        'EXECUTA A SUA QUERY SQL ATRIBUIDA AO SEU COMMAND
-        cmd.ExecuteNonQuery()
+                'EXECUTA A SUA QUERY SQL ATRIBUIDA AO SEU COMMAND
+                cmd.ExecuteNonQuery()
 
-        'FECHA A LIGAÇÃO
-        ligacao.Close()
-        ligacao.Dispose() 'DISPOSE METODO QUE LIBERTA A LIGAÇÃO DA MEMÓRIA
+                'FECHA A LIGAÇÃO
+                ligacao.Close()
+                ligacao.Dispose() 'DISPOSE METODO QUE LIBERTA A LIGAÇÃO DA MEMÓRIA
+            End Using
+        End Using
 
         ' Names are collected first because removing controls inside the For Each would change the
         ' collection being walked.
@@ -104,7 +106,9 @@ Public Class FrmEliminarTArtigos
         If Indice > 0 Then
             For Indice = LBound(ArrayStr) To UBound(ArrayStr)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(ArrayStr(Indice), True).Length > 0 Then
+                    Dim CtrlRemovido As Control = FrmPrincipalV2.PnlGlobal.Controls(ArrayStr(Indice))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(ArrayStr(Indice))
+                    If TypeOf CtrlRemovido Is Form Then CtrlRemovido.Dispose()
                 End If
             Next
         End If
