@@ -157,7 +157,9 @@ Public Class FrmEliminarTDepartamentos
                 If Ctrl.Length > 0 Then
                     ' RemoveByKey removes only the first direct child with that name, even though
                     ' Find also searched nested controls.
+                    Dim Removido As Control = FrmPrincipalV2.PnlGlobal.Controls(allElements(iTeste))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(allElements(iTeste))
+                    If TypeOf Removido Is Form Then Removido.Dispose()
                 End If
             Next
         End If
