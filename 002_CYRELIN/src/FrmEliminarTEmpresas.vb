@@ -66,10 +66,13 @@ Public Class FrmEliminarTEmpresas
         Dim Cdcom As New SqlCommand("DELETE FROM EMPRESAS ", CnLinuxServer)
         Dim Tabela As String = "EMPRESAS"
 
-        CnLinuxServer.Open()
-        Cdcom.ExecuteNonQuery()
-        CnLinuxServer.Close()
-        CnLinuxServer.Dispose()
+        Try
+            CnLinuxServer.Open()
+            Cdcom.ExecuteNonQuery()
+        Finally
+            CnLinuxServer.Close()
+            CnLinuxServer.Dispose()
+        End Try
 
         ' The combo is cleared before the reload so that names of deleted companies do not remain
         ' in it.
@@ -81,21 +84,24 @@ Public Class FrmEliminarTEmpresas
         .ConnectionString = ClsLigacaoSql.StrQueryLig
     }
 
-        TalriroConnection.Open()
+        Try
+            TalriroConnection.Open()
 
-        Dim queryStringTalriro As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) ORDER BY CODEMPRESA ASC "
-        Dim CommandTalriro As New SqlCommand(queryStringTalriro, TalriroConnection)
-        Dim ReaderTalriro As SqlDataReader = CommandTalriro.ExecuteReader()
-        ' At most TotalEmpresas() names are added, one row per pass, in CODEMPRESA order.
-        For i As Integer = 1 To MdlGeral.TotalEmpresas()
-            If ReaderTalriro.HasRows Then
-                ReaderTalriro.Read()
+            Dim queryStringTalriro As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) ORDER BY CODEMPRESA ASC "
+            Dim CommandTalriro As New SqlCommand(queryStringTalriro, TalriroConnection)
+            Dim ReaderTalriro As SqlDataReader = CommandTalriro.ExecuteReader()
+            ' At most TotalEmpresas() names are added, one row per pass, in CODEMPRESA order.
+            For i As Integer = 1 To MdlGeral.TotalEmpresas()
+                If ReaderTalriro.HasRows Then
+                    ReaderTalriro.Read()
 
-                FrmPrincipalV2.CmbEmpresas.Items.Add(ReaderTalriro("NomeEmpresa"))
+                    FrmPrincipalV2.CmbEmpresas.Items.Add(ReaderTalriro("NomeEmpresa"))
 
-            End If
-        Next
-        TalriroConnection.Close()
+                End If
+            Next
+        Finally
+            TalriroConnection.Close()
+        End Try
 
         'ADICIONA AO CMBEMPRESASPRINCIPAL A EMPRESA QUE ESTÁ ATUAL
         If FrmPrincipalV2.CmbEmpresas.Items.Count > 0 Then
@@ -105,18 +111,21 @@ Public Class FrmEliminarTEmpresas
         .ConnectionString = ClsLigacaoSql.StrQueryLig
     }
 
-            TalriroConnectionCodEmpresa.Open()
+            Try
+                TalriroConnectionCodEmpresa.Open()
 
-            Dim queryStringTalriroCodEmpresa As String = "SELECT TOP 1 * FROM " & TabelaEmpresa & " WITH(NOLOCK) WHERE EMPRESAATUAL = 1"
-            Dim CommandTalriroCodEmpresa As New SqlCommand(queryStringTalriroCodEmpresa, TalriroConnectionCodEmpresa)
-            Dim ReaderTalriroCodEmpresa As SqlDataReader = CommandTalriroCodEmpresa.ExecuteReader()
+                Dim queryStringTalriroCodEmpresa As String = "SELECT TOP 1 * FROM " & TabelaEmpresa & " WITH(NOLOCK) WHERE EMPRESAATUAL = 1"
+                Dim CommandTalriroCodEmpresa As New SqlCommand(queryStringTalriroCodEmpresa, TalriroConnectionCodEmpresa)
+                Dim ReaderTalriroCodEmpresa As SqlDataReader = CommandTalriroCodEmpresa.ExecuteReader()
 
-            If ReaderTalriroCodEmpresa.HasRows Then
-                ReaderTalriroCodEmpresa.Read()
-                FrmPrincipalV2.CmbEmpresas.Text = ReaderTalriroCodEmpresa("NomeEmpresa")
+                If ReaderTalriroCodEmpresa.HasRows Then
+                    ReaderTalriroCodEmpresa.Read()
+                    FrmPrincipalV2.CmbEmpresas.Text = ReaderTalriroCodEmpresa("NomeEmpresa")
 
-            End If
-            TalriroConnectionCodEmpresa.Close()
+                End If
+            Finally
+                TalriroConnectionCodEmpresa.Close()
+            End Try
         End If
         'LIMPAR FORMULÁRIOS
         '=========================================
@@ -136,7 +145,12 @@ Public Class FrmEliminarTEmpresas
         If i1 > 0 Then
             For i As Integer = LBound(arr) To UBound(arr)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(arr(i), True).Length > 0 Then
-                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(arr(i))
+                    Dim idxRem As Integer = FrmPrincipalV2.PnlGlobal.Controls.IndexOfKey(arr(i))
+                    If idxRem >= 0 Then
+                        Dim ctlRem As Control = FrmPrincipalV2.PnlGlobal.Controls(idxRem)
+                        FrmPrincipalV2.PnlGlobal.Controls.RemoveAt(idxRem)
+                        If TypeOf ctlRem Is Form Then ctlRem.Dispose()
+                    End If
                 End If
             Next
         End If
