@@ -60,10 +60,13 @@ Public Class FrmEliminarTFamilias
 
         Dim mstrtabela As String = "FAMILIAS"
 
-        STRConexao.Open()
-        com.ExecuteNonQuery()
-        STRConexao.Close()
-        STRConexao.Dispose()
+        Try
+            STRConexao.Open()
+            com.ExecuteNonQuery()
+        Finally
+            STRConexao.Close()
+            STRConexao.Dispose()
+        End Try
 
         Dim comando As SqlCommand
         Dim adaptador As SqlDataAdapter
@@ -79,26 +82,29 @@ Public Class FrmEliminarTFamilias
         Dim strSql As String = "SELECT CODFAMILIA, NOMEFAMILIA FROM " & mstrtabela & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa"
         Dim STRConexaoCards = New SqlConnection(strLigacao)
 
-        STRConexaoCards.Open()
+        Try
+            STRConexaoCards.Open()
 
-        ' define o comando a executar distribuindo a conexão
-        comando = New SqlCommand(strSql, STRConexaoCards)
-        comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            ' define o comando a executar distribuindo a conexão
+            comando = New SqlCommand(strSql, STRConexaoCards)
+            comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
 
-        ' preenche o dataset a partir do comando
-        adaptador = New SqlDataAdapter(comando)
-        construtor = New SqlCommandBuilder(adaptador)
+            ' preenche o dataset a partir do comando
+            adaptador = New SqlDataAdapter(comando)
+            construtor = New SqlCommandBuilder(adaptador)
 
-        ds = New DataSet()
+            ds = New DataSet()
 
-        ' The table is filled under the name in mstrtabela, and the lookups below find it by that
-        ' same name.
-        adaptador.Fill(ds, mstrtabela)
+            ' The table is filled under the name in mstrtabela, and the lookups below find it by that
+            ' same name.
+            adaptador.Fill(ds, mstrtabela)
 
-        tabela = ds.Tables(mstrtabela)
+            tabela = ds.Tables(mstrtabela)
 
-        STRConexaoCards.Close()
-        STRConexaoCards.Dispose()
+        Finally
+            STRConexaoCards.Close()
+            STRConexaoCards.Dispose()
+        End Try
 
         FrmFamiliasV3.DGVFamilias.DataSource = ds.Tables(mstrtabela)
 
