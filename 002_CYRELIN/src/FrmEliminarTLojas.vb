@@ -62,8 +62,8 @@ Public Class FrmEliminarTLojas
     End Sub
 
     ''' <summary>
-    ''' Each delete opens its own connection and commits alone, with no transaction. If one throws,
-    ''' the tables before it are already cleared and the ones after it are untouched.
+    ''' All deletes share one connection and one transaction. If one throws, the transaction is
+    ''' rolled back and no table is cleared.
     ''' </summary>
     Private Sub BtnSim_Click(sender As Object, e As EventArgs) Handles BtnSim.Click
 
@@ -76,36 +76,36 @@ Public Class FrmEliminarTLojas
         ' Tab names both the table the grid reloads from and the DataSet table, so changing it
         ' moves both.
         Dim Tab As String = "IP"
-        Ligacao_Eliminar1.Open()
-        Comando1.ExecuteNonQuery()
-        Ligacao_Eliminar1.Close()
-        Ligacao_Eliminar1.Dispose()
+        Try
+            Ligacao_Eliminar1.Open()
+            Dim Transacao As SqlTransaction = Ligacao_Eliminar1.BeginTransaction()
+            Try
+                Comando1.Transaction = Transacao
+                Comando1.ExecuteNonQuery()
 
-        'Eliminar Tabela CaixaIP
-        Dim Ligacao_Eliminar2 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-        ' There is no WHERE clause, so every row goes, whatever the company. Only the IP delete is
-        ' limited to the current company.
-        Dim Comando2 As New SqlCommand("DELETE FROM CAIXAIP", Ligacao_Eliminar2)
-        Ligacao_Eliminar2.Open()
-        Comando2.ExecuteNonQuery()
-        Ligacao_Eliminar2.Close()
-        Ligacao_Eliminar2.Dispose()
+                'Eliminar Tabela CaixaIP
+                ' There is no WHERE clause, so every row goes, whatever the company. Only the IP delete is
+                ' limited to the current company.
+                Dim Comando2 As New SqlCommand("DELETE FROM CAIXAIP", Ligacao_Eliminar1, Transacao)
+                Comando2.ExecuteNonQuery()
 
-        'Eliminar Tabela Servidores
-        Dim Ligacao_Eliminar3 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-        Dim Comando3 As New SqlCommand("DELETE FROM SERVIDORES", Ligacao_Eliminar3)
-        Ligacao_Eliminar3.Open()
-        Comando3.ExecuteNonQuery()
-        Ligacao_Eliminar3.Close()
-        Ligacao_Eliminar3.Dispose()
+                'Eliminar Tabela Servidores
+                Dim Comando3 As New SqlCommand("DELETE FROM SERVIDORES", Ligacao_Eliminar1, Transacao)
+                Comando3.ExecuteNonQuery()
 
-        'Eliminar Tabela BM5CaixaIP
-        Dim Ligacao_Eliminar4 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-        Dim Comando4 As New SqlCommand("DELETE FROM BM5CAIXAIP", Ligacao_Eliminar4)
-        Ligacao_Eliminar4.Open()
-        Comando4.ExecuteNonQuery()
-        Ligacao_Eliminar4.Close()
-        Ligacao_Eliminar4.Dispose()
+                'Eliminar Tabela BM5CaixaIP
+                Dim Comando4 As New SqlCommand("DELETE FROM BM5CAIXAIP", Ligacao_Eliminar1, Transacao)
+                Comando4.ExecuteNonQuery()
+
+                Transacao.Commit()
+            Catch
+                Transacao.Rollback()
+                Throw
+            End Try
+        Finally
+            Ligacao_Eliminar1.Close()
+            Ligacao_Eliminar1.Dispose()
+        End Try
 
         'Bind DataGrid
         Dim Comando As SqlCommand
@@ -119,16 +119,19 @@ Public Class FrmEliminarTLojas
         ' parameter.
         Dim StrSql As String = "SELECT POSTO, NOMEPOSTO, LOCALIZACAO FROM " & Tab & " WITH (NOLOCK) WHERE CODEMPRESA = @CODEMPRESA"
         Dim Ligacao As New SqlConnection(StrLigacao)
-        Ligacao.Open()
-        Comando = New SqlCommand(StrSql, Ligacao)
-        Comando.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-        Adaptador = New SqlDataAdapter(Comando)
-        Construtor = New SqlCommandBuilder(Adaptador)
-        DsLojas = New DataSet()
-        Adaptador.Fill(DsLojas, Tab)
-        DtLojas = DsLojas.Tables(Tab)
-        Ligacao.Close()
-        Ligacao.Dispose()
+        Try
+            Ligacao.Open()
+            Comando = New SqlCommand(StrSql, Ligacao)
+            Comando.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
+            Adaptador = New SqlDataAdapter(Comando)
+            Construtor = New SqlCommandBuilder(Adaptador)
+            DsLojas = New DataSet()
+            Adaptador.Fill(DsLojas, Tab)
+            DtLojas = DsLojas.Tables(Tab)
+        Finally
+            Ligacao.Close()
+            Ligacao.Dispose()
+        End Try
 
         ' FrmLojasV2 here is the form's default instance.
         FrmLojasV2.DGVLojas.DataSource = DsLojas.Tables(Tab)

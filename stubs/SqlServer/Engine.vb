@@ -113,6 +113,11 @@ Public Class Engine
         catalog.Clear()
     End Sub
 
+    ' BEGIN, COMMIT or ROLLBACK of the session's transaction on its SQLite connection.
+    Public Sub Transaction(verb As String)
+        NonQuery(verb)
+    End Sub
+
     Public Shared Function MissingParameter(declared As String, given As Dictionary(Of String, SqlParam)) As String
         For Each t In Lexer.Tokenize(If(declared, ""))
             If t.Kind = TK.Var AndAlso Not given.ContainsKey(t.Text) Then Return t.Text

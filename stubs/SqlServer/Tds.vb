@@ -1,5 +1,6 @@
 ' Stand-in for Microsoft SQL Server: the TDS 7.4 conversation of one client connection
-' (PRELOGIN, LOGIN7, SQL batch, RPC sp_executesql, attention), as System.Data.SqlClient speaks it.
+' (PRELOGIN, LOGIN7, SQL batch, RPC sp_executesql, attention, transaction manager requests), as
+' System.Data.SqlClient speaks it.
 Public Class TdsSession
     Private ReadOnly net As Stream
     Private packetSize As Integer = 4096
@@ -22,7 +23,7 @@ Public Class TdsSession
                 Case &H1 : RunBatch(msg)
                 Case &H3 : RunRpc(msg)
                 Case &H6 : Send(Function(w) WriteDone(w, &HFD, &H20, 0, 0))
-                Case &HE : Send(Function(w) WriteDone(w, &HFD, 0, 0, 0))
+                Case &HE : RunTransaction(msg)
             End Select
         Loop
     End Sub
@@ -260,6 +261,34 @@ Public Class TdsSession
                  Else
                      WriteDone(w, &HFD, status, 0, 0)
                  End If
+             End Sub)
+    End Sub
+
+    ' ---------- transactions ----------
+    ' A transaction manager request (SqlConnection.BeginTransaction, SqlTransaction.Commit and
+    ' Rollback): begin (5), commit (7) or rollback (8) runs as the same on the session's SQLite
+    ' connection and is told back as ENVCHANGE 8, 9 or 10 with the transaction's descriptor.
+    Private Sub RunTransaction(m As Byte())
+        Dim r As New TdsReader(m, SkipHeaders(m))
+        Dim request = r.U16()
+        Dim verb = If(request = 5, "BEGIN", If(request = 7, "COMMIT", If(request = 8, "ROLLBACK", "")))
+        Dim failure As SqlError = Nothing
+        Try
+            If verb <> "" Then engine.Transaction(verb)
+        Catch ex As SqlError
+            failure = ex
+        Catch ex As Exception
+            failure = New SqlError(50000, 16, ex.Message)
+        End Try
+        Send(Sub(w)
+                 If verb <> "" AndAlso failure Is Nothing Then
+                     w.Write(CByte(&HE3)) : w.Write(CUShort(11)) : w.Write(CByte(If(request = 5, 8, If(request = 7, 9, 10))))
+                     If request = 5 Then w.Write(CByte(8)) : w.Write(1L)
+                     w.Write(CByte(0))
+                     If request <> 5 Then w.Write(CByte(8)) : w.Write(1L)
+                 End If
+                 If failure IsNot Nothing Then WriteMessageToken(w, &HAA, failure.Number, failure.Severity, failure.State, failure.Message)
+                 WriteDone(w, &HFD, If(failure IsNot Nothing, CUShort(2), CUShort(0)), 0, 0)
              End Sub)
     End Sub
 
