@@ -62,10 +62,13 @@ Public Class FrmEliminarTModosPagamento
         ' so it must stay a fixed table name set before both uses.
         nome_tabela = "MODOSPAGAMENTO"
 
-        connection2.Open()
-        command2.ExecuteNonQuery()
-        connection2.Close()
-        connection2.Dispose()
+        Try
+            connection2.Open()
+            command2.ExecuteNonQuery()
+            connection2.Close()
+        Finally
+            connection2.Dispose()
+        End Try
 
         'Preenchimento da DataGridView - Modos Pagamento
         Dim strSql4, strConn4 As String
@@ -83,18 +86,21 @@ Public Class FrmEliminarTModosPagamento
         strSql4 = "SELECT Mpay_number, DESCRICAO FROM " & nome_tabela & " WITH (NOLOCK) WHERE CODEMPRESA = @CODEMPRESA ORDER BY Cast(Mpay_number AS INT)"
 
         ConnSql4 = New SqlConnection(strConn4)
-        ConnSql4.Open()
-        Command4 = New SqlCommand(strSql4, ConnSql4)
-        Command4.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-        Adapter4 = New SqlDataAdapter(Command4)
-        Builder4 = New SqlCommandBuilder(Adapter4)
-        dset4 = New DataSet()
-        ' After the delete this normally returns no rows for the company, but Fill still creates
-        ' the columns, so the grid keeps its headers.
-        Adapter4.Fill(dset4, nome_tabela)
-        dTable4 = dset4.Tables(nome_tabela)
-        ConnSql4.Close()
-        ConnSql4.Dispose()
+        Try
+            ConnSql4.Open()
+            Command4 = New SqlCommand(strSql4, ConnSql4)
+            Command4.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
+            Adapter4 = New SqlDataAdapter(Command4)
+            Builder4 = New SqlCommandBuilder(Adapter4)
+            dset4 = New DataSet()
+            ' After the delete this normally returns no rows for the company, but Fill still creates
+            ' the columns, so the grid keeps its headers.
+            Adapter4.Fill(dset4, nome_tabela)
+            dTable4 = dset4.Tables(nome_tabela)
+            ConnSql4.Close()
+        Finally
+            ConnSql4.Dispose()
+        End Try
 
         FrmModosPagamentoV2.DGVModosPaga.DataSource = dset4.Tables(nome_tabela)
         FrmModosPagamentoV2.DGVModosPaga.ReadOnly = True
