@@ -58,10 +58,14 @@ Public Class FrmEliminarTOperadores
         SqlCmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
         Dim strTabela As String = "UTILIZADORES"
 
-        SqlCon.Open()
-        SqlCmd.ExecuteNonQuery()
-        SqlCon.Close()
-        SqlCon.Dispose()
+        Try
+            SqlCon.Open()
+            SqlCmd.ExecuteNonQuery()
+        Finally
+            SqlCon.Close()
+            SqlCmd.Dispose()
+            SqlCon.Dispose()
+        End Try
 
         ' Close does not end this handler, so the panel refresh below still runs.
         Me.Close()
