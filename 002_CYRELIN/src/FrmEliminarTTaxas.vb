@@ -51,9 +51,12 @@ Public Class FrmEliminarTTaxas
         ' fixed table name.
         Dim Eliminar As String = "TAXAS"
         QueryLig.Open()
-        SqlCmdDel.ExecuteNonQuery()
-        QueryLig.Close()
-        QueryLig.Dispose()
+        Try
+            SqlCmdDel.ExecuteNonQuery()
+        Finally
+            QueryLig.Close()
+            QueryLig.Dispose()
+        End Try
 
         'REFRESH
         Dim DBase As String = StrQueryLig
@@ -96,7 +99,9 @@ Public Class FrmEliminarTTaxas
             With FrmPrincipalV2.PnlGlobal
                 For i As Integer = LBound(FormLista) To UBound(FormLista)
                     If FrmPrincipalV2.PnlGlobal.Controls.Find(FormLista(i), True).Length > 0 Then
+                        Dim removido As Control = FrmPrincipalV2.PnlGlobal.Controls(FormLista(i))
                         FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(FormLista(i))
+                        If TypeOf removido Is Form Then removido.Dispose()
                     End If
                 Next
             End With
