@@ -47,10 +47,13 @@ Public Class FrmEliminarTUnidades
         ' This name is joined into the SELECT text, so it must stay a fixed table name.
         Dim tabela As String = "UNIDADES"
 
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
-        con.Dispose()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+            con.Dispose()
+        End Try
 
         Dim connString As String = ClsLigacaoSql.StrQueryLig
         ' The delete above normally leaves this empty, but NOLOCK can return rows from other
@@ -60,17 +63,20 @@ Public Class FrmEliminarTUnidades
         Dim dsClientes As DataSet
 
         Dim conn As SqlConnection = New SqlConnection(connString)
-        conn.Open()
-        Dim daClientes As SqlDataAdapter
-        Dim cmdClientes As SqlCommand = New SqlCommand(sqlSelect, conn)
-        cmdClientes.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-        daClientes = New SqlDataAdapter(cmdClientes)
-        Dim cbClientes As SqlCommandBuilder = New SqlCommandBuilder(daClientes)
-        dsClientes = New DataSet()
-        daClientes.Fill(dsClientes, tabela)
-        Dim dtb As DataTable = dsClientes.Tables(tabela)
-        conn.Close()
-        conn.Dispose()
+        Try
+            conn.Open()
+            Dim daClientes As SqlDataAdapter
+            Dim cmdClientes As SqlCommand = New SqlCommand(sqlSelect, conn)
+            cmdClientes.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
+            daClientes = New SqlDataAdapter(cmdClientes)
+            Dim cbClientes As SqlCommandBuilder = New SqlCommandBuilder(daClientes)
+            dsClientes = New DataSet()
+            daClientes.Fill(dsClientes, tabela)
+            Dim dtb As DataTable = dsClientes.Tables(tabela)
+        Finally
+            conn.Close()
+            conn.Dispose()
+        End Try
 
         FrmTaxasV2.DGVTaxas.DataSource = dsClientes.Tables(tabela)
         FrmTaxasV2.DGVTaxas.ReadOnly = True
