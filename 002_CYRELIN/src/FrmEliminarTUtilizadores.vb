@@ -65,10 +65,14 @@ Public Class FrmEliminarTUtilizadores
         Dim SqlCmdLocal As New SqlClient.SqlCommand("DELETE FROM OPERADORES WHERE CODOP <> 'ADMIN'", ConnLocal)
         Dim pos As String = "OPERADORES"
 
-        ConnLocal.Open()
-        SqlCmdLocal.ExecuteNonQuery()
-        ConnLocal.Close()
-        ConnLocal.Dispose()
+        Try
+            ConnLocal.Open()
+            SqlCmdLocal.ExecuteNonQuery()
+        Finally
+            ConnLocal.Close()
+            ConnLocal.Dispose()
+            SqlCmdLocal.Dispose()
+        End Try
         Me.Close()
 
         'Recarregar Form
