@@ -28,7 +28,7 @@ Partial Public Class FrmEmpresasV2
         ' The header is renamed only on the first change, while Save is still hidden; later
         ' changes keep whatever header text is already there.
         If RSGravar.Visible = False Then
-            LblEmpresasEsq.Text = traducoes("Editar")
+            LblEmpresasEsq.Text = traducoes("Editar") + " " + traducoes("Empresa")
         End If
         CorFundo_Vermelho(LblEmpresasEsq)
         CorFundo_Vermelho(PnlSuperiorFamilia)
@@ -80,7 +80,7 @@ Partial Public Class FrmEmpresasV2
     Private Sub PBMostrarArt_Click(sender As Object, e As EventArgs) Handles PBMostrarArt.Click
         CmbArtigos.DroppedDown = True
         If LblEmpresasEsq.Text <> traducoes("Nova Empresa") Then
-            LblEmpresasEsq.Text = traducoes("Editar")
+            LblEmpresasEsq.Text = traducoes("Editar") + " " + traducoes("Empresa")
             CorFundo_Vermelho(LblEmpresasEsq)
             CorFundo_Vermelho(PnlSuperiorFamilia)
             RSGravar.Visible = True
@@ -111,7 +111,7 @@ Partial Public Class FrmEmpresasV2
     Private Sub PBMostrarFam_Click(sender As Object, e As EventArgs) Handles PBMostrarFam.Click
         CmbFamilias.DroppedDown = True
         If LblEmpresasEsq.Text <> traducoes("Nova Empresa") Then
-            LblEmpresasEsq.Text = traducoes("Editar")
+            LblEmpresasEsq.Text = traducoes("Editar") + " " + traducoes("Empresa")
             CorFundo_Vermelho(LblEmpresasEsq)
             CorFundo_Vermelho(PnlSuperiorFamilia)
             RSGravar.Visible = True
@@ -238,8 +238,8 @@ Partial Public Class FrmEmpresasV2
         PnlEsqDir2.Visible = False
         '---------------------------------
         DGVEmpresas.ClearSelection()
-        ' Setting CurrentCell on an empty grid raises an error; error 5 jumps back to L0 and the
-        ' rest runs, while any other error ends the Sub quietly at L1.
+        ' Setting CurrentCell on an empty grid raises an error; error 5 resumes at the next
+        ' statement and the rest runs, while any other error ends the Sub quietly at L1.
         On Error GoTo L1
         DGVEmpresas.CurrentCell = DGVEmpresas.Rows(0).Cells(0)
 L0:
@@ -317,7 +317,7 @@ L0:
         Exit Sub
 ' L1 is reached only through the On Error handler above; the Exit Sub keeps normal flow from
 ' falling into it.
-L1:     If Err.Number = 5 Then GoTo L0
+L1:     If Err.Number = 5 Then Resume Next
     End Sub
 
     ''' <summary>
