@@ -2791,7 +2791,7 @@ Partial Public Class FrmEmpresasV2
                 End Select
                 ' A new connection is opened on every call, using the connection string held by
                 ' ClsLigacaoSql.
-                Dim SQLConn As New SqlClient.SqlConnection
+                Using SQLConn As New SqlClient.SqlConnection
                 SQLConn.ConnectionString = ClsLigacaoSql.StrQueryLig
                 SQLConn.Open()
                 ' WITH(NOLOCK) reads without shared locks, so the shown values can include changes
@@ -2824,6 +2824,7 @@ Partial Public Class FrmEmpresasV2
                 ' Every value is already copied into locals, so the connection can close before
                 ' the controls are filled.
                 SQLConn.Close()
+                End Using
                 TxtCodigo.Text = Codigo
                 TxtDescricao.Text = Descricao
                 ' The decimal separator comes from ClsIdioma, not from the company record. It is
