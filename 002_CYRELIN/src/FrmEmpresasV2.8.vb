@@ -124,6 +124,7 @@ Partial Public Class FrmEmpresasV2
             If ChkAtual.Checked = True Then
                 PnlMsg.Visible = False
                 MsgBox(Traducoes("Não pode eliminar a empresa em uso"), MsgBoxStyle.Exclamation, Traducoes("INFORMAÇÃO"))
+                conn.Close()
                 Exit Sub
             End If
 
@@ -144,7 +145,7 @@ Partial Public Class FrmEmpresasV2
             SqlDeleteEmp.ExecuteNonQuery()
 
             'FIM DO DELETE
-            conn.Close()
+            accessEmp.Close()
             Dim strC As String = StrQueryLig
             ' CAST(... AS INT) sorts the grid numerically: codes "2" and "10" list as 2, 10 rather
             ' than "10", "2". Every code must convert to an integer or the query fails.
