@@ -5,6 +5,13 @@ Partial Public Class FrmEnviarArtigos
 
     Private WithEvents Panel15 As Panel
 
+    Private FonteNegritoFamilias As Font
+
+    Private Sub FrmEnviarArtigos_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If FonteNegritoFamilias IsNot Nothing Then FonteNegritoFamilias.Dispose()
+        FonteNegritoFamilias = Nothing
+    End Sub
+
     Private Sub FrmEnviarArtigos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The language is set before any translation call so that every label below uses it.
@@ -158,13 +165,10 @@ Partial Public Class FrmEnviarArtigos
         Dim SelTCount As Integer = DGVFamilias.Rows.GetRowCount(DataGridViewElementStates.Selected)
         LblContadorFam.Text = SelTCount.ToString + " " + ClsIdioma.Traducoes("selecionado") + " " + ClsIdioma.Traducoes("de") + " " + CStr(Countf) + " " + ClsIdioma.Traducoes("Famílias")
 
-        Dim F1 As New Font(DGVFamilias.Font, FontStyle.Bold)
-        Dim f2 As Font = Nothing
+        If FonteNegritoFamilias Is Nothing Then FonteNegritoFamilias = New Font(DGVFamilias.Font, FontStyle.Bold)
         ' Cells of selected rows are drawn bold. Unselected rows keep the grid's default font.
         If DGVFamilias.Rows(e.RowIndex).Selected = True Then
-            e.CellStyle.Font = F1
-        Else
-            f2 = New Font(DGVFamilias.Font, FontStyle.Bold)
+            e.CellStyle.Font = FonteNegritoFamilias
         End If
 
     End Sub
