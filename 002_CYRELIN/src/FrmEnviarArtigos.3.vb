@@ -3,6 +3,12 @@ Imports System.Data.SqlClient
 Partial Public Class FrmEnviarArtigos
     Inherits System.Windows.Forms.Form
 
+    Private FonteLinhasNegrito As Font
+
+    Private Sub LibertarFonteLinhas(sender As Object, e As EventArgs) Handles Me.Disposed
+        If FonteLinhasNegrito IsNot Nothing Then FonteLinhasNegrito.Dispose()
+    End Sub
+
     Private Sub DGVArtigos_CellFormatting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DGVArtigos.CellFormatting
         Dim CorDaLinha As Color = Color.White
         ' Stripes are recomputed by display index for every row on each formatted cell. This keeps
@@ -15,7 +21,8 @@ Partial Public Class FrmEnviarArtigos
         ' Count mirrors the article grid's row count and is refreshed on every formatting pass.
         Count = DGVArtigos.Rows.Count
 
-        Dim TipoLetraLinhas As New Font(DGVArtigos.Font, FontStyle.Bold)
+        If FonteLinhasNegrito Is Nothing Then FonteLinhasNegrito = New Font(DGVArtigos.Font, FontStyle.Bold)
+        Dim TipoLetraLinhas As Font = FonteLinhasNegrito
 
         ' Selected rows get bold text and the _Bra circle, while unselected rows use _Ver. The
         ' checkbox images are the same in both cases.
@@ -47,7 +54,7 @@ Partial Public Class FrmEnviarArtigos
                 End If
             End If
         Else
-            TipoLetraLinhas = New Font(DGVArtigos.Font, FontStyle.Bold)
+            TipoLetraLinhas = FonteLinhasNegrito
 
             If DGVArtigos.Columns(e.ColumnIndex).Name = "Enviar" Then
                 If Not e.Value Is Nothing Then
@@ -298,7 +305,11 @@ Partial Public Class FrmEnviarArtigos
         If i > 0 Then
             For i = LBound(ArrayObj) To UBound(ArrayObj)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(ArrayObj(i), True).Length > 0 Then
+                    Dim ctl As Control = FrmPrincipalV2.PnlGlobal.Controls(ArrayObj(i))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(ArrayObj(i))
+                    ' A hosted form (this one too) is disposed once this click has finished; the
+                    ' main window's menu panels are kept, as they are shown again.
+                    If TypeOf ctl Is Form Then FrmPrincipalV2.PnlGlobal.BeginInvoke(New MethodInvoker(AddressOf ctl.Dispose))
                 End If
             Next
         End If
@@ -366,7 +377,9 @@ Partial Public Class FrmEnviarArtigos
             If i > 0 Then
                 For i = LBound(ArrayObj) To UBound(ArrayObj)
                     If FrmPrincipalV2.PnlGlobal.Controls.Find(ArrayObj(i), True).Length > 0 Then
+                        Dim ctl As Control = FrmPrincipalV2.PnlGlobal.Controls(ArrayObj(i))
                         FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(ArrayObj(i))
+                        If TypeOf ctl Is Form Then FrmPrincipalV2.PnlGlobal.BeginInvoke(New MethodInvoker(AddressOf ctl.Dispose))
                     End If
                 Next
             End If
@@ -448,10 +461,13 @@ Partial Public Class FrmEnviarArtigos
                 Dim da = New SqlDataAdapter(cmd)
                 Dim builder = New SqlCommandBuilder(da)
                 Dim ds = New DataSet()
-                da.Fill(ds, NomeTabela)
+                Try
+                    da.Fill(ds, NomeTabela)
+                Finally
+                    sqlConnection1.Close()
+                    sqlConnection1.Dispose()
+                End Try
                 Dim dt = ds.Tables(NomeTabela)
-                sqlConnection1.Close()
-                sqlConnection1.Dispose()
 
                 DGVArtigos.DataSource = ds.Tables(NomeTabela)
                 DGVArtigos.ReadOnly = True
