@@ -87,10 +87,13 @@ Partial Public Class FrmEnviarArtigos
                 Sqlun.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
                 ' This connection serves only the update and is disposed before the reload opens
                 ' its own.
-                Strq.Open()
-                Sqlun.ExecuteNonQuery()
-                Strq.Close()
-                Strq.Dispose()
+                Try
+                    Strq.Open()
+                    Sqlun.ExecuteNonQuery()
+                Finally
+                    Strq.Close()
+                    Strq.Dispose()
+                End Try
 
                 Dim sqlcommand4 As SqlCommand
                 Dim SQLADP4 As SqlDataAdapter
