@@ -126,10 +126,9 @@ Partial Public Class FrmEnviarArtigos
 
         DGVFamilias.ClearSelection()
 
-        ' Runs after the count logic above, so the form always ends in the edited/selected view.
+        ' Runs after the count logic above, so the form ends in the edited/selected view, or in
+        ' the full list (PBChkVerF shown) when no article is edited.
         LblEditados_Click(LblEditados, Nothing)
-
-        PBChkVerF.Visible = False
 
     End Sub
 

@@ -404,9 +404,9 @@ Partial Public Class FrmEnviarArtigos
         DGVFamilias.ClearSelection()
 
         ChkTodas.Checked = False
-        ' This runs after any fallback to LblTodos_Click, so PBChkVerF ends up hidden even when
-        ' that call made it visible.
-        PBChkVerF.Visible = False
+        ' This runs after any fallback to LblTodos_Click, so PBChkVerF follows the mode flag and
+        ' stays visible when that call showed the full list.
+        PBChkVerF.Visible = (LblEditados.ForeColor = Color.Silver)
 
     End Sub
 #End Region
@@ -441,11 +441,6 @@ Partial Public Class FrmEnviarArtigos
                 Using Adp As New SqlDataAdapter(Cmd)
                     Using Dts As New DataTable
                         Adp.Fill(Dts)
-
-                        ' Queued window messages, clicks included, are processed here before the
-                        ' grid is bound, so other handlers on this form can run in the middle of
-                        ' this method.
-                        Application.DoEvents()
 
                         DGVArtigos.DataSource = Dts
 
