@@ -175,10 +175,10 @@ Partial Public Class FrmEnviarArtigos
         Exit Function
 
 ' If row Linha does not exist, the row before it is selected instead. With 5 rows (0 to 4) and
-' Linha = 5, row 4 is selected. This retry uses Linha, not the floored LinhaN. An error here goes
+' Linha = 5, row 4 is selected. This retry uses the floored LinhaN. An error here goes
 ' to the caller, because the handler is already active.
 Voltar1:
-        LinhaN = Linha - 1
+        LinhaN = LinhaN - 1
         DGVArtigos.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         DGVArtigos.CurrentCell = DGVArtigos.Item(0, LinhaN)
         Exit Function
