@@ -8,6 +8,8 @@ Public Class FrmEnviarFamilias
 
     Public Idioma As String
 
+    Private FonteNegrito As Font
+
     Private Sub FrmEnviarFamilias_Load(sender As Object, e As EventArgs) Handles Me.Load
         Idioma = My.Settings.Linguagem
         My.Settings.Save()
@@ -229,7 +231,7 @@ Public Class FrmEnviarFamilias
 
             For Count = LBound(DetalheF) To UBound(DetalheF)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(DetalheF(Count), True).Length > 0 Then
-                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(DetalheF(Count))
+                    RemoverControlo(DetalheF(Count))
                 End If
             Next
 
@@ -343,7 +345,7 @@ Public Class FrmEnviarFamilias
 
             For Count = LBound(DetalheF) To UBound(DetalheF)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(DetalheF(Count), True).Length > 0 Then
-                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(DetalheF(Count))
+                    RemoverControlo(DetalheF(Count))
                 End If
             Next
 
@@ -441,7 +443,8 @@ Public Class FrmEnviarFamilias
         Next
 
         Dim NewBoldFont As Font
-        NewBoldFont = New Font(DGVFamilias.Font, FontStyle.Bold)
+        If FonteNegrito Is Nothing Then FonteNegrito = New Font(DGVFamilias.Font, FontStyle.Bold)
+        NewBoldFont = FonteNegrito
 
         'MUDA COR DA LINHA
         If DGVFamilias.Rows.Item(e.RowIndex).Selected = True Then
@@ -479,7 +482,7 @@ Public Class FrmEnviarFamilias
         Else
 
             Dim NewBoldFont2 As Font
-            NewBoldFont2 = New Font(DGVFamilias.Font, FontStyle.Bold)
+            NewBoldFont2 = FonteNegrito
 
             If DGVFamilias.Columns(e.ColumnIndex).Name = "Enviar" Then
                 If Not e.Value Is Nothing Then
@@ -763,6 +766,13 @@ Public Class FrmEnviarFamilias
                             Nothing, control, New Object() {True})
     End Sub
 
+    Private Sub RemoverControlo(ByVal Nome As String)
+        Dim Removido As Control = FrmPrincipalV2.PnlGlobal.Controls(Nome)
+        FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(Nome)
+        ' Hosted forms are disposed once the current event has finished; shared panels are kept.
+        If TypeOf Removido Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf Removido.Dispose))
+    End Sub
+
     ''' <summary>
     ''' Moves to the next step only when TFamiliasSend() is above 0. Otherwise PnlGlobal is left as
     ''' it is and a message is shown.
@@ -784,7 +794,7 @@ Public Class FrmEnviarFamilias
 
                 For Count = LBound(DetalheF) To UBound(DetalheF)
                     If FrmPrincipalV2.PnlGlobal.Controls.Find(DetalheF(Count), True).Length > 0 Then
-                        FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(DetalheF(Count))
+                        RemoverControlo(DetalheF(Count))
                     End If
                 Next
 
@@ -955,10 +965,10 @@ Public Class FrmEnviarFamilias
                 'ACERTO - "TODOS" NAO MOSTRAVA A BOLA A VERMELHO WIN7
 
                 Dim SCLigX As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
-                ' Writes the fixed BLACKLIST value to every family of the company except the one
-                ' just ticked. Unticking never touches BLACKLIST.
-                Dim SComLigX As New SqlClient.SqlCommand("UPDATE FAMILIAS SET BLACKLIST = 'AAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA=' WHERE CODEMPRESA = " & NEmpresa() & " AND CODFAMILIA <> @CodFamilia", SCLigX)
-                SComLigX.Parameters.AddWithValue("@CodFamilia", CodFamilia)
+                ' Writes the fixed BLACKLIST value (an empty list) to every family of the company
+                ' that has none yet, so each family sent carries one; a saved BLACKLIST is kept.
+                ' Unticking never touches BLACKLIST.
+                Dim SComLigX As New SqlClient.SqlCommand("UPDATE FAMILIAS SET BLACKLIST = 'AAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA=' WHERE CODEMPRESA = " & NEmpresa() & " AND (BLACKLIST IS NULL OR BLACKLIST = '')", SCLigX)
                 SCLigX.Open()
                 SComLigX.ExecuteNonQuery()
                 SCLigX.Close()
