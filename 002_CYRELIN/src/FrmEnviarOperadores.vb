@@ -10,6 +10,7 @@ Public Class FrmEnviarOperadores
     'VARIÁVEIS GLOBAIS
     Public Idioma As String
     Public Count As Integer = 0
+    Private FonteNegrito As Font
 
     Private Sub FrmEnviarOperadores_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Idioma = My.Settings.Linguagem
@@ -123,6 +124,10 @@ Public Class FrmEnviarOperadores
     End Sub
 
 
+    Private Sub FrmEnviarOperadores_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If FonteNegrito IsNot Nothing Then FonteNegrito.Dispose()
+    End Sub
+
     Private Sub TxtProcurarTaxas_TextChanged(sender As Object, e As EventArgs) Handles TxtProcurarTaxas.TextChanged
         FilterDataF(TxtProcurarTaxas.Text)
     End Sub
@@ -149,10 +154,11 @@ Public Class FrmEnviarOperadores
 
         ElseIf LblEditados.ForeColor = Color.Black And (ValoraProcurar <> ClsIdioma.Traducoes("Pesquisar") And ValoraProcurar <> "") Then
 
-            ' This filtered edited view matches on ENVIAR = 1 alone and has no ORDER BY. Rows with
-            ' only SELECTED = 1 are left out, and row order is up to the server.
+            ' This filtered edited view keeps rows with ENVIAR = 1 or SELECTED = 1, as in
+            ' LblEditados_Click, ordered by NUMERO.
             Query = "SELECT SELECTED, ENVIAR, NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) " &
-                "WHERE (NOME Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND ENVIAR = 1 AND CODEMPRESA = " & NEmpresa()
+                "WHERE (NOME Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND (ENVIAR = 1 OR SELECTED = 1) AND CODEMPRESA = " & NEmpresa() & " " &
+                "ORDER BY Cast(NUMERO As INT)"
             PBApagarPesquisa.Visible = True
 
         ElseIf LblEditados.ForeColor = Color.Black Then
@@ -160,9 +166,11 @@ Public Class FrmEnviarOperadores
             ' The placeholder text counts as no search.
             If ValoraProcurar.Trim = ClsIdioma.Traducoes("Pesquisar") Then ValoraProcurar = ""
             ' An empty @Procurar makes the pattern '%%', which matches every row whose NOME or
-            ' NUMERO is not NULL. This lists all ENVIAR = 1 rows of the company.
+            ' NUMERO is not NULL. This lists the company's edited or selected rows, as
+            ' LblEditados_Click does.
             Query = "SELECT SELECTED, ENVIAR, NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) " &
-                "WHERE (NOME Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND ENVIAR = 1 AND CODEMPRESA = " & NEmpresa()
+                "WHERE (NOME Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND (ENVIAR = 1 OR SELECTED = 1) AND CODEMPRESA = " & NEmpresa() & " " &
+                "ORDER BY Cast(NUMERO As INT)"
             PBApagarPesquisa.Visible = True
         Else
             Query = "SELECT SELECTED, ENVIAR, NUMERO, NOME FROM UTILIZADORES WITH (NOLOCK) " &
@@ -223,7 +231,11 @@ Public Class FrmEnviarOperadores
                 ' have a Name. RemoveByKey takes the first match; a duplicated name is listed once
                 ' per control, so all copies go.
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(NomePainel(Num), True).Length > 0 Then
+                    Dim Removido As Control = FrmPrincipalV2.PnlGlobal.Controls(NomePainel(Num))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(NomePainel(Num))
+                    ' This form is among them, so hosted forms are disposed once the click has
+                    ' finished, not while its handler still runs.
+                    If TypeOf Removido Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf Removido.Dispose))
 
                 End If
             Next
@@ -322,7 +334,9 @@ Public Class FrmEnviarOperadores
         If Num > 0 Then
             For Num = LBound(NomePainel) To UBound(NomePainel)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(NomePainel(Num), True).Length > 0 Then
+                    Dim Removido As Control = FrmPrincipalV2.PnlGlobal.Controls(NomePainel(Num))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(NomePainel(Num))
+                    If TypeOf Removido Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf Removido.Dispose))
 
                 End If
             Next
@@ -408,7 +422,8 @@ Public Class FrmEnviarOperadores
         Next
 
         'Coluna de Imagens
-        Dim oFont As Font = New Font(DGVOperadores.Font, FontStyle.Bold)
+        If FonteNegrito Is Nothing Then FonteNegrito = New Font(DGVOperadores.Font, FontStyle.Bold)
+        Dim oFont As Font = FonteNegrito
 
         ' Selected rows get the bold font and the _Bra circle, drawn over the selection colour.
         ' Other rows get the _Ver circle.
@@ -441,7 +456,7 @@ Public Class FrmEnviarOperadores
             End If
 
         Else
-            oFont = New Font(DGVOperadores.Font, FontStyle.Bold)
+            oFont = FonteNegrito
 
             If DGVOperadores.Columns(e.ColumnIndex).Name = "Enviar" Then
                 If e.Value IsNot Nothing Then
@@ -743,7 +758,9 @@ Public Class FrmEnviarOperadores
             If Num > 0 Then
                 For Num = LBound(NomePainel) To UBound(NomePainel)
                     If FrmPrincipalV2.PnlGlobal.Controls.Find(NomePainel(Num), True).Length > 0 Then
+                        Dim Removido As Control = FrmPrincipalV2.PnlGlobal.Controls(NomePainel(Num))
                         FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(NomePainel(Num))
+                        If TypeOf Removido Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf Removido.Dispose))
 
                     End If
                 Next
