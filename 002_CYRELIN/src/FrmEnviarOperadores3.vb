@@ -105,11 +105,15 @@ Public Class FrmEnviarOperadores3
                 ' all users of the current company.
                 Dim Cn = New SqlClient.SqlConnection(StrQueryLig)
                 Dim Cmd = New SqlClient.SqlCommand("UPDATE UTILIZADORES SET ENVIAR = 0 , SELECTED = 0 WHERE CODEMPRESA = @CodEmpresa", Cn)
-                Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-                Cn.Open()
-                Cmd.ExecuteNonQuery()
-                Cn.Close()
-                Cn.Dispose()
+                Try
+                    Cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+                    Cn.Open()
+                    Cmd.ExecuteNonQuery()
+                Finally
+                    Cmd.Dispose()
+                    Cn.Close()
+                    Cn.Dispose()
+                End Try
                 TimerLojas.Enabled = True
             End If
         End If
