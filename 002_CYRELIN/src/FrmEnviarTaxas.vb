@@ -3,6 +3,13 @@ Imports System.Data.SqlClient
 Public Class FrmEnviarTaxas
     Public Idioma As String
     Public Count As Integer = 0
+    Private FontBoldCache As Font
+    Private BitmapVazio As Bitmap = New Bitmap(1, 1)
+
+    Private Sub FrmEnviarTaxas_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If FontBoldCache IsNot Nothing Then FontBoldCache.Dispose()
+        BitmapVazio.Dispose()
+    End Sub
 
     ''' <summary>
     ''' Load translates the captions, loads the rates of company NEmpresa(), and picks the initial
@@ -136,7 +143,7 @@ Public Class FrmEnviarTaxas
         Else '### CASO O VALOR DO TEXTO PESQUISAR NÃO CONSTE ###
             ' In the Editados view, the search keeps only rows with ENVIAR = 1 or SELECTED = 1.
             If LblEditados.ForeColor = Color.Black And (ValoraProcurar <> Traducoes("Pesquisar") And ValoraProcurar <> "") Then
-                StrComandeSQL = "SELECT SELECTED, ENVIAR, NUMERO, DESCRICAO FROM TAXAS WITH (NOLOCK) WHERE (DESCRICAO Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND (ENVIAR = 1 OR SELECTED = 1) AND CODEMPRESA = " & NEmpresa()
+                StrComandeSQL = "SELECT SELECTED, ENVIAR, NUMERO, DESCRICAO FROM TAXAS WITH (NOLOCK) WHERE (DESCRICAO Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND (ENVIAR = 1 OR SELECTED = 1) AND CODEMPRESA = " & NEmpresa() & " ORDER BY CAST(NUMERO AS INT)"
                 '### APARECER BOTÃO APAGAR TEXTO ###
                 PBApagarPesquisa.Visible = True
             Else '### PESQUISAR POR TODAS AS TAXAS ###  
@@ -145,7 +152,7 @@ Public Class FrmEnviarTaxas
                     ' pattern '%%', which matches every edited or selected row whose DESCRICAO or
                     ' NUMERO is not null.
                     If ValoraProcurar.Trim = Traducoes("Pesquisar") Then ValoraProcurar = ""
-                    StrComandeSQL = "SELECT SELECTED, ENVIAR, NUMERO, DESCRICAO FROM TAXAS WITH (NOLOCK) WHERE (DESCRICAO Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND (ENVIAR = 1 OR SELECTED = 1) AND CODEMPRESA = " & NEmpresa()
+                    StrComandeSQL = "SELECT SELECTED, ENVIAR, NUMERO, DESCRICAO FROM TAXAS WITH (NOLOCK) WHERE (DESCRICAO Like '%' + @Procurar + '%' OR NUMERO Like '%' + @Procurar + '%') AND (ENVIAR = 1 OR SELECTED = 1) AND CODEMPRESA = " & NEmpresa() & " ORDER BY CAST(NUMERO AS INT)"
                     '### APARECER BOTÃO APAGAR TEXTO ###
                     PBApagarPesquisa.Visible = True
                 Else
@@ -393,7 +400,8 @@ Public Class FrmEnviarTaxas
         Next
 
         '#MUDAR O TIPO DE LETRA QUANDO SELECIONA O ARTIGO
-        Dim FontBold As Font = New Font(DGVTaxas.Font, FontStyle.Bold)
+        If FontBoldCache Is Nothing Then FontBoldCache = New Font(DGVTaxas.Font, FontStyle.Bold)
+        Dim FontBold As Font = FontBoldCache
         If DGVTaxas.Rows(e.RowIndex).Selected Then
             e.CellStyle.Font = FontBold
             If DGVTaxas.Columns(e.ColumnIndex).Name = "Enviar" Then
@@ -404,7 +412,7 @@ Public Class FrmEnviarTaxas
                     Else
                         ' A 1x1 bitmap keeps an image cell blank. An image column with no image
                         ' shows its default placeholder picture.
-                        e.Value = New Bitmap(1, 1)
+                        e.Value = BitmapVazio
                     End If
                 End If
             End If
@@ -422,7 +430,7 @@ Public Class FrmEnviarTaxas
             End If
         Else
             '#MUDAR O TIPO DE LETRA
-            FontBold = New Font(DGVTaxas.Font, FontStyle.Bold)
+            FontBold = FontBoldCache
 
             'ENVIAR
             If DGVTaxas.Columns(e.ColumnIndex).Name = "Enviar" Then
@@ -431,7 +439,7 @@ Public Class FrmEnviarTaxas
                     If CInt(e.Value) = True Then
                         e.Value = My.Resources.circulo_5x5_Ver
                     Else
-                        e.Value = New Bitmap(1, 1)
+                        e.Value = BitmapVazio
                     End If
                 End If
             End If
@@ -760,8 +768,10 @@ Public Class FrmEnviarTaxas
                         LblContador.Text = ToTalTaxEdit() + " " + Traducoes("Editadas") + "/" + Traducoes("Seleccionadas") + " " + Traducoes("de") + " " + ToTalTaxasIvaDEL() + " " + Traducoes("Taxas")
                     End If
                 End If
+                FilterDataF(TxtProcurarTaxas.Text)
                 ' DESMARCAR LINHA ###
-                SelecaoLinha(e.RowIndex)
+                ' The view and search kept by FilterDataF can leave no row, and then none is selected.
+                If DGVTaxas.RowCount > 0 Then SelecaoLinha(e.RowIndex)
             Else
                 '### ATUALIZAR MODELO ##
                 Dim BDD As New SqlConnection(StrQueryLig)
@@ -814,8 +824,9 @@ Public Class FrmEnviarTaxas
                         LblContador.Text = ToTalTaxEdit() + " " + Traducoes("Editadas") + "/" + Traducoes("Seleccionadas") + " " + Traducoes("de") + " " + ToTalTaxasIvaDEL() + " " + Traducoes("Taxas")
                     End If
                 End If
+                FilterDataF(TxtProcurarTaxas.Text)
                 '# DESMARCAR LINHA ###
-                SelecaoLinha(e.RowIndex)
+                If DGVTaxas.RowCount > 0 Then SelecaoLinha(e.RowIndex)
             End If
         End If
     End Sub
