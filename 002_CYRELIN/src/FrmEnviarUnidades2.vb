@@ -15,6 +15,7 @@ Imports System.Drawing.Printing
 Public Class FrmEnviarUnidades2
     Public Idioma As String
     Public Count As Integer = 0
+    Private FonteNegrito As Font
 
     Private Sub FrmEnviarUnidades2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -48,17 +49,20 @@ Public Class FrmEnviarUnidades2
         ' shared locks, so rows from uncommitted transactions can appear.
         Dim Strdepartamentof As String = "SELECT '' AS a, '' AS B, CASH_DESC, CASH_ID, '' as T FROM " + tabelaf + " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY ABS (Cash_ID) "
         Dim liguef As New SqlConnection(strconf)
-        liguef.Open()
-        Dim cmddepartamentof As New SqlCommand(Strdepartamentof, liguef)
-        ' Only the tills of the current company are listed.
-        cmddepartamentof.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        Dim dartf As New SqlDataAdapter(cmddepartamentof)
-        Dim cbdepartamentof As New SqlCommandBuilder(dartf)
         Dim dsdepartamentof As New DataSet()
-        dartf.Fill(dsdepartamentof, tabelaf)
-        Dim dtdepartamentof As DataTable = dsdepartamentof.Tables(tabelaf)
-        liguef.Close()
-        liguef.Dispose()
+        Try
+            liguef.Open()
+            Dim cmddepartamentof As New SqlCommand(Strdepartamentof, liguef)
+            ' Only the tills of the current company are listed.
+            cmddepartamentof.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            Dim dartf As New SqlDataAdapter(cmddepartamentof)
+            Dim cbdepartamentof As New SqlCommandBuilder(dartf)
+            dartf.Fill(dsdepartamentof, tabelaf)
+            Dim dtdepartamentof As DataTable = dsdepartamentof.Tables(tabelaf)
+        Finally
+            liguef.Close()
+            liguef.Dispose()
+        End Try
 
 
         DGVDepartamentos.DataSource = dsdepartamentof.Tables(tabelaf)
@@ -118,7 +122,11 @@ Public Class FrmEnviarUnidades2
                 ' Find also searches nested controls, but RemoveByKey removes only a direct child
                 ' of PnlGlobal with that name.
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(ControlNames(j), True).Length > 0 Then
+                    Dim Removido As Control = FrmPrincipalV2.PnlGlobal.Controls(ControlNames(j))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey((ControlNames(j)))
+                    ' This form is among them, so hosted forms are disposed once the click has
+                    ' finished, not while its handler still runs.
+                    If TypeOf Removido Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf Removido.Dispose))
                 End If
             Next
         End If
@@ -185,12 +193,15 @@ Public Class FrmEnviarUnidades2
             VScrollBarD.Visible = False
         End If
 
-        Dim NewFont As New Font(DGVDepartamentos.Font, FontStyle.Bold)
+        If FonteNegrito Is Nothing Then
+            FonteNegrito = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+        End If
+        Dim NewFont As Font = FonteNegrito
 
         If DGVDepartamentos.Rows(e.RowIndex).Selected = True Then
             e.CellStyle.Font = NewFont
         Else
-            NewFont = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+            NewFont = FonteNegrito
         End If
         ' Clearing the selection and disabling the grid keep the till list display-only. No row
         ' can stay selected or be clicked.
@@ -263,7 +274,9 @@ Public Class FrmEnviarUnidades2
             Dim j As Integer
             For j = LBound(ControlNames) To UBound(ControlNames)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(ControlNames(j), True).Length > 0 Then
+                    Dim Removido As Control = FrmPrincipalV2.PnlGlobal.Controls(ControlNames(j))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey((ControlNames(j)))
+                    If TypeOf Removido Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf Removido.Dispose))
                 End If
             Next
         End If
@@ -331,5 +344,11 @@ Public Class FrmEnviarUnidades2
     ''' </summary>
     Private Sub PictureBox2_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox2.MouseLeave, PBEnviar.MouseLeave
         LblEnviar_MouseLeave(LblEnviar, Nothing)
+    End Sub
+    Private Sub FrmEnviarUnidades2_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If FonteNegrito IsNot Nothing Then
+            FonteNegrito.Dispose()
+            FonteNegrito = Nothing
+        End If
     End Sub
 End Class
