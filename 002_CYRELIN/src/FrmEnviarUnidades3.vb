@@ -118,7 +118,7 @@ Public Class FrmEnviarUnidades3
             If ClsEnviarUnidades.Controlo <> "" Then
                 LblConcluir_Click(LblConcluir, Nothing)
             Else
-                Dim cn3 As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
+                Using cn3 As New SqlClient.SqlConnection(ClsLigacaoSql.StrQueryLig)
                 ' Runs only after every server send and only when Controlo is empty. It is limited
                 ' to the current company's rows.
                 Dim DeleteUnidades As New SqlClient.SqlCommand("UPDATE UNIDADES SET ENVIAR = 0 , SELECTED = 0 WHERE CODEMPRESA = @CODEMPRESA", cn3)
@@ -127,6 +127,7 @@ Public Class FrmEnviarUnidades3
                 DeleteUnidades.ExecuteNonQuery()
                 cn3.Close()
                 cn3.Dispose()
+                End Using
 
                 'Mostrar os dados a enviar
                 TimerLojas.Enabled = True
