@@ -134,6 +134,8 @@ Partial Public Class FrmFamiliasV3
 
         Else
             ' This branch runs when no family with this code exists for the company.
+            dr2.Close()
+            con2.Close()
             LblFamiliaEsq.BackColor = Color.Silver
             ClsCores.CorFundo_Vermelho(PnlSuperiorFamilia)
             ClsCores.CorTextos_Branco(LblFamiliaEsq)
