@@ -30,7 +30,11 @@ Partial Public Class FrmFamiliasV3
                 ' pass, so both are still removed.
                 Dim col As Control() = FrmPrincipalV2.PnlGlobal.Controls.Find(ArrayForm(iArray), True)
                 If col.Length > 0 Then
+                    Dim oldCtl As Control = FrmPrincipalV2.PnlGlobal.Controls(ArrayForm(iArray))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(ArrayForm(iArray))
+                    ' Only forms are released (the main window's submenu panels are added again later),
+                    ' once this click is over, as this form is one of them.
+                    If TypeOf oldCtl Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf oldCtl.Dispose))
                 End If
             Next
         End If
