@@ -5,6 +5,8 @@ Partial Public Class FrmFamiliasV3
 
     Private WithEvents Panel11 As Panel
 
+    Private FonteNegrito As Font
+
     ''' <summary>
     ''' Configurações Iniciais do Formulário FamiliasV3
     ''' </summary>
@@ -85,7 +87,13 @@ Partial Public Class FrmFamiliasV3
         Dim SqlCmdBuilder As New SqlCommandBuilder(SqlAdapter) 'SqlCommandBuilder para gerar comandos de atualização
         Dim DataF As New DataSet 'criação do "espaço" onde serão colocados os dados (funciona como uma pasta na memória RAM)
 
-        SqlAdapter.Fill(DataF, TabelaFamilia) 'objeto dataAdapter associado a ligação sql server preenche o dataset
+        Try
+            SqlAdapter.Fill(DataF, TabelaFamilia) 'objeto dataAdapter associado a ligação sql server preenche o dataset
+        Catch
+            StrLigacao.Close()
+            StrLigacao.Dispose()
+            Throw
+        End Try
         Dim DataTableF As DataTable = DataF.Tables(TabelaFamilia)
 
         ' Fill has already copied the rows into the DataSet, so the connection can be closed
@@ -212,7 +220,8 @@ Partial Public Class FrmFamiliasV3
 
         LblContador.Text = ClsIdioma.Traducoes("Total") & " " & ClsIdioma.Traducoes("de") & " " & CStr(Count) & " " & ClsIdioma.Traducoes("Famílias")
 
-        Dim font As New Font(DGVFamilias.Font, FontStyle.Bold)
+        If FonteNegrito Is Nothing Then FonteNegrito = New Font(DGVFamilias.Font, FontStyle.Bold)
+        Dim font As Font = FonteNegrito
 
         If DGVFamilias.Rows(e.RowIndex).Selected Then
             e.CellStyle.Font = font
@@ -226,9 +235,14 @@ Partial Public Class FrmFamiliasV3
                 End If
             End If
         Else
-            font = New Font(DGVFamilias.Font, FontStyle.Bold)
+            font = FonteNegrito
         End If
 
+    End Sub
+
+    Private Sub FrmFamiliasV3_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If FonteNegrito IsNot Nothing Then FonteNegrito.Dispose()
+        FonteNegrito = Nothing
     End Sub
 
     ''' <summary>
