@@ -395,32 +395,32 @@ Partial Public Class FrmFornecedores
 
             If DGVFornecedores.RowCount > 0 Then
 
-                Me.TxtEmpresa.Text = Me.DGVFornecedores.CurrentRow.Cells("CodEmpresa").Value
-                Me.TxtCodigo.Text = Me.DGVFornecedores.CurrentRow.Cells("Codigo").Value
-                Me.TxtNome.Text = Me.DGVFornecedores.CurrentRow.Cells("Nome").Value
-                Me.TxtNome2.Text = Me.DGVFornecedores.CurrentRow.Cells("Nome2").Value
-                Me.TxtMorada.Text = Me.DGVFornecedores.CurrentRow.Cells("Morada").Value
-                Me.TxtLocalidade.Text = Me.DGVFornecedores.CurrentRow.Cells("Localidade").Value
-                Me.TxtCodPostal.Text = Me.DGVFornecedores.CurrentRow.Cells("CodPostal").Value
+                Me.TxtEmpresa.Text = Me.DGVFornecedores.CurrentRow.Cells("CodEmpresa").Value & ""
+                Me.TxtCodigo.Text = Me.DGVFornecedores.CurrentRow.Cells("Codigo").Value & ""
+                Me.TxtNome.Text = Me.DGVFornecedores.CurrentRow.Cells("Nome").Value & ""
+                Me.TxtNome2.Text = Me.DGVFornecedores.CurrentRow.Cells("Nome2").Value & ""
+                Me.TxtMorada.Text = Me.DGVFornecedores.CurrentRow.Cells("Morada").Value & ""
+                Me.TxtLocalidade.Text = Me.DGVFornecedores.CurrentRow.Cells("Localidade").Value & ""
+                Me.TxtCodPostal.Text = Me.DGVFornecedores.CurrentRow.Cells("CodPostal").Value & ""
                 ' Some fields show differently named columns: TxtSitio shows Concelho, TxtNIF
                 ' shows Contribuinte, TxtCondPaga shows Num_cond_pag and TxtDesc2 shows Cond_pag.
-                Me.TxtSitio.Text = Me.DGVFornecedores.CurrentRow.Cells("Concelho").Value
-                Me.TxtTelefone.Text = Me.DGVFornecedores.CurrentRow.Cells("Telefone").Value
-                Me.TxtNIF.Text = Me.DGVFornecedores.CurrentRow.Cells("Contribuinte").Value
-                Me.TxtTlm.Text = Me.DGVFornecedores.CurrentRow.Cells("Telemovel").Value
-                Me.TxtObs.Text = Me.DGVFornecedores.CurrentRow.Cells("Obs").Value
-                Me.TxtEmail.Text = Me.DGVFornecedores.CurrentRow.Cells("Email").Value
-                Me.TxtData.Text = Me.DGVFornecedores.CurrentRow.Cells("D_ini").Value
-                Me.TxtFax.Text = Me.DGVFornecedores.CurrentRow.Cells("Fax").Value
-                Me.TxtCondPaga.Text = Me.DGVFornecedores.CurrentRow.Cells("Num_cond_pag").Value
-                Me.TxtDesc2.Text = Me.DGVFornecedores.CurrentRow.Cells("Cond_pag").Value
-                Me.TxtPrazo.Text = Me.DGVFornecedores.CurrentRow.Cells("Prazo").Value
-                Me.TxtDesconto.Text = Me.DGVFornecedores.CurrentRow.Cells("Desconto").Value
-                Me.TxtSaldo.Text = Me.DGVFornecedores.CurrentRow.Cells("Saldo").Value
+                Me.TxtSitio.Text = Me.DGVFornecedores.CurrentRow.Cells("Concelho").Value & ""
+                Me.TxtTelefone.Text = Me.DGVFornecedores.CurrentRow.Cells("Telefone").Value & ""
+                Me.TxtNIF.Text = Me.DGVFornecedores.CurrentRow.Cells("Contribuinte").Value & ""
+                Me.TxtTlm.Text = Me.DGVFornecedores.CurrentRow.Cells("Telemovel").Value & ""
+                Me.TxtObs.Text = Me.DGVFornecedores.CurrentRow.Cells("Obs").Value & ""
+                Me.TxtEmail.Text = Me.DGVFornecedores.CurrentRow.Cells("Email").Value & ""
+                Me.TxtData.Text = Me.DGVFornecedores.CurrentRow.Cells("D_ini").Value & ""
+                Me.TxtFax.Text = Me.DGVFornecedores.CurrentRow.Cells("Fax").Value & ""
+                Me.TxtCondPaga.Text = Me.DGVFornecedores.CurrentRow.Cells("Num_cond_pag").Value & ""
+                Me.TxtDesc2.Text = Me.DGVFornecedores.CurrentRow.Cells("Cond_pag").Value & ""
+                Me.TxtPrazo.Text = Me.DGVFornecedores.CurrentRow.Cells("Prazo").Value & ""
+                Me.TxtDesconto.Text = Me.DGVFornecedores.CurrentRow.Cells("Desconto").Value & ""
+                Me.TxtSaldo.Text = Me.DGVFornecedores.CurrentRow.Cells("Saldo").Value & ""
 
                 ' The cell text, such as "True" or "False", is converted to Boolean by Visual
-                ' Basic. An empty value throws, and the Catch below shows the message.
-                Dim Estado As Boolean = Me.DGVFornecedores.CurrentRow.Cells("Enviar").Value.ToString
+                ' Basic. An empty value counts as not flagged.
+                Dim Estado As Boolean = Not IsDBNull(Me.DGVFornecedores.CurrentRow.Cells("Enviar").Value) AndAlso CBool(Me.DGVFornecedores.CurrentRow.Cells("Enviar").Value.ToString)
 
                 If Estado = True Then
                     Me.ChkEnviar.Checked = True
@@ -524,7 +524,7 @@ Partial Public Class FrmFornecedores
 
                 ' The flag is read from the grid row, not from ChkEnviar, and it decides the
                 ' direction of the toggle: a flagged supplier is cleared and any other is flagged.
-                Dim Estado As Boolean = Me.DGVFornecedores.CurrentRow.Cells("Enviar").Value.ToString
+                Dim Estado As Boolean = Not IsDBNull(Me.DGVFornecedores.CurrentRow.Cells("Enviar").Value) AndAlso CBool(Me.DGVFornecedores.CurrentRow.Cells("Enviar").Value.ToString)
 
                 If Estado = True Then
 
@@ -710,7 +710,7 @@ Partial Public Class FrmFornecedores
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
 
         Exit Sub
