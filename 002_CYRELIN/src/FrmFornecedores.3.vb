@@ -35,7 +35,8 @@ Partial Public Class FrmFornecedores
 
             Dim SqlCom2 As SqlCommand = New SqlCommand("INSERT INTO " & TABELA & " (Codigo,CodEmpresa,Nome,Nome2,Morada,Localidade,CodPostal,Concelho,Obs,Telemovel, Contribuinte,Telefone,Fax,Email,Num_cond_pag,Cond_pag,Prazo,Desconto,Saldo,Plafond,Codprod1,Codprod2,Codprod3,Desativo,D_ini,Enviar) Values (@Codigo,@CodEmpresa,@Nome,@Nome2,@Morada,@Localidade,@CodPostal,@Concelho,@Obs,@Telemovel,@Contribuinte,@Telefone,@Fax,@Email,@Num_cond_pag,@Cond_pag,@Prazo,@Desconto,@Saldo,@Plafond,@Codprod1,@Codprod2,@Codprod3,@Desativo,@D_ini,@Enviar)", condb)
             If TxtCodigo.Text.Trim() <> "" Then
-                SqlCom2.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = TxtCodigo.Text
+                ' The code is stored in the trimmed, upper-cased form the lookup above searches for.
+                SqlCom2.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text).ToUpper
             Else
                 ' A blank code gets one more than the value MAXFornecedores returns, so 41 gives a
                 ' new code of 42.
@@ -111,9 +112,12 @@ Partial Public Class FrmFornecedores
             ' updating.
             SqlCom2.Parameters.Add("@Enviar", SqlDbType.Int).Value = 1
             condb.Open()
-            SqlCom2.ExecuteNonQuery()
-            condb.Close()
-            condb.Dispose()
+            Try
+                SqlCom2.ExecuteNonQuery()
+            Finally
+                condb.Close()
+                condb.Dispose()
+            End Try
 
 
             Dim sqlStr As String
@@ -166,11 +170,11 @@ Partial Public Class FrmFornecedores
             ' CodEmpresa is rewritten with the current company, and the WHERE clause limits the
             ' update to rows of that same company.
             Dim SqlCom2 As SqlCommand = New SqlCommand("UPDATE " & TABELA & " SET Codigo = @Codigo, CodEmpresa = @CodEmpresa, Nome = @Nome , Nome2 = @Nome2 , Morada = @Morada, Localidade = @Localidade, CodPostal = @CodPostal , Concelho = @Concelho, Obs = @Obs, Telemovel = @Telemovel, Contribuinte = @Contribuinte, Telefone = @Telefone, Fax = @Fax, Email = @Email, Num_cond_pag = @Num_cond_pag, Cond_pag = @Cond_pag, Prazo = @Prazo, Desconto = @Desconto, Saldo = @Saldo, Plafond = @Plafond, Codprod1 = @Codprod1, Codprod2 = @Codprod2, Codprod3 = @Codprod3, Desativo = @Desativo, D_ini = @D_ini, Enviar = @Enviar WHERE CODIGO = @CodigoFiltro AND CODEMPRESA = " & NEmpresa(), condb)
-            ' The row is matched on the trimmed code, while Codigo itself is written back from the
-            ' box as typed.
-            SqlCom2.Parameters.Add("@CodigoFiltro", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text)
+            ' The row is matched, and Codigo written back, in the trimmed, upper-cased form the
+            ' lookup found.
+            SqlCom2.Parameters.Add("@CodigoFiltro", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text).ToUpper
 
-            SqlCom2.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = TxtCodigo.Text
+            SqlCom2.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text).ToUpper
             SqlCom2.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
             SqlCom2.Parameters.Add("@Nome", SqlDbType.VarChar).Value = TxtNome.Text
             SqlCom2.Parameters.Add("@Nome2", SqlDbType.VarChar).Value = TxtNome2.Text
@@ -235,9 +239,12 @@ Partial Public Class FrmFornecedores
             End If
             SqlCom2.Parameters.Add("@Enviar", SqlDbType.Int).Value = Enviar1
             condb.Open()
-            SqlCom2.ExecuteNonQuery()
-            condb.Close()
-            condb.Dispose()
+            Try
+                SqlCom2.ExecuteNonQuery()
+            Finally
+                condb.Close()
+                condb.Dispose()
+            End Try
 
 
             Dim sqlStr As String
