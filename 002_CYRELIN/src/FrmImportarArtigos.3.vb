@@ -22,7 +22,9 @@ Partial Public Class FrmImportarArtigos
         If count > 0 Then
             For i As Integer = LBound(strArray) To UBound(strArray)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(strArray(i), True).Length > 0 Then
+                    Dim ctl As Control = FrmPrincipalV2.PnlGlobal.Controls(strArray(i))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(strArray(i))
+                    If TypeOf ctl Is Form AndAlso ctl IsNot Me Then ctl.Dispose()
                 End If
             Next
         End If
@@ -151,7 +153,17 @@ Partial Public Class FrmImportarArtigos
                     Me.Cursor = Cursors.Default
                     Exit Sub
                 Catch ex As Exception
-
+                    PBImportarNormal.Visible = False
+                    PBImportar.Visible = False
+                    LblImportar.Visible = False
+                    PnlMeio.Visible = False
+                    DGVArtigos.Visible = False
+                    ClsCores.CorFundo_Branco(LblCarregarFicheiro)
+                    ClsCores.CorTextos_Preto(LblCarregarFicheiro)
+                    RSCarregarFicheiro.Visible = False
+                    MsgBox(ex.Message, vbExclamation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
                 End Try
 
 
@@ -215,9 +227,9 @@ Partial Public Class FrmImportarArtigos
                     TxtNumeros.Text = "1 " & ClsIdioma.Traducoes("a") & " 8"
                     LblContador.Visible = True
 
-                    Me.Cursor = Cursors.Default
                 End While
                 Ler.Close()
+                Me.Cursor = Cursors.Default
             Else
                 MsgBox(ClsIdioma.Traducoes("O ficheiro indicado não existe") + "!", vbInformation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
                 DGVArtigos.Visible = False
@@ -255,9 +267,9 @@ Partial Public Class FrmImportarArtigos
         If My.Settings.PathFile = "" Then
             DirecAtual = IO.Path.GetFullPath(DirecDefault)
         Else
-            ' The saved value is the full path of the last loaded file, reused as the dialog's
-            ' starting point.
-            DirecAtual = My.Settings.PathFile
+            ' The saved value is the full path of the last loaded file; its folder is used as the
+            ' dialog's starting point.
+            DirecAtual = IO.Path.GetDirectoryName(My.Settings.PathFile)
         End If
         OpenFileDialog1.InitialDirectory = DirecAtual
         OpenFileDialog1.Filter = ClsIdioma.Traducoes("Ficheiros de Texto") & " |*.txt;*.csv"
