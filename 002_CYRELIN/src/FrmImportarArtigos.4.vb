@@ -128,6 +128,12 @@ Partial Public Class FrmImportarArtigos
         End Try
     End Sub
 
+    Private fNegrito As Font
+
+    Private Sub LibertarFonteNegrito(sender As Object, e As EventArgs) Handles Me.Disposed
+        If fNegrito IsNot Nothing Then fNegrito.Dispose()
+    End Sub
+
     ''' <summary>
     ''' CellFormatting is raised for each cell as it is painted, and each call walks every row
     ''' twice. The striping and row heights are therefore reapplied once per formatted cell, not
@@ -144,7 +150,8 @@ Partial Public Class FrmImportarArtigos
         Next
 
         'Propriedades da Letra em Negrito para as Colunas
-        Dim fStyle = New Font(DGVArtigos.Font, FontStyle.Bold)
+        If fNegrito Is Nothing Then fNegrito = New Font(DGVArtigos.Font, FontStyle.Bold)
+        Dim fStyle = fNegrito
 
         'Preencher a linha toda de negrito
         If DGVArtigos.Rows(e.RowIndex).Selected = True Then
@@ -152,7 +159,7 @@ Partial Public Class FrmImportarArtigos
             ' row passes through here, the whole selected row is drawn bold.
             e.CellStyle.Font = fStyle
         Else
-            fStyle = New Font(DGVArtigos.Font, FontStyle.Bold)
+            fStyle = fNegrito
         End If
 
         'Altear Altura Linhas
@@ -623,7 +630,7 @@ Partial Public Class FrmImportarArtigos
         PBDireita17.Visible = False
         PBMaxDireita.Visible = True
 
-        TxtNumeros.Text = "9 " & ClsIdioma.Traducoes("a") & " 17"
+        TxtNumeros.Text = "9 " & ClsIdioma.Traducoes("a") & " 16"
 
         ' Each label slot n now captions file column n + 8, e.g. LblColuna1 shows column 9.
         LblColuna1.Text = ClsIdioma.Traducoes("Coluna") & "9"

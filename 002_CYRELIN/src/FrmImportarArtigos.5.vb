@@ -66,16 +66,16 @@ Partial Public Class FrmImportarArtigos
     Private Sub PBMostrarColuna8_Click(sender As Object, e As EventArgs) Handles PBMostrarColuna8.Click
         CmbColuna8.DroppedDown = True
     End Sub
-    Private Sub PBEsquerda9_Click(sender As Object, e As EventArgs) Handles PBEsquerda9.Click 'passar para a segunda pagina(9-17)
+    Private Sub PBEsquerda9_Click(sender As Object, e As EventArgs) Handles PBEsquerda9.Click 'passar para a segunda pagina(9-16)
         ' Setting CurrentCell scrolls the grid to bring that column into view. Column 14 is what
-        ' shows page 9 to 17; a grid with fewer columns throws here.
-        DGVArtigos.CurrentCell = DGVArtigos(14, 0) 'passar para a segunda pagina(9-17)
+        ' shows page 9 to 16; a grid with fewer columns throws here.
+        DGVArtigos.CurrentCell = DGVArtigos(14, 0) 'passar para a segunda pagina(9-16)
 
         PBEsquerdaPrimeira.Visible = True
         PBDireita17.Visible = True
         PBMaxDireita.Visible = False
 
-        TxtNumeros.Text = "9 " & ClsIdioma.Traducoes("a") & " 17" 'passar para a segunda pagina(9-17)
+        TxtNumeros.Text = "9 " & ClsIdioma.Traducoes("a") & " 16" 'passar para a segunda pagina(9-16)
 
     End Sub
     Private Sub PBDireita26_Click(sender As Object, e As EventArgs) Handles PBDireita26.Click
@@ -95,9 +95,9 @@ Partial Public Class FrmImportarArtigos
         PBMaxDireita.Visible = True
         PBEsquerda18.Visible = False
         PBEsquerda0.Visible = True
-        ' Going back from the last page shows page 9 to 17 again through column 14.
+        ' Going back from the last page shows page 9 to 16 again through column 14.
         DGVArtigos.CurrentCell = DGVArtigos(14, 0)
-        TxtNumeros.Text = "9 " & ClsIdioma.Traducoes("a") & " 17" 'passar para a segunda pagina(9-17)
+        TxtNumeros.Text = "9 " & ClsIdioma.Traducoes("a") & " 16" 'passar para a segunda pagina(9-16)
 
     End Sub
 
