@@ -399,29 +399,30 @@ Public Class FrmLogin
                     & "database=" & NomeBD
 
                     'Fetch image from database
-                    Dim conn As New SqlConnection
-                    conn.ConnectionString = connString
-                    conn.Open()
-                    Dim sql As String
-                    sql = "SELECT ISNULL(IMAGEM,'') FROM OPERADORES where CODOP = @CodOp"
-                    Dim cmd As New SqlCommand(sqlQuery, conn)
-                    Dim sdr As SqlDataReader = sqlCommand.ExecuteReader()
+                    Using conn As New SqlConnection
+                        conn.ConnectionString = connString
+                        conn.Open()
+                        Dim sql As String
+                        sql = "SELECT ISNULL(IMAGEM,'') FROM OPERADORES where CODOP = @CodOp"
+                        Dim cmd As New SqlCommand(sqlQuery, conn)
+                        Dim sdr As SqlDataReader = sqlCommand.ExecuteReader()
 
-                    If sdr.HasRows Then
-                        sdr.Read()
+                        If sdr.HasRows Then
+                            sdr.Read()
 
-                        Dim sqlImageBin As Byte() = New Byte() {}
-                        If Not IsDBNull(sdr.Item("Imagem")) Then
-                            sqlImageBin = sdr.Item("Imagem")
+                            Dim sqlImageBin As Byte() = New Byte() {}
+                            If Not IsDBNull(sdr.Item("Imagem")) Then
+                                sqlImageBin = sdr.Item("Imagem")
+                            End If
+                            Dim ms As New MemoryStream(sqlImageBin)
+                            If sqlImageBin.Length = 0 Then
+                                FrmPrincipal.PBFoto.Image = My.Resources.UserSemFotoUsers
+                            Else : FrmPrincipal.PBFoto.Image = Image.FromStream(ms)
+                            End If
+
                         End If
-                        Dim ms As New MemoryStream(sqlImageBin)
-                        If sqlImageBin.Length = 0 Then
-                            FrmPrincipal.PBFoto.Image = My.Resources.UserSemFotoUsers
-                        Else : FrmPrincipal.PBFoto.Image = Image.FromStream(ms)
-                        End If
-
-                    End If
-                    conn.Close()
+                        conn.Close()
+                    End Using
 
                     My.Settings.Save()
                     FrmPrincipal.Show()
@@ -519,10 +520,13 @@ Public Class FrmLogin
         Dim sqlDataAdapterUtilizadores As New SqlDataAdapter(SqlCUtilizadores, sqlConUtilizadores)
         Dim dataSetUtilizadores As New DataSet()
 
-        sqlConUtilizadores.Open()
-        sqlDataAdapterUtilizadores.Fill(dataSetUtilizadores, tabela_nameoperadores)
-        sqlConUtilizadores.Close()
-        sqlConUtilizadores.Dispose()
+        Try
+            sqlConUtilizadores.Open()
+            sqlDataAdapterUtilizadores.Fill(dataSetUtilizadores, tabela_nameoperadores)
+            sqlConUtilizadores.Close()
+        Finally
+            sqlConUtilizadores.Dispose()
+        End Try
 
         DGVUtilizadores.DataSource = dataSetUtilizadores
         DGVUtilizadores.DataMember = tabela_nameoperadores
