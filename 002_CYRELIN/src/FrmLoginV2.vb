@@ -353,9 +353,10 @@ Public Class FrmLoginV2
 
                         connImagem = New SqlConnection() With {.ConnectionString = ClsLigacaoSql.StrQueryLig}
                         connImagem.Open()
-                        sQLImagem = "Select ISNULL(IMAGEM,'') FROM OPERADORES WHERE CODOP = @Username"
-                        cmdImagem = New SqlCommand(sQLCommand, connImagem)
-                        reader = cmd.ExecuteReader()
+                        sQLImagem = "Select ISNULL(IMAGEM,'') AS IMAGEM FROM OPERADORES WHERE CODOP = @Username"
+                        cmdImagem = New SqlCommand(sQLImagem, connImagem)
+                        cmdImagem.Parameters.AddWithValue("@Username", TxtUtilizador.Text)
+                        reader = cmdImagem.ExecuteReader()
                         If reader.HasRows Then
                             reader.Read()
                             Dim imagemBytes As Byte() = CType(reader("Imagem"), Byte())
@@ -645,7 +646,7 @@ Public Class FrmLoginV2
 
     Private Sub TxtUtilizador_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtUtilizador.KeyDown
         If (e.KeyCode = Keys.Return) Or (e.KeyCode = Keys.Down) Then
-            SendKeys.Send("+{TAB}")
+            SendKeys.Send("{TAB}")
         End If
         If e.KeyCode = Keys.Up Then
             SendKeys.Send("+{TAB}")
