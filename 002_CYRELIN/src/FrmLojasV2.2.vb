@@ -5,6 +5,7 @@ Partial Public Class FrmLojasV2
 
     Public WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Public WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Private dFont As Font
 
     Private Sub FrmLojas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -138,27 +139,29 @@ Partial Public Class FrmLojasV2
         'Coloca a devida informação na Datagrid de acordo com a Query SQL
         ConsultaSQLPopular = "SELECT POSTO, NOMEPOSTO, LOCALIZACAO FROM " & tabela & " WITH (NOLOCK)" & " WHERE CODEMPRESA = @CodEmpresa"
 
-        Dim Ligacao As New SqlConnection(Conexao)
-        Ligacao.Open()
-
-        Dim ComandoPopular As New SqlCommand(ConsultaSQLPopular, Ligacao)
-        ' Only the company code travels as a parameter. The table name is concatenated, so it must
-        ' stay a fixed literal.
-        ComandoPopular.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        Dim adaptadorPopular As New SqlDataAdapter(ComandoPopular)
-        ' The builder derives insert, update and delete commands from the SELECT. That needs the
-        ' result to include a primary or unique key.
-        Dim BuilderPopular As New SqlCommandBuilder(adaptadorPopular)
         Dim dsPopular As New DataSet()
-        ' Fill names the DataTable after tabela. The lookups below must use the same name or they
-        ' get Nothing.
-        adaptadorPopular.Fill(dsPopular, tabela)
-        Dim dtPopular As DataTable = dsPopular.Tables(tabela)
+        Dim Ligacao As New SqlConnection(Conexao)
+        Try
+            Ligacao.Open()
 
-        ' The rows already sit in the DataSet, so the grid keeps showing them after the connection
-        ' is closed.
-        Ligacao.Close()
-        Ligacao.Dispose()
+            Dim ComandoPopular As New SqlCommand(ConsultaSQLPopular, Ligacao)
+            ' Only the company code travels as a parameter. The table name is concatenated, so it must
+            ' stay a fixed literal.
+            ComandoPopular.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            Dim adaptadorPopular As New SqlDataAdapter(ComandoPopular)
+            ' The builder derives insert, update and delete commands from the SELECT. That needs the
+            ' result to include a primary or unique key.
+            Dim BuilderPopular As New SqlCommandBuilder(adaptadorPopular)
+            ' Fill names the DataTable after tabela. The lookups below must use the same name or they
+            ' get Nothing.
+            adaptadorPopular.Fill(dsPopular, tabela)
+            Dim dtPopular As DataTable = dsPopular.Tables(tabela)
+        Finally
+            ' The rows already sit in the DataSet, so the grid keeps showing them after the
+            ' connection is closed.
+            Ligacao.Close()
+            Ligacao.Dispose()
+        End Try
 
         DGVLojas.DataSource = dsPopular.Tables(tabela)
 
@@ -381,7 +384,7 @@ Partial Public Class FrmLojasV2
             VScrollBarL.Visible = False
         End If
 
-        Dim dFont As New Font(DGVLojas.Font, FontStyle.Bold)
+        If dFont Is Nothing Then dFont = New Font(DGVLojas.Font, FontStyle.Bold)
 
         ' Only the selected row is bold. In Column1 a non-null value gets the white delete icon
         ' and a null value gets the grey one.
@@ -446,6 +449,10 @@ Partial Public Class FrmLojasV2
 
         End If
 
+    End Sub
+
+    Private Sub FrmLojasV2_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If dFont IsNot Nothing Then dFont.Dispose()
     End Sub
 
 End Class
