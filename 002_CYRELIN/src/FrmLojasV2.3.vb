@@ -90,87 +90,87 @@ Partial Public Class FrmLojasV2
                 Dim FTelefone As String = ""
                 Dim FEmail As String = ""
 
-                Dim SqlConnection1 As New SqlClient.SqlConnection
-                SqlConnection1.ConnectionString = ClsLigacaoSql.StrQueryLig
-                SqlConnection1.Open()
+                Using SqlConnection1 As New SqlClient.SqlConnection
+                    SqlConnection1.ConnectionString = ClsLigacaoSql.StrQueryLig
+                    SqlConnection1.Open()
 
-                Dim Campos As String = "*"
-                Dim Origem As String = "IP"
-                Dim condição1 As String = "POSTO = @Posto"
+                    Dim Campos As String = "*"
+                    Dim Origem As String = "IP"
+                    Dim condição1 As String = "POSTO = @Posto"
 
-                ' The row must match both the company from NEmpresa() and the shop code chosen in
-                ' the grid.
-                Dim StrQueryGrid As String = "SELECT " + Campos + " FROM " + Origem + " WITH(NOLOCK) WHERE CODEMPRESA = " + NEmpresa() + " AND " + condição1
-                Dim cmd As New SqlClient.SqlCommand(StrQueryGrid, SqlConnection1)
-                cmd.Parameters.AddWithValue("@Posto", DGVLojas.CurrentRow.Cells("Posto").Value.ToString())
+                    ' The row must match both the company from NEmpresa() and the shop code chosen in
+                    ' the grid.
+                    Dim StrQueryGrid As String = "SELECT " + Campos + " FROM " + Origem + " WITH(NOLOCK) WHERE CODEMPRESA = " + NEmpresa() + " AND " + condição1
+                    Dim cmd As New SqlClient.SqlCommand(StrQueryGrid, SqlConnection1)
+                    cmd.Parameters.AddWithValue("@Posto", DGVLojas.CurrentRow.Cells("Posto").Value.ToString())
 
-                Dim Resultado As SqlClient.SqlDataReader
+                    Using Resultado As SqlClient.SqlDataReader = cmd.ExecuteReader
 
-                Resultado = cmd.ExecuteReader
+                        ' If no row matches the company and shop code, every field gets the empty default
+                        ' from above. Only the first matching row is read.
+                        If Resultado.HasRows Then
 
-                ' If no row matches the company and shop code, every field gets the empty default
-                ' from above. Only the first matching row is read.
-                If Resultado.HasRows Then
+                            Resultado.Read()
 
-                    Resultado.Read()
+                            ' Posto is read without a DBNull check, so this column must always hold a
+                            ' value.
+                            FCodigo2 = Resultado.Item("Posto")
 
-                    ' Posto is read without a DBNull check, so this column must always hold a
-                    ' value.
-                    FCodigo2 = Resultado.Item("Posto")
+                            If Not IsDBNull(Resultado.Item("NomePosto")) Then
+                                FNomeLoja = Resultado.Item("NomePosto")
+                            Else
+                                FNomeLoja = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("NomePosto")) Then
-                        FNomeLoja = Resultado.Item("NomePosto")
-                    Else
-                        FNomeLoja = ""
-                    End If
+                            If Not IsDBNull(Resultado.Item("AnoAtual")) Then
+                                FAno = Resultado.Item("AnoAtual")
+                            Else
+                                FAno = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("AnoAtual")) Then
-                        FAno = Resultado.Item("AnoAtual")
-                    Else
-                        FAno = ""
-                    End If
+                            If Not IsDBNull(Resultado.Item("Localizacao")) Then
+                                FLocalizacao = Resultado.Item("Localizacao")
+                            Else
+                                FLocalizacao = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("Localizacao")) Then
-                        FLocalizacao = Resultado.Item("Localizacao")
-                    Else
-                        FLocalizacao = ""
-                    End If
+                            If Not IsDBNull(Resultado.Item("Armazem")) Then
+                                FArmazem = Resultado.Item("Armazem")
+                            Else
+                                FArmazem = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("Armazem")) Then
-                        FArmazem = Resultado.Item("Armazem")
-                    Else
-                        FArmazem = ""
-                    End If
+                            If Not IsDBNull(Resultado.Item("IP")) Then
+                                FIP = Resultado.Item("IP")
+                            Else
+                                FIP = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("IP")) Then
-                        FIP = Resultado.Item("IP")
-                    Else
-                        FIP = ""
-                    End If
+                            If Not IsDBNull(Resultado.Item("Responsavel")) Then
+                                FResponsavel = Resultado.Item("Responsavel")
+                            Else
+                                FResponsavel = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("Responsavel")) Then
-                        FResponsavel = Resultado.Item("Responsavel")
-                    Else
-                        FResponsavel = ""
-                    End If
+                            If Not IsDBNull(Resultado.Item("Telefone")) Then
+                                FTelefone = Resultado.Item("Telefone")
+                            Else
+                                FTelefone = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("Telefone")) Then
-                        FTelefone = Resultado.Item("Telefone")
-                    Else
-                        FTelefone = ""
-                    End If
+                            If Not IsDBNull(Resultado.Item("Email")) Then
+                                FEmail = Resultado.Item("Email")
+                            Else
+                                FEmail = ""
+                            End If
 
-                    If Not IsDBNull(Resultado.Item("Email")) Then
-                        FEmail = Resultado.Item("Email")
-                    Else
-                        FEmail = ""
-                    End If
+                        End If
+                    End Using
 
-                End If
-
-                ' The text boxes are filled only after the connection is closed, so the fields on
-                ' screen never hold half-read values.
-                SqlConnection1.Close()
+                    ' The text boxes are filled only after the connection is closed, so the fields on
+                    ' screen never hold half-read values.
+                    SqlConnection1.Close()
+                End Using
 
                 TxtCodigo.Text = FCodigo2
                 TxtNomeLoja.Text = FNomeLoja
