@@ -3011,13 +3011,17 @@ Partial Public Class FrmLojasV2
                                                                                     If LblLocEmpresa16.Text = "" Then
                                                                                         LblLocEmpresa16.Text = item
                                                                                     Else
-                                                                                        ' LblLocEmpresa17 is the last location label this
-                                                                                        ' loop checks. A location arriving once it is full
-                                                                                        ' is dropped.
                                                                                         If LblLocEmpresa17.Text = "" Then
                                                                                             LblLocEmpresa17.Text = item
                                                                                         Else
+                                                                                            ' LblLocEmpresa18 is the last location label this
+                                                                                            ' loop checks. A location arriving once it is full
+                                                                                            ' is dropped.
+                                                                                            If LblLocEmpresa18.Text = "" Then
+                                                                                                LblLocEmpresa18.Text = item
+                                                                                            Else
 
+                                                                                            End If
                                                                                         End If
                                                                                     End If
                                                                                 End If
