@@ -36,9 +36,11 @@ Partial Public Class FrmLojasV2
 
         DGVLojas.ClearSelection()
 
-        ' This requires at least one row; row 0 becomes the current and selected row.
-        DGVLojas.CurrentCell = DGVLojas.Rows(0).Cells(0)
-        DGVLojas.Rows(0).Selected = True
+        ' With at least one row, row 0 becomes the current and selected row.
+        If DGVLojas.Rows.Count > 0 Then
+            DGVLojas.CurrentCell = DGVLojas.Rows(0).Cells(0)
+            DGVLojas.Rows(0).Selected = True
+        End If
         RectangleShape7.Visible = True
         LblContador.Visible = True
 
@@ -89,7 +91,13 @@ Partial Public Class FrmLojasV2
                 ' Find also searches nested controls, but RemoveByKey only removes a direct child
                 ' with that name.
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(ControlArray(i2), True).Length > 0 Then
+                    Dim ctlRem As Control = FrmPrincipalV2.PnlGlobal.Controls(ControlArray(i2))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(ControlArray(i2))
+                    ' Only forms are released (the main window's submenu panels are added again later),
+                    ' once this click is over, as this form is one of them.
+                    If TypeOf ctlRem Is Form Then
+                        FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf ctlRem.Dispose))
+                    End If
                 End If
             Next
         End If
@@ -432,9 +440,8 @@ Partial Public Class FrmLojasV2
 
         ClsCores.CorTextos_Preto(LblCancela)
 
-        ' BCancelar is True only while the title reads exactly the translated "Editar" and "Loja"
-        ' joined by a space.
-        If LblCancela.Visible = True And LblLojasEsq.Text = ClsIdioma.Traducoes("Editar") + " " + ClsIdioma.Traducoes("Loja") Then
+        ' BCancelar is True only while the title reads exactly the translated "Editar".
+        If LblCancela.Visible = True And LblLojasEsq.Text = ClsIdioma.Traducoes("Editar") Then
             BCancelar = True
         Else
             BCancelar = False
