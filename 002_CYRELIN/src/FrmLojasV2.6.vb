@@ -17,10 +17,13 @@ Partial Public Class FrmLojasV2
                 sqlDelete.Parameters.AddWithValue("@Posto", If(cellCodigo, ""))
                 ' Each delete opens its own connection and there is no transaction. If the CAIXAIP
                 ' delete below fails, the IP rows stay deleted.
-                ConnDelete.Open()
-                sqlDelete.ExecuteNonQuery()
-                ConnDelete.Close()
-                ConnDelete.Dispose()
+                Try
+                    ConnDelete.Open()
+                    sqlDelete.ExecuteNonQuery()
+                Finally
+                    ConnDelete.Close()
+                    ConnDelete.Dispose()
+                End Try
                 'apagar tabela CAIXAIP
                 Dim ConnCaixaIpDelete As New SqlConnection(ClsLigacaoSql.StrQueryLig)
                 Dim sqlCaixaIpDelete As SqlCommand = New SqlCommand("DELETE FROM CAIXAIP WHERE CodEmpresa = @CodEmpresa", ConnCaixaIpDelete)
