@@ -28,23 +28,23 @@ Partial Public Class FrmLojasV2
         LblCodEmpresa17.Text = ""
         LblCodEmpresa18.Text = ""
 
-        LblCodEmpresa1.Text = ""
-        LblCodEmpresa2.Text = ""
-        LblCodEmpresa3.Text = ""
-        LblCodEmpresa4.Text = ""
-        LblCodEmpresa5.Text = ""
-        LblCodEmpresa6.Text = ""
-        LblCodEmpresa7.Text = ""
-        LblCodEmpresa8.Text = ""
-        LblCodEmpresa9.Text = ""
-        LblCodEmpresa10.Text = ""
-        LblCodEmpresa11.Text = ""
-        LblCodEmpresa12.Text = ""
-        LblCodEmpresa13.Text = ""
-        LblCodEmpresa14.Text = ""
-        LblCodEmpresa15.Text = ""
-        LblCodEmpresa16.Text = ""
-        LblCodEmpresa17.Text = ""
+        LblNomeEmpresa.Text = ""
+        LblNomeEmpresa2.Text = ""
+        LblNomeEmpresa3.Text = ""
+        LblNomeEmpresa4.Text = ""
+        LblNomeEmpresa5.Text = ""
+        LblNomeEmpresa6.Text = ""
+        LblNomeEmpresa7.Text = ""
+        LblNomeEmpresa8.Text = ""
+        LblNomeEmpresa9.Text = ""
+        LblNomeEmpresa10.Text = ""
+        LblNomeEmpresa11.Text = ""
+        LblNomeEmpresa12.Text = ""
+        LblNomeEmpresa13.Text = ""
+        LblNomeEmpresa14.Text = ""
+        LblNomeEmpresa15.Text = ""
+        LblNomeEmpresa16.Text = ""
+        LblNomeEmpresa17.Text = ""
         LblNomeEmpresa18.Text = ""
     End Function
 
@@ -241,6 +241,9 @@ Partial Public Class FrmLojasV2
 
             ' No IP row matched the company and store, so nothing is deleted. The header is
             ' repainted and the user is told there is nothing to delete.
+            MyReader3.Close()
+            OpenLig3.Close()
+            OpenLig3.Dispose()
             LblLojasEsq.BackColor = Color.Silver
             CorFundo_Vermelho(PnlSuperiorFamilia)
             CorTextos_Branco(LblLojasEsq)
@@ -306,7 +309,13 @@ Partial Public Class FrmLojasV2
             For i4 = LBound(myStringAuxs) To UBound(myStringAuxs)
                 ' Find searches nested controls, but RemoveByKey only removes a direct child of
                 ' PnlGlobal with that name.
-                If FrmPrincipalV2.PnlGlobal.Controls.Find(myStringAuxs(i4), True).Length > 0 Then FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(myStringAuxs(i4))
+                If FrmPrincipalV2.PnlGlobal.Controls.Find(myStringAuxs(i4), True).Length > 0 Then
+                    Dim ctlRem As Control = FrmPrincipalV2.PnlGlobal.Controls(myStringAuxs(i4))
+                    FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(myStringAuxs(i4))
+                    ' Only forms are released (the main window's submenu panels are added again later),
+                    ' once this click is over, as this form is one of them.
+                    If TypeOf ctlRem Is Form Then FrmPrincipalV2.BeginInvoke(New MethodInvoker(AddressOf ctlRem.Dispose))
+                End If
             Next
         End If
 
