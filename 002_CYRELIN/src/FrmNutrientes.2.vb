@@ -57,19 +57,22 @@ Partial Public Class FrmNutrientes
         ' is a fixed constant, so it is not escaped.
         query = "SELECT NUMERO AS [" & Numero.Replace("]", "]]") & "] , DESIGNACAO as [" & Designacao.Replace("]", "]]") & "] , ENVIAR AS [" & Enviar2.Replace("]", "]]") & "] FROM " & Tabela & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa"
         SQLp = New SqlConnection(cnstr)
-        SQLp.Open()
-        cmd = New SqlCommand(query, SQLp)
-        ' Only the current company's rows are loaded, with its code passed as a parameter.
-        cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        da = New SqlDataAdapter(cmd)
-        cb = New SqlCommandBuilder(da)
-        ds = New DataSet
-        da.Fill(ds, Tabela)
-        dt = ds.Tables(Tabela)
-        ' Fill has already copied the rows into ds, so the grid binds to a disconnected table and
-        ' closing here leaves it populated.
-        SQLp.Close()
-        SQLp.Dispose()
+        Try
+            SQLp.Open()
+            cmd = New SqlCommand(query, SQLp)
+            ' Only the current company's rows are loaded, with its code passed as a parameter.
+            cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            da = New SqlDataAdapter(cmd)
+            cb = New SqlCommandBuilder(da)
+            ds = New DataSet
+            da.Fill(ds, Tabela)
+            dt = ds.Tables(Tabela)
+        Finally
+            ' Fill has already copied the rows into ds, so the grid binds to a disconnected table
+            ' and closing here leaves it populated.
+            SQLp.Close()
+            SQLp.Dispose()
+        End Try
 
         DGVNutrientes.DataSource = ds.Tables(Tabela)
 
