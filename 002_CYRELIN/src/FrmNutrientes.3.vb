@@ -82,405 +82,406 @@ Partial Public Class FrmNutrientes
                 ' Initial Catalog and database both name the catalog and the later keyword wins,
                 ' so the query runs in BaseDados, not master. Pooling=False makes every Open a new
                 ' physical connection, and this handler opens one each time a cell is entered.
-                Dim connection As New SqlConnection With {
+                Using connection As New SqlConnection With {
                     .ConnectionString = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados
                 }
-                connection.Open()
-                ' NUMERO is matched only within the current company's rows. WITH(NOLOCK) reads
-                ' without shared locks, so a row being changed by another session can show
-                ' uncommitted values.
-                Dim sql As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & NEmpresa().ToString() & " AND NUMERO = @Numero"
-                Dim command As New SqlCommand(sql, connection)
-                ' The grid cell is looked up by the translated "Código" name, which must match the
-                ' alias FilterData gives NUMERO. If the two ever differ, the lookup fails and the
-                ' error ends in the message box below.
-                command.Parameters.AddWithValue("@Numero", DGVNutrientes.CurrentRow.Cells(ClsIdioma.Traducoes("Código")).Value)
-                Dim reader As SqlDataReader = command.ExecuteReader
-                ' With no matching row every variable keeps its initial value, so the form shows
-                ' "0" as the code, blank texts and an unchecked flag instead of clearing the code
-                ' box.
-                If reader.HasRows Then
-                    reader.Read()
+                    connection.Open()
+                    ' NUMERO is matched only within the current company's rows. WITH(NOLOCK) reads
+                    ' without shared locks, so a row being changed by another session can show
+                    ' uncommitted values.
+                    Dim sql As String = "SELECT * FROM " & Tabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & NEmpresa().ToString() & " AND NUMERO = @Numero"
+                    Dim command As New SqlCommand(sql, connection)
+                    ' The grid cell is looked up by the translated "Código" name, which must match the
+                    ' alias FilterData gives NUMERO. If the two ever differ, the lookup fails and the
+                    ' error ends in the message box below.
+                    command.Parameters.AddWithValue("@Numero", DGVNutrientes.CurrentRow.Cells(ClsIdioma.Traducoes("Código")).Value)
+                    Dim reader As SqlDataReader = command.ExecuteReader
+                    ' With no matching row every variable keeps its initial value, so the form shows
+                    ' "0" as the code, blank texts and an unchecked flag instead of clearing the code
+                    ' box.
+                    If reader.HasRows Then
+                        reader.Read()
 
-                    ' Numero, these four descriptions and Enviar are read with no DBNull check, so
-                    ' those columns must not be NULL; a NULL there raises a cast error that ends
-                    ' in the message box.
-                    Numero = reader("Numero")
-                    Designacao = reader("Designacao")
-                    Designacao2 = reader("Designacao2")
-                    Designacao3 = reader("Mod_a")
-                    Designacao4 = reader("Mod_b")
+                        ' Numero, these four descriptions and Enviar are read with no DBNull check, so
+                        ' those columns must not be NULL; a NULL there raises a cast error that ends
+                        ' in the message box.
+                        Numero = reader("Numero")
+                        Designacao = reader("Designacao")
+                        Designacao2 = reader("Designacao2")
+                        Designacao3 = reader("Mod_a")
+                        Designacao4 = reader("Mod_b")
 
-                    ' Txt0 to Txt19 fill Valor01 to Valor20, one index higher than the column,
-                    ' e.g. Txt9 goes to Valor10 and TxtV10. A NULL becomes an empty box.
-                    If Not IsDBNull(reader("Txt0")) Then
-                        Valor01 = reader("Txt0")
-                    Else
-                        Valor01 = ""
+                        ' Txt0 to Txt19 fill Valor01 to Valor20, one index higher than the column,
+                        ' e.g. Txt9 goes to Valor10 and TxtV10. A NULL becomes an empty box.
+                        If Not IsDBNull(reader("Txt0")) Then
+                            Valor01 = reader("Txt0")
+                        Else
+                            Valor01 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt1")) Then
+                            Valor02 = reader("Txt1")
+                        Else
+                            Valor02 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt2")) Then
+                            Valor03 = reader("Txt2")
+                        Else
+                            Valor03 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt3")) Then
+                            Valor04 = reader("Txt3")
+                        Else
+                            Valor04 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt4")) Then
+                            Valor05 = reader("Txt4")
+                        Else
+                            Valor05 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt5")) Then
+                            Valor06 = reader("Txt5")
+                        Else
+                            Valor06 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt6")) Then
+                            Valor07 = reader("Txt6")
+                        Else
+                            Valor07 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt7")) Then
+                            Valor08 = reader("Txt7")
+                        Else
+                            Valor08 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt8")) Then
+                            Valor09 = reader("Txt8")
+                        Else
+                            Valor09 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt9")) Then
+                            Valor10 = reader("Txt9")
+                        Else
+                            Valor10 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt10")) Then
+                            Valor11 = reader("Txt10")
+                        Else
+                            Valor11 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt11")) Then
+                            Valor12 = reader("Txt11")
+                        Else
+                            Valor12 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt12")) Then
+                            Valor13 = reader("Txt12")
+                        Else
+                            Valor13 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt13")) Then
+                            Valor14 = reader("Txt13")
+                        Else
+                            Valor14 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt14")) Then
+                            Valor15 = reader("Txt14")
+                        Else
+                            Valor15 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt15")) Then
+                            Valor16 = reader("Txt15")
+                        Else
+                            Valor16 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt16")) Then
+                            Valor17 = reader("Txt16")
+                        Else
+                            Valor17 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt17")) Then
+                            Valor18 = reader("Txt17")
+                        Else
+                            Valor18 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt18")) Then
+                            Valor19 = reader("Txt18")
+                        Else
+                            Valor19 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Txt19")) Then
+                            Valor20 = reader("Txt19")
+                        Else
+                            Valor20 = ""
+                        End If
+
+                        ' Val_a0 to Val_a19 fill pairs 1 to 10: columns 2k-2 and 2k-1 give pair k,
+                        ' e.g. Val_a6 and Val_a7 go to Valor4_1 and Valor4_2.
+                        If Not IsDBNull(reader("Val_a0")) Then
+                            Valor1_1 = reader("Val_a0")
+                        Else
+                            Valor1_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a1")) Then
+                            Valor1_2 = reader("Val_a1")
+                        Else
+                            Valor1_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a2")) Then
+                            Valor2_1 = reader("Val_a2")
+                        Else
+                            Valor2_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a3")) Then
+                            Valor2_2 = reader("Val_a3")
+                        Else
+                            Valor2_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a4")) Then
+                            Valor3_1 = reader("Val_a4")
+                        Else
+                            Valor3_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a5")) Then
+                            Valor3_2 = reader("Val_a5")
+                        Else
+                            Valor3_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a6")) Then
+                            Valor4_1 = reader("Val_a6")
+                        Else
+                            Valor4_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a7")) Then
+                            Valor4_2 = reader("Val_a7")
+                        Else
+                            Valor4_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a8")) Then
+                            Valor5_1 = reader("Val_a8")
+                        Else
+                            Valor5_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a9")) Then
+                            Valor5_2 = reader("Val_a9")
+                        Else
+                            Valor5_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a10")) Then
+                            Valor6_1 = reader("Val_a10")
+                        Else
+                            Valor6_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a11")) Then
+                            Valor6_2 = reader("Val_a11")
+                        Else
+                            Valor6_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a12")) Then
+                            Valor7_1 = reader("Val_a12")
+                        Else
+                            Valor7_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a13")) Then
+                            Valor7_2 = reader("Val_a13")
+                        Else
+                            Valor7_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a14")) Then
+                            Valor8_1 = reader("Val_a14")
+                        Else
+                            Valor8_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a15")) Then
+                            Valor8_2 = reader("Val_a15")
+                        Else
+                            Valor8_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a16")) Then
+                            Valor9_1 = reader("Val_a16")
+                        Else
+                            Valor9_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a17")) Then
+                            Valor9_2 = reader("Val_a17")
+                        Else
+                            Valor9_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a18")) Then
+                            Valor10_1 = reader("Val_a18")
+                        Else
+                            Valor10_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_a19")) Then
+                            Valor10_2 = reader("Val_a19")
+                        Else
+                            Valor10_2 = ""
+                        End If
+
+                        ' Val_b0 to Val_b19 continue with pairs 11 to 20, so Val_bn belongs to pair 11
+                        ' + n \ 2, e.g. Val_b4 and Val_b5 go to Valor13_1 and Valor13_2.
+                        If Not IsDBNull(reader("Val_b0")) Then
+                            Valor11_1 = reader("Val_b0")
+                        Else
+                            Valor11_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b1")) Then
+                            Valor11_2 = reader("Val_b1")
+                        Else
+                            Valor11_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b2")) Then
+                            Valor12_1 = reader("Val_b2")
+                        Else
+                            Valor12_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b3")) Then
+                            Valor12_2 = reader("Val_b3")
+                        Else
+                            Valor12_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b4")) Then
+                            Valor13_1 = reader("Val_b4")
+                        Else
+                            Valor13_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b5")) Then
+                            Valor13_2 = reader("Val_b5")
+                        Else
+                            Valor13_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b6")) Then
+                            Valor14_1 = reader("Val_b6")
+                        Else
+                            Valor14_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b7")) Then
+                            Valor14_2 = reader("Val_b7")
+                        Else
+                            Valor14_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b8")) Then
+                            Valor15_1 = reader("Val_b8")
+                        Else
+                            Valor15_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b9")) Then
+                            Valor15_2 = reader("Val_b9")
+                        Else
+                            Valor15_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b10")) Then
+                            Valor16_1 = reader("Val_b10")
+                        Else
+                            Valor16_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b11")) Then
+                            Valor16_2 = reader("Val_b11")
+                        Else
+                            Valor16_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b12")) Then
+                            Valor17_1 = reader("Val_b12")
+                        Else
+                            Valor17_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b13")) Then
+                            Valor17_2 = reader("Val_b13")
+                        Else
+                            Valor17_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b14")) Then
+                            Valor18_1 = reader("Val_b14")
+                        Else
+                            Valor18_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b15")) Then
+                            Valor18_2 = reader("Val_b15")
+                        Else
+                            Valor18_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b16")) Then
+                            Valor19_1 = reader("Val_b16")
+                        Else
+                            Valor19_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b17")) Then
+                            Valor19_2 = reader("Val_b17")
+                        Else
+                            Valor19_2 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b18")) Then
+                            Valor20_1 = reader("Val_b18")
+                        Else
+                            Valor20_1 = ""
+                        End If
+
+                        If Not IsDBNull(reader("Val_b19")) Then
+                            Valor20_2 = reader("Val_b19")
+                        Else
+                            Valor20_2 = ""
+                        End If
+
+                        Enviar = reader("Enviar")
                     End If
-
-                    If Not IsDBNull(reader("Txt1")) Then
-                        Valor02 = reader("Txt1")
-                    Else
-                        Valor02 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt2")) Then
-                        Valor03 = reader("Txt2")
-                    Else
-                        Valor03 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt3")) Then
-                        Valor04 = reader("Txt3")
-                    Else
-                        Valor04 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt4")) Then
-                        Valor05 = reader("Txt4")
-                    Else
-                        Valor05 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt5")) Then
-                        Valor06 = reader("Txt5")
-                    Else
-                        Valor06 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt6")) Then
-                        Valor07 = reader("Txt6")
-                    Else
-                        Valor07 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt7")) Then
-                        Valor08 = reader("Txt7")
-                    Else
-                        Valor08 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt8")) Then
-                        Valor09 = reader("Txt8")
-                    Else
-                        Valor09 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt9")) Then
-                        Valor10 = reader("Txt9")
-                    Else
-                        Valor10 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt10")) Then
-                        Valor11 = reader("Txt10")
-                    Else
-                        Valor11 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt11")) Then
-                        Valor12 = reader("Txt11")
-                    Else
-                        Valor12 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt12")) Then
-                        Valor13 = reader("Txt12")
-                    Else
-                        Valor13 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt13")) Then
-                        Valor14 = reader("Txt13")
-                    Else
-                        Valor14 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt14")) Then
-                        Valor15 = reader("Txt14")
-                    Else
-                        Valor15 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt15")) Then
-                        Valor16 = reader("Txt15")
-                    Else
-                        Valor16 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt16")) Then
-                        Valor17 = reader("Txt16")
-                    Else
-                        Valor17 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt17")) Then
-                        Valor18 = reader("Txt17")
-                    Else
-                        Valor18 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt18")) Then
-                        Valor19 = reader("Txt18")
-                    Else
-                        Valor19 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Txt19")) Then
-                        Valor20 = reader("Txt19")
-                    Else
-                        Valor20 = ""
-                    End If
-
-                    ' Val_a0 to Val_a19 fill pairs 1 to 10: columns 2k-2 and 2k-1 give pair k,
-                    ' e.g. Val_a6 and Val_a7 go to Valor4_1 and Valor4_2.
-                    If Not IsDBNull(reader("Val_a0")) Then
-                        Valor1_1 = reader("Val_a0")
-                    Else
-                        Valor1_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a1")) Then
-                        Valor1_2 = reader("Val_a1")
-                    Else
-                        Valor1_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a2")) Then
-                        Valor2_1 = reader("Val_a2")
-                    Else
-                        Valor2_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a3")) Then
-                        Valor2_2 = reader("Val_a3")
-                    Else
-                        Valor2_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a4")) Then
-                        Valor3_1 = reader("Val_a4")
-                    Else
-                        Valor3_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a5")) Then
-                        Valor3_2 = reader("Val_a5")
-                    Else
-                        Valor3_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a6")) Then
-                        Valor4_1 = reader("Val_a6")
-                    Else
-                        Valor4_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a7")) Then
-                        Valor4_2 = reader("Val_a7")
-                    Else
-                        Valor4_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a8")) Then
-                        Valor5_1 = reader("Val_a8")
-                    Else
-                        Valor5_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a9")) Then
-                        Valor5_2 = reader("Val_a9")
-                    Else
-                        Valor5_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a10")) Then
-                        Valor6_1 = reader("Val_a10")
-                    Else
-                        Valor6_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a11")) Then
-                        Valor6_2 = reader("Val_a11")
-                    Else
-                        Valor6_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a12")) Then
-                        Valor7_1 = reader("Val_a12")
-                    Else
-                        Valor7_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a13")) Then
-                        Valor7_2 = reader("Val_a13")
-                    Else
-                        Valor7_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a14")) Then
-                        Valor8_1 = reader("Val_a14")
-                    Else
-                        Valor8_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a15")) Then
-                        Valor8_2 = reader("Val_a15")
-                    Else
-                        Valor8_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a16")) Then
-                        Valor9_1 = reader("Val_a16")
-                    Else
-                        Valor9_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a17")) Then
-                        Valor9_2 = reader("Val_a17")
-                    Else
-                        Valor9_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a18")) Then
-                        Valor10_1 = reader("Val_a18")
-                    Else
-                        Valor10_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_a19")) Then
-                        Valor10_2 = reader("Val_a19")
-                    Else
-                        Valor10_2 = ""
-                    End If
-
-                    ' Val_b0 to Val_b19 continue with pairs 11 to 20, so Val_bn belongs to pair 11
-                    ' + n \ 2, e.g. Val_b4 and Val_b5 go to Valor13_1 and Valor13_2.
-                    If Not IsDBNull(reader("Val_b0")) Then
-                        Valor11_1 = reader("Val_b0")
-                    Else
-                        Valor11_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b1")) Then
-                        Valor11_2 = reader("Val_b1")
-                    Else
-                        Valor11_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b2")) Then
-                        Valor12_1 = reader("Val_b2")
-                    Else
-                        Valor12_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b3")) Then
-                        Valor12_2 = reader("Val_b3")
-                    Else
-                        Valor12_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b4")) Then
-                        Valor13_1 = reader("Val_b4")
-                    Else
-                        Valor13_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b5")) Then
-                        Valor13_2 = reader("Val_b5")
-                    Else
-                        Valor13_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b6")) Then
-                        Valor14_1 = reader("Val_b6")
-                    Else
-                        Valor14_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b7")) Then
-                        Valor14_2 = reader("Val_b7")
-                    Else
-                        Valor14_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b8")) Then
-                        Valor15_1 = reader("Val_b8")
-                    Else
-                        Valor15_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b9")) Then
-                        Valor15_2 = reader("Val_b9")
-                    Else
-                        Valor15_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b10")) Then
-                        Valor16_1 = reader("Val_b10")
-                    Else
-                        Valor16_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b11")) Then
-                        Valor16_2 = reader("Val_b11")
-                    Else
-                        Valor16_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b12")) Then
-                        Valor17_1 = reader("Val_b12")
-                    Else
-                        Valor17_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b13")) Then
-                        Valor17_2 = reader("Val_b13")
-                    Else
-                        Valor17_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b14")) Then
-                        Valor18_1 = reader("Val_b14")
-                    Else
-                        Valor18_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b15")) Then
-                        Valor18_2 = reader("Val_b15")
-                    Else
-                        Valor18_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b16")) Then
-                        Valor19_1 = reader("Val_b16")
-                    Else
-                        Valor19_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b17")) Then
-                        Valor19_2 = reader("Val_b17")
-                    Else
-                        Valor19_2 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b18")) Then
-                        Valor20_1 = reader("Val_b18")
-                    Else
-                        Valor20_1 = ""
-                    End If
-
-                    If Not IsDBNull(reader("Val_b19")) Then
-                        Valor20_2 = reader("Val_b19")
-                    Else
-                        Valor20_2 = ""
-                    End If
-
-                    Enviar = reader("Enviar")
-                End If
-                ' Closing the connection also closes the reader opened on it.
-                connection.Close()
+                    ' Closing the connection also closes the reader opened on it.
+                    connection.Close()
+                End Using
 
                 ' The text boxes are written only after the read has finished, so an exception
                 ' while reading leaves the previous nutrient's values on screen.
