@@ -42,10 +42,13 @@ Partial Public Class FrmNutrientes
                     ' no Numero for this company, no row is updated, but ChkEnviar still flips and
                     ' the grid still reloads.
                     comando4.Parameters.AddWithValue("@Numero", TxtCodigo.Text)
-                    conexao4.Open()
-                    comando4.ExecuteNonQuery()
-                    conexao4.Close()
-                    conexao4.Dispose()
+                    Try
+                        conexao4.Open()
+                        comando4.ExecuteNonQuery()
+                    Finally
+                        conexao4.Close()
+                        conexao4.Dispose()
+                    End Try
                     ChkEnviar.Checked = False
 
                     Dim comando0 As SqlClient.SqlCommand
@@ -160,10 +163,16 @@ Partial Public Class FrmNutrientes
         Dim conexao6 As New Data.SqlClient.SqlConnection("Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;database=" & BaseDados)
         ' One statement for all rows of NEmpresa. Rows of other companies keep their marks.
         Dim comando6 As New SqlCommand("UPDATE " & Tipo & " SET ENVIAR = 1 WHERE CODEMPRESA = " & NEmpresa.ToString, conexao6)
-        conexao6.Open()
-        comando6.ExecuteNonQuery()
-        conexao6.Close()
-        conexao6.Dispose()
+        Try
+            conexao6.Open()
+            comando6.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation)
+            Exit Sub
+        Finally
+            conexao6.Close()
+            conexao6.Dispose()
+        End Try
         ' fim alterar ****************************************
 
         ' carregar grid
