@@ -43,7 +43,7 @@ Partial Public Class FrmNutrientes
                 ' Every row matching both the code and the company is removed. The count of
                 ' affected rows is not checked, and the reload that follows runs either way.
                 queryEliminar.ExecuteNonQuery()
-                SELECCIONALINHA.Close()
+                bdadaEliminar.Close()
                 Dim daEliminar As SqlCommand
                 Dim dataAdapterEliminar As SqlDataAdapter
                 Dim dsEliminar As DataSet
@@ -208,6 +208,7 @@ Partial Public Class FrmNutrientes
             ' If still runs.
             MsgBox(ClsIdioma.Traducoes("Não existem registos para eliminar!"), 64, ClsIdioma.Traducoes("INFORMAÇÃO"))
         End If
+        SELECCIONALINHA.Close()
 
         ' This check runs on every path, including when the code was not found. When the company
         ' has no nutrients, the fields are cleared a second time and the empty grid is rebound and
