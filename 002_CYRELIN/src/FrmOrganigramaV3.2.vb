@@ -159,6 +159,8 @@ Partial Public Class FrmOrganigramaV3
         ' magnitude, so IDs 2, -3, 4 come out in that order.
         Dim sqlString As String = "SELECT CASH_DESC, CASH_IP, CASH_ID, Servidor FROM " & Tabela & " WITH (NOLOCK)" & " WHERE CODEMPRESA = @CodEmpresa" & " ORDER BY ABS (Cash_ID)"
         Dim connection = New SqlConnection(conString)
+        Dim ds = New DataSet
+        Try
 
         connection.Open()
         Dim cmd = New SqlCommand(sqlString, connection)
@@ -166,13 +168,14 @@ Partial Public Class FrmOrganigramaV3
         cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
         Dim adp = New SqlDataAdapter(cmd)
         Dim cmdb = New SqlCommandBuilder(adp)
-        Dim ds = New DataSet
         adp.Fill(ds, Tabela)
         Dim dt = ds.Tables(Tabela)
 
+        Finally
         ' The DataSet is disconnected, so the connection can close before the grid is bound.
         connection.Close()
         connection.Dispose()
+        End Try
 
         DGVDepartamentos.DataSource = ds.Tables(Tabela)
         DGVDepartamentos.ReadOnly = True
