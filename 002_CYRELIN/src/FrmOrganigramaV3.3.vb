@@ -14,7 +14,7 @@ Partial Public Class FrmOrganigramaV3
 
         RSVerPrincipal.Visible = True
 
-        PBCima.Visible = False
+        PBCima.Visible = True
         PBBaixo.Visible = False
         PBLojaBranco.Visible = True
 
@@ -23,6 +23,7 @@ Partial Public Class FrmOrganigramaV3
 
         PBEditarBranco.Visible = True
         PBEliminarBranco.Visible = True
+        PBDepartamentosBranco.Visible = True
 
         PBDepartamentos.Visible = False
         PBEditar.Visible = False
@@ -222,7 +223,11 @@ Partial Public Class FrmOrganigramaV3
         If i > 0 Then
             For i = LBound(Teste) To UBound(Teste)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(Teste(i), True).Length > 0 Then
+                    Dim CtrlRemovido As Control = FrmPrincipalV2.PnlGlobal.Controls(Teste(i))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(Teste(i))
+                    ' Only screens are released: the hover submenu panels are added back later, and an
+                    ' import screen keeps running its automatic import after it leaves the panel.
+                    If TypeOf CtrlRemovido Is Form AndAlso Not TypeOf CtrlRemovido Is FrmImportarArtigos Then CtrlRemovido.Dispose()
                 End If
             Next i
         End If
@@ -355,7 +360,9 @@ Partial Public Class FrmOrganigramaV3
         If i > 0 Then
             For i = LBound(Teste) To UBound(Teste)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(Teste(i), True).Length > 0 Then
+                    Dim CtrlRemovido As Control = FrmPrincipalV2.PnlGlobal.Controls(Teste(i))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(Teste(i))
+                    If TypeOf CtrlRemovido Is Form AndAlso Not TypeOf CtrlRemovido Is FrmImportarArtigos Then CtrlRemovido.Dispose()
                 End If
             Next i
         End If
@@ -413,7 +420,9 @@ Partial Public Class FrmOrganigramaV3
         If i > 0 Then
             For i = LBound(Teste) To UBound(Teste)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(Teste(i), True).Length > 0 Then
+                    Dim CtrlRemovido As Control = FrmPrincipalV2.PnlGlobal.Controls(Teste(i))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(Teste(i))
+                    If TypeOf CtrlRemovido Is Form AndAlso Not TypeOf CtrlRemovido Is FrmImportarArtigos Then CtrlRemovido.Dispose()
                 End If
             Next i
         End If
@@ -481,34 +490,46 @@ Partial Public Class FrmOrganigramaV3
             ' The store removed is the one shown in LblCodigo2, the same code the confirmation
             ' prompt shows. Change both together or the user confirms one store and loses another.
             sqlcom1.Parameters.AddWithValue("@POSTO", LblCodigo2.Text)
-            sqlcon1.Open()
-            sqlcom1.ExecuteNonQuery()
-            sqlcon1.Close()
-            sqlcon1.Dispose()
+            Try
+                sqlcon1.Open()
+                sqlcom1.ExecuteNonQuery()
+            Finally
+                sqlcon1.Close()
+                sqlcon1.Dispose()
+            End Try
 
             Dim sqlcon2 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
             Dim sqlcom2 As New SqlCommand("DELETE FROM CAIXAIP WHERE CODEMPRESA = @CODEMPRESA", sqlcon2)
             sqlcom2.Parameters.AddWithValue("@CODEMPRESA", Convert.ToString(NEmpresa()))
-            sqlcon2.Open()
-            sqlcom2.ExecuteNonQuery()
-            sqlcon2.Close()
-            sqlcon2.Dispose()
+            Try
+                sqlcon2.Open()
+                sqlcom2.ExecuteNonQuery()
+            Finally
+                sqlcon2.Close()
+                sqlcon2.Dispose()
+            End Try
 
             Dim sqlcon3 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
             Dim sqlcom3 As New SqlCommand("DELETE FROM SERVIDORES WHERE CODEMPRESA = @CODEMPRESA", sqlcon3)
             sqlcom3.Parameters.AddWithValue("@CODEMPRESA", Convert.ToString(NEmpresa()))
-            sqlcon3.Open()
-            sqlcom3.ExecuteNonQuery()
-            sqlcon3.Close()
-            sqlcon3.Dispose()
+            Try
+                sqlcon3.Open()
+                sqlcom3.ExecuteNonQuery()
+            Finally
+                sqlcon3.Close()
+                sqlcon3.Dispose()
+            End Try
 
             Dim sqlcon4 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
             Dim sqlcom4 As New SqlCommand("DELETE FROM BM5CAIXAIP WHERE CODEMPRESA = @CODEMPRESA", sqlcon4)
             sqlcom4.Parameters.AddWithValue("@CODEMPRESA", Convert.ToString(NEmpresa()))
-            sqlcon4.Open()
-            sqlcom4.ExecuteNonQuery()
-            sqlcon4.Close()
-            sqlcon4.Dispose()
+            Try
+                sqlcon4.Open()
+                sqlcom4.ExecuteNonQuery()
+            Finally
+                sqlcon4.Close()
+                sqlcon4.Dispose()
+            End Try
 
             'Eliminar painel, para reiniciar form
             Dim Teste(0) As String
@@ -527,7 +548,9 @@ Partial Public Class FrmOrganigramaV3
             If i > 0 Then
                 For i = LBound(Teste) To UBound(Teste)
                     If FrmPrincipalV2.PnlGlobal.Controls.Find(Teste(i), True).Length > 0 Then
+                        Dim CtrlRemovido As Control = FrmPrincipalV2.PnlGlobal.Controls(Teste(i))
                         FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(Teste(i))
+                        If TypeOf CtrlRemovido Is Form AndAlso Not TypeOf CtrlRemovido Is FrmImportarArtigos Then CtrlRemovido.Dispose()
                     End If
                 Next i
             End If
