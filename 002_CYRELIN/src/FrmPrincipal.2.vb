@@ -127,6 +127,7 @@ Partial Public Class FrmPrincipal
         Cnn2.ConnectionString = "Data Source=(local)\SQLEXPRESS;Initial Catalog=master;Integrated Security=True;Pooling=False;" + "database=" + BaseDados
         Dim Cmd2 As SqlConnection = Cnn2
         Cmd4.Open()
+        On Error GoTo FecharLigacao
 
         Dim St2 As String
         St2 = "SELECT IMAGEM FROM OPERADORES WHERE CODOP = @CODOP"
@@ -141,7 +142,7 @@ Partial Public Class FrmPrincipal
             Rs2.Read()
 
             Dim data As Byte()
-            data = DirectCast(Rs2("Imagem"), Byte())
+            data = If(IsDBNull(Rs2("Imagem")), New Byte() {}, DirectCast(Rs2("Imagem"), Byte()))
             ' The stream is left open because Image.FromStream needs it for as long as the image
             ' is in use.
             Dim mstream As New System.IO.MemoryStream(data)
@@ -154,6 +155,11 @@ Partial Public Class FrmPrincipal
             End If
         End If
         Cmd4.Close()
+        Exit Sub
+FecharLigacao:
+        Dim ErroLigacao As Exception = Err.GetException()
+        Cmd4.Close()
+        Throw ErroLigacao
 
     End Sub
 
