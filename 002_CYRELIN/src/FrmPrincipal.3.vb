@@ -429,7 +429,9 @@ Partial Public Class FrmPrincipal
                 ' Find with True also searches nested children. RemoveByKey then removes the first
                 ' direct child with that name.
                 If PnlGlobal.Controls.Find(array(i), True).Length > 0 Then
+                    Dim removido As Control = PnlGlobal.Controls(array(i))
                     PnlGlobal.Controls.RemoveByKey(array(i))
+                    If TypeOf removido Is Form Then removido.Dispose()
                 End If
             Next i
         End If
@@ -576,7 +578,9 @@ Partial Public Class FrmPrincipal
         If iArraySizeMinusOne > 0 Then
             For i = LBound(array) To UBound(array)
                 If PnlGlobal.Controls.Find(array(i), True).Length > 0 Then
+                    Dim removido As Control = PnlGlobal.Controls(array(i))
                     PnlGlobal.Controls.RemoveByKey(array(i))
+                    If TypeOf removido Is Form Then removido.Dispose()
                 End If
             Next i
         End If
@@ -638,7 +642,9 @@ Partial Public Class FrmPrincipal
         If iArraySizeMinusOne > 0 Then
             For i = LBound(array) To UBound(array)
                 If PnlGlobal.Controls.Find(array(i), True).Length > 0 Then
+                    Dim removido As Control = PnlGlobal.Controls(array(i))
                     PnlGlobal.Controls.RemoveByKey(array(i))
+                    If TypeOf removido Is Form Then removido.Dispose()
                 End If
             Next i
         End If
@@ -670,7 +676,9 @@ Partial Public Class FrmPrincipal
         If iArraySizeMinusOne > 0 Then
             For i = LBound(array) To UBound(array)
                 If PnlGlobal.Controls.Find(array(i), True).Length > 0 Then
+                    Dim removido As Control = PnlGlobal.Controls(array(i))
                     PnlGlobal.Controls.RemoveByKey(array(i))
+                    If TypeOf removido Is Form Then removido.Dispose()
                 End If
             Next i
         End If
