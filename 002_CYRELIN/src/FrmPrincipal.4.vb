@@ -178,7 +178,9 @@ Partial Public Class FrmPrincipal
         If index > 0 Then
             For index = LBound(Hcon) To UBound(Hcon)
                 If PnlGlobal.Controls.Find(Hcon(index), True).Length > 0 Then
+                    Dim removido As Control = PnlGlobal.Controls(Hcon(index))
                     PnlGlobal.Controls.RemoveByKey(Hcon(index))
+                    If TypeOf removido Is Form Then removido.Dispose()
                 End If
             Next
         End If
