@@ -29,7 +29,7 @@ Partial Public Class FrmPrincipal
                 If PnlGlobal.Controls.Find(list(i), True).Length > 0 Then
                     ' The list holds one entry per control, so several controls sharing a name
                     ' each get their own RemoveByKey call.
-                    PnlGlobal.Controls.RemoveByKey(list(i))
+                    RemoverControlo(list(i))
                 End If
             Next
         End If
@@ -86,7 +86,7 @@ Partial Public Class FrmPrincipal
             Dim i As Integer
             For i = LBound(list) To UBound(list)
                 If PnlGlobal.Controls.Find(list(i), True).Length > 0 Then
-                    PnlGlobal.Controls.RemoveByKey(list(i))
+                    RemoverControlo(list(i))
                 End If
             Next
         End If
@@ -112,7 +112,7 @@ Partial Public Class FrmPrincipal
             Dim i As Integer
             For i = LBound(list) To UBound(list)
                 If PnlGlobal.Controls.Find(list(i), True).Length > 0 Then
-                    PnlGlobal.Controls.RemoveByKey(list(i))
+                    RemoverControlo(list(i))
                 End If
             Next
         End If
@@ -138,9 +138,18 @@ Partial Public Class FrmPrincipal
             Dim i As Integer
             For i = LBound(list) To UBound(list)
                 If PnlGlobal.Controls.Find(list(i), True).Length > 0 Then
-                    PnlGlobal.Controls.RemoveByKey(list(i))
+                    RemoverControlo(list(i))
                 End If
             Next
+        End If
+    End Sub
+
+    Private Sub RemoverControlo(nome As String)
+        Dim c As Control = PnlGlobal.Controls(nome)
+        PnlGlobal.Controls.RemoveByKey(nome)
+        ' Embedded child forms are not reused, so they are released once taken off the panel.
+        If TypeOf c Is Form Then
+            c.Dispose()
         End If
     End Sub
 
