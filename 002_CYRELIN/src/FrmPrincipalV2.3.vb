@@ -40,7 +40,9 @@ Partial Public Class FrmPrincipalV2
                 ' moved into PnlGlobal are removed here as well, and return on the next hover.
                 Dim TesteNome() As Control = PnlGlobal.Controls.Find(ControlesNomes(ContadorNomeControles), True)
                 If TesteNome.Length > 0 Then
+                    Dim ctrlRemovido As Control = PnlGlobal.Controls(ControlesNomes(ContadorNomeControles))
                     PnlGlobal.Controls.RemoveByKey(ControlesNomes(ContadorNomeControles))
+                    If TypeOf ctrlRemovido Is Form AndAlso Not TypeOf ctrlRemovido Is FrmImportarArtigos Then ctrlRemovido.Dispose()
                 End If
             Next
         End If
@@ -62,23 +64,25 @@ Partial Public Class FrmPrincipalV2
         ' transactions' locks, so rows still being written can appear.
         Dim StrQuery As String = "SELECT IMAGEM, CODOP FROM " & StrDadosOp & " WITH (NOLOCK) WHERE ACTIVOOP = 1"
         Dim SqlLigacao As New SqlConnection(StrBaseDados)
-        SqlLigacao.Open()
-
-
-        Dim SqlCmd As New SqlCommand(StrQuery, SqlLigacao)
-        Dim SqlAdaptador As New SqlDataAdapter(SqlCmd)
-        Dim sqlBuilder As New SqlCommandBuilder(SqlAdaptador)
         Dim DstQShortcuts As New DataSet
         Dim DttQShortcuts As DataTable
-        ' The DataSet table is given the same name as the SQL table, which is the key used to read
-        ' it back below.
-        SqlAdaptador.Fill(DstQShortcuts, StrDadosOp)
-        DttQShortcuts = DstQShortcuts.Tables(StrDadosOp)
+        Try
+            SqlLigacao.Open()
 
-        ' The DataSet holds its own copy of the rows, so the connection can be closed before the
-        ' grid is bound.
-        SqlLigacao.Close()
-        SqlLigacao.Dispose()
+
+            Dim SqlCmd As New SqlCommand(StrQuery, SqlLigacao)
+            Dim SqlAdaptador As New SqlDataAdapter(SqlCmd)
+            Dim sqlBuilder As New SqlCommandBuilder(SqlAdaptador)
+            ' The DataSet table is given the same name as the SQL table, which is the key used to read
+            ' it back below.
+            SqlAdaptador.Fill(DstQShortcuts, StrDadosOp)
+            DttQShortcuts = DstQShortcuts.Tables(StrDadosOp)
+        Finally
+            ' The DataSet holds its own copy of the rows, so the connection can be closed before the
+            ' grid is bound.
+            SqlLigacao.Close()
+            SqlLigacao.Dispose()
+        End Try
 
         ' The grid shows both returned columns, IMAGEM and CODOP, read-only with whole-row
         ' selection.
@@ -431,9 +435,12 @@ Partial Public Class FrmPrincipalV2
             PnlUnidadesV2.Visible = False
             PnlTaxasV2.Visible = False
             PnlVisualizacaoV2.Visible = False
-            PnlImportacaoArtigosV2.Visible = True
+            PnlImportacaoArtigosV2.Visible = False
             PnlUtilizadoresV2.Visible = False
-            PnlOutrosV2.Visible = False
+            PnlOutrosV2.Visible = True
+
+            PnlGlobal.Controls.Add(PnlOutrosV2)
+            PnlOutrosV2.BringToFront()
         End If
 
     End Sub
@@ -464,7 +471,9 @@ Partial Public Class FrmPrincipalV2
             For ContadorNomeControles = LimiteInferiorArray To LimiteSuperiorArray
                 Dim TesteNome() As Control = PnlGlobal.Controls.Find(ControlesNomes(ContadorNomeControles), True)
                 If TesteNome.Length > 0 Then
+                    Dim ctrlRemovido As Control = PnlGlobal.Controls(ControlesNomes(ContadorNomeControles))
                     PnlGlobal.Controls.RemoveByKey(ControlesNomes(ContadorNomeControles))
+                    If TypeOf ctrlRemovido Is Form AndAlso Not TypeOf ctrlRemovido Is FrmImportarArtigos Then ctrlRemovido.Dispose()
                 End If
             Next
         End If
