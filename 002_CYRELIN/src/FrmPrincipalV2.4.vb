@@ -26,7 +26,10 @@ Partial Public Class FrmPrincipalV2
         If indice > 0 Then
             For indice = LBound(nome) To UBound(nome)
                 If PnlGlobal.Controls.Find(nome(indice), True).Length > 0 Then
+                    Dim ctrlRemovido As Control = PnlGlobal.Controls(nome(indice))
                     PnlGlobal.Controls.RemoveByKey(nome(indice))
+                    ' An import screen is kept: its automatic import runs on after it leaves the panel.
+                    If TypeOf ctrlRemovido Is Form AndAlso Not TypeOf ctrlRemovido Is FrmImportarArtigos Then ctrlRemovido.Dispose()
                 End If
             Next
         End If
@@ -96,6 +99,7 @@ Partial Public Class FrmPrincipalV2
         BtnVisualizacao.BackgroundImage = My.Resources.visualizacao_menu_color
         BtnImportacaoArtigos.BackgroundImage = My.Resources.importar_menu_color
         BtnUtilizadores.BackgroundImage = My.Resources.utilizadores_menu_color_50x50
+        BtnOutros.BackgroundImage = My.Resources.outros_menu_color
 
         ' Moves the indicator bar so it lines up with the selected button.
         PnlBarraBotoes.Height = BtnArtigos.Height
@@ -217,6 +221,7 @@ Partial Public Class FrmPrincipalV2
         Dim NomeEmp As String = CmbEmpresas.SelectedItem.ToString()
         Dim Tabela As String = "EMPRESAS"
         Dim QueryLigacao As New SqlConnection(ClsLigacaoSql.StrQueryLig)
+        Try
         ' Every row is reset to 0 first and the chosen row is set to 1 afterwards, so at most one
         ' name is current. Swapping the two updates would leave no company marked.
         Dim SqlUpdateEmpValor0 As New SqlCommand("UPDATE " & Tabela & " SET EMPRESAATUAL = 0", QueryLigacao)
@@ -233,7 +238,9 @@ Partial Public Class FrmPrincipalV2
         QueryLigacao.Open()
         SqlUpdateEmpValor1.ExecuteNonQuery()
         QueryLigacao.Close()
+        Finally
         QueryLigacao.Dispose()
+        End Try
 
         ' Names are gathered first and removed in a second pass, so the removal does not alter
         ' PnlGlobal.Controls while For Each is walking it. With 3 children, nome ends as
@@ -255,7 +262,10 @@ Partial Public Class FrmPrincipalV2
                 If PnlGlobal.Controls.Find(nome(indice), True).Length > 0 Then
                     ' RemoveByKey removes the first match only. Two children with the same name
                     ' still both go, because each one left its own entry in nome.
+                    Dim ctrlRemovido As Control = PnlGlobal.Controls(nome(indice))
                     PnlGlobal.Controls.RemoveByKey(nome(indice))
+                    ' Released after the change: the company screens that set CmbEmpresas are still in their own handlers.
+                    If TypeOf ctrlRemovido Is Form AndAlso Not TypeOf ctrlRemovido Is FrmImportarArtigos Then BeginInvoke(New MethodInvoker(AddressOf ctrlRemovido.Dispose))
                 End If
             Next
         End If
@@ -310,6 +320,7 @@ Partial Public Class FrmPrincipalV2
         ClsCores.CorFundo_CinzaMenuLateral(BtnVisualizacao)
         ClsCores.CorFundo_CinzaMenuLateral(BtnImportacaoArtigos)
         ClsCores.CorFundo_CinzaMenuLateral(BtnUtilizadores)
+        ClsCores.CorFundo_CinzaMenuLateral(BtnOutros)
 
 
         ' Here every menu button gets white text and the grey side-menu background, so no button
@@ -352,7 +363,9 @@ Partial Public Class FrmPrincipalV2
         If indice > 0 Then
             For indice = LBound(nome) To UBound(nome)
                 If PnlGlobal.Controls.Find(nome(indice), True).Length > 0 Then
+                    Dim ctrlRemovido As Control = PnlGlobal.Controls(nome(indice))
                     PnlGlobal.Controls.RemoveByKey(nome(indice))
+                    If TypeOf ctrlRemovido Is Form AndAlso Not TypeOf ctrlRemovido Is FrmImportarArtigos Then ctrlRemovido.Dispose()
                 End If
             Next
         End If
@@ -406,6 +419,9 @@ Partial Public Class FrmPrincipalV2
         BtnArtigos.BackgroundImage = My.Resources.artigos_menu_color_50x50
         BtnFamilias.BackgroundImage = My.Resources.familia_menu_color_50x50
 
+        PnlBarraBotoes.Height = BtnLojas.Height
+        PnlBarraBotoes.Top = BtnLojas.Top
+
         ' Only BtnLojas uses the "branco" icon, and the other buttons get their "color" icons.
         BtnLojas.BackgroundImage = My.Resources.loja_menu_branco_50x50
         ClsCores.CorFundo_Vermelho(BtnLojas)
@@ -449,7 +465,9 @@ Partial Public Class FrmPrincipalV2
         If indice > 0 Then
             For indice = LBound(nome) To UBound(nome)
                 If PnlGlobal.Controls.Find(nome(indice), True).Length > 0 Then
+                    Dim ctrlRemovido As Control = PnlGlobal.Controls(nome(indice))
                     PnlGlobal.Controls.RemoveByKey(nome(indice))
+                    If TypeOf ctrlRemovido Is Form AndAlso Not TypeOf ctrlRemovido Is FrmImportarArtigos Then ctrlRemovido.Dispose()
                 End If
             Next
         End If
