@@ -34,7 +34,10 @@ Partial Public Class FrmPrincipalV2
                 ' PnlGlobal with that name. This pass also clears any submenu panel currently
                 ' placed in PnlGlobal.
                 If Me.PnlGlobal.Controls.Find(controlName(N), True).Length > 0 Then
+                    Dim ctrl As Control = Me.PnlGlobal.Controls(controlName(N))
                     Me.PnlGlobal.Controls.RemoveByKey(controlName(N))
+                    ' An import screen is kept: its automatic import runs on after it leaves the panel.
+                    If TypeOf ctrl Is Form AndAlso Not TypeOf ctrl Is FrmImportarArtigos Then ctrl.Dispose()
                 End If
             Next
         End If
@@ -169,7 +172,9 @@ Partial Public Class FrmPrincipalV2
         If N > 0 Then
             For N = LBound(controlName) To UBound(controlName)
                 If Me.PnlGlobal.Controls.Find(controlName(N), True).Length > 0 Then
+                    Dim ctrl As Control = Me.PnlGlobal.Controls(controlName(N))
                     Me.PnlGlobal.Controls.RemoveByKey(controlName(N))
+                    If TypeOf ctrl Is Form AndAlso Not TypeOf ctrl Is FrmImportarArtigos Then ctrl.Dispose()
                 End If
             Next
         End If
@@ -249,6 +254,8 @@ Partial Public Class FrmPrincipalV2
         ClsCores.CorTextos_CinzaMenuLateral(BtnDepartamentosV2)
         ClsCores.CorTextos_CinzaMenuLateral(BtnUnidadesV2)
         ClsCores.CorTextos_CinzaMenuLateral(BtnUtilizadoresV2)
+        ClsCores.CorTextos_CinzaMenuLateral(BtnTaxasV2)
+        ClsCores.CorTextos_CinzaMenuLateral(BtnImportacaoArtigosV2)
 
         PBEmpresa.BackgroundImage = My.Resources.empresa_16x16
 
@@ -288,7 +295,9 @@ Partial Public Class FrmPrincipalV2
         If N > 0 Then
             For N = LBound(controlName) To UBound(controlName)
                 If Me.PnlGlobal.Controls.Find(controlName(N), True).Length > 0 Then
+                    Dim ctrl As Control = Me.PnlGlobal.Controls(controlName(N))
                     Me.PnlGlobal.Controls.RemoveByKey(controlName(N))
+                    If TypeOf ctrl Is Form AndAlso Not TypeOf ctrl Is FrmImportarArtigos Then ctrl.Dispose()
                 End If
             Next
         End If
@@ -369,6 +378,8 @@ Partial Public Class FrmPrincipalV2
         ClsCores.CorTextos_CinzaMenuLateral(BtnDepartamentosV2)
         ClsCores.CorTextos_CinzaMenuLateral(BtnUnidadesV2)
         ClsCores.CorTextos_CinzaMenuLateral(BtnUtilizadoresV2)
+        ClsCores.CorTextos_CinzaMenuLateral(BtnTaxasV2)
+        ClsCores.CorTextos_CinzaMenuLateral(BtnVisualizacaoV2)
 
         PBEmpresa.BackgroundImage = My.Resources.empresa_16x16
 
@@ -453,6 +464,7 @@ Partial Public Class FrmPrincipalV2
         ClsCores.CorTextos_CinzaMenuLateral(BtnUnidadesV2)
         ClsCores.CorTextos_CinzaMenuLateral(BtnTaxasV2)
         ClsCores.CorTextos_CinzaMenuLateral(BtnImportacaoArtigosV2)
+        ClsCores.CorTextos_CinzaMenuLateral(BtnVisualizacaoV2)
 
         FrmPrincipal.Close()
     End Sub
