@@ -51,11 +51,17 @@ Partial Public Class FrmPrincipalV2
         ' element, so the removal loop is skipped.
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
-                ' Find searches nested children too, but RemoveByKey acts only on direct children
-                ' of PnlGlobal. When two children share a name, each RemoveByKey takes out the
+                ' Find searches nested children too, but IndexOfKey acts only on direct children
+                ' of PnlGlobal. When two children share a name, each removal takes out the
                 ' first match, and the name appears twice in the array, so both are removed.
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
+                    If idx >= 0 Then
+                        Dim ctl As Control = PnlGlobal.Controls(idx)
+                        PnlGlobal.Controls.RemoveAt(idx)
+                        ' An import screen is kept: its automatic import runs on after it leaves the panel.
+                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
+                    End If
                 End If
             Next
         End If
@@ -141,7 +147,12 @@ Partial Public Class FrmPrincipalV2
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
+                    If idx >= 0 Then
+                        Dim ctl As Control = PnlGlobal.Controls(idx)
+                        PnlGlobal.Controls.RemoveAt(idx)
+                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
+                    End If
                 End If
             Next
         End If
@@ -226,14 +237,14 @@ Partial Public Class FrmPrincipalV2
         Application.DoEvents()
         ' The loop stops only when the width lands exactly on 60, so the starting width must be 60
         ' plus a multiple of 60. For example, 240 goes to 180, 120, then 60 in three steps.
-        ' PnlGlobal shrinks by the same 60 each step to keep the two panels side by side.
+        ' PnlGlobal grows by the same 60 each step to keep the two panels side by side.
         Do Until PnlEsquerdo.Width = 60
             ' DoEvents lets the form repaint between steps, so the menu visibly slides shut
             ' instead of jumping to its final width.
             Application.DoEvents()
 
             PnlEsquerdo.Width = PnlEsquerdo.Width - 60
-            PnlGlobal.Width = PnlGlobal.Width - 60
+            PnlGlobal.Width = PnlGlobal.Width + 60
 
             Application.DoEvents()
         Loop
@@ -381,7 +392,12 @@ Partial Public Class FrmPrincipalV2
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
+                    If idx >= 0 Then
+                        Dim ctl As Control = PnlGlobal.Controls(idx)
+                        PnlGlobal.Controls.RemoveAt(idx)
+                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
+                    End If
                 End If
             Next
         End If
@@ -419,6 +435,7 @@ Partial Public Class FrmPrincipalV2
         ' window.
         PnlGlobal.Controls.Remove(PnlArtigosV2)
         PnlGlobal.Controls.Remove(PnlFamiliasV2)
+        PnlGlobal.Controls.Remove(PnlLojasV2)
         PnlGlobal.Controls.Remove(PnlUnidadesV2)
         PnlGlobal.Controls.Remove(PnlTaxasV2)
         PnlGlobal.Controls.Remove(PnlVisualizacaoV2)
@@ -441,7 +458,12 @@ Partial Public Class FrmPrincipalV2
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
+                    If idx >= 0 Then
+                        Dim ctl As Control = PnlGlobal.Controls(idx)
+                        PnlGlobal.Controls.RemoveAt(idx)
+                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
+                    End If
                 End If
             Next
         End If
