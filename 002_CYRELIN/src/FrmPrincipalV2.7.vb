@@ -24,7 +24,10 @@ Partial Public Class FrmPrincipalV2
         If (intCount > 0) Then
             For Each el In ListControlos
                 If (PnlGlobal.Controls.Find(el, True).Length > 0) Then
+                    Dim frmAnterior As Form = TryCast(PnlGlobal.Controls(el), Form)
                     PnlGlobal.Controls.RemoveByKey(el)
+                    ' An import screen is kept: its automatic import runs on after it leaves the panel.
+                    If frmAnterior IsNot Nothing AndAlso Not TypeOf frmAnterior Is FrmImportarArtigos Then frmAnterior.Dispose()
                 End If
             Next
         End If
@@ -111,7 +114,9 @@ Partial Public Class FrmPrincipalV2
         If (intCount > 0) Then
             For Each el In ListControlos
                 If (PnlGlobal.Controls.Find(el, True).Length > 0) Then
+                    Dim frmAnterior As Form = TryCast(PnlGlobal.Controls(el), Form)
                     PnlGlobal.Controls.RemoveByKey(el)
+                    If frmAnterior IsNot Nothing AndAlso Not TypeOf frmAnterior Is FrmImportarArtigos Then frmAnterior.Dispose()
                 End If
             Next
         End If
@@ -154,7 +159,9 @@ Partial Public Class FrmPrincipalV2
         If (intCount > 0) Then
             For Each el In ListControlos
                 If (PnlGlobal.Controls.Find(el, True).Length > 0) Then
+                    Dim frmAnterior As Form = TryCast(PnlGlobal.Controls(el), Form)
                     PnlGlobal.Controls.RemoveByKey(el)
+                    If frmAnterior IsNot Nothing AndAlso Not TypeOf frmAnterior Is FrmImportarArtigos Then frmAnterior.Dispose()
                 End If
             Next
         End If
@@ -217,7 +224,9 @@ Partial Public Class FrmPrincipalV2
         If (intCount > 0) Then
             For Each el In ListControlos
                 If (PnlGlobal.Controls.Find(el, True).Length > 0) Then
+                    Dim frmAnterior As Form = TryCast(PnlGlobal.Controls(el), Form)
                     PnlGlobal.Controls.RemoveByKey(el)
+                    If frmAnterior IsNot Nothing AndAlso Not TypeOf frmAnterior Is FrmImportarArtigos Then frmAnterior.Dispose()
                 End If
             Next
         End If
