@@ -1,6 +1,10 @@
 Public Class FrmReceberArtigos
     Public Idioma As String
     Public Count As Integer = 0
+    Private FonteNegrito As Font
+    Private Sub FrmReceberArtigos_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If FonteNegrito IsNot Nothing Then FonteNegrito.Dispose()
+    End Sub
     Private Sub FrmReceberArtigos_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         'Idioma
@@ -53,12 +57,15 @@ Public Class FrmReceberArtigos
         Dim DtaB As New SqlClient.SqlCommandBuilder(DtaA)
         Dim DtsTabela As New DataSet
 
-        DtaA.Fill(DtsTabela, Tabela)
-        Dim DtTabela As DataTable = DtsTabela.Tables(Tabela)
-        ' The filled DataTable is disconnected, so the grid keeps its rows after the connection is
-        ' closed.
-        Sql_Ligacao.Close()
-        Sql_Ligacao.Dispose()
+        Try
+            DtaA.Fill(DtsTabela, Tabela)
+            Dim DtTabela As DataTable = DtsTabela.Tables(Tabela)
+            ' The filled DataTable is disconnected, so the grid keeps its rows after the connection is
+            ' closed.
+            Sql_Ligacao.Close()
+        Finally
+            Sql_Ligacao.Dispose()
+        End Try
 
         Me.DGVDepartamentos.DataSource = DtsTabela.Tables(Tabela)
 
@@ -130,7 +137,9 @@ Public Class FrmReceberArtigos
         If count2 > 0 Then
             For count2 = LBound(QRYArray) To UBound(QRYArray)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(QRYArray(count2), True).Length > 0 Then
+                    Dim CtlRemovido As Control = FrmPrincipalV2.PnlGlobal.Controls(QRYArray(count2))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(QRYArray(count2))
+                    If TypeOf CtlRemovido Is Form AndAlso CtlRemovido IsNot Me Then CtlRemovido.Dispose()
                 End If
             Next
         End If
@@ -189,13 +198,14 @@ Public Class FrmReceberArtigos
 
         End If
 
-        Dim boldFont As Font = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+        If FonteNegrito Is Nothing Then FonteNegrito = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+        Dim boldFont As Font = FonteNegrito
 
         If DGVDepartamentos.Rows(e.RowIndex).Selected = True Then
             e.CellStyle.Font = boldFont
         Else
 
-            boldFont = New Font(DGVDepartamentos.Font, FontStyle.Bold)
+            boldFont = FonteNegrito
         End If
         DGVDepartamentos.ClearSelection()
         DGVDepartamentos.Enabled = False
@@ -299,7 +309,9 @@ Public Class FrmReceberArtigos
         If count2 > 0 Then
             For count2 = LBound(QRYArray) To UBound(QRYArray)
                 If FrmPrincipalV2.PnlGlobal.Controls.Find(QRYArray(count2), True).Length > 0 Then
+                    Dim CtlRemovido As Control = FrmPrincipalV2.PnlGlobal.Controls(QRYArray(count2))
                     FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(QRYArray(count2))
+                    If TypeOf CtlRemovido Is Form AndAlso CtlRemovido IsNot Me Then CtlRemovido.Dispose()
                 End If
             Next
         End If
