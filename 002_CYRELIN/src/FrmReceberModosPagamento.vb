@@ -1,6 +1,7 @@
 Public Class FrmReceberModosPagamento
     Public Idioma As String
     Public Count As Integer = 0
+    Private FonteNegrito As Font
     Private Sub FrmReceberModosPagamento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'DESCRIÇÃO IDIOMAS
@@ -39,19 +40,22 @@ Public Class FrmReceberModosPagamento
         Dim DtTable As DataTable
 
         'CRIAÇÃO DA TABELA
-        Ligacao.Open()
-        Dim cmd As New SqlClient.SqlCommand(SQLQuery, Ligacao)
-        cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        Adaptador = New SqlClient.SqlDataAdapter(cmd)
-        Dim cmb As New SqlClient.SqlCommandBuilder(Adaptador)
-        DtSet = New DataSet()
-        Adaptador.Fill(DtSet, TabelaG)
-        ' The DataSet table name must stay equal to TabelaG, because the table is read back by
-        ' that name here and when binding the grid.
-        DtTable = DtSet.Tables(TabelaG)
-        ' The filled DataTable keeps its rows in memory, so the grid can be bound after the
-        ' connection is closed.
-        Ligacao.Close() : Ligacao.Dispose()
+        Try
+            Ligacao.Open()
+            Dim cmd As New SqlClient.SqlCommand(SQLQuery, Ligacao)
+            cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            Adaptador = New SqlClient.SqlDataAdapter(cmd)
+            Dim cmb As New SqlClient.SqlCommandBuilder(Adaptador)
+            DtSet = New DataSet()
+            Adaptador.Fill(DtSet, TabelaG)
+            ' The DataSet table name must stay equal to TabelaG, because the table is read back by
+            ' that name here and when binding the grid.
+            DtTable = DtSet.Tables(TabelaG)
+            ' The filled DataTable keeps its rows in memory, so the grid can be bound after the
+            ' connection is closed.
+        Finally
+            Ligacao.Close() : Ligacao.Dispose()
+        End Try
 
         DGVModosPagamento.DataSource = DtSet.Tables(TabelaG)
         DGVModosPagamento.ReadOnly = True
@@ -122,16 +126,20 @@ Public Class FrmReceberModosPagamento
             Linha.DefaultCellStyle.BackColor = cor
             cor = If(cor = Color.White, Color.WhiteSmoke, Color.White)
         Next
-        Dim fonte As New Font(DGVModosPagamento.Font, FontStyle.Bold)
+        If FonteNegrito Is Nothing Then FonteNegrito = New Font(DGVModosPagamento.Font, FontStyle.Bold)
+        Dim fonte As Font = FonteNegrito
         If DGVModosPagamento.Rows(e.RowIndex).Selected = True Then
             e.CellStyle.Font = fonte
         Else
-            fonte = New Font(DGVModosPagamento.Font, FontStyle.Bold)
+            fonte = FonteNegrito
         End If
         ' The selection is cleared and the grid disabled, so the list stays display-only and no
         ' row remains highlighted.
         DGVModosPagamento.ClearSelection()
         DGVModosPagamento.Enabled = False
+    End Sub
+    Private Sub FrmReceberModosPagamento_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        If FonteNegrito IsNot Nothing Then FonteNegrito.Dispose()
     End Sub
     ''' <summary>
     ''' After a resize the row height is re-applied and the grid is disabled again.
