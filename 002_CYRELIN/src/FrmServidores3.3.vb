@@ -2,6 +2,8 @@ Imports System.Data.SqlClient
 Partial Public Class FrmServidores3
     Inherits System.Windows.Forms.Form
 
+    Private FonteNegritoTerminais As Font
+
     ''' <summary>
     ''' Translates the labels, fills the type combo (index 0 Balança, 1 POS) and lists the servers
     ''' of the section chosen in the organisation chart (My.Settings.IDDepLoja). The combo is
@@ -118,47 +120,47 @@ Partial Public Class FrmServidores3
                 Dim IP As String = ""
                 Dim Porta As String = ""
 
-                Dim CNome As New SqlConnection
-                CNome.ConnectionString = ClsLigacaoSql.StrQueryLig
-                CNome.Open()
-                ' NOLOCK may return uncommitted rows. Rows are filtered by the current company and
-                ' the grid's Nome.
-                Dim StrSQL As String = "SELECT * FROM " & NomeTabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & NEmpresa() & " AND Nome = @Nome"
-                Dim CmdSQL3 As SqlCommand = New SqlCommand(StrSQL, CNome)
-                ' Concatenating with "" turns a Nothing or DBNull cell into an empty string before
-                ' it is sent as @Nome.
-                CmdSQL3.Parameters.AddWithValue("@Nome", "" & DGVServidores.CurrentRow.Cells("Nome").Value)
-                Dim DtrCod3 As SqlDataReader
-                DtrCod3 = CmdSQL3.ExecuteReader
-                If DtrCod3.HasRows = True Then
+                Using CNome As New SqlConnection
+                    CNome.ConnectionString = ClsLigacaoSql.StrQueryLig
+                    CNome.Open()
+                    ' NOLOCK may return uncommitted rows. Rows are filtered by the current company and
+                    ' the grid's Nome.
+                    Dim StrSQL As String = "SELECT * FROM " & NomeTabela & " WITH(NOLOCK) WHERE CODEMPRESA = " & NEmpresa() & " AND Nome = @Nome"
+                    Dim CmdSQL3 As SqlCommand = New SqlCommand(StrSQL, CNome)
+                    ' Concatenating with "" turns a Nothing or DBNull cell into an empty string before
+                    ' it is sent as @Nome.
+                    CmdSQL3.Parameters.AddWithValue("@Nome", "" & DGVServidores.CurrentRow.Cells("Nome").Value)
+                    Dim DtrCod3 As SqlDataReader
+                    DtrCod3 = CmdSQL3.ExecuteReader
+                    If DtrCod3.HasRows = True Then
 
-                    'TIPO BALANÇA
-                    DtrCod3.Read()
-                    TipoServidor = DtrCod3("TipoServidor")
+                        'TIPO BALANÇA
+                        DtrCod3.Read()
+                        TipoServidor = DtrCod3("TipoServidor")
 
-                    If Not IsDBNull(DtrCod3("Nome")) Then
-                        Nome = DtrCod3("Nome")
-                    Else
-                        Nome = ""
-                    End If
+                        If Not IsDBNull(DtrCod3("Nome")) Then
+                            Nome = DtrCod3("Nome")
+                        Else
+                            Nome = ""
+                        End If
 
-                    If Not IsDBNull(DtrCod3("IP")) Then
-                        IP = DtrCod3("IP")
-                    Else
-                        IP = ""
-                    End If
-                    ' When IP is null or empty, ServidorPos supplies the address instead.
-                    If IP = "" Then
-                        IP = DtrCod3("ServidorPos")
-                    End If
+                        If Not IsDBNull(DtrCod3("IP")) Then
+                            IP = DtrCod3("IP")
+                        Else
+                            IP = ""
+                        End If
+                        ' When IP is null or empty, ServidorPos supplies the address instead.
+                        If IP = "" Then
+                            IP = "" & DtrCod3("ServidorPos")
+                        End If
 
-                    If Not IsDBNull(DtrCod3("Porta")) Then
-                        Porta = DtrCod3("Porta")
-                    Else
-                        Porta = ""
+                        If Not IsDBNull(DtrCod3("Porta")) Then
+                            Porta = DtrCod3("Porta")
+                        Else
+                            Porta = ""
+                        End If
                     End If
-                End If
-                CNome.Close()
+                End Using
 
                 TxtNome.Text = Nome
                 TxtIp.Text = IP
@@ -299,7 +301,8 @@ Partial Public Class FrmServidores3
         Next
 
 
-        Dim f As New Font(DGVTerminais.Font, FontStyle.Bold)
+        If FonteNegritoTerminais Is Nothing Then FonteNegritoTerminais = New Font(DGVTerminais.Font, FontStyle.Bold)
+        Dim f As Font = FonteNegritoTerminais
         ' Only the selected row is drawn bold. Both branches set the same images and type flags.
         If DGVTerminais.Rows(e.RowIndex).Selected = True Then
             e.CellStyle.Font = f
@@ -333,7 +336,7 @@ Partial Public Class FrmServidores3
             End If
 
         Else
-            Dim f2 As New Font(DGVTerminais.Font, FontStyle.Bold)
+            Dim f2 As Font = FonteNegritoTerminais
 
             If DGVTerminais.Columns(e.ColumnIndex).Name = "TipoServidorP" Then
                 If Not e.Value Is Nothing Then
