@@ -31,7 +31,8 @@ Partial Public Class FrmServidores3
                 TxtIp.Select()
                 Exit Sub
             End If
-            If Trim(TxtPorta.Text) = "" Then
+            Dim PortaNum As Integer
+            If Trim(TxtPorta.Text) = "" OrElse Not Integer.TryParse(Trim(TxtPorta.Text), PortaNum) Then
                 MsgBox(ClsIdioma.Traducoes("Indique a Porta do Servidor") & "!",
                        vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
                 TxtPorta.Select()
@@ -197,7 +198,7 @@ Partial Public Class FrmServidores3
                                                       "Porta = @Porta, CodEmpresa = @CodEmpresa, Codigo = @Codigo " &
                                                       " WHERE CODEMPRESA = @WCodEmpresa " &
                                                       "AND NOME = @WNome " &
-                                                      "AND IP = @WIP " &
+                                                      "AND " & Sdados & " = @WIP " &
                                                       "AND PORTA = 7878 " &
                                                       "AND TIPOSERVIDOR = " & STipoServER, ConnectionServer)
                     ' Taken after the swap, so it holds the name the row is stored under, for the
@@ -307,7 +308,9 @@ Partial Public Class FrmServidores3
                         ' Find searches nested controls. RemoveByKey acts on the panel's direct
                         ' children, which is where the hosted forms are added.
                         If FrmPrincipalV2.PnlGlobal.Controls.Find(ControlArray(Contador), True).Length > 0 Then
+                            Dim ControloAntigo As Control = FrmPrincipalV2.PnlGlobal.Controls(ControlArray(Contador))
                             FrmPrincipalV2.PnlGlobal.Controls.RemoveByKey(ControlArray(Contador))
+                            If TypeOf ControloAntigo Is Form AndAlso ControloAntigo IsNot Me Then ControloAntigo.Dispose()
                         End If
                     Next
                 End If
@@ -333,21 +336,21 @@ Partial Public Class FrmServidores3
     End Sub
 
     ''' <summary>
-    ''' Removes a server row by company, name, IP, port and type, with the type taken from the combo
-    ''' index. Port is compared with the box text, and the insert always stored 7878, so a row is
-    ''' removed only when the box holds 7878.
+    ''' Removes a server row by company, name, address (IP for a scale, ServidorPOS for a POS), port
+    ''' and type, with the type taken from the combo index. Port is compared with the box text, and
+    ''' the insert always stored 7878, so a row is removed only when the box holds 7878.
     ''' </summary>
     Private Sub DeleteAfterInsertServer()
         Dim ConnectionServer As New SqlConnection(ClsLigacaoSql.StrQueryLig)
         Dim DeleteQuery As New SqlCommand("DELETE FROM SERVIDORES " &
                                           "WHERE CODEMPRESA = @CodEmpresa " &
                                           "AND NOME = @Nome " &
-                                          "AND IP = @IP " &
+                                          "AND " & If(CmbTipos.SelectedIndex = 0, "IP", "ServidorPOS") & " = @IP " &
                                           "AND PORTA = @Porta " &
                                           "AND TIPOSERVIDOR= " & CmbTipos.SelectedIndex, ConnectionServer)
         DeleteQuery.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
-        DeleteQuery.Parameters.Add("@Nome", SqlDbType.VarChar).Value = TxtNome.Text
-        DeleteQuery.Parameters.Add("@IP", SqlDbType.VarChar).Value = TxtIp.Text
+        DeleteQuery.Parameters.Add("@Nome", SqlDbType.VarChar).Value = Trim(TxtNome.Text)
+        DeleteQuery.Parameters.Add("@IP", SqlDbType.VarChar).Value = Trim(TxtIp.Text)
         DeleteQuery.Parameters.Add("@Porta", SqlDbType.VarChar).Value = TxtPorta.Text
         ConnectionServer.Open()
         DeleteQuery.ExecuteNonQuery()
