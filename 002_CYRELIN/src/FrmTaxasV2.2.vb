@@ -7,6 +7,11 @@ Partial Public Class FrmTaxasV2
     Private WithEvents Panel11 As Panel
     Public WithEvents PBAllEmpresas As PictureBox
     Public WithEvents PictureBox1 As PictureBox
+    Private FonteBold As Font
+
+    Private Sub FrmTaxasV2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If FonteBold IsNot Nothing Then FonteBold.Dispose() : FonteBold = Nothing
+    End Sub
 
     Private Sub FrmTaxasV2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Idioma = My.Settings.Linguagem
@@ -67,19 +72,22 @@ Partial Public Class FrmTaxasV2
         ' without waiting on locks, so uncommitted rows can appear.
         Dim QueryTaxas As String = "SELECT NUMERO, DESCRICAO FROM " & Tabela_Taxas & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
         Dim LigacaoTaxas = New SqlClient.SqlConnection(Ligacao)
-        LigacaoTaxas.Open()
-        Dim cmd2 As New SqlClient.SqlCommand(QueryTaxas, LigacaoTaxas)
-        ' The company code goes in as a parameter, so only the current company's rates are loaded.
-        cmd2.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        Dim da2 As New SqlClient.SqlDataAdapter(cmd2) 'Aqui é onde corre a query no SQL
-        Dim cbd2 As New SqlClient.SqlCommandBuilder(da2)
         Dim ds2 As New DataSet
-        da2.Fill(ds2, Tabela_Taxas)
-        Dim DTTaxas As DataTable = ds2.Tables(Tabela_Taxas)
+        Try
+            LigacaoTaxas.Open()
+            Dim cmd2 As New SqlClient.SqlCommand(QueryTaxas, LigacaoTaxas)
+            ' The company code goes in as a parameter, so only the current company's rates are loaded.
+            cmd2.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
+            Dim da2 As New SqlClient.SqlDataAdapter(cmd2) 'Aqui é onde corre a query no SQL
+            Dim cbd2 As New SqlClient.SqlCommandBuilder(da2)
+            da2.Fill(ds2, Tabela_Taxas)
+            Dim DTTaxas As DataTable = ds2.Tables(Tabela_Taxas)
 
 
-        LigacaoTaxas.Close()
-        LigacaoTaxas.Dispose()
+        Finally
+            LigacaoTaxas.Close()
+            LigacaoTaxas.Dispose()
+        End Try
 
         ' The DataTable keeps its rows in memory, so the grid still has them after the connection
         ' is closed.
@@ -153,7 +161,8 @@ Partial Public Class FrmTaxasV2
         LblContador.Text = ClsIdioma.Traducoes("Total") & " " & ClsIdioma.Traducoes("de") & " " & Count & " " + ClsIdioma.Traducoes("Taxas")
 
         'AQUI É SUPOSTO FICAR BOLD QUANDO CLICAR SENAO TAMBEM é  bold foi um bug q ficou
-        Dim fontStyleBold As New Font(DGVTaxas.Font, FontStyle.Bold)
+        If FonteBold Is Nothing Then FonteBold = New Font(DGVTaxas.Font, FontStyle.Bold)
+        Dim fontStyleBold As Font = FonteBold
 
         ' Only the selected row gets the bold font and the delete icon swap.
         If DGVTaxas.Rows(e.RowIndex).Selected Then
@@ -169,7 +178,7 @@ Partial Public Class FrmTaxasV2
                 End If
             End If
         Else
-            fontStyleBold = New Font(DGVTaxas.Font, FontStyle.Bold)
+            fontStyleBold = FonteBold
         End If
 
     End Sub
