@@ -95,15 +95,15 @@ Public Class TerminaisTests
         Servidor()
         Dim emp = Empresa()
         Dim codigos = {ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO"), ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")}
-        Pedir("POST", "/year/artigos", "[" & String.Join(",", codigos.Select(Function(c) "{""codigo"": """ & c & """, ""designacao"": ""Novo " & c & """, ""familia"": ""2"", ""preco1"": ""3.10"", ""n_iva"": ""1""}")) & "]")
+        Pedir("POST", "/year/artigos", "[" & String.Join(",", codigos.Select(Function(c) "{""codigo"": """ & c & """, ""designacao"": ""Novo " & c & """, ""familia"": ""2"", ""preco1"": ""3.10"", ""n_iva"": ""1"", ""d_entrada"": ""2024-03-15""}")) & "]")
         Try
             Programa.Limpar()
             Abrir(principal.BtnArtigos)
             Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblReceber)
             Abrir(Programa.Aberto(Of CYRELIN.FrmReceberArtigos)().LblReceber)
             EsperarMensagem("Artigos recebidos com sucesso!")
-            ' New rows: the MERGE leaves their flags NULL.
-            Assert.Equal(2, Contar("SELECT COUNT(*) FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO IN (@p1, @p2) AND FLG_PRECO IS NULL", emp, codigos(0), codigos(1)))
+            ' New rows: the MERGE leaves their flags NULL and keeps the entry date the terminal sent.
+            Assert.Equal(2, Contar("SELECT COUNT(*) FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO IN (@p1, @p2) AND FLG_PRECO IS NULL AND D_ENTRADA = '20240315'", emp, codigos(0), codigos(1)))
             Abrir(Programa.Aberto(Of CYRELIN.FrmReceberArtigos2)().LblConcluir)
 
             ' The articles screen lists them, their flags drawn as not set.
@@ -239,6 +239,7 @@ Public Class TerminaisTests
             Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA, TIPO_PRODUTO, CATEGORIA, SECCAO, SECCAO2, BLACKLIST, ENVIAR, FAMILIASELECT) " &
                               "VALUES (@p0, @p1, @p2, '0', '0', '1', '0', '', 1, 0)", CStr(100 + i), emp, "Família " & i)
         Next
+        Programa.Executar("UPDATE FAMILIAS SET NOMEFAMILIA = @p1, IMAGEMFAMILIA = @p2 WHERE CODEMPRESA = @p0 AND CODFAMILIA = '107'", emp, "Pão ""caseiro""", "C:\Imagens\pao.png")
         Programa.Limpar()
         Abrir(principal.BtnFamilias)
         Abrir(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)().LblEnviar)
@@ -250,6 +251,10 @@ Public Class TerminaisTests
         For i = 1 To 120
             Assert.Contains(CStr(100 + i), codigos)
         Next
+        ' A name with quotes and an image path with backslashes arrive as they are.
+        Dim texto = Pedir("GET", "/year/familias?limit=100000")
+        Assert.Contains("""descricao"": ""Pão ""caseiro""""," & vbLf, texto)
+        Assert.Contains("""img"": ""C:\Imagens\pao.png""," & vbLf, texto)
         Assert.Equal(0, Contar("SELECT COUNT(*) FROM FAMILIAS WHERE CODEMPRESA = @p0 AND (ENVIAR = 1 OR FAMILIASELECT = 1)", emp))
     End Sub
 
@@ -308,10 +313,13 @@ Public Class TerminaisTests
         Dim corpo As New StringBuilder
         For i = 1 To 210
             If corpo.Length > 0 Then corpo.Append(",")
-            corpo.Append("{""zona_fiscal"": 1, ""numero"": " & i & ", ""descricao"": ""Recebida " & i & """, ""taxa"": " & (i Mod 30) & ".5}")
+            ' The 100th rate belongs to another fiscal zone.
+            corpo.Append("{""zona_fiscal"": " & If(i = 100, 2, 1) & ", ""numero"": " & i & ", ""descricao"": ""Recebida " & i & """, ""taxa"": " & (i Mod 30) & ".5}")
         Next
         Pedir("POST", "/year/ivas", "[" & corpo.ToString() & "]")
         Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+        ' Rate 5 is already here in zone 1 and in zone 2.
+        Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA) VALUES (@p0, '1', '5', 'Antiga', 5), (@p0, '2', '5', 'Zona 2', 5)", emp)
 
         Programa.Limpar()
         Abrir(principal.BtnTaxas)
@@ -320,8 +328,9 @@ Public Class TerminaisTests
         EsperarMensagem("Taxas recebidas com sucesso!")
 
         Assert.Equal("1", Programa.Ler(Function() CYRELIN.ClsReceberZonaFiscal.ZFiscal))
-        Assert.Equal(210, Contar("SELECT COUNT(*) FROM TAXAS WHERE CODEMPRESA = @p0 AND ZONA_FISCAL = '1'", emp))
+        Assert.Equal(209, Contar("SELECT COUNT(*) FROM TAXAS WHERE CODEMPRESA = @p0 AND ZONA_FISCAL = '1'", emp))
         Assert.Equal("Recebida 205", CStr(Programa.Consultar("SELECT DESCRICAO FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '205'", emp).Rows(0)(0)))
+        Assert.Equal({"Recebida 5", "Zona 2"}, Programa.Consultar("SELECT DESCRICAO FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '5' ORDER BY ZONA_FISCAL", emp).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
     <Fact>
