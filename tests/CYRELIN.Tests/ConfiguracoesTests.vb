@@ -85,12 +85,84 @@ Public Class ConfiguracoesTests
     End Sub
 
     <Fact>
+    Public Sub PerfilAlteradoDeixaODoMesmoNomeNoutraEmpresa()
+        Dim Principal = Programa.Entrar()
+        Dim Nome = "P" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        Dim Empresa = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
+        Dim Outra = If(Empresa = "98", "97", "98")
+        Programa.Executar("INSERT INTO PERFIS (CodEmpresa, NomePerfil, Ativo, AlterarArtigos) VALUES (@p0, @p1, 1, 0)", Empresa, Nome)
+        Programa.Executar("INSERT INTO PERFIS (CodEmpresa, NomePerfil, Ativo, AlterarArtigos) VALUES (@p0, @p1, 1, 0)", Outra, Nome)
+        Try
+            Dim Perfis = AbrirPerfis(Principal)
+            Escolher(Perfis, Nome)
+            Programa.Limpar()
+            Programa.Fazer(Sub()
+                               Perfis.ChkAlterarArtigos.Checked = True
+                               Programa.Clicar(Perfis.LblGravar)
+                           End Sub)
+            Assert.Equal("Perfil alterado com sucesso!", Programa.UltimaMensagem())
+            Assert.True(CBool(Perfil(Nome).Rows.Cast(Of DataRow).Single()("AlterarArtigos")))
+            ' The other company's profile of the same name keeps its company and its rights.
+            Dim DaOutra = Programa.Consultar("SELECT * FROM PERFIS WHERE NOMEPERFIL = @p0 AND CODEMPRESA = @p1", Nome, Outra)
+            Assert.False(CBool(DaOutra.Rows.Cast(Of DataRow).Single()("AlterarArtigos")))
+        Finally
+            Programa.Executar("DELETE FROM PERFIS WHERE NOMEPERFIL = @p0", Nome)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VoltarDeixaAsConfiguracoes()
         Dim Principal = Programa.Entrar()
         Dim Perfis = AbrirPerfis(Principal)
         Programa.Fazer(Sub() Programa.Clicar(Perfis.LblCancelar))
         ' The screens dropped from PnlGlobal stay open forms, so PnlGlobal is read.
         Assert.Equal({GetType(CYRELIN.FrmOrganigramaV3)}, Programa.Ler(Function() Principal.PnlGlobal.Controls.Cast(Of Control).Select(Function(c) c.GetType()).ToArray()))
+    End Sub
+
+    ''' <summary>
+    ''' Preços (disabled in FREE, so LblConfig1 is enabled for the test only): VOLTAR asks before
+    ''' discarding only when an option was changed, not for the stored options Load ticks.
+    ''' </summary>
+    <Fact>
+    Public Sub PrecosPerguntaAoVoltarSoComAlteracoes()
+        Dim Principal = Programa.Entrar()
+        Dim Definicoes = CYRELIN.My.MySettings.Default
+        Dim Anterior = Programa.Ler(Function() Definicoes.Preco2)
+        Try
+            Programa.Fazer(Sub() Definicoes.Preco2 = True)
+            Dim AbrirPrecos = Function()
+                                  Dim Perfis = AbrirPerfis(Principal)
+                                  Programa.Fazer(Sub()
+                                                     Perfis.LblConfig1.Enabled = True
+                                                     Programa.Clicar(Perfis.LblConfig1)
+                                                 End Sub)
+                                  Return Programa.Aberto(Of CYRELIN.FrmConfigPrecos)()
+                              End Function
+            Dim Precos = AbrirPrecos()
+            Assert.True(Programa.Ler(Function() Precos.ChkPreco2.Checked))
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Precos.LblCancelar))
+            Assert.Empty(Programa.Mensagens)
+            Assert.Null(Programa.Aberto(Of CYRELIN.FrmConfigPrecos)())
+
+            ' A ticked price 3 is a change: No keeps the screen, Yes leaves it.
+            Precos = AbrirPrecos()
+            Programa.Limpar()
+            Programa.Respostas.Enqueue(DialogResult.No)
+            Programa.Fazer(Sub()
+                               Precos.ChkPreco3.Checked = True
+                               Programa.Clicar(Precos.LblCancelar)
+                           End Sub)
+            Assert.Equal({"Pretende descartar as alterações realizadas?"}, Programa.Mensagens.ToArray())
+            Assert.Same(Precos, Programa.Aberto(Of CYRELIN.FrmConfigPrecos)())
+            Programa.Fazer(Sub() Programa.Clicar(Precos.LblCancelar))
+            Assert.Null(Programa.Aberto(Of CYRELIN.FrmConfigPrecos)())
+        Finally
+            Programa.Fazer(Sub()
+                               Definicoes.Preco2 = Anterior
+                               Definicoes.Save()
+                           End Sub)
+        End Try
     End Sub
 
     <Fact>
