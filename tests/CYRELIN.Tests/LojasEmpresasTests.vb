@@ -218,6 +218,29 @@ Public Class LojasEmpresasTests
     End Sub
 
     <Fact>
+    Public Sub LojaEditadaPerguntaAntesDeMostrarOutraEGuardaAEdicaoComNao()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja', 'Porto')", Codigo)
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (2, @p0, 'Outra', 'Faro')", Codigo)
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnLojas))
+            Dim Lojas = Ecra(Of CYRELIN.FrmLojasV2)(Principal)
+            Programa.Escrever(Lojas.TxtLocalizacao, "x")
+            ' Choosing the other store asks first; "Não" keeps the edit on screen.
+            Programa.Limpar()
+            Programa.Respostas.Enqueue(DialogResult.No)
+            Programa.Fazer(Sub() Lojas.DGVLojas.CurrentCell = Lojas.DGVLojas.Rows(1).Cells("NomePosto"))
+            Assert.Equal({"Pretende descartar as alterações realizadas?"}, Programa.Mensagens.ToArray())
+            Assert.Equal("Portox", Programa.Ler(Function() Lojas.TxtLocalizacao.Text))
+        Finally
+            Programa.Respostas.Clear()
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SeccaoGravadaCarregadaNoEditorEMostradaNoOrganigrama()
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()
