@@ -81,4 +81,42 @@ Public Class EcraTests
                            End Sub)
         End Try
     End Sub
+
+    ''' <summary>The pointer resting on a control: its OnMouseHover (on the UI thread).</summary>
+    Private Shared Sub Apontar(Alvo As Control)
+        GetType(Control).GetMethod("OnMouseHover", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Alvo, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub MenuRecolhidoMostraOSubmenuDoBotaoApontado()
+        Dim Principal = Programa.Entrar()
+        ' The submenu panels PnlGlobal shows once the pointer rests on Botao.
+        Dim Submenus = Function(Botao As Control) Programa.Ler(Function()
+                                                                  Apontar(Botao)
+                                                                  Return Principal.PnlGlobal.Controls.OfType(Of Panel)().Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray()
+                                                              End Function)
+        Try
+            Programa.Fazer(Sub()
+                               Principal.BtnOutros.Visible = True
+                               Programa.Clicar(Principal.PBHome)
+                               Programa.Clicar(Principal.PBLogoTexto)
+                           End Sub)
+            Assert.Equal(60, Programa.Ler(Function() Principal.PnlEsquerdo.Width))
+            ' With the menu collapsed, the button pointed at shows its own submenu, Outros included.
+            Assert.Equal({"PnlOutrosV2"}, Submenus(Principal.BtnOutros))
+            Assert.Equal({"PnlFamiliasV2"}, Submenus(Principal.BtnFamilias))
+            ' The org chart's Adicionar Loja, pressed while a submenu is shown, leaves it usable.
+            Programa.Fazer(Sub()
+                               Apontar(Principal.BtnFamilias)
+                               Programa.Clicar(Principal.PnlGlobal.Controls.OfType(Of CYRELIN.FrmOrganigramaV3).Last().LblAddLoja)
+                           End Sub)
+            Assert.Equal({"PnlFamiliasV2"}, Submenus(Principal.BtnFamilias))
+        Finally
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Principal.PBMax)
+                               Principal.BtnOutros.Visible = False
+                               Programa.Clicar(Principal.PBHome)
+                           End Sub)
+        End Try
+    End Sub
 End Class

@@ -331,6 +331,27 @@ Public Class LojasEmpresasTests
     End Sub
 
     <Fact>
+    Public Sub LojaDoOrganigramaFechaPelaSetaEMostraOIconeDeSeccoes()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja', 'Porto')", Codigo)
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho')", Codigo)
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Try
+            Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Dim Icones = Function() Programa.Ler(Function() New Control() {Organigrama.PBCima, Organigrama.PBBaixo, Organigrama.PBDepartamentos, Organigrama.PBDepartamentosBranco}.Where(Function(c) c.Visible).Select(Function(c) c.Name).ToArray())
+            ' The store opens expanded: its up arrow closes it, its white icon adds a section.
+            Assert.Equal({"PBCima", "PBDepartamentosBranco"}, Icones())
+            Programa.Fazer(Sub() Programa.Clicar(Organigrama.PBCima))
+            Assert.Equal({"PBBaixo", "PBDepartamentos"}, Icones())
+            Programa.Fazer(Sub() Programa.Clicar(Organigrama.PBBaixo))
+            Assert.Equal({"PBCima", "PBDepartamentosBranco"}, Icones())
+        Finally
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SeccaoEliminadaEEditadaPelosIconesDoOrganigrama()
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()
