@@ -109,6 +109,16 @@ Public Class ArtigosFamiliasTests
                            End Sub)
             Assert.Equal("Indique a Família!", Programa.UltimaMensagem())
             Assert.Equal(0, Programa.Consultar("SELECT * FROM ARTIGOS WHERE CODIGO = @p0", Novo).Rows.Count)
+            ' A family code no family has is emptied on leaving its box, so the article is not saved either.
+            Dim Inexistente = CodigoLivre("FAMILIAS", "CODFAMILIA")
+            Programa.Limpar()
+            Programa.Fazer(Sub()
+                               Artigos.TxtFam.Text = Inexistente
+                               GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Artigos.TxtFam, New Object() {EventArgs.Empty})
+                               Programa.Clicar(Artigos.LblGravar)
+                           End Sub)
+            Assert.Equal({"Indique a Família!"}, Programa.Mensagens)
+            Assert.Equal(0, Programa.Consultar("SELECT * FROM ARTIGOS WHERE CODIGO = @p0", Novo).Rows.Count)
             Programa.Fazer(Sub()
                                Artigos.TxtFam.Text = Familia
                                Programa.Clicar(Artigos.LblGravar)
@@ -141,6 +151,38 @@ Public Class ArtigosFamiliasTests
         Finally
             Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", Novo, Existente)
             Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ArtigoAlteradoComIvaEUnidadeEmBrancoEPrecoSoComVirgula()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO")
+        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Num_Unidades, Unidades, Preco1, Preco2, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Sal', '1', 2, 1, 'UN', '1,00', '3,00', 0, 0)", Empresa, Artigo)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnArtigos))
+            Dim Artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            Escolher(Artigos.DGVArtigos, "Codigo", Artigo, "Designacao")
+            ' A lone comma, which the price keys let through, reads as 0 when the box is left.
+            Programa.Fazer(Sub()
+                               Artigos.TxtPreco2.Text = ","
+                               GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Artigos.TxtPreco2, New Object() {EventArgs.Empty})
+                           End Sub)
+            Assert.Equal(0.0, Programa.Ler(Function() CDbl(Artigos.TxtPreco2.Text)))
+            ' Saved with the rate and unit numbers left blank, the article gets 0 for both.
+            Programa.Fazer(Sub()
+                               Artigos.TxtIva.Text = ""
+                               Artigos.TxtUnidades.Text = ""
+                               Programa.Clicar(Artigos.LblGravar)
+                           End Sub)
+            Assert.Equal("Artigo alterado com sucesso!", Programa.UltimaMensagem())
+            Dim Linha = Programa.Consultar("SELECT N_IVA, NUM_UNIDADES, PRECO1, PRECO2 FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)
+            Assert.Equal({"0", "0"}, {CStr(Linha(0)), CStr(Linha(1))})
+            Assert.Equal({1.0, 0.0}, {CDbl(Linha(2)), CDbl(Linha(3))})
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
         End Try
     End Sub
 

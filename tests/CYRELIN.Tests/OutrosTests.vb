@@ -120,6 +120,33 @@ Public Class OutrosTests
     End Sub
 
     <Fact>
+    Public Sub ClienteComEspacoEMinusculasNoCodigoGravadoSoUmaVez()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = "C" & Sufixo()
+        Dim Clientes As CYRELIN.FrmClientes = Nothing
+        Try
+            Clientes = Abrir(Of CYRELIN.FrmClientes)(Principal, Function() Principal.LblClientes)
+            ' The same code typed three times as " c...": the first save inserts it, the others find and change it.
+            Programa.Limpar()
+            For Each Nome In {"Um", "Dois", "Tres"}
+                Programa.Fazer(Sub()
+                                   Programa.Clicar(Clientes.PBAdicionar)
+                                   Clientes.TxtCodigo.Text = " " & Codigo.ToLower()
+                                   Clientes.TxtNome.Text = Nome
+                                   Programa.Clicar(Clientes.PBGuardar)
+                               End Sub)
+            Next
+            Assert.Equal({"Cliente inserido com sucesso!", "Cliente Alterado com sucesso!", "Cliente Alterado com sucesso!"}, Programa.Mensagens.ToArray())
+            Dim Linhas = Programa.Consultar("SELECT CODIGO, NOME FROM CLIENTES WHERE CODEMPRESA = @p0 AND UPPER(LTRIM(CODIGO)) = @p1", Empresa(), Codigo).Rows
+            Assert.Equal(1, Linhas.Count)
+            Assert.Equal({Codigo, "Tres"}, {CStr(Linhas(0)(0)), CStr(Linhas(0)(1))})
+        Finally
+            Fechar(Principal, Clientes)
+            Programa.Executar("DELETE FROM CLIENTES WHERE UPPER(LTRIM(CODIGO)) = @p0", Codigo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FornecedoresAbertoDoPainelOutrosListaGravaEElimina()
         Dim Principal = Programa.Entrar()
         Dim Antigo = "F" & Sufixo(), Novo = "F" & Sufixo()
