@@ -134,6 +134,37 @@ Public Class LojasEmpresasTests
     End Sub
 
     <Fact>
+    Public Sub EmpresaAlteradaDepoisDaListaDeTamanhosPerguntaAntesDeDescartar()
+        Dim Principal = Programa.Entrar()
+        Dim Atual = EmpresaAtual(), NomeAtual = Nome(Atual), Codigo = CodigoLivre()
+        Programa.Executar("INSERT INTO EMPRESAS (CodEmpresa, NomeEmpresa, NCD, AnoAtual, TamCodArtigo, TamCodFamilia, EmpresaAtual) VALUES (@p0, @p1, '2', '2026', '5', '2', 0)",
+                          Codigo, "EMPRESA " & Codigo)
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.PBEmpresa))
+            Dim Empresas = Ecra(Of CYRELIN.FrmEmpresasV2)(Principal)
+            Programa.Fazer(Sub() Programa.Clicar(Empresas.PBLista))
+            Empresas = Ecra(Of CYRELIN.FrmEmpresasV2)(Principal)
+            Dim Linha = Function(c As String) Programa.Ler(Function() Empresas.DGVEmpresas.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("CodEmpresa").Value) = c).Cells("NomeEmpresa"))
+            Dim CelulaAtual = Linha(Atual), CelulaNova = Linha(Codigo)
+            ' The current company's row, its articles' size list opened and closed, then its name typed in.
+            Programa.Fazer(Sub() ClicarCelula(Empresas.DGVEmpresas, CelulaAtual))
+            Programa.Fazer(Sub()
+                               Programa.Clicar(Empresas.PBMostrarArt)
+                               Empresas.CmbArtigos.DroppedDown = False
+                           End Sub)
+            Programa.Escrever(Empresas.TxtDescricao, "x")
+            ' Another row asks before the change is dropped; answered No, the change stays.
+            Programa.Respostas.Enqueue(DialogResult.No)
+            Programa.Fazer(Sub() ClicarCelula(Empresas.DGVEmpresas, CelulaNova))
+            Assert.Equal("Pretende descartar as alterações realizadas?", Programa.UltimaMensagem())
+            Assert.Equal(NomeAtual & "x", Programa.Ler(Function() Empresas.TxtDescricao.Text))
+        Finally
+            Programa.Executar("DELETE FROM EMPRESAS WHERE CODEMPRESA = @p0", Codigo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EscolherEmpresaNoComboMarcaSoEssaComoAtual()
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()

@@ -143,6 +143,34 @@ Public Class TerminaisTests
     End Sub
 
     <Fact>
+    Public Sub MarcarUmaFamiliaGuardaOsTerminaisDasFamilias()
+        Dim principal = Programa.Entrar()
+        Dim emp = Empresa()
+        ' The first family is shown on terminal 7 (byte 7 holds 7); the second has no list yet.
+        Dim lista(127) As Byte
+        lista(7) = 7
+        Dim terminal7 = Convert.ToBase64String(lista), nenhum = Convert.ToBase64String(New Byte(127) {})
+        Dim familias = {ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA"), ArtigosFamiliasTests.CodigoLivre("FAMILIAS", "CODFAMILIA")}
+        Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA, BLACKLIST, ENVIAR, FAMILIASELECT) VALUES (@p0, @p1, 'Talho', @p2, 1, 0)", familias(0), emp, terminal7)
+        Programa.Executar("INSERT INTO FAMILIAS (CODFAMILIA, CODEMPRESA, NOMEFAMILIA, BLACKLIST, ENVIAR, FAMILIASELECT) VALUES (@p0, @p1, 'Peixaria', '', 1, 0)", familias(1), emp)
+        Dim listas = Function() familias.Select(Function(f) CStr(Programa.Consultar("SELECT BLACKLIST FROM FAMILIAS WHERE CODEMPRESA = @p0 AND CODFAMILIA = @p1", emp, f).Rows(0)(0))).ToArray()
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnFamilias)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmFamiliasV3)().LblEnviar)
+            Dim ecra = Programa.Aberto(Of CYRELIN.FrmEnviarFamilias)()
+            ' Ticking either family keeps the first one's terminal; the second goes out with an empty list.
+            For Each f In {familias(1), familias(0)}
+                ClicarCelula(ecra.DGVFamilias, Linha(ecra.DGVFamilias, "CodFamilia", f), "FAMILIASELECT")
+                Assert.Equal({terminal7, nenhum}, listas())
+            Next
+            Programa.Fazer(Sub() Programa.Clicar(ecra.LblVoltar))
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", familias(0), familias(1))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EnviarArtigosMarcaDetalhesEPrecosDeUmArtigoEGuardaALista()
         Dim principal = Programa.Entrar()
         Dim emp = Empresa()
@@ -179,6 +207,36 @@ Public Class TerminaisTests
         Finally
             Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", artigos(0), artigos(1))
             Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", familias(0), familias(1))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SemArtigosEditadosOPrecoMarcaTodosOsArtigosDaEmpresa()
+        Dim principal = Programa.Entrar()
+        Dim emp = Empresa()
+        ' No article of the company edited: the screen shows them all, in two families here.
+        Programa.Executar("UPDATE ARTIGOS SET ENVIAR = 0, SELECTEDDET = 0, FLG_PRECO = 0, SELECTEDPR = 0 WHERE CODEMPRESA = @p0", emp)
+        Dim artigos = {ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO"), ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")}
+        For Each a In artigos
+            Programa.Executar("INSERT INTO ARTIGOS (CODIGO, CODEMPRESA, DESIGNACAO, FAMILIA, PRECO1, ENVIAR, SELECTEDDET, FLG_PRECO, SELECTEDPR) VALUES (@p0, @p1, @p2, @p0, 1.5, 0, 0, 0, 0)",
+                              a, emp, "Preco " & a)
+        Next
+        Dim marcados = Function() Contar("SELECT COUNT(*) FROM ARTIGOS WHERE CODEMPRESA = @p0 AND CODIGO IN (@p1, @p2) AND SELECTEDPR = 1", emp, artigos(0), artigos(1))
+        Try
+            Programa.Limpar()
+            Abrir(principal.BtnArtigos)
+            Abrir(Programa.Aberto(Of CYRELIN.FrmArtigosV2)().LblEnviar)
+            Dim ecra = Programa.Aberto(Of CYRELIN.FrmEnviarArtigos)()
+            ' The price tick, on opening and again after EDITADOS (which falls back to the full list), marks every article.
+            For Each Editados In {False, True}
+                Programa.Executar("UPDATE ARTIGOS SET SELECTEDPR = 0 WHERE CODEMPRESA = @p0", emp)
+                If Editados Then Programa.Fazer(Sub() Programa.Clicar(ecra.LblEditados))
+                Programa.Fazer(Sub() Programa.Clicar(ecra.PBChkPrGrey))
+                Assert.Equal(2, marcados())
+            Next
+            Programa.Fazer(Sub() Programa.Clicar(ecra.LblVoltar))
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", artigos(0), artigos(1))
         End Try
     End Sub
 
