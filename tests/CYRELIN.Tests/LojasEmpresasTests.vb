@@ -169,12 +169,16 @@ Public Class LojasEmpresasTests
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()
         Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Dim Organigrama As CYRELIN.FrmOrganigramaV3 = Nothing
         Try
             Assert.Equal({Codigo}, Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS WHERE EMPRESAATUAL = 1").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
-            Assert.NotNull(Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal))
+            Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Assert.NotNull(Organigrama)
         Finally
             Restaurar(Principal, Anterior, Codigo)
         End Try
+        ' The chart the combo replaced is released, so its tooltip timer stops ticking.
+        Assert.True(Programa.Ler(Function() Organigrama.IsDisposed))
         Assert.Equal({Anterior}, Programa.Consultar("SELECT CODEMPRESA FROM EMPRESAS WHERE EMPRESAATUAL = 1").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
