@@ -138,21 +138,9 @@ Partial Public Class FrmImportarArtigos
                     fs.Close()
                     fs.Dispose()
                     fs = Nothing
-                Catch ex As IOException
-                    ' A locked file puts the window back in its pre-load state: grid and import
-                    ' buttons hidden, load label white again.
-                    PBImportarNormal.Visible = False
-                    PBImportar.Visible = False
-                    LblImportar.Visible = False
-                    PnlMeio.Visible = False
-                    DGVArtigos.Visible = False
-                    ClsCores.CorFundo_Branco(LblCarregarFicheiro)
-                    ClsCores.CorTextos_Preto(LblCarregarFicheiro)
-                    RSCarregarFicheiro.Visible = False
-                    MsgBox(ClsIdioma.Traducoes("O ficheiro indicado encontra-se aberto por outro processo") + "!", vbInformation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
-                    Me.Cursor = Cursors.Default
-                    Exit Sub
                 Catch ex As Exception
+                    ' A locked file, or one that cannot be opened, puts the window back in its pre-load
+                    ' state: grid and import buttons hidden, load label white again.
                     PBImportarNormal.Visible = False
                     PBImportar.Visible = False
                     LblImportar.Visible = False
@@ -161,7 +149,11 @@ Partial Public Class FrmImportarArtigos
                     ClsCores.CorFundo_Branco(LblCarregarFicheiro)
                     ClsCores.CorTextos_Preto(LblCarregarFicheiro)
                     RSCarregarFicheiro.Visible = False
-                    MsgBox(ex.Message, vbExclamation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
+                    If TypeOf ex Is IOException Then
+                        MsgBox(ClsIdioma.Traducoes("O ficheiro indicado encontra-se aberto por outro processo") + "!", vbInformation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
+                    Else
+                        MsgBox(ex.Message, vbExclamation + vbOKOnly, ClsIdioma.Traducoes("INFORMAÇÃO"))
+                    End If
                     Me.Cursor = Cursors.Default
                     Exit Sub
                 End Try

@@ -51,17 +51,14 @@ Partial Public Class FrmPrincipalV2
         ' element, so the removal loop is skipped.
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
-                ' Find searches nested children too, but IndexOfKey acts only on direct children
-                ' of PnlGlobal. When two children share a name, each removal takes out the
+                ' Find searches nested children too, but RemoveByKey acts only on direct children
+                ' of PnlGlobal. When two children share a name, each RemoveByKey takes out the
                 ' first match, and the name appears twice in the array, so both are removed.
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
-                    If idx >= 0 Then
-                        Dim ctl As Control = PnlGlobal.Controls(idx)
-                        PnlGlobal.Controls.RemoveAt(idx)
-                        ' An import screen is kept: its automatic import runs on after it leaves the panel.
-                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
-                    End If
+                    Dim ctl As Control = PnlGlobal.Controls(formcontrols(j))
+                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    ' An import screen is kept: its automatic import runs on after it leaves the panel.
+                    If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
                 End If
             Next
         End If
@@ -147,12 +144,9 @@ Partial Public Class FrmPrincipalV2
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
-                    If idx >= 0 Then
-                        Dim ctl As Control = PnlGlobal.Controls(idx)
-                        PnlGlobal.Controls.RemoveAt(idx)
-                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
-                    End If
+                    Dim ctl As Control = PnlGlobal.Controls(formcontrols(j))
+                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
                 End If
             Next
         End If
@@ -392,12 +386,9 @@ Partial Public Class FrmPrincipalV2
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
-                    If idx >= 0 Then
-                        Dim ctl As Control = PnlGlobal.Controls(idx)
-                        PnlGlobal.Controls.RemoveAt(idx)
-                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
-                    End If
+                    Dim ctl As Control = PnlGlobal.Controls(formcontrols(j))
+                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
                 End If
             Next
         End If
@@ -458,12 +449,9 @@ Partial Public Class FrmPrincipalV2
         If i > 0 Then
             For j As Integer = LBound(formcontrols) To UBound(formcontrols)
                 If PnlGlobal.Controls.Find(formcontrols(j), True).Length > 0 Then
-                    Dim idx As Integer = PnlGlobal.Controls.IndexOfKey(formcontrols(j))
-                    If idx >= 0 Then
-                        Dim ctl As Control = PnlGlobal.Controls(idx)
-                        PnlGlobal.Controls.RemoveAt(idx)
-                        If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
-                    End If
+                    Dim ctl As Control = PnlGlobal.Controls(formcontrols(j))
+                    PnlGlobal.Controls.RemoveByKey(formcontrols(j))
+                    If TypeOf ctl Is Form AndAlso Not TypeOf ctl Is FrmImportarArtigos Then ctl.Dispose()
                 End If
             Next
         End If
