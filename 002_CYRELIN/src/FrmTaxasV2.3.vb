@@ -49,6 +49,12 @@ Partial Public Class FrmTaxasV2
                     Exit Sub
                 Else
                     If TxtCodigo.Text.Trim <> "" Then
+                        Dim CodigoNumerico As Integer
+                        If Integer.TryParse(Trim(TxtCodigo.Text), CodigoNumerico) = False Then
+                            MsgBox(Traducoes("O Código indicado tem de ser numérico") + "!", vbInformation, Traducoes("INFORMAÇÃO"))
+                            TxtCodigo.Focus()
+                            Exit Sub
+                        End If
                         ' SqlClient accepts parameter names without the @ prefix, so "Numero"
                         ' binds to @Numero. The insert stores the code trimmed but not uppercased.
                         cmdINSERT.Parameters.Add("Numero", SqlDbType.VarChar).Value = Trim(TxtCodigo.Text)
@@ -115,10 +121,13 @@ Partial Public Class FrmTaxasV2
                 '-- Já envia para todos os servidores -----
 
                 ConecaoPreco.Open()
-                cmdINSERT.ExecuteNonQuery()
-                ConecaoPreco.Close()
-                ' This connection is not used again in this branch after the insert.
-                ConecaoPreco.Dispose()
+                Try
+                    cmdINSERT.ExecuteNonQuery()
+                Finally
+                    ConecaoPreco.Close()
+                    ' This connection is not used again in this branch after the insert.
+                    ConecaoPreco.Dispose()
+                End Try
 
 
                 '------------------ CARREGA NO GRIDVIEW ----------------------------
@@ -127,8 +136,8 @@ Partial Public Class FrmTaxasV2
                 Dim tab_name As String = "TAXAS"
                 Dim strConnString As String = StrQueryLig
                 ' Cast(NUMERO AS INT) sorts codes by number, so "10" comes after "9". It also
-                ' means every stored code for this company must convert to an integer, or the
-                ' reload fails once the data is already written.
+                ' means every stored code for this company must convert to an integer, which is
+                ' why a code that does not is refused before the insert.
                 Dim strsql As String = "SELECT NUMERO, DESCRICAO FROM " & tab_name & " WITH (NOLOCK) WHERE CODEMPRESA = @CodEmpresa ORDER BY Cast(NUMERO AS INT)"
 
                 Dim conns As New SqlConnection(strConnString)
@@ -196,6 +205,9 @@ Partial Public Class FrmTaxasV2
                 EditAllIn()
 
                 DGVTaxas.ClearSelection()
+                For i As Integer = 0 To (DGVTaxas.Rows.Count - 1)
+                    If DGVTaxas.Rows(i).Cells("Numero").Value.ToString() = cmdINSERT.Parameters("Numero").Value.ToString() Then NRows = i
+                Next
                 DGVTaxas.Rows(NRows).Selected = True
                 Dim dgvRow As DataGridViewRow = DGVTaxas.Rows(NRows)
 
@@ -300,9 +312,12 @@ Partial Public Class FrmTaxasV2
 
 
             ConecaoPreco.Open()
-            cmdUP.ExecuteNonQuery()
-            ConecaoPreco.Close()
-            ConecaoPreco.Dispose()
+            Try
+                cmdUP.ExecuteNonQuery()
+            Finally
+                ConecaoPreco.Close()
+                ConecaoPreco.Dispose()
+            End Try
 
 
             ' The index is taken before DataSource is replaced, because the reload resets the
@@ -562,6 +577,8 @@ Partial Public Class FrmTaxasV2
             CorTextos_Branco(LblTaxasEsq)
             CorTextos_CinzaEscuro(LblIndicacao)
             '-------------------------------------------------------------
+            conn.Close()
+            conn.Dispose()
             MsgBox(Traducoes("Não existem registos para eliminar!"), vbInformation, Traducoes("INFORMAÇÃO"))
 
         End If
