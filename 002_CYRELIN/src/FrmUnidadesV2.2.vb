@@ -4,6 +4,7 @@ Partial Public Class FrmUnidadesV2
     Private WithEvents Panel2 As Panel
     Public WithEvents PBAllEmpresas As PictureBox
     Public WithEvents PictureBox1 As PictureBox
+    Private NFont As Font
 
     Private Sub FrmUnidadesV2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -66,21 +67,24 @@ Partial Public Class FrmUnidadesV2
         Dim strSelect As String = "SELECT NUMERO, DESCRICAO FROM " & nometabela & " WITH (NOLOCK) WHERE CODEMPRESA = @CODEMPRESA ORDER BY Cast(NUMERO AS INT)"
 
         Dim sqlConn As System.Data.SqlClient.SqlConnection = New System.Data.SqlClient.SqlConnection(strLig)
-        sqlConn.Open()
-        Dim sqlCmd As System.Data.SqlClient.SqlCommand = New System.Data.SqlClient.SqlCommand(strSelect, sqlConn)
-        ' Only units of the current company are listed. The company code is sent as a parameter,
-        ' and only the fixed table name is concatenated into the query.
-        sqlCmd.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-        Dim sdAdapter As System.Data.SqlClient.SqlDataAdapter = New System.Data.SqlClient.SqlDataAdapter(sqlCmd)
-        Dim sqlBuilder As SqlClient.SqlCommandBuilder = New System.Data.SqlClient.SqlCommandBuilder(sdAdapter)
         Dim dSet As DataSet = New DataSet()
-        sdAdapter.Fill(dSet, nometabela)
-        Dim dTable As DataTable = dSet.Tables(nometabela)
+        Try
+            sqlConn.Open()
+            Dim sqlCmd As System.Data.SqlClient.SqlCommand = New System.Data.SqlClient.SqlCommand(strSelect, sqlConn)
+            ' Only units of the current company are listed. The company code is sent as a parameter,
+            ' and only the fixed table name is concatenated into the query.
+            sqlCmd.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
+            Dim sdAdapter As System.Data.SqlClient.SqlDataAdapter = New System.Data.SqlClient.SqlDataAdapter(sqlCmd)
+            Dim sqlBuilder As SqlClient.SqlCommandBuilder = New System.Data.SqlClient.SqlCommandBuilder(sdAdapter)
+            sdAdapter.Fill(dSet, nometabela)
+            Dim dTable As DataTable = dSet.Tables(nometabela)
 
-        ' Fill has already copied the rows into dSet, so the grid stays bound to that in-memory
-        ' table after the connection is closed.
-        sqlConn.Close()
-        sqlConn.Dispose()
+            ' Fill has already copied the rows into dSet, so the grid stays bound to that in-memory
+            ' table after the connection is closed.
+        Finally
+            sqlConn.Close()
+            sqlConn.Dispose()
+        End Try
 
         DGVUnidades.DataSource = dSet.Tables(nometabela)
         DGVUnidades.ReadOnly = True
@@ -145,7 +149,7 @@ Partial Public Class FrmUnidadesV2
         Count = DGVUnidades.Rows.Count
         LblContador.Text = ClsIdioma.Traducoes("Total") + " " + ClsIdioma.Traducoes("de") + " " & Count & " " & ClsIdioma.Traducoes("Unidades")
 
-        Dim NFont As New Font(DGVUnidades.Font, FontStyle.Bold)
+        If NFont Is Nothing Then NFont = New Font(DGVUnidades.Font, FontStyle.Bold)
 
         ' The bold font and the icon swap apply only to cells of selected rows. Other rows keep
         ' the style the grid gives them.
@@ -161,8 +165,6 @@ Partial Public Class FrmUnidadesV2
                     e.Value = My.Resources.eliminar_10x10_Grey
                 End If
             End If
-        Else
-            NFont = New Font(DGVUnidades.Font, FontStyle.Bold)
         End If
 
     End Sub

@@ -95,10 +95,13 @@ Partial Public Class FrmUnidadesV2
             SDAUnidades = New SqlClient.SqlDataAdapter(SqlUnidades)
             SCBUnidades = New SqlClient.SqlCommandBuilder(SDAUnidades)
             DSUnidades = New DataSet
-            SDAUnidades.Fill(DSUnidades, SQLTabela)
-            DTUnidades = DSUnidades.Tables(SQLTabela)
-            SqlConUnidades.Close()
-            SqlConUnidades.Dispose()
+            Try
+                SDAUnidades.Fill(DSUnidades, SQLTabela)
+                DTUnidades = DSUnidades.Tables(SQLTabela)
+            Finally
+                SqlConUnidades.Close()
+                SqlConUnidades.Dispose()
+            End Try
             DGVUnidades.DataSource = DSUnidades.Tables(SQLTabela)
             DGVUnidades.ReadOnly = True
             DGVUnidades.SelectionMode = DataGridViewSelectionMode.FullRowSelect
@@ -269,10 +272,13 @@ Partial Public Class FrmUnidadesV2
             SDAUnidades = New SqlClient.SqlDataAdapter(SqlUnidades)
             SCBUnidades = New SqlClient.SqlCommandBuilder(SDAUnidades)
             DSUnidades = New DataSet
-            SDAUnidades.Fill(DSUnidades, SQLTabela)
-            DTUnidades = DSUnidades.Tables(SQLTabela)
-            SqlConUnidades.Close()
-            SqlConUnidades.Dispose()
+            Try
+                SDAUnidades.Fill(DSUnidades, SQLTabela)
+                DTUnidades = DSUnidades.Tables(SQLTabela)
+            Finally
+                SqlConUnidades.Close()
+                SqlConUnidades.Dispose()
+            End Try
 
             DGVUnidades.DataSource = DSUnidades.Tables(SQLTabela)
             DGVUnidades.ReadOnly = True
@@ -455,11 +461,14 @@ Partial Public Class FrmUnidadesV2
             SDA = New SqlClient.SqlDataAdapter(Sqlcom)
             SCB = New SqlClient.SqlCommandBuilder(SDA)
             DS = New DataSet
-            SDA.Fill(DS, SQLTabela)
+            Try
+                SDA.Fill(DS, SQLTabela)
 
-            DT = DS.Tables(SQLTabela)
-            SqlCon.Close()
-            SqlCon.Dispose()
+                DT = DS.Tables(SQLTabela)
+            Finally
+                SqlCon.Close()
+                SqlCon.Dispose()
+            End Try
 
             DGVUnidades.DataSource = DS.Tables(SQLTabela)
             DGVUnidades.ReadOnly = True

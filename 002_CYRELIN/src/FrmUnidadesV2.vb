@@ -89,6 +89,7 @@ Partial Public Class FrmUnidadesV2
             ' This runs in Finally so the base form still releases its window handle and child
             ' controls even if disposing the component list throws.
             MyBase.Dispose(disposing)
+            If disposing AndAlso NFont IsNot Nothing Then NFont.Dispose()
         End Try
     End Sub
 
