@@ -60,7 +60,7 @@ Partial Public Class FrmVisualizacao
             Else
                 ' The placeholder passed as the term lists every register of the current company
                 ' without a LIKE filter.
-                If TxtProcurarSeccoes.Text <> Traducoes("Pesquisar") And ValoraProcurar = Traducoes("Pesquisar") Then
+                If ValoraProcurar = Traducoes("Pesquisar") Then
                     sqlquery = "SELECT CASH_DESC, Servidor, Cash_id FROM CAIXAIP WITH(NOLOCK) WHERE CODEMPRESA = @CodEmpresa"
                     PBApagarPesquisa.Visible = False
                 Else
@@ -343,9 +343,9 @@ Partial Public Class FrmVisualizacao
         If ControloGrid = "1" Then
             value = DGVTerminais1.SelectedCells(8).Value
         Else
-            ' From here to the end of the method every failing statement is skipped, including the
-            ' database calls below.
-            On Error Resume Next
+            ' From here to the end of the method any failing statement, including the database
+            ' calls below, stops the method and the error is shown.
+            On Error GoTo L1
             value = DGVTerminais2.SelectedCells(8).Value
         End If
         Dim comando As SqlCommand
@@ -408,8 +408,9 @@ Partial Public Class FrmVisualizacao
         myConnectionBlack = New SqlConnection(StrQueryLig)
 
         ' Every family of the company gets this fixed blacklist literal and is marked for sending
-        ' again.
-        comandoBlack = New SqlCommand("UPDATE FAMILIAS SET Blacklist = 'AAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA=' ,Enviar = 1 WHERE CodEmpresa = @CodEmpresa", myConnectionBlack)
+        ' again. The terminal's slot POSTOSSENDn (n 1 to 10) is cleared, as turning one family off
+        ' clears it, so later rebuilds of a family's list leave this terminal off.
+        comandoBlack = New SqlCommand("UPDATE FAMILIAS SET Blacklist = 'AAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA=' ,Enviar = 1" & If(Val(value) >= 1 And Val(value) <= 10, " ,POSTOSSEND" & Val(value) & " = ''", "") & " WHERE CodEmpresa = @CodEmpresa", myConnectionBlack)
         comandoBlack.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
         myConnectionBlack.Open()
 
@@ -417,12 +418,19 @@ Partial Public Class FrmVisualizacao
         myConnectionBlack.Close()
         myConnectionBlack.Dispose()
         ControloGrid = ""
+        Exit Sub
+L1:
+        If myConnection IsNot Nothing Then myConnection.Dispose()
+        If sqlCnn IsNot Nothing Then sqlCnn.Dispose()
+        If myConnectionBlack IsNot Nothing Then myConnectionBlack.Dispose()
+        MsgBox(Traducoes("Erro ao aceder à base de dados") & "!" & vbNewLine & Err.Description, vbExclamation, Traducoes("INFORMAÇÃO"))
+        ControloGrid = ""
     End Sub
 
 
     Private Sub DGVTerminais2_MouseClick(sender As Object, e As MouseEventArgs) Handles DGVTerminais2.MouseClick
-        ' Any error skips only the failing statement. With no row selected, for example, the
-        ' following statements still run.
+        ' Any error is shown and the remaining loading is skipped. A click with no row selected
+        ' (the empty grid, its header) selects no terminal and leaves the families list empty.
         On Error GoTo L0
         PBChkVerF.Visible = False
 
@@ -449,7 +457,7 @@ Partial Public Class FrmVisualizacao
         sqlCnn.Open()
         sqlCmd = New SqlCommand(StrSqlQuery, sqlCnn)
         sqlCmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        sqlCmd.Parameters.AddWithValue("@CodPosto", DGVTerminais2.SelectedCells(8).Value)
+        sqlCmd.Parameters.AddWithValue("@CodPosto", If(DGVTerminais2.SelectedCells.Count > 8, DGVTerminais2.SelectedCells(8).Value, DBNull.Value))
         sqlDa = New SqlDataAdapter(sqlCmd)
         sqlCmdBuilder = New SqlCommandBuilder(sqlDa)
         sqlDs = New DataSet
@@ -473,13 +481,15 @@ Partial Public Class FrmVisualizacao
             ChkTodas.Visible = False
             LblTodas.Visible = False
         End If
+L1:
         Timer1.Enabled = False
         T1 = ""
         ' Exit Sub keeps normal flow from reaching L0, because Resume with no active error raises
         ' an error of its own.
         Exit Sub
 L0:
-        Resume Next
+        MsgBox(Traducoes("Erro ao aceder à base de dados") & "!" & vbNewLine & Err.Description, vbExclamation, Traducoes("INFORMAÇÃO"))
+        Resume L1
     End Sub
 
     ''' <summary>
