@@ -29,38 +29,38 @@ Partial Public Class FrmVisualizacao
             ' error from here on jumps to MErroNEmpresa, which ends the handler with no message
             ' and keeps any UPDATE that already ran.
             On Error GoTo MErroNEmpresa
-            Dim EnviarQuerySend1 As String = "SELECT * FROM FAMILIAPOSTO WITH(NOLOCK) WHERE CODEMPRESA = @CODEMPRESA" &
-            " AND CODPOSTO = @CODPOSTO" &
-            " AND CODFAMILIA = @CODFAMILIA"
+            Using EnviarConnectionSend1
+                Dim EnviarQuerySend1 As String = "SELECT * FROM FAMILIAPOSTO WITH(NOLOCK) WHERE CODEMPRESA = @CODEMPRESA" &
+                " AND CODPOSTO = @CODPOSTO" &
+                " AND CODFAMILIA = @CODFAMILIA"
 
-            Dim EnviarCommandSend1 As New SqlCommand(EnviarQuerySend1, EnviarConnectionSend1)
-            EnviarCommandSend1.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-            ' SelectedCells is indexed by position in the selection, not by column. Index 8 lands
-            ' on the terminal code (Posto) only when a whole row of DGVTerminais1 is selected. The
-            ' family code is read from the entered row's CodFamilia cell.
-            EnviarCommandSend1.Parameters.AddWithValue("@CODPOSTO", Me.DGVTerminais1.SelectedCells(8).Value)
-            EnviarCommandSend1.Parameters.AddWithValue("@CODFAMILIA", Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value)
-            Dim EnviarReaderSend1 As SqlDataReader = EnviarCommandSend1.ExecuteReader
-            ' With no matching row, or with NULL columns, the locals keep their defaults: the flag
-            ' stays False and the codes stay Nothing, so the handler takes the turn-on branch.
-            If EnviarReaderSend1.HasRows Then
-                EnviarReaderSend1.Read()
-                StrCodPostoSend1 = EnviarReaderSend1("codposto")
-                If IsDBNull(EnviarReaderSend1("codfamilia")) = False Then
-                    StrCodigoFamiliaReaderSend1 = EnviarReaderSend1("codfamilia")
+                Dim EnviarCommandSend1 As New SqlCommand(EnviarQuerySend1, EnviarConnectionSend1)
+                EnviarCommandSend1.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
+                ' SelectedCells is indexed by position in the selection, not by column. Index 8 lands
+                ' on the terminal code (Posto) only when a whole row of DGVTerminais1 is selected. The
+                ' family code is read from the entered row's CodFamilia cell.
+                EnviarCommandSend1.Parameters.AddWithValue("@CODPOSTO", Me.DGVTerminais1.SelectedCells(8).Value)
+                EnviarCommandSend1.Parameters.AddWithValue("@CODFAMILIA", Me.DGVFamiliasPosto.Rows(e.RowIndex).Cells("CodFamilia").Value)
+                Dim EnviarReaderSend1 As SqlDataReader = EnviarCommandSend1.ExecuteReader
+                ' With no matching row, or with NULL columns, the locals keep their defaults: the flag
+                ' stays False and the codes stay Nothing, so the handler takes the turn-on branch.
+                If EnviarReaderSend1.HasRows Then
+                    EnviarReaderSend1.Read()
+                    StrCodPostoSend1 = EnviarReaderSend1("codposto")
+                    If IsDBNull(EnviarReaderSend1("codfamilia")) = False Then
+                        StrCodigoFamiliaReaderSend1 = EnviarReaderSend1("codfamilia")
+                    End If
+                    If IsDBNull(EnviarReaderSend1("nomefamilia")) = False Then
+                        StrNomeFamiliaReaderSend1 = EnviarReaderSend1("nomefamilia")
+                    End If
+                    If IsDBNull(EnviarReaderSend1("enviar")) = False Then
+                        BolEnviarSend1 = EnviarReaderSend1("enviar")
+                    End If
                 End If
-                If IsDBNull(EnviarReaderSend1("nomefamilia")) = False Then
-                    StrNomeFamiliaReaderSend1 = EnviarReaderSend1("nomefamilia")
-                End If
-                If IsDBNull(EnviarReaderSend1("enviar")) = False Then
-                    BolEnviarSend1 = EnviarReaderSend1("enviar")
-                End If
-            End If
 
-            ' The needed values are already copied into locals, because closing the connection
-            ' also closes the reader still open on it.
-            EnviarConnectionSend1.Close()
-            EnviarConnectionSend1.Dispose()
+                ' The needed values are already copied into locals, because End Using closes the
+                ' connection, and with it the reader still open on it.
+            End Using
 
             ' False, including a NULL flag or a missing row, turns sending on; True turns it off.
             If BolEnviarSend1 = False Then
@@ -114,22 +114,21 @@ Partial Public Class FrmVisualizacao
                                                        " = 1 " &
                                                        "WHERE CODPOSTO = @CODPOSTO" &
                                                        " AND CODFAMILIA = @CODFAMILIA" &
-                                                       " AND NOMEFAMILIA = @NOMEFAMILIA" &
+                                                       " AND ISNULL(NOMEFAMILIA, '') = @NOMEFAMILIA" &
                                                        " AND CODEMPRESA = @CODEMPRESA", SendConnectionSend1)
                 SendCommandSend1.Parameters.AddWithValue("@CODPOSTO", StrCodPostoSend1)
                 SendCommandSend1.Parameters.AddWithValue("@CODFAMILIA", StrCodigoFamiliaReaderSend1)
-                ' A NULL family name is sent as an empty string, which matches only rows whose
-                ' NOMEFAMILIA is '' and never rows where it is NULL.
+                ' A NULL family name is sent as an empty string, and the WHERE clause reads a
+                ' NULL NOMEFAMILIA as '' so that row still matches.
                 SendCommandSend1.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSend1.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-                SendConnectionSend1.Open()
-                SendCommandSend1.ExecuteNonQuery()
+                Using SendConnectionSend1
+                    SendConnectionSend1.Open()
+                    SendCommandSend1.ExecuteNonQuery()
+                End Using
                 ' This row is committed on its own connection with no transaction around it. If a
                 ' later step fails, FAMILIAPOSTO keeps the new flag while FAMILIAS keeps its old
                 ' values.
-                SendConnectionSend1.Close()
-
-                SendConnectionSend1.Dispose()
 
                 'BLACKLIST POSTO
                 Dim EnviarBlacklistPostoSend1(127) As Integer
@@ -497,7 +496,7 @@ Partial Public Class FrmVisualizacao
                                                        "BLACKLIST = @BLACKLIST" & " , " &
                                                        "SENDP" & Me.DGVTerminais1.SelectedCells(8).Value & " = 1 " &
                                                        "WHERE CODFAMILIA = @CODFAMILIA" &
-                                                       " AND NOMEFAMILIA = @NOMEFAMILIA" & " " &
+                                                       " AND ISNULL(NOMEFAMILIA, '') = @NOMEFAMILIA" & " " &
                                                        "AND CODEMPRESA = @CODEMPRESA", SendConnectionSend1Posto)
                 SendCommandSend1Posto.Parameters.AddWithValue("@VALORPOSTO", Me.DGVTerminais1.SelectedCells(8).Value)
                 SendCommandSend1Posto.Parameters.AddWithValue("@BLACKLIST", StrBlackListEnviarSend1)
@@ -505,10 +504,10 @@ Partial Public Class FrmVisualizacao
                 SendCommandSend1Posto.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSend1Posto.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
 
-                SendConnectionSend1Posto.Open()
-                SendCommandSend1Posto.ExecuteNonQuery()
-                SendConnectionSend1Posto.Close()
-                SendConnectionSend1Posto.Dispose()
+                Using SendConnectionSend1Posto
+                    SendConnectionSend1Posto.Open()
+                    SendCommandSend1Posto.ExecuteNonQuery()
+                End Using
 
                 NFazDelete = True
 
@@ -528,17 +527,17 @@ Partial Public Class FrmVisualizacao
                                                        "WHERE CODPOSTO = @CODPOSTO" &
                                                        " " &
                                                        "And CODFAMILIA = @CODFAMILIA" &
-                                                       " And NOMEFAMILIA = @NOMEFAMILIA" & " " &
+                                                       " And ISNULL(NOMEFAMILIA, '') = @NOMEFAMILIA" & " " &
                                                        "AND CODEMPRESA = @CODEMPRESA", SendConnectionSend1SemPosto)
                 SendCommandSend1SemPosto.Parameters.AddWithValue("@CODPOSTO", StrCodPostoSend1)
                 SendCommandSend1SemPosto.Parameters.AddWithValue("@CODFAMILIA", StrCodigoFamiliaReaderSend1)
                 SendCommandSend1SemPosto.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSend1SemPosto.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
 
-                SendConnectionSend1SemPosto.Open()
-                SendCommandSend1SemPosto.ExecuteNonQuery()
-                SendConnectionSend1SemPosto.Close()
-                SendConnectionSend1SemPosto.Dispose()
+                Using SendConnectionSend1SemPosto
+                    SendConnectionSend1SemPosto.Open()
+                    SendCommandSend1SemPosto.ExecuteNonQuery()
+                End Using
 
                 'FAMILIAS
 
@@ -773,8 +772,8 @@ Partial Public Class FrmVisualizacao
                 Dim StrBlackListEnviarSemPosto As String = System.Convert.ToBase64String(BLBytesEnviarSendSemPosto)
 
                 Dim SendConnectionSendSemPosto As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-                ' ENVIAR is cleared and the list is replaced. POSTOSSENDn is written with the
-                ' terminal code, the same value the turn-on branch writes, and SENDPn is not
+                ' ENVIAR is cleared and the list is replaced. POSTOSSENDn is cleared to an empty
+                ' string, as in FAMILIAPOSTO, so the slot loops read it as off; SENDPn is not
                 ' touched here.
                 Dim SendCommandSendSemPosto As New SqlCommand("UPDATE FAMILIAS " &
                                                        "SET ENVIAR = 0 , " &
@@ -783,17 +782,17 @@ Partial Public Class FrmVisualizacao
                                                     " , " &
                                                         "BLACKLIST = @BLACKLIST" &
                                                        " " & "WHERE CODFAMILIA = @CODFAMILIA" &
-                                                       " AND NOMEFAMILIA = @NOMEFAMILIA" & " " &
+                                                       " AND ISNULL(NOMEFAMILIA, '') = @NOMEFAMILIA" & " " &
                                                        "AND CODEMPRESA = @CODEMPRESA", SendConnectionSendSemPosto)
-                SendCommandSendSemPosto.Parameters.AddWithValue("@VALORPOSTO", Me.DGVTerminais1.SelectedCells(8).Value)
+                SendCommandSendSemPosto.Parameters.AddWithValue("@VALORPOSTO", "")
                 SendCommandSendSemPosto.Parameters.AddWithValue("@BLACKLIST", StrBlackListEnviarSemPosto)
                 SendCommandSendSemPosto.Parameters.AddWithValue("@CODFAMILIA", StrCodigoFamiliaReaderSend1)
                 SendCommandSendSemPosto.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSendSemPosto.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-                SendConnectionSendSemPosto.Open()
-                SendCommandSendSemPosto.ExecuteNonQuery()
-                SendConnectionSendSemPosto.Close()
-                SendConnectionSendSemPosto.Dispose()
+                Using SendConnectionSendSemPosto
+                    SendConnectionSendSemPosto.Open()
+                    SendCommandSendSemPosto.ExecuteNonQuery()
+                End Using
 
                 NFazDelete = True
 
