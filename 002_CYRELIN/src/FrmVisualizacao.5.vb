@@ -4,8 +4,7 @@ Partial Public Class FrmVisualizacao
     Inherits System.Windows.Forms.Form
 
     Private Sub DGVTerminais1_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DGVTerminais1.CellMouseClick
-        ' Any failing statement is skipped and the next one runs, so later steps such as binding
-        ' the grid and resetting the search box still happen after a failed open, query or fill.
+        ' Any failing statement stops the load, stops the timer and reports the error to the user.
         On Error GoTo Erro
 
         PBChkVerF.Visible = False
@@ -31,9 +30,9 @@ Partial Public Class FrmVisualizacao
         _Ligacao.Open()
         _Comando = New SqlCommand(CmdQ, _Ligacao)
         _Comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        ' The terminal code is read from the ninth selected cell, so at least nine cells must be
-        ' selected.
-        _Comando.Parameters.AddWithValue("@CodPosto", DGVTerminais1.SelectedCells(8).Value)
+        ' The terminal code is read from the ninth selected cell. With no terminal selected (an
+        ' empty grid, as the timer finds it) no terminal matches and the list is left empty.
+        _Comando.Parameters.AddWithValue("@CodPosto", If(DGVTerminais1.SelectedCells.Count > 8, DGVTerminais1.SelectedCells(8).Value, DBNull.Value))
         _Dta = New SqlDataAdapter(_Comando)
         _BLTravarTabela = New SqlCommandBuilder(_Dta)
         _DtsObterFamilias = New DataSet()
@@ -42,6 +41,9 @@ Partial Public Class FrmVisualizacao
         _Ligacao.Close()
         _Ligacao.Dispose()
 
+        ' The placeholder counts as "no search" in FilterDataF. Setting it raises TextChanged only
+        ' when the text actually changes.
+        TxtProcurarFamilias.Text = Traducoes("Pesquisar")
         DGVFamiliasPosto.DataSource = _DtsObterFamilias.Tables(tabela)
         DGVFamiliasPosto.ReadOnly = True
         DGVFamiliasPosto.SelectionMode = DataGridViewSelectionMode.FullRowSelect
@@ -62,12 +64,12 @@ Partial Public Class FrmVisualizacao
         ' Timer1_Tick.
         Timer1.Enabled = False
         T1 = ""
-        ' The placeholder counts as "no search" in FilterDataF. Setting it raises TextChanged only
-        ' when the text actually changes.
-        TxtProcurarFamilias.Text = Traducoes("Pesquisar")
         Exit Sub
 Erro:
-        Resume Next
+        If _Ligacao IsNot Nothing Then _Ligacao.Dispose()
+        Timer1.Enabled = False
+        T1 = ""
+        MsgBox(Traducoes("Erro ao aceder à base de dados") & "!" & vbNewLine & Err.Description, vbExclamation, Traducoes("INFORMAÇÃO"))
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -145,7 +147,7 @@ Erro:
         _Ligacao.Open()
         _Comando = New SqlCommand(CmdQ, _Ligacao)
         _Comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
-        _Comando.Parameters.AddWithValue("@CodPosto", DGVTerminais2.SelectedCells(8).Value)
+        _Comando.Parameters.AddWithValue("@CodPosto", If(DGVTerminais2.SelectedCells.Count > 8, DGVTerminais2.SelectedCells(8).Value, DBNull.Value))
         _Dta = New SqlDataAdapter(_Comando)
         _BLTravarTabela = New SqlCommandBuilder(_Dta)
         _DtsObterFamilias = New DataSet()
@@ -155,6 +157,7 @@ Erro:
         _Ligacao.Dispose()
 
 
+        TxtProcurarFamilias.Text = Traducoes("Pesquisar")
         DGVFamiliasPosto.DataSource = _DtsObterFamilias.Tables(tabela)
         DGVFamiliasPosto.ReadOnly = True
         DGVFamiliasPosto.SelectionMode = DataGridViewSelectionMode.FullRowSelect
@@ -170,12 +173,14 @@ Erro:
         End If
         Timer1.Enabled = False
         T1 = ""
-        TxtProcurarFamilias.Text = Traducoes("Pesquisar")
 
 
         Exit Sub
 Erro:
-        Resume Next
+        If _Ligacao IsNot Nothing Then _Ligacao.Dispose()
+        Timer1.Enabled = False
+        T1 = ""
+        MsgBox(Traducoes("Erro ao aceder à base de dados") & "!" & vbNewLine & Err.Description, vbExclamation, Traducoes("INFORMAÇÃO"))
     End Sub
 
     Private Sub PBApagarPesquisaFamilias_Click(sender As Object, e As EventArgs) Handles PBApagarPesquisaFamilias.Click
