@@ -342,4 +342,59 @@ Public Class ArtigosFamiliasTests
             Programa.Executar("DELETE FROM SERVIDORES WHERE CODIGO = @p0", Servidor)
         End Try
     End Sub
+
+    ' Issue 37 (FrmVisualizacao.3 and .5): the sections listed on opening, and the families shown for a terminal
+    ' clicked while a search is typed in the families box.
+    <Fact>
+    Public Sub VisualizacaoListaSoAsSeccoesDaEmpresaAtual()
+        Dim Principal = Programa.Entrar()
+        Dim Seccao = CodigoLivre("CAIXAIP", "CASH_ID"), Outra = CodigoLivre("EMPRESAS", "CODEMPRESA")
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, 'Peixaria')", Outra, Seccao)
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
+            Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
+            Assert.DoesNotContain(Seccao, Valores(Ecra.DGVSeccoes, "ID"))
+        Finally
+            Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VisualizacaoMostraAsFamiliasDoTerminalClicadoComUmaPesquisaEscrita()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Seccao = CodigoLivre("CAIXAIP", "CASH_ID")
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Enviar) VALUES (@p0, @p1, 'Padaria', 0)", Familia, Empresa)
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, @p2)", Empresa, Seccao, "Padaria " & Seccao)
+        ' A scale terminal (5) and a POS terminal (6) of the section, each showing the family (ENVIAR 1 in
+        ' FAMILIAPOSTO; the company's FAMILIAS row keeps 0).
+        For Each Tipo In {0, 1}
+            Dim Servidor = "127.0.0.1:" & Seccao & Tipo
+            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (@p0, 'Servidor', '127.0.0.1', '7878', @p1, @p2, @p3)", Tipo, Empresa, Servidor, Seccao)
+            Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, @p1, @p2, 'Terminal', @p3, @p4, 1)", Empresa, CStr(5 + Tipo), Seccao, Servidor, Tipo)
+            Programa.Executar("INSERT INTO FAMILIAPOSTO (CodEmpresa, CodPosto, CodFamilia, NomeFamilia, Enviar) VALUES (@p0, @p1, @p2, 'Padaria', 1)", Empresa, CStr(5 + Tipo), Familia)
+        Next
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
+            Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
+            Escolher(Ecra.DGVSeccoes, "ID", Seccao, "NomePosto")
+            Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVSeccoes, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+            Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
+            For Each Terminal In {(Ecra.DGVTerminais1, "Cash_ID", "Cash_Desc"), (Ecra.DGVTerminais2, "DataGridViewTextBoxColumn6", "DataGridViewTextBoxColumn5")}
+                Programa.Escrever(Ecra.TxtProcurarFamilias, "Padaria")
+                Escolher(Terminal.Item1, Terminal.Item2, Seccao, Terminal.Item3)
+                Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Terminal.Item1,
+                                   New Object() {New DataGridViewCellMouseEventArgs(Terminal.Item1.CurrentCell.ColumnIndex, Terminal.Item1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
+                ' The search is cleared and the list is the terminal's, where the family is on.
+                Assert.Equal(CYRELIN.ClsIdioma.Traducoes("Pesquisar"), Programa.Ler(Function() Ecra.TxtProcurarFamilias.Text))
+                Assert.Equal({"True"}, Programa.Ler(Function() Ecra.DGVFamiliasPosto.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells("CodFamilia").Value) = Familia).Select(Function(r) CStr(CBool(r.Cells("Enviar").Value))).ToArray()))
+            Next
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAPOSTO WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM SERVIDORES WHERE ID = @p0", Seccao)
+        End Try
+    End Sub
 End Class
