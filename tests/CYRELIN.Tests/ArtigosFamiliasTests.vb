@@ -397,4 +397,51 @@ Public Class ArtigosFamiliasTests
             Programa.Executar("DELETE FROM SERVIDORES WHERE ID = @p0", Seccao)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub VisualizacaoFamiliaSemNomeLigadaEDesligadaEmDoisTerminais()
+        ' A family with no name (NOMEFAMILIA NULL) is turned on and off on terminal 3, then on and off on terminal 5.
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Seccao = CodigoLivre("CAIXAIP", "CASH_ID"), Caixa5 = CodigoLivre("BM5CAIXAIP", "CASH_ID")
+        Dim Servidor = "127.0.0.1:" & Seccao
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, Blacklist) VALUES (@p0, @p1, @p2)", Familia, Empresa, Convert.ToBase64String(New Byte(127) {}))
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, @p2)", Empresa, Seccao, "Peixaria " & Seccao)
+        Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, 'Balancas', '127.0.0.1', '7878', @p0, @p1, @p2)", Empresa, Servidor, Seccao)
+        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '3', @p1, 'Balanca 3', @p2, 0, 1)", Empresa, Seccao, Servidor)
+        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '5', @p1, 'Balanca 5', @p2, 0, 1)", Empresa, Caixa5, Servidor)
+        ' The terminal's ENVIAR and the family's blacklist, whose byte n holds n while terminal n shows the family.
+        Dim Estado = Function(Posto As String) Programa.Consultar("SELECT P.ENVIAR, F.BLACKLIST FROM FAMILIAPOSTO P INNER JOIN FAMILIAS F ON F.CODFAMILIA = P.CODFAMILIA AND F.CODEMPRESA = P.CODEMPRESA WHERE P.CODEMPRESA = @p0 AND P.CODPOSTO = @p1 AND P.CODFAMILIA = @p2",
+                                                                  Empresa, Posto, Familia).Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0)) & " " & CStr(r(1))).Single()
+        Dim Lista = Function(n As Integer)
+                        Dim Bytes(127) As Byte
+                        Bytes(n) = CByte(n)
+                        Return Convert.ToBase64String(Bytes)
+                    End Function
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
+            Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
+            Escolher(Ecra.DGVSeccoes, "ID", Seccao, "NomePosto")
+            Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVSeccoes, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+            For Each Terminal In {Seccao, Caixa5}
+                Dim Posto = If(Terminal = Seccao, "3", "5")
+                Escolher(Ecra.DGVTerminais1, "Cash_ID", Terminal, "Cash_Desc")
+                Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVTerminais1,
+                                   New Object() {New DataGridViewCellMouseEventArgs(Ecra.DGVTerminais1.CurrentCell.ColumnIndex, Ecra.DGVTerminais1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
+                ' On shows the family on this terminal only (terminal 3, turned off before, stays off); off shows it on none.
+                For Each Ligada In {True, False}
+                    Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+                    Assert.Equal(Ligada & " " & Lista(If(Ligada, CInt(Posto), 0)), Estado(Posto))
+                    Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
+                    Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "NomeFamilia")
+                Next
+            Next
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAPOSTO WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID IN (@p0, @p1)", Seccao, Caixa5)
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODIGO = @p0", Servidor)
+        End Try
+    End Sub
 End Class
