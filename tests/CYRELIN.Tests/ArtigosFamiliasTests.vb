@@ -436,6 +436,15 @@ Public Class ArtigosFamiliasTests
                     Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "NomeFamilia")
                 Next
             Next
+            ' On again at terminal 5, then every family of terminal 5 cleared at once: turned on at terminal 3, it shows there only.
+            Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+            Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
+            Programa.Fazer(Sub() Programa.Clicar(Ecra.PBChkVerF))
+            Escolher(Ecra.DGVTerminais1, "Cash_ID", Seccao, "Cash_Desc")
+            Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVTerminais1,
+                               New Object() {New DataGridViewCellMouseEventArgs(Ecra.DGVTerminais1.CurrentCell.ColumnIndex, Ecra.DGVTerminais1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
+            Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+            Assert.Equal("True " & Lista(3), Estado("3"))
         Finally
             Programa.Executar("DELETE FROM FAMILIAPOSTO WHERE CODFAMILIA = @p0", Familia)
             Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
