@@ -191,6 +191,12 @@ Public Class ArtigosFamiliasTests
         Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
     End Sub
 
+    ''' <summary>A click on the grid's current cell: its CellMouseClick.</summary>
+    Private Shared Sub ClicarCelulaAtual(Grelha As DataGridView)
+        Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grelha,
+                           New Object() {New DataGridViewCellMouseEventArgs(Grelha.CurrentCell.ColumnIndex, Grelha.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
+    End Sub
+
     <Fact>
     Public Sub EscolhaDeFamiliaDaAoArtigoOCodigoEAFamiliaListaO()
         Dim Principal = Programa.Entrar()
@@ -297,48 +303,61 @@ Public Class ArtigosFamiliasTests
     End Sub
 
     <Fact>
-    Public Sub VisualizacaoLigaEDesligaUmaFamiliaNumTerminal()
+    Public Sub VisualizacaoLigaEDesligaUmaFamiliaSemNomeEmDoisTerminais()
         Dim Principal = Programa.Entrar()
         Dim Empresa = EmpresaAtual()
-        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Seccao = CodigoLivre("CAIXAIP", "CASH_ID")
-        Dim Servidor = "127.0.0.1:" & Seccao, Posto = "7"
-        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Blacklist) VALUES (@p0, @p1, 'Congelados', @p2)", Familia, Empresa, Convert.ToBase64String(New Byte(127) {}))
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Seccao = CodigoLivre("CAIXAIP", "CASH_ID"), Caixa5 = CodigoLivre("BM5CAIXAIP", "CASH_ID")
+        Dim Servidor = "127.0.0.1:" & Seccao
+        ' A family with no name (NOMEFAMILIA NULL), and two scale terminals of the section, 7 and 5.
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, Blacklist) VALUES (@p0, @p1, @p2)", Familia, Empresa, Convert.ToBase64String(New Byte(127) {}))
         Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, @p2)", Empresa, Seccao, "Talho " & Seccao)
         Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, 'Balancas', '127.0.0.1', '7878', @p0, @p1, @p2)", Empresa, Servidor, Seccao)
-        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, @p1, @p2, 'Balanca 7', @p3, 0, 1)", Empresa, Posto, Seccao, Servidor)
+        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '7', @p1, 'Balanca 7', @p2, 0, 1)", Empresa, Seccao, Servidor)
+        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '5', @p1, 'Balanca 5', @p2, 0, 1)", Empresa, Caixa5, Servidor)
         ' The family's blacklist: byte n holds n while terminal n shows the family (n = 0: none does).
         Dim Lista = Function(n As Integer)
                         Dim Bytes(127) As Byte
                         Bytes(n) = CByte(n)
                         Return Convert.ToBase64String(Bytes)
                     End Function
-        Dim Estado = Function() Programa.Consultar("SELECT P.ENVIAR, F.BLACKLIST FROM FAMILIAPOSTO P INNER JOIN FAMILIAS F ON F.CODFAMILIA = P.CODFAMILIA AND F.CODEMPRESA = P.CODEMPRESA WHERE P.CODEMPRESA = @p0 AND P.CODPOSTO = @p1 AND P.CODFAMILIA = @p2",
-                                                   Empresa, Posto, Familia).Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0)) & " " & CStr(r(1))).Single()
+        Dim Estado = Function(Posto As String) Programa.Consultar("SELECT P.ENVIAR, F.BLACKLIST FROM FAMILIAPOSTO P INNER JOIN FAMILIAS F ON F.CODFAMILIA = P.CODFAMILIA AND F.CODEMPRESA = P.CODEMPRESA WHERE P.CODEMPRESA = @p0 AND P.CODPOSTO = @p1 AND P.CODFAMILIA = @p2",
+                                                                  Empresa, Posto, Familia).Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0)) & " " & CStr(r(1))).Single()
         Try
             Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
             Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
-            ' The section, then its scale terminal, as the user clicks them.
+            ' The section, then each scale terminal, as the user clicks them.
             Escolher(Ecra.DGVSeccoes, "ID", Seccao, "NomePosto")
-            Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVSeccoes, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
-            Escolher(Ecra.DGVTerminais1, "Cash_ID", Seccao, "Cash_Desc")
-            Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVTerminais1,
-                               New Object() {New DataGridViewCellMouseEventArgs(Ecra.DGVTerminais1.CurrentCell.ColumnIndex, Ecra.DGVTerminais1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
-            Assert.Contains(Familia, Valores(Ecra.DGVFamiliasPosto, "CodFamilia"))
-            Assert.Equal("False " & Lista(0), Estado())
+            ClicarGrelha(Ecra.DGVSeccoes)
+            For Each Terminal In {Seccao, Caixa5}
+                Dim Posto = If(Terminal = Seccao, "7", "5")
+                Escolher(Ecra.DGVTerminais1, "Cash_ID", Terminal, "Cash_Desc")
+                ClicarCelulaAtual(Ecra.DGVTerminais1)
+                Assert.Contains(Familia, Valores(Ecra.DGVFamiliasPosto, "CodFamilia"))
+                Assert.Equal("False " & Lista(0), Estado(Posto))
 
-            ' Entering the family's send cell turns it on for the terminal; entering it again, off.
-            For Each Ligada In {True, False}
-                Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
-                Assert.Equal(Ligada & " " & Lista(If(Ligada, 7, 0)), Estado())
-                ' The screen reloads the terminal's families through its timer.
-                Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
-                Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "NomeFamilia")
+                ' Entering the family's send cell turns it on for the terminal alone (7, turned off before, stays off);
+                ' entering it again, off.
+                For Each Ligada In {True, False}
+                    Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+                    Assert.Equal(Ligada & " " & Lista(If(Ligada, CInt(Posto), 0)), Estado(Posto))
+                    ' The screen reloads the terminal's families through its timer.
+                    Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
+                    Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "NomeFamilia")
+                Next
             Next
+            ' On again at terminal 5, then every family of terminal 5 cleared at once: turned on at terminal 7, it shows there only.
+            Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+            Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
+            Programa.Fazer(Sub() Programa.Clicar(Ecra.PBChkVerF))
+            Escolher(Ecra.DGVTerminais1, "Cash_ID", Seccao, "Cash_Desc")
+            ClicarCelulaAtual(Ecra.DGVTerminais1)
+            Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+            Assert.Equal("True " & Lista(7), Estado("7"))
         Finally
             Programa.Executar("DELETE FROM FAMILIAPOSTO WHERE CODFAMILIA = @p0", Familia)
             Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
             Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
-            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID IN (@p0, @p1)", Seccao, Caixa5)
             Programa.Executar("DELETE FROM SERVIDORES WHERE CODIGO = @p0", Servidor)
         End Try
     End Sub
@@ -378,13 +397,12 @@ Public Class ArtigosFamiliasTests
             Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
             Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
             Escolher(Ecra.DGVSeccoes, "ID", Seccao, "NomePosto")
-            Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVSeccoes, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+            ClicarGrelha(Ecra.DGVSeccoes)
             Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
             For Each Terminal In {(Ecra.DGVTerminais1, "Cash_ID", "Cash_Desc"), (Ecra.DGVTerminais2, "DataGridViewTextBoxColumn6", "DataGridViewTextBoxColumn5")}
                 Programa.Escrever(Ecra.TxtProcurarFamilias, "Padaria")
                 Escolher(Terminal.Item1, Terminal.Item2, Seccao, Terminal.Item3)
-                Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Terminal.Item1,
-                                   New Object() {New DataGridViewCellMouseEventArgs(Terminal.Item1.CurrentCell.ColumnIndex, Terminal.Item1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
+                ClicarCelulaAtual(Terminal.Item1)
                 ' The search is cleared and the list is the terminal's, where the family is on.
                 Assert.Equal(CYRELIN.ClsIdioma.Traducoes("Pesquisar"), Programa.Ler(Function() Ecra.TxtProcurarFamilias.Text))
                 Assert.Equal({"True"}, Programa.Ler(Function() Ecra.DGVFamiliasPosto.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells("CodFamilia").Value) = Familia).Select(Function(r) CStr(CBool(r.Cells("Enviar").Value))).ToArray()))
@@ -395,62 +413,6 @@ Public Class ArtigosFamiliasTests
             Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
             Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID = @p0", Seccao)
             Programa.Executar("DELETE FROM SERVIDORES WHERE ID = @p0", Seccao)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub VisualizacaoFamiliaSemNomeLigadaEDesligadaEmDoisTerminais()
-        ' A family with no name (NOMEFAMILIA NULL) is turned on and off on terminal 3, then on and off on terminal 5.
-        Dim Principal = Programa.Entrar()
-        Dim Empresa = EmpresaAtual()
-        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Seccao = CodigoLivre("CAIXAIP", "CASH_ID"), Caixa5 = CodigoLivre("BM5CAIXAIP", "CASH_ID")
-        Dim Servidor = "127.0.0.1:" & Seccao
-        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, Blacklist) VALUES (@p0, @p1, @p2)", Familia, Empresa, Convert.ToBase64String(New Byte(127) {}))
-        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, @p2)", Empresa, Seccao, "Peixaria " & Seccao)
-        Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, 'Balancas', '127.0.0.1', '7878', @p0, @p1, @p2)", Empresa, Servidor, Seccao)
-        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '3', @p1, 'Balanca 3', @p2, 0, 1)", Empresa, Seccao, Servidor)
-        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '5', @p1, 'Balanca 5', @p2, 0, 1)", Empresa, Caixa5, Servidor)
-        ' The terminal's ENVIAR and the family's blacklist, whose byte n holds n while terminal n shows the family.
-        Dim Estado = Function(Posto As String) Programa.Consultar("SELECT P.ENVIAR, F.BLACKLIST FROM FAMILIAPOSTO P INNER JOIN FAMILIAS F ON F.CODFAMILIA = P.CODFAMILIA AND F.CODEMPRESA = P.CODEMPRESA WHERE P.CODEMPRESA = @p0 AND P.CODPOSTO = @p1 AND P.CODFAMILIA = @p2",
-                                                                  Empresa, Posto, Familia).Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0)) & " " & CStr(r(1))).Single()
-        Dim Lista = Function(n As Integer)
-                        Dim Bytes(127) As Byte
-                        Bytes(n) = CByte(n)
-                        Return Convert.ToBase64String(Bytes)
-                    End Function
-        Try
-            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
-            Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
-            Escolher(Ecra.DGVSeccoes, "ID", Seccao, "NomePosto")
-            Programa.Fazer(Sub() GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVSeccoes, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
-            For Each Terminal In {Seccao, Caixa5}
-                Dim Posto = If(Terminal = Seccao, "3", "5")
-                Escolher(Ecra.DGVTerminais1, "Cash_ID", Terminal, "Cash_Desc")
-                Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVTerminais1,
-                                   New Object() {New DataGridViewCellMouseEventArgs(Ecra.DGVTerminais1.CurrentCell.ColumnIndex, Ecra.DGVTerminais1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
-                ' On shows the family on this terminal only (terminal 3, turned off before, stays off); off shows it on none.
-                For Each Ligada In {True, False}
-                    Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
-                    Assert.Equal(Ligada & " " & Lista(If(Ligada, CInt(Posto), 0)), Estado(Posto))
-                    Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
-                    Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "NomeFamilia")
-                Next
-            Next
-            ' On again at terminal 5, then every family of terminal 5 cleared at once: turned on at terminal 3, it shows there only.
-            Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
-            Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
-            Programa.Fazer(Sub() Programa.Clicar(Ecra.PBChkVerF))
-            Escolher(Ecra.DGVTerminais1, "Cash_ID", Seccao, "Cash_Desc")
-            Programa.Fazer(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.DGVTerminais1,
-                               New Object() {New DataGridViewCellMouseEventArgs(Ecra.DGVTerminais1.CurrentCell.ColumnIndex, Ecra.DGVTerminais1.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
-            Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
-            Assert.Equal("True " & Lista(3), Estado("3"))
-        Finally
-            Programa.Executar("DELETE FROM FAMILIAPOSTO WHERE CODFAMILIA = @p0", Familia)
-            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
-            Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
-            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID IN (@p0, @p1)", Seccao, Caixa5)
-            Programa.Executar("DELETE FROM SERVIDORES WHERE CODIGO = @p0", Servidor)
         End Try
     End Sub
 End Class

@@ -47,6 +47,25 @@ Public Class EditoresTests
         Programa.Fazer(Sub() f.BtnSim.PerformClick())
         Assert.Equal(0, Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '1'", emp).Rows.Count)
         Assert.Equal(2, Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp).Rows.Count)
+
+        ' A code pasted into the box, which its keys would not let through, is refused before it is stored; the free
+        ' code 1, which sorts before the others, is saved and is the row shown.
+        Programa.Limpar()
+        Programa.Fazer(Sub()
+                           Programa.Clicar(f.LblNovo)
+                           f.TxtCodigo.Text = "IVA"
+                           f.TxtDescricao.Text = "Isenta"
+                           f.TxtValor.Text = "0"
+                           Programa.Clicar(f.LblGravar)
+                       End Sub)
+        Assert.Equal({"O Código indicado tem de ser numérico!"}, Programa.Mensagens)
+        Assert.Equal(2, Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp).Rows.Count)
+        Programa.Fazer(Sub()
+                           f.TxtCodigo.Text = "1"
+                           Programa.Clicar(f.LblGravar)
+                       End Sub)
+        Assert.Equal({"1", "Isenta", "0,00"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtValor.Text}))
+        Assert.Equal({"1"}, Programa.Ler(Function() f.DGVTaxas.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Numero").Value)).ToArray()))
     End Sub
 
     <Fact>
@@ -153,69 +172,6 @@ Public Class EditoresTests
             Assert.Equal({"2", "Normal", "22,00"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtValor.Text}))
             Programa.Fazer(Sub() Programa.Clicar(f.LblGravar))
             Assert.Equal(22D, CDec(Programa.Consultar("SELECT TAXA FROM TAXAS WHERE CODEMPRESA = @p0 AND NUMERO = '2'", emp).Rows(0)(0)))
-        Finally
-            Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
-            For Each Linha As DataRow In Antes.Rows
-                Programa.Executar("INSERT INTO TAXAS (" & String.Join(", ", Antes.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & ") VALUES (" &
-                                  String.Join(", ", Antes.Columns.Cast(Of DataColumn).Select(Function(c, i) "@p" & i)) & ")", Linha.ItemArray)
-            Next
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub TaxaNovaDeCodigoMenorFicaSelecionadaComOsSeusDados()
-        Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
-        Dim Antes = Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp)
-        Try
-            Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", emp)
-            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, TipoServidorPOS, ServidorPOS, ID) VALUES (0, 'B', '127.0.0.1', '7878', @p0, '127.0.0.17878', 0, '', '1')", emp)
-            Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
-            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', '2', 'Intermedia', 13, 0, 0)", emp)
-            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', '3', 'Normal', 23, 0, 0)", emp)
-            Programa.Fazer(Sub() Programa.Clicar(principal.BtnTaxas))
-            Dim f = Programa.Aberto(Of CYRELIN.FrmTaxasV2)()
-            ' A new rate given the free code 1, which sorts before the others: it is the row shown.
-            Programa.Fazer(Sub()
-                               Programa.Clicar(f.LblNovo)
-                               f.TxtCodigo.Text = "1"
-                               f.TxtDescricao.Text = "Reduzida"
-                               f.TxtValor.Text = "6"
-                               Programa.Clicar(f.LblGravar)
-                           End Sub)
-            Assert.Equal({"1", "Reduzida", "6,00"}, Programa.Ler(Function() {f.TxtCodigo.Text, f.TxtDescricao.Text, f.TxtValor.Text}))
-            Assert.Equal({"1"}, Programa.Ler(Function() f.DGVTaxas.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Numero").Value)).ToArray()))
-        Finally
-            Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
-            For Each Linha As DataRow In Antes.Rows
-                Programa.Executar("INSERT INTO TAXAS (" & String.Join(", ", Antes.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & ") VALUES (" &
-                                  String.Join(", ", Antes.Columns.Cast(Of DataColumn).Select(Function(c, i) "@p" & i)) & ")", Linha.ItemArray)
-            Next
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub TaxaNovaComCodigoNaoNumericoNaoEGravada()
-        Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
-        Dim Antes = Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp)
-        Try
-            Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", emp)
-            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, TipoServidorPOS, ServidorPOS, ID) VALUES (0, 'B', '127.0.0.1', '7878', @p0, '127.0.0.17878', 0, '', '1')", emp)
-            Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
-            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', '1', 'Normal', 23, 0, 0)", emp)
-            Programa.Fazer(Sub() Programa.Clicar(principal.BtnTaxas))
-            Dim f = Programa.Aberto(Of CYRELIN.FrmTaxasV2)()
-            Programa.Limpar()
-            ' A code pasted into the box, which its keys would not let through, is refused before it is stored.
-            Programa.Fazer(Sub()
-                               Programa.Clicar(f.LblNovo)
-                               f.TxtCodigo.Text = "IVA"
-                               f.TxtDescricao.Text = "Isenta"
-                               Programa.Clicar(f.LblGravar)
-                           End Sub)
-            Assert.Equal({"O Código indicado tem de ser numérico!"}, Programa.Mensagens)
-            Assert.Equal(1, Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp).Rows.Count)
         Finally
             Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
             For Each Linha As DataRow In Antes.Rows
