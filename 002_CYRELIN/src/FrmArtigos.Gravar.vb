@@ -421,8 +421,7 @@ Errado:
         DGVCBarras.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
         DGVCBarras.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
         ' The label shows how many barcode rows were loaded for the article.
-        Dim TOTALCodBArtE As Integer = DGVCBarras.Rows.Count
-        LblTotalCodBarras.Text = TOTALCodBArtE
+        LblTotalCodBarras.Text = DGVCBarras.Rows.Count
     End Sub
 
     ''' <summary>

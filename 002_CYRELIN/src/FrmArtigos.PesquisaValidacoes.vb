@@ -40,8 +40,7 @@ Partial Public Class FrmArtigos
         DGVArtigos.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
         DGVArtigos.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
         ' The counter shows the number of grid rows after the reload.
-        Dim IntRowss As Integer = DGVArtigos.Rows.Count
-        LblContador.Text = IntRowss
+        LblContador.Text = DGVArtigos.Rows.Count
         TxtProcurarArt.Select()
         FormatarGrid(DGVArtigos)
     End Sub
@@ -121,8 +120,7 @@ Partial Public Class FrmArtigos
         DGVArtigos.AdvancedCellBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
         DGVArtigos.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
         DGVArtigos.AdvancedCellBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
-        Dim IntRowss As Integer = DGVArtigos.Rows.Count
-        LblContador.Text = IntRowss
+        LblContador.Text = DGVArtigos.Rows.Count
         ' Focus returns to the family box so typing can go on.
         TxtProcurarF.Select()
     End Sub

@@ -280,8 +280,7 @@ Partial Public Class FrmArtigosV2
                 ' order of the selected cells is the runtime's: under Mono the name came first).
                 TxtControloF2.Text = Me.DGVFamiliasEscolha.CurrentRow.DataBoundItem("CodFamilia").ToString()
                 TxtControloFNome2.Text = Me.DGVFamiliasEscolha.CurrentRow.DataBoundItem("NomeFamilia").ToString()
-                Dim selecao As Integer = Me.DGVFamiliasEscolha.CurrentCell.RowIndex
-                VSelecao2 = selecao
+                VSelecao2 = Me.DGVFamiliasEscolha.CurrentCell.RowIndex
             Else
                 TxtControloF2.Text = ""
                 TxtControloFNome2.Text = ""
