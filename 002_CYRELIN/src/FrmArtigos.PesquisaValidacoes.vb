@@ -558,7 +558,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
         '-Assinalar a check do Preço-
         ChkEnviarPreco.Checked = True
     End Sub
@@ -572,7 +572,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
         '-Assinalar a check do Preço-
         ChkEnviarPreco.Checked = True
     End Sub
@@ -586,7 +586,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
         '-Assinalar a check do Preço-
         ChkEnviarPreco.Checked = True
     End Sub
@@ -600,7 +600,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
         '-Assinalar a check do Preço-
         ChkEnviarPreco.Checked = True
     End Sub
@@ -615,7 +615,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     '-Margem-
@@ -674,7 +674,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     '-Por click no PSIVA2-
@@ -687,7 +687,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     '-Por click no PSIVA3-
@@ -700,7 +700,7 @@ Partial Public Class FrmArtigos
             FrmPrincipal.PnlGlobal.Select()
         End If
         '-Validação para Não Pudeerem Introduzir Letras ou Simbolos (mas permite a ",")-
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
 End Class

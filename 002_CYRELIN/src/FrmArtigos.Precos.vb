@@ -10,7 +10,7 @@ Partial Public Class FrmArtigos
         End If
         ' Digits, backspace (code 8) and the comma are the only keys let through. The comma is the
         ' only decimal separator accepted.
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     Private Sub TxtCodFornecedor_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCodFornecedor.KeyPress
@@ -92,7 +92,7 @@ Partial Public Class FrmArtigos
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
         End If
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     Private Sub TxtQtdmin_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtQtdmin.KeyPress
@@ -100,7 +100,7 @@ Partial Public Class FrmArtigos
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
         End If
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     Private Sub TxtQtdDef_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtQtdDef.KeyPress
@@ -108,7 +108,7 @@ Partial Public Class FrmArtigos
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
         End If
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     Private Sub TxtQtdMax_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtQtdMax.KeyPress
@@ -116,7 +116,7 @@ Partial Public Class FrmArtigos
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
         End If
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ",")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
 
     Private Sub TxtEtiqueta_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtEtiqueta.KeyPress
