@@ -7,7 +7,7 @@ Partial Public Class FrmLojasV2
     Public WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Private dFont As Font
 
-    Private Sub FrmLojas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmLojasV2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Definição do contador a 0
         contador = 0
