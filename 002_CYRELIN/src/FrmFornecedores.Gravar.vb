@@ -405,7 +405,7 @@ Partial Public Class FrmFornecedores
         TxtProcurar.Select()
     End Sub
 
-    ' Esc closes the screen, like the KeyPress of the other boxes (FrmFornecedores.2.vb).
+    ' Esc closes the screen, like the KeyPress of the other boxes (FrmFornecedores.Grelha.vb).
     Private Sub ChkDesativo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ChkDesativo.KeyPress, ChkEnviar.KeyPress,
         DGVFornecedores.KeyPress, PnlDados.KeyPress, TxtData.KeyPress, TxtDesc2.KeyPress, TxtFax.KeyPress
         If e.KeyChar = Chr(27) Then
