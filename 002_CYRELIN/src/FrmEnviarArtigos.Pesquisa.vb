@@ -87,7 +87,7 @@ Partial Public Class FrmEnviarArtigos
     ''' Rows created by a rebind don't keep the height set on earlier rows, so 30 is reapplied here
     ''' on resize and after every refill.
     ''' </summary>
-    Private Sub FrmArtigosV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub FrmEnviarArtigos_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         Dim intIndex As Integer
         Dim dgvRow As DataGridViewRow
 
