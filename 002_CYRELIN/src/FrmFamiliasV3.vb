@@ -361,8 +361,7 @@ Partial Public Class FrmFamiliasV3
                 ' Estabelecer a coneção com o servidor SQL, 
                 Dim connection As New SqlClient.SqlConnection()
 
-                Dim V As String = ClsLigacaoSql.StrQueryLig
-                connection.ConnectionString = V
+                connection.ConnectionString = ClsLigacaoSql.StrQueryLig
                 connection.Open()
 
                 '---- 2 ----
