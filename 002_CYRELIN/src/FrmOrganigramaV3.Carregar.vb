@@ -5,7 +5,7 @@ Partial Public Class FrmOrganigramaV3
     '-----------------------------------------------------------------------------------------------'
     '-------------------------------------- PROPRIEDADES -------------------------------------------'
     '-----------------------------------------------------------------------------------------------'
-    Private Sub FrmOrganigramaV2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmOrganigramaV3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The language setting is copied into Idioma before any label is translated, so every
         ' Traducoes call below uses it.
@@ -222,7 +222,7 @@ Partial Public Class FrmOrganigramaV3
     ''' Fixed row heights are reapplied on every resize: 45 for sections and 40 for servers. The
     ''' cost grows with the number of rows.
     ''' </summary>
-    Private Sub FrmDepartamentosV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub FrmOrganigramaV3_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         For i = 0 To DGVDepartamentos.Rows.Count - 1
             Dim DGVr As DataGridViewRow = DGVDepartamentos.Rows(i)
             DGVr.Height = 45

@@ -125,7 +125,7 @@ Partial Public Class FrmOrganigramaV3
 
         ' The layout handler is run by hand because the sizes above were changed in code. It also
         ' receives e = Nothing.
-        FrmDepartamentosV2_SizeChanged(FrmDepartamentosV2, Nothing)
+        FrmOrganigramaV3_SizeChanged(FrmDepartamentosV2, Nothing)
     End Sub
 
     ''' <summary>
