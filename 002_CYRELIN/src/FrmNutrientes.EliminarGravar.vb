@@ -30,8 +30,8 @@ Partial Public Class FrmNutrientes
             Dim Simples As Integer
             ' Style 68 is 4 (Yes/No buttons) plus 64 (information icon); the value 6 tested below
             ' is the Yes result, so any other answer skips the delete.
-            Simples = MsgBox(ClsIdioma.Traducoes("Deseja Eliminar o Nutriente ").ToString & TxtCodigo.Text & " ?", 68, ClsIdioma.Traducoes("INFORMAÇÃO"))
-            If Simples = 6 Then
+            Simples = MsgBox(ClsIdioma.Traducoes("Deseja Eliminar o Nutriente ").ToString & TxtCodigo.Text & " ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            If Simples = MsgBoxResult.Yes Then
                 ' The reader from the existence check is still open on this connection. Closing
                 ' the connection closes the reader before the delete runs on its own connection.
                 SELECCIONALINHA.Close()
@@ -206,7 +206,7 @@ Partial Public Class FrmNutrientes
         Else
             ' Nothing is deleted when the code has no row for this company. The check after this
             ' If still runs.
-            MsgBox(ClsIdioma.Traducoes("Não existem registos para eliminar!"), 64, ClsIdioma.Traducoes("INFORMAÇÃO"))
+            MsgBox(ClsIdioma.Traducoes("Não existem registos para eliminar!"), vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
         End If
         SELECCIONALINHA.Close()
 
