@@ -12,7 +12,7 @@ Public Class FrmEliminarTArtigos
 
     Public Idioma As String
 
-    Private Sub FrmEliminarTEmpresas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEliminarTArtigos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Idioma = My.Settings.Linguagem
         My.Settings.Save()

@@ -10,7 +10,7 @@ Public Class FrmEliminarTDepartamentos
     'HERANÇA DE PROPRIEDADES ATRAVÉS DO MYSETTINGS -> LINGUAGEM DEFINIDA P/ O USUÁRIO 
     Public Idioma As String
 
-    Private Sub FrmEliminarTLojas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEliminarTDepartamentos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'PRÉ DEFINIÇÕES
         'SETA OS VALORES STANDARDS DO MYSETTINGS
         Idioma = My.Settings.Linguagem

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Public Class FrmEliminarTTaxas
     Public Idioma As String
 
-    Private Sub FrmFecharSoftware_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEliminarTTaxas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Idioma = My.Settings.Linguagem
         My.Settings.Save()
         Traducoes("")

@@ -2,7 +2,7 @@ Public Class FrmEliminarTUtilizadores
 
     Public Idioma As String
 
-    Private Sub FrmEliminarTUnidades_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEliminarTUtilizadores_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'LINGUAGEM
         Idioma = My.Settings.Linguagem

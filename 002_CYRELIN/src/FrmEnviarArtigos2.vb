@@ -4,7 +4,7 @@ Public Class FrmEnviarArtigos2
     Public Idioma As String
     Public Count As Integer = 0
 
-    Private Sub FrmEnviarTaxas_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmEnviarArtigos2_Load(sender As Object, e As EventArgs) Handles Me.Load
         Idioma = My.Settings.Linguagem
         My.Settings.Save()
 
@@ -213,7 +213,7 @@ Public Class FrmEnviarArtigos2
     ''' A resize can change row heights, so they are set back to 30. The grid is kept cleared and
     ''' disabled.
     ''' </summary>
-    Private Sub FrmTaxasV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub FrmEnviarArtigos2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         For linhas As Integer = 0 To DGVDepartamentos.Rows.Count - 1
 
             With DGVDepartamentos.Rows(linhas)

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Public Class FrmEnviarFamilias2
     Public Idioma As String
     Public Count As Integer = 0
-    Private Sub FrmEnviarTaxas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEnviarFamilias2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Idioma = My.Settings.Linguagem
         My.Settings.Save()
         ClsIdioma.Traducoes("")
@@ -201,7 +201,7 @@ Public Class FrmEnviarFamilias2
     ''' <summary>
     ''' Resizing re-applies the 30-pixel row height and keeps the grid disabled.
     ''' </summary>
-    Private Sub FrmTaxasV2_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
+    Private Sub FrmEnviarFamilias2_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
 
 
         'Faz com que as linhas não tenham um tamanho muito pequeno

@@ -7,7 +7,7 @@ Public Class FrmEnviarFamilias3
     ''' below. The timer later shows this value as both the store's and the overall sent total.
     ''' </summary>
     Public AEnviar As String = ToTalFamEdit()
-    Private Sub FrmEnviarTaxas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEnviarFamilias3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Idioma = My.Settings.Linguagem
         My.Settings.Save()
         Traducoes("")

@@ -108,7 +108,7 @@ Public Class FrmEnviarTaxas
     ''' <summary>
     ''' This keeps the rows at 30 px after the form resizes.
     ''' </summary>
-    Private Sub FrmTaxasV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub FrmEnviarTaxas_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
 
         '### AO MUDAR O TAMANHO REDIMENSIONAR O DGV ###
         For LinCabe = 0 To DGVTaxas.Rows.Count - 1

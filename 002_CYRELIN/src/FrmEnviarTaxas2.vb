@@ -1,7 +1,7 @@
 Public Class FrmEnviarTaxas2
     Public Idioma As String
     Public Count As Integer = 0
-    Private Sub FrmEnviarTaxas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEnviarTaxas2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The current language is read from settings before the labels below are translated.
         Idioma = My.Settings.Linguagem
         My.Settings.Save()
@@ -193,7 +193,7 @@ Public Class FrmEnviarTaxas2
     ''' <summary>
     ''' A resize restores the 30-pixel rows and the cleared, disabled state.
     ''' </summary>
-    Private Sub FrmTaxasV2_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
+    Private Sub FrmEnviarTaxas2_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
         For x = 0 To DGVDepartamentos.Rows.Count() - 1
             Dim row = DGVDepartamentos.Rows(x)
             row.Height = 30

@@ -9,7 +9,7 @@ Public Class FrmEnviarTaxas3
     ''' clears ENVIAR and SELECTED. The finished gauge shows it as the sent total.
     ''' </summary>
     Public AEnviar As String = ToTalTaxasIva()
-    Private Sub FrmEnviarTaxas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEnviarTaxas3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'IDIOMA
         Idioma = My.Settings.Linguagem
         My.Settings.Save()

@@ -10,7 +10,7 @@ Public Class FrmEnviarUnidades3
     ''' </summary>
     Public AEnviar As String = ToTalUnidades()
 
-    Private Sub FrmEnviarTaxas_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmEnviarUnidades3_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Idioma = My.Settings.Linguagem
         My.Settings.Save()

@@ -215,7 +215,7 @@ Public Class FrmReceberArtigos
     ''' Resizing can recreate the row layout, so the height and the disabled state are set again
     ''' here.
     ''' </summary>
-    Private Sub FrmTaxasV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub FrmReceberArtigos_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
 
         For i As Integer = 0 To DGVDepartamentos.Rows.Count - 1
             Dim LinhaGridView As DataGridViewRow = DGVDepartamentos.Rows.Item(i)

@@ -144,7 +144,7 @@ Public Class FrmReceberModosPagamento
     ''' <summary>
     ''' After a resize the row height is re-applied and the grid is disabled again.
     ''' </summary>
-    Private Sub FrmTaxasV2_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
+    Private Sub FrmReceberModosPagamento_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
         For i As Integer = 0 To DGVModosPagamento.Rows.Count - 1
             Dim r As DataGridViewRow = DGVModosPagamento.Rows(i)
             r.Height = 30

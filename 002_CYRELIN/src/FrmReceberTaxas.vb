@@ -4,7 +4,7 @@ Public Class FrmReceberTaxas
     Public Idioma As String
     Public Count As Integer = 0
 
-    Private Sub FrmReceberUnidades_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmReceberTaxas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The language setting is read into Idioma before the first Traducoes call, so every label
         ' below is translated in the selected language.
@@ -179,7 +179,7 @@ Public Class FrmReceberTaxas
     ''' <summary>
     ''' Row heights are reset to 30 after each resize, and the grid is kept unselected and disabled.
     ''' </summary>
-    Private Sub FrmTaxasV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub FrmReceberTaxas_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         For i = 0 To DGVDepartamentos.Rows.Count - 1
             Dim dr As DataGridViewRow = Me.DGVDepartamentos.Rows(i)
             dr.Height = 30
