@@ -100,7 +100,7 @@ Public Class FrmEnviarTaxas3
             For Each IpTaxas As String In ipss
                 ' CInt raises an exception if the port text is not numeric, and nothing in Load
                 ' catches it.
-                If IpTaxas <> "" Then ClsEnviarIvas.Send_IVAS(IpTaxas, CInt(Porta_Servidores()), "TAXAS")
+                If IpTaxas <> "" Then ClsEnviarIvas.Send_IVAS(IpTaxas, Porta_Servidores(), "TAXAS")
             Next
 
             If ClsEnviarIvas.Controlo <> "" Then

@@ -104,7 +104,7 @@ Public Class FrmEnviarUnidades3
                 If ipss <> "" Then
                     ' CInt throws if the configured port is not numeric. Each server is sent to in
                     ' turn, on the UI thread, before Load returns.
-                    ClsEnviarUnidades.Send_Unidades(ipss, CInt(Porta_Servidores()), "UNIDADES")
+                    ClsEnviarUnidades.Send_Unidades(ipss, Porta_Servidores(), "UNIDADES")
                 End If
             Next
 
