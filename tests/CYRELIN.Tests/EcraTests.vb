@@ -1,5 +1,5 @@
 ''' <summary>
-''' The screens the main window puts in PnlGlobal (issue 16): the openers embed them with Dock = Fill
+''' The screens the main window puts in PnlGlobal: the openers embed them with Dock = Fill
 ''' and AutoSize = True; each must stay inside PnlGlobal, or its right-hand buttons (GRAVAR, ENVIAR,
 ''' Adicionar Loja, NOVO) lie outside the window; and their labels must show their text.
 ''' </summary>

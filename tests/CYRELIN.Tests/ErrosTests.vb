@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Errors that leave an event handler (issue 18): the program shows them and goes on, as the
+''' Errors that leave an event handler: the program shows them and goes on, as the
 ''' framework's error dialog lets it on Windows (My/ApplicationEvents.vb); the login's list of users
 ''' draws the operators' pictures (MdlGeral.UpdateNullImage). Ingredientes and Nutrientes sit behind
 ''' the FREE gate: the tests show BtnOutros to reach them and hide it again, as OutrosTests does.

@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Text
 
 ''' <summary>
-''' Outros › Modos de Pagamento (issue 23): FrmModosPagamentoV2 lists, creates and edits the current
+''' Outros › Modos de Pagamento: FrmModosPagamentoV2 lists, creates and edits the current
 ''' company's payment modes (MODOSPAGAMENTO), empties them through FrmEliminarTModosPagamento and
 ''' receives them from the terminal stand-in through FrmReceberModosPagamento(2). The Outros panel is
 ''' hidden in FREE: each test shows BtnOutros (a test-only step) to reach the entry and hides it again.

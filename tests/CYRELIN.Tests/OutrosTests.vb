@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The main window's Outros panel (issue 13): Clientes, Fornecedores, Nutrientes, Ingredientes and
+''' The main window's Outros panel: Clientes, Fornecedores, Nutrientes, Ingredientes and
 ''' Códigos de Barras open the older screens in PnlGlobal, which list, save and delete the current
 ''' company's rows. The panel is hidden in FREE: each test finds BtnOutros hidden, shows it (a
 ''' test-only step) to reach the entry, and hides it again at the end.
