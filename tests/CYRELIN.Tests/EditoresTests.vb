@@ -18,7 +18,7 @@ Public Class EditoresTests
     <Fact>
     Public Sub TaxasCarregaNovaGravaEElimina()
         Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
         Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", emp)
         Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, TipoServidorPOS, ServidorPOS, ID) VALUES (0, 'B', '127.0.0.1', '7878', @p0, '127.0.0.17878', 0, '', '1')", emp)
         Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
@@ -71,7 +71,7 @@ Public Class EditoresTests
     <Fact>
     Public Sub UnidadesCarregaNovaGravaEElimina()
         Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
         Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
         Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
         Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 2, 'UN', 0, 0, 0)", emp)
@@ -100,7 +100,7 @@ Public Class EditoresTests
     <Fact>
     Public Sub UnidadesATeclaDeleteDeixaALinha()
         Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
         Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
         Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
         Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 2, 'UN', 0, 0, 0)", emp)
@@ -118,7 +118,7 @@ Public Class EditoresTests
     <Fact>
     Public Sub UnidadeNovaGravadaDaEdicaoSemPergunta()
         Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
         Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
         Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 7, 'Kg', 3, 0, 0)", emp)
         Programa.Limpar()
@@ -142,7 +142,7 @@ Public Class EditoresTests
     <Fact>
     Public Sub UnidadeEliminadaDeixaASeguinteComAsCasasDecimais()
         Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
         Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0", emp)
         Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
         Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 2, 'Lt', 2, 0, 0)", emp)
@@ -158,7 +158,7 @@ Public Class EditoresTests
     <Fact>
     Public Sub TaxaEliminadaDeixaASeguinteComOSeuValor()
         Dim principal = Programa.Entrar()
-        Dim emp = Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
         Dim Antes = Programa.Consultar("SELECT * FROM TAXAS WHERE CODEMPRESA = @p0", emp)
         Try
             Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)

@@ -13,7 +13,7 @@ Imports System.Text
 Public Class ModosPagamentoTests
 
     Private Shared Function Empresa() As String
-        Return Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Return Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
     End Function
 
     ''' <summary>

@@ -12,7 +12,7 @@ Imports System.Reflection
 Public Class OperadoresTests
 
     Private Shared Function Empresa() As String
-        Return Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Return Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
     End Function
 
     ''' <summary>The company's rows of a table, to put back with Repor.</summary>

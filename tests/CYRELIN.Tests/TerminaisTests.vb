@@ -15,7 +15,7 @@ Public Class TerminaisTests
     Private Const Terminal As String = "http://127.0.0.1:7878"
 
     Private Shared Function Empresa() As String
-        Return Programa.Ler(Function() CStr(CYRELIN.MdlGeral.NEmpresa()))
+        Return Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
     End Function
 
     ''' <summary>The current company's only server: the stand-in (or, with another port, nothing).</summary>
