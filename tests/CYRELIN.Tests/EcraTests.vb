@@ -33,7 +33,7 @@ Public Class EcraTests
     ''' Windows draws it clipped (a title in Segoe UI 14.25 bold is 22 px high). MeasureString with LineLimit
     ''' in the label's client area fills no line for those. A run of dashes in a 10-px label is a separator
     ''' no font's line fits.</summary>
-    Private Shared Function Mudas(Janela As Control) As String()
+    Private Shared Function EtiquetasEmBranco(Janela As Control) As String()
         Dim Lista As New List(Of String)
         Dim Formato As New StringFormat(StringFormatFlags.LineLimit)
         Using g = Janela.CreateGraphics()
@@ -72,7 +72,7 @@ Public Class EcraTests
                 Programa.Fazer(Sub() Programa.Clicar(Entrada()))
                 Assert.True(Programa.Ler(Function() Principal.PnlGlobal.Controls.OfType(Of Form).Any(Function(f) f.Visible)))
                 Assert.Empty(Programa.Ler(Function() Fora(Principal.PnlGlobal)))
-                Assert.Empty(Programa.Ler(Function() Mudas(Principal)))
+                Assert.Empty(Programa.Ler(Function() EtiquetasEmBranco(Principal)))
             Next
         Finally
             Programa.Fazer(Sub()

@@ -89,7 +89,7 @@ Public Class ImportacaoTests
         File.WriteAllText(Path.Combine(Pasta, "artigos.txt"), A & ";Caneta;2,50;P" & vbLf)
         Dim Ecra As CYRELIN.FrmImportarArtigos = Nothing
         ' The timer's Tick, as the interval ends.
-        Dim Tique = Sub() Programa.Fazer(Sub() GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.TimerDemo, New Object() {EventArgs.Empty}), Nothing, 120)
+        Dim TickDoTimer = Sub() Programa.Fazer(Sub() GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.TimerDemo, New Object() {EventArgs.Empty}), Nothing, 120)
         Try
             ' Automatic mode is offered once a file was imported by hand; ticked, with an interval.
             Ecra = Carregar(Path.Combine(Pasta, "artigos.txt"))
@@ -100,13 +100,13 @@ Public Class ImportacaoTests
                            End Sub)
             Assert.Equal(60000, Programa.Ler(Function() If(Ecra.TimerDemo.Enabled, Ecra.TimerDemo.Interval, 0)))
             File.WriteAllText(Path.Combine(Pasta, "novos.txt"), B & ";Borracha;0,30;U" & vbLf)
-            Tique()
+            TickDoTimer()
             ' Every file of the folder is imported and renamed to name_yyyyMMdd_HHmmss.OLD.
             Assert.Equal({"artigos.txt", "novos.txt"}, Directory.GetFiles(Pasta).Select(Function(f) Regex.Match(Path.GetFileName(f), "^(.+)_\d{8}_\d{6}\.OLD$").Groups(1).Value).OrderBy(Function(f) f).ToArray())
             Assert.Equal({"Borracha;0.3;UN"}, Artigos(B, Empresa))
             ' Renamed, the file is not imported again.
             Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", B)
-            Tique()
+            TickDoTimer()
             Assert.Empty(Artigos(B, Empresa))
             Assert.Equal(2, Directory.GetFiles(Pasta).Length)
         Finally
