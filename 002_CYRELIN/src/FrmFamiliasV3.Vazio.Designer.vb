@@ -1,4 +1,0 @@
-Partial Class FrmFamiliasV3
-    Inherits System.Windows.Forms.Form
-
-End Class
