@@ -28,8 +28,7 @@ Partial Public Class FrmNutrientes
         ' Only the existence of a matching row is used; no column of the reader is read.
         If Resultado.HasRows Then
             Dim Simples As Integer
-            ' Style 68 is 4 (Yes/No buttons) plus 64 (information icon); the value 6 tested below
-            ' is the Yes result, so any other answer skips the delete.
+            ' Any answer other than Yes skips the delete.
             Simples = MsgBox(ClsIdioma.Traducoes("Deseja Eliminar o Nutriente ").ToString & TxtCodigo.Text & " ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, ClsIdioma.Traducoes("INFORMAÇÃO"))
             If Simples = MsgBoxResult.Yes Then
                 ' The reader from the existence check is still open on this connection. Closing

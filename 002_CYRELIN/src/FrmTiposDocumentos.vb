@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The document types screen that the old main window embeds in its PnlGlobal
-''' (FrmPrincipal.4.vb BtnTiposDocumentos_Click). Nothing else of it is called for, so it is a
+''' (FrmPrincipal.Menu.vb BtnTiposDocumentos_Click). Nothing else of it is called for, so it is a
 ''' plain form like the V2 list forms' frame, with no controls of its own.
 ''' </summary>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

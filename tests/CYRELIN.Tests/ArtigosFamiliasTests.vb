@@ -362,7 +362,7 @@ Public Class ArtigosFamiliasTests
         End Try
     End Sub
 
-    ' (FrmVisualizacao.3 and .5): the sections listed on opening, and the families shown for a terminal
+    ' FrmVisualizacao.Seccoes and .Terminais: the sections listed on opening, and the families shown for a terminal
     ' clicked while a search is typed in the families box.
     <Fact>
     Public Sub VisualizacaoListaSoAsSeccoesDaEmpresaAtual()
