@@ -98,8 +98,6 @@ Public Class FrmEnviarTaxas3
 
             Dim ipss() As String = StrIps.Split(";"c)
             For Each IpTaxas As String In ipss
-                ' CInt raises an exception if the port text is not numeric, and nothing in Load
-                ' catches it.
                 If IpTaxas <> "" Then ClsEnviarIvas.Send_IVAS(IpTaxas, Porta_Servidores(), "TAXAS")
             Next
 

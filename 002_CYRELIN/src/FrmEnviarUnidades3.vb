@@ -102,8 +102,7 @@ Public Class FrmEnviarUnidades3
             IPS = IP_Servidor.Split(";")
             For Each ipss As String In IPS
                 If ipss <> "" Then
-                    ' CInt throws if the configured port is not numeric. Each server is sent to in
-                    ' turn, on the UI thread, before Load returns.
+                    ' Each server is sent to in turn, on the UI thread, before Load returns.
                     ClsEnviarUnidades.Send_Unidades(ipss, Porta_Servidores(), "UNIDADES")
                 End If
             Next
