@@ -8,7 +8,7 @@ Partial Public Class FrmArtigos
             Me.Close()
             FrmPrincipal.PnlGlobal.Select()
         End If
-        ' Digits, backspace (code 8) and the comma are the only keys let through. The comma is the
+        ' Digits, backspace and the comma are the only keys let through. The comma is the
         ' only decimal separator accepted.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or e.KeyChar = ",")
     End Sub
