@@ -222,7 +222,7 @@ Partial Public Class FrmUnidadesV2
             Sql.Close()
             ' @NumeroAtual receives the same trimmed code as @Numero, so an edit rewrites the
             ' other columns of that unit and leaves its code as it was.
-            Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand("UPDATE " & SQLTabela & " SET CodEmpresa = @CodEmpresa, Numero = @Numero, Descricao = @Descricao, CasasDecimais = @CasasDecimais, Enviar = @Enviar, Selected = @Selected WHERE Numero = @NumeroAtual", Sql)
+            Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand("UPDATE " & SQLTabela & " SET CodEmpresa = @CodEmpresa, Numero = @Numero, Descricao = @Descricao, CasasDecimais = @CasasDecimais, Enviar = @Enviar, Selected = @Selected WHERE Numero = @NumeroAtual AND CODEMPRESA = @CodEmpresa", Sql)
 
             cmd.Parameters.Add("@CodEmpresa", SqlDbType.VarChar).Value = NEmpresa()
 

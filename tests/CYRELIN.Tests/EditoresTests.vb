@@ -140,6 +140,32 @@ Public Class EditoresTests
     End Sub
 
     <Fact>
+    Public Sub UnidadeEditadaSoMudaADaEmpresa()
+        Dim principal = Programa.Entrar()
+        Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
+        Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0 OR CODEMPRESA = 'OUTRA'", emp)
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES (@p0, 1, 'Kg', 3, 0, 0)", emp)
+        ' Another company has a unit with the same code.
+        Programa.Executar("INSERT INTO UNIDADES (CODEMPRESA, NUMERO, DESCRICAO, CASASDECIMAIS, ENVIAR, SELECTED) VALUES ('OUTRA', 1, 'Caixa', 0, 0, 0)")
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(principal.BtnUnidades))
+            Dim f = Programa.Aberto(Of CYRELIN.FrmUnidadesV2)()
+            Celula(f.DGVUnidades, 0, "Descricao")
+            Programa.Fazer(Sub()
+                               f.TxtDescricao.Text = "Quilo"
+                               f.TxtDescricao.Modified = True
+                               Programa.Clicar(f.LblGravar)
+                           End Sub)
+            Assert.Equal({"Unidade alterada com sucesso!"}, Programa.Mensagens)
+            Assert.Equal("Quilo", CStr(Programa.Consultar("SELECT DESCRICAO FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = 1", emp).Rows(0)(0)))
+            Assert.Equal("Caixa", CStr(Programa.Consultar("SELECT DESCRICAO FROM UNIDADES WHERE CODEMPRESA = 'OUTRA' AND NUMERO = 1").Rows(0)(0)))
+        Finally
+            Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = 'OUTRA'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UnidadeEliminadaDeixaASeguinteComAsCasasDecimais()
         Dim principal = Programa.Entrar()
         Dim emp = Programa.Ler(Function() CYRELIN.MdlGeral.NEmpresa())
