@@ -71,9 +71,9 @@ Public Class ClsEnviarIvas
 
                     On Error GoTo Trata_erro_2
 
-                    ' The fiscal zone comes from ClsReceberZonaFiscal, not from the row, so every
-                    ' rate in a send carries the same zone.
-                    Zona_fiscal = ClsReceberZonaFiscal.ZFiscal
+                    ' Each rate goes out under its own row's fiscal zone, so rates of different
+                    ' zones stay apart.
+                    Zona_fiscal = readeoEnviar("Zona_Fiscal")
 
                     numero = readeoEnviar("Numero")
 

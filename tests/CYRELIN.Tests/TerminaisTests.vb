@@ -345,9 +345,10 @@ Public Class TerminaisTests
         Servidor()
         Dim emp = Empresa()
         Programa.Executar("DELETE FROM TAXAS WHERE CODEMPRESA = @p0", emp)
+        ' Rate 4 belongs to another fiscal zone than the server's.
         For i = 1 To 4
-            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, '1', @p1, @p2, @p3, 1, 0)",
-                              emp, CStr(i), "Taxa " & i, {23D, 13D, 6D, 0D}(i - 1))
+            Programa.Executar("INSERT INTO TAXAS (CODEMPRESA, ZONA_FISCAL, NUMERO, DESCRICAO, TAXA, ENVIAR, SELECTED) VALUES (@p0, @p4, @p1, @p2, @p3, 1, 0)",
+                              emp, CStr(i), "Taxa " & i, {23D, 13D, 6D, 0D}(i - 1), If(i = 4, "2", "1"))
         Next
         Programa.Limpar()
         Abrir(principal.BtnTaxas)
@@ -360,6 +361,10 @@ Public Class TerminaisTests
         For i = 1 To 4
             Assert.Contains("Taxa " & i, descricoes)
         Next
+        ' Each rate goes out under its own fiscal zone.
+        Dim ivas = Pedir("GET", "/year/ivas?limit=100000")
+        Assert.Matches("""zona_fiscal"": 1,\n""numero"": 3,", ivas)
+        Assert.Matches("""zona_fiscal"": 2,\n""numero"": 4,", ivas)
         Assert.Equal(0, Contar("SELECT COUNT(*) FROM TAXAS WHERE CODEMPRESA = @p0 AND (ENVIAR = 1 OR SELECTED = 1)", emp))
     End Sub
 
