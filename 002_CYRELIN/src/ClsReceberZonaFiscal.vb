@@ -10,8 +10,8 @@ Imports System.Text
 Public Class ClsReceberZonaFiscal
 
     ''' <summary>
-    ''' The fiscal zone of the last server asked, as the text of a number ("1"). ClsEnviarIvas
-    ''' sends it unquoted and ClsReceberIVAS keeps only the rates of this zone.
+    ''' The fiscal zone of the last server asked, as the text of a number ("1"). FrmTaxasV2 gives
+    ''' it to new rates and ClsReceberIVAS keeps only the rates of this zone.
     ''' </summary>
     Public Shared ZFiscal As String = ""
 
