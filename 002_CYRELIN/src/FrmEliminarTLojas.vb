@@ -84,17 +84,19 @@ Public Class FrmEliminarTLojas
                 Comando1.ExecuteNonQuery()
 
                 'Eliminar Tabela CaixaIP
-                ' There is no WHERE clause, so every row goes, whatever the company. Only the IP delete is
-                ' limited to the current company.
-                Dim Comando2 As New SqlCommand("DELETE FROM CAIXAIP", Ligacao_Eliminar1, Transacao)
+                ' Like the IP delete, each delete below is limited to the current company.
+                Dim Comando2 As New SqlCommand("DELETE FROM CAIXAIP WHERE CODEMPRESA = @CODEMPRESA", Ligacao_Eliminar1, Transacao)
+                Comando2.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
                 Comando2.ExecuteNonQuery()
 
                 'Eliminar Tabela Servidores
-                Dim Comando3 As New SqlCommand("DELETE FROM SERVIDORES", Ligacao_Eliminar1, Transacao)
+                Dim Comando3 As New SqlCommand("DELETE FROM SERVIDORES WHERE CODEMPRESA = @CODEMPRESA", Ligacao_Eliminar1, Transacao)
+                Comando3.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
                 Comando3.ExecuteNonQuery()
 
                 'Eliminar Tabela BM5CaixaIP
-                Dim Comando4 As New SqlCommand("DELETE FROM BM5CAIXAIP", Ligacao_Eliminar1, Transacao)
+                Dim Comando4 As New SqlCommand("DELETE FROM BM5CAIXAIP WHERE CODEMPRESA = @CODEMPRESA", Ligacao_Eliminar1, Transacao)
+                Comando4.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
                 Comando4.ExecuteNonQuery()
 
                 Transacao.Commit()

@@ -223,6 +223,42 @@ Public Class LojasEmpresasTests
     End Sub
 
     <Fact>
+    Public Sub TodasAsLojasEliminadasSoNaEmpresaAtual()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Dim Id = "T" & Codigo
+        ' The new company has a store; it and the company that was current each have a section, a server and a terminal.
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, AnoAtual, Localizacao, Armazem, IP, Responsavel, Telefone, Email) VALUES (7, @p0, 'Loja', '2026', 'Porto', '', '10.0.0.7', '', '', '')", Codigo)
+        For Each Empresa In {Codigo, Anterior}
+            Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor) VALUES (@p0, '7', @p1, 'Caixa', '10.0.0.77878', 0)", Empresa, Id)
+            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, 'Balancas', '10.0.0.7', '7878', @p0, '10.0.0.77878', @p1)", Empresa, Id)
+            Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '7', @p1, 'Balanca', '10.0.0.77878', 0, 1)", Empresa, Id)
+        Next
+        Dim Tabelas = {"CAIXAIP", "SERVIDORES", "BM5CAIXAIP"}, Chaves = {"CASH_ID", "ID", "CASH_ID"}
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnLojas))
+            Dim Lojas = Ecra(Of CYRELIN.FrmLojasV2)(Principal)
+            Programa.Fazer(Sub() Programa.Clicar(Lojas.PBDelete), Function(d As Form)
+                                                                      If TypeOf d IsNot CYRELIN.FrmEliminarTLojas Then Return False
+                                                                      Programa.Clicar(CType(d, CYRELIN.FrmEliminarTLojas).BtnSim)
+                                                                      Return True
+                                                                  End Function)
+            ' The current company's store goes with its section, server and terminal; the other company keeps its own.
+            Assert.Equal(0, Programa.Consultar("SELECT * FROM IP WHERE CODEMPRESA = @p0", Codigo).Rows.Count)
+            Assert.Equal({"CAIXAIP 0 1", "SERVIDORES 0 1", "BM5CAIXAIP 0 1"},
+                         Tabelas.Select(Function(t, i) t & " " & Programa.Consultar("SELECT * FROM " & t & " WHERE CODEMPRESA = @p0 AND " & Chaves(i) & " = @p1", Codigo, Id).Rows.Count &
+                                                          " " & Programa.Consultar("SELECT * FROM " & t & " WHERE CODEMPRESA = @p0 AND " & Chaves(i) & " = @p1", Anterior, Id).Rows.Count).ToArray())
+        Finally
+            For i = 0 To 2
+                Programa.Executar("DELETE FROM " & Tabelas(i) & " WHERE " & Chaves(i) & " = @p0", Id)
+            Next
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LojaEditadaOutraVezMostraCancelarEGrava()
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()
