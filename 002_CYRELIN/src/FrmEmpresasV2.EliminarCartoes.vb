@@ -213,7 +213,7 @@ Partial Public Class FrmEmpresasV2
                             ' Setting Text to a name that matches an item selects that item.
                             FrmPrincipalV2.CmbEmpresas.Text = reader3("NomeEmpresa")
                         End If
-                        cn2.Close()
+                        reader3.Close() : cn3.Close()
                     End If
 
                     'ESPAÇO LIMPO 

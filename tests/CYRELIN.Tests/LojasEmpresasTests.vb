@@ -123,8 +123,11 @@ Public Class LojasEmpresasTests
             Assert.Equal(1, Programa.Consultar("SELECT * FROM EMPRESAS WHERE CODEMPRESA = @p0", Atual).Rows.Count)
 
             Dim IconeNovo = Controlo(Empresas, "PBDelEmp" & Novo)
+            Dim Ligacoes = LigacoesAbertas()
             Programa.Fazer(Sub() Programa.Clicar(IconeNovo))
             Assert.Equal("Deseja Eliminar a Empresa ( " & Codigo & " - " & NomeNovo & " ) ?", Programa.UltimaMensagem())
+            ' The delete leaves no connection to the database open.
+            Assert.Equal(Ligacoes, LigacoesAbertas())
             Assert.Equal(0, Programa.Consultar("SELECT * FROM EMPRESAS WHERE CODEMPRESA = @p0", Codigo).Rows.Count)
             Assert.DoesNotContain(NomeNovo, Combo(Principal))
             Assert.Equal(0, Cartao(Ecra(Of CYRELIN.FrmEmpresasV2)(Principal), Codigo))
@@ -221,6 +224,12 @@ Public Class LojasEmpresasTests
             Restaurar(Principal, Anterior, Codigo)
         End Try
     End Sub
+
+    ''' <summary>The connections to the database (port 1433) open now.</summary>
+    Private Shared Function LigacoesAbertas() As Integer
+        Return Net.NetworkInformation.IPGlobalProperties.GetIPGlobalProperties().GetActiveTcpConnections().
+            Count(Function(c) c.RemoteEndPoint.Port = 1433 AndAlso c.State = Net.NetworkInformation.TcpState.Established)
+    End Function
 
     <Fact>
     Public Sub TodasAsLojasEliminadasSoNaEmpresaAtual()
