@@ -139,10 +139,10 @@ Partial Public Class FrmLojasV2
             myCommand2.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
             myCommand2.Parameters.AddWithValue("@Servidor", IpF)
             OpenLig2.Open()
-            ' From here to the end of this procedure any runtime error is skipped and execution
-            ' continues at the next statement. That covers the BM5CAIXAIP delete, the grid reload,
-            ' the detail boxes and the panel rebuild.
-            On Error Resume Next
+            ' From here to the end of this procedure a runtime error is shown and ends it at Falhou,
+            ' so a failed BM5CAIXAIP delete, grid reload or detail box is not taken for success and
+            ' the screen is not rebuilt.
+            On Error GoTo Falhou
             myCommand2.ExecuteNonQuery()
             OpenLig2.Close()
             OpenLig2.Dispose()
@@ -332,7 +332,10 @@ Partial Public Class FrmLojasV2
             FrmPrincipalV2.PnlGlobal.Controls.Add(ff)
             ff.Show()
         End If
+        Exit Sub
 
+Falhou:
+        MsgBox(Err.Description, MsgBoxStyle.Information, Traducoes("INFORMAÇÃO"))
     End Sub
 
     ''' <summary>
