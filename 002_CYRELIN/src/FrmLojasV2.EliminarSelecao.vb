@@ -26,10 +26,11 @@ Partial Public Class FrmLojasV2
                 End Try
                 'apagar tabela CAIXAIP
                 Dim ConnCaixaIpDelete As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-                Dim sqlCaixaIpDelete As SqlCommand = New SqlCommand("DELETE FROM CAIXAIP WHERE CodEmpresa = @CodEmpresa", ConnCaixaIpDelete)
-                ' The till rows are keyed by NEmpresa(), not by cellCodigo. A Nothing key is sent
+                Dim sqlCaixaIpDelete As SqlCommand = New SqlCommand("DELETE FROM CAIXAIP WHERE CodEmpresa = @CodEmpresa AND Posto = @Posto", ConnCaixaIpDelete)
+                ' The till rows of this store only, as for the IP row above. A Nothing key is sent
                 ' as an empty string.
                 sqlCaixaIpDelete.Parameters.AddWithValue("@CodEmpresa", If(NEmpresa(), ""))
+                sqlCaixaIpDelete.Parameters.AddWithValue("@Posto", If(cellCodigo, ""))
                 ConnCaixaIpDelete.Open()
                 sqlCaixaIpDelete.ExecuteNonQuery()
                 ConnCaixaIpDelete.Close()

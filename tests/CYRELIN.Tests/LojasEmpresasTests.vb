@@ -268,6 +268,32 @@ Public Class LojasEmpresasTests
     End Sub
 
     <Fact>
+    Public Sub LojaEliminadaPeloCartaoLevaSoAsSuasSeccoes()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        ' The company has two stores, each with a section.
+        For Each Posto In {"3", "5"}
+            Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, AnoAtual, Localizacao, Armazem, IP, Responsavel, Telefone, Email) VALUES (@p0, @p1, @p2, '2026', 'Porto', '', '', '', '', '')", Posto, Codigo, "Loja " & Posto)
+            Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, TipoServidor) VALUES (@p0, @p1, @p2, 'Caixa', 0)", Codigo, Posto, "S" & Posto)
+        Next
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnLojas))
+            Dim Lojas = Ecra(Of CYRELIN.FrmLojasV2)(Principal)
+            Programa.Fazer(Sub() Programa.Clicar(Lojas.PBGrelha))
+            Dim Icone = Controlo(Lojas, "PBDelEmp" & Cartao(Lojas, "3"))
+            Programa.Fazer(Sub() Programa.Clicar(Icone))
+            Assert.Equal("Deseja Eliminar a Loja ( 3 - Loja 3 ) ?", Programa.UltimaMensagem())
+            ' Store 3 goes with its section; store 5 keeps its own.
+            Assert.Equal({"5"}, Programa.Consultar("SELECT POSTO FROM IP WHERE CODEMPRESA = @p0", Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+            Assert.Equal({"5"}, Programa.Consultar("SELECT POSTO FROM CAIXAIP WHERE CODEMPRESA = @p0", Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+        Finally
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LojaEditadaOutraVezMostraCancelarEGrava()
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()
