@@ -9,7 +9,7 @@ Partial Public Class FrmVisualizacao
     ''' Toggles sending of the selected family to the selected terminal when the send cell is
     ''' entered. It reads the FAMILIAPOSTO row and flips its flag, then rewrites the family's
     ''' FAMILIAS row with a rebuilt 128-byte blocking list and reloads the screen. Each write runs
-    ''' on its own connection.
+    ''' on its own connection; the FAMILIAPOSTO row is written just before the FAMILIAS row.
     ''' </summary>
     Private Sub DGVFamiliasPosto_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGVFamiliasPosto.CellEnter
         Dim StrCodPostoSend1 As String
@@ -26,8 +26,7 @@ Partial Public Class FrmVisualizacao
             EnviarConnectionSend1.ConnectionString = ClsLigacaoSql.StrQueryLig
             EnviarConnectionSend1.Open()
             ' Placed after Open, so a failure to open the connection is raised to the caller. Any
-            ' error from here on jumps to MErroNEmpresa, which ends the handler with no message
-            ' and keeps any UPDATE that already ran.
+            ' error from here on jumps to MErroNEmpresa, which shows it and ends the handler.
             On Error GoTo MErroNEmpresa
             Using EnviarConnectionSend1
                 Dim EnviarQuerySend1 As String = "SELECT * FROM FAMILIAPOSTO WITH(NOLOCK) WHERE CODEMPRESA = @CODEMPRESA" &
@@ -122,13 +121,6 @@ Partial Public Class FrmVisualizacao
                 ' NULL NOMEFAMILIA as '' so that row still matches.
                 SendCommandSend1.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSend1.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
-                Using SendConnectionSend1
-                    SendConnectionSend1.Open()
-                    SendCommandSend1.ExecuteNonQuery()
-                End Using
-                ' This row is committed on its own connection with no transaction around it. If a
-                ' later step fails, FAMILIAPOSTO keeps the new flag while FAMILIAS keeps its old
-                ' values.
 
                 'BLACKLIST POSTO
                 Dim EnviarBlacklistPostoSend1(127) As Integer
@@ -472,8 +464,7 @@ Partial Public Class FrmVisualizacao
                 BLBytesEnviarSend1(0) = "0"
                 ' Each string is converted implicitly to Byte, so a slot value must be a whole
                 ' number from 0 to 255. A value such as "300", or anything that is not a number,
-                ' throws, and the error jump ends the handler after FAMILIAPOSTO has already been
-                ' written.
+                ' throws, and the error jump ends the handler before either table is written.
                 BLBytesEnviarSend1(1) = V_StrCodPosto1
                 BLBytesEnviarSend1(2) = V_StrCodPosto2
                 BLBytesEnviarSend1(3) = V_StrCodPosto3
@@ -504,6 +495,12 @@ Partial Public Class FrmVisualizacao
                 SendCommandSend1Posto.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSend1Posto.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
 
+                ' The FAMILIAPOSTO row is written only now, once the list is built, so a failing
+                ' step above leaves both tables as they were.
+                Using SendConnectionSend1
+                    SendConnectionSend1.Open()
+                    SendCommandSend1.ExecuteNonQuery()
+                End Using
                 Using SendConnectionSend1Posto
                     SendConnectionSend1Posto.Open()
                     SendCommandSend1Posto.ExecuteNonQuery()
@@ -534,11 +531,6 @@ Partial Public Class FrmVisualizacao
                 SendCommandSend1SemPosto.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSend1SemPosto.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
 
-                Using SendConnectionSend1SemPosto
-                    SendConnectionSend1SemPosto.Open()
-                    SendCommandSend1SemPosto.ExecuteNonQuery()
-                End Using
-
                 'FAMILIAS
 
                 Dim v_StrBL1PostoSemPosto As String = ""
@@ -556,8 +548,7 @@ Partial Public Class FrmVisualizacao
                 Dim StrCampoPostoFamiliaSendSemPosto As String = ""
 
                 ' This is the same 1-to-10 list as in the turn-on branch. Outside it the name
-                ' stays empty and the FAMILIAS UPDATE below is malformed, after FAMILIAPOSTO has
-                ' already been changed.
+                ' stays empty and the FAMILIAS UPDATE below is malformed.
                 Select Case Me.DGVTerminais1.SelectedCells(8).Value
                     Case 1
                         StrCampoPostoFamiliaSendSemPosto = "POSTOSSEND" & Me.DGVTerminais1.SelectedCells(8).Value
@@ -789,6 +780,11 @@ Partial Public Class FrmVisualizacao
                 SendCommandSendSemPosto.Parameters.AddWithValue("@CODFAMILIA", StrCodigoFamiliaReaderSend1)
                 SendCommandSendSemPosto.Parameters.AddWithValue("@NOMEFAMILIA", If(StrNomeFamiliaReaderSend1, ""))
                 SendCommandSendSemPosto.Parameters.AddWithValue("@CODEMPRESA", NEmpresa())
+                ' As when turning on, the FAMILIAPOSTO row is written just before the FAMILIAS row.
+                Using SendConnectionSend1SemPosto
+                    SendConnectionSend1SemPosto.Open()
+                    SendCommandSend1SemPosto.ExecuteNonQuery()
+                End Using
                 Using SendConnectionSendSemPosto
                     SendConnectionSendSemPosto.Open()
                     SendCommandSendSemPosto.ExecuteNonQuery()
@@ -802,9 +798,8 @@ Partial Public Class FrmVisualizacao
         End If
 
         Exit Sub
-' The label has no statements, so an error raised after the On Error line ends the handler
-' silently, keeping whatever was already written.
 MErroNEmpresa:
+        MsgBox(Traducoes("Erro ao aceder à base de dados") & "!" & vbNewLine & Err.Description, vbExclamation, Traducoes("INFORMAÇÃO"))
     End Sub
 
 

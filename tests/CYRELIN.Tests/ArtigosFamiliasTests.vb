@@ -362,6 +362,40 @@ Public Class ArtigosFamiliasTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub VisualizacaoMostraOErroEDeixaAsTabelasComoEstavamQuandoAListaDaFamiliaNaoSeLe()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Familia = CodigoLivre("FAMILIAS", "CODFAMILIA"), Seccao = CodigoLivre("CAIXAIP", "CASH_ID")
+        Dim Servidor = "127.0.0.1:" & Seccao
+        ' A family whose blacklist, as a terminal sent it, holds 8 bytes, not 128; one scale terminal of the section, 5.
+        Dim Lista = Convert.ToBase64String(New Byte(7) {})
+        Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Blacklist) VALUES (@p0, @p1, 'Peixaria', @p2)", Familia, Empresa, Lista)
+        Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', @p1, @p2)", Empresa, Seccao, "Peixaria " & Seccao)
+        Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, 'Balancas', '127.0.0.1', '7878', @p0, @p1, @p2)", Empresa, Servidor, Seccao)
+        Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '5', @p1, 'Balanca 5', @p2, 0, 1)", Empresa, Seccao, Servidor)
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnVisualizacao))
+            Dim Ecra = Programa.Aberto(Of CYRELIN.FrmVisualizacao)()
+            Escolher(Ecra.DGVSeccoes, "ID", Seccao, "NomePosto")
+            ClicarGrelha(Ecra.DGVSeccoes)
+            Escolher(Ecra.DGVTerminais1, "Cash_ID", Seccao, "Cash_Desc")
+            ClicarCelulaAtual(Ecra.DGVTerminais1)
+            Programa.Limpar()
+            Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
+            ' The list can't be rebuilt: the error is shown, and neither table has the family turned on at terminal 5.
+            Assert.StartsWith("Erro ao aceder à base de dados!", Programa.UltimaMensagem())
+            Assert.Equal("0 0  " & Lista, Programa.Consultar("SELECT COALESCE(P.ENVIAR, 0), COALESCE(F.ENVIAR, 0), COALESCE(F.POSTOSSEND5, ''), F.BLACKLIST FROM FAMILIAPOSTO P INNER JOIN FAMILIAS F ON F.CODFAMILIA = P.CODFAMILIA AND F.CODEMPRESA = P.CODEMPRESA WHERE P.CODEMPRESA = @p0 AND P.CODPOSTO = '5' AND P.CODFAMILIA = @p1",
+                                                               Empresa, Familia).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0)) & " " & CInt(r(1)) & " " & CStr(r(2)) & " " & CStr(r(3))).Single())
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAPOSTO WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA = @p0", Familia)
+            Programa.Executar("DELETE FROM CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CASH_ID = @p0", Seccao)
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODIGO = @p0", Servidor)
+        End Try
+    End Sub
+
     ' FrmVisualizacao.Seccoes and .Terminais: the sections listed on opening, and the families shown for a terminal
     ' clicked while a search is typed in the families box.
     <Fact>
