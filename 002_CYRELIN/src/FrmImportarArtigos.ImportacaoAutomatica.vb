@@ -404,16 +404,17 @@ Partial Public Class FrmImportarArtigos
                 ' end of file still goes through the body once before the loop ends.
                 Line = ReadFicheiro.ReadLine 'apanha os valores da linha  
                 ValoresLinha = Split(Line, My.Settings.VCSeparador) 'SEPARA OS VALORES SEPARADOS com o caracter dado a variavel
-                Dim VCodigo As String 'CODIGO DO ARTIGO 
+                Dim VCodigo As String = "" 'CODIGO DO ARTIGO 
                 ' Column settings hold indices as text. An empty setting means the column is not
                 ' mapped and the field takes its default, "" or "0.00". The code column has no
-                ' such check and must always be mapped.
+                ' such check and must always be mapped. Each field starts at that default on every
+                ' row, so a field the row lacks (its index error skipped) takes it too.
                 VCodigo = ValoresLinha(My.Settings.VCodigoDemo)
                 ' Rows with a blank code, such as empty lines, are skipped without touching the
                 ' database.
                 If VCodigo.Trim = "" Then 'SALTA CASO O CODIGO DO ARTIGO NÃO TENHA CODIGO
                 Else
-                    Dim VUnidade As String 'UNIDADE DO ARTIGO
+                    Dim VUnidade As String = "" 'UNIDADE DO ARTIGO
                     If My.Settings.VCUnidade = "" Then
                         VUnidade = ""
                     Else
@@ -428,14 +429,14 @@ Partial Public Class FrmImportarArtigos
                         End If
                     End If
 
-                    Dim VEAN As String 'CODIGO DE BARRAS
+                    Dim VEAN As String = "" 'CODIGO DE BARRAS
                     If My.Settings.VCEAN = "" Then 'SE NAO TIVER CODIGO DE BARRAS
                         VEAN = ""
                     Else
                         VEAN = ValoresLinha(My.Settings.VCEAN) 'tem codigo de barras
                     End If
 
-                    Dim VPreco As String 'PRECO DO ARTIGO 
+                    Dim VPreco As String = "0.00" 'PRECO DO ARTIGO 
                     If My.Settings.VCPreco = "" Then 'se nao tiver preço
                         ' Prices stay text here, in whatever decimal format the file uses. The
                         ' UpdatePrecos calls after the file work on the stored values.
@@ -444,49 +445,49 @@ Partial Public Class FrmImportarArtigos
                         VPreco = ValoresLinha(My.Settings.VCPreco) 'se tiver preço do artigo
                     End If
 
-                    Dim VDesignacao As String 'DESIGNAÇAO DO ARTIGO
+                    Dim VDesignacao As String = "" 'DESIGNAÇAO DO ARTIGO
                     If My.Settings.VCDesignacao1 = "" Then 'se nao tiver IDESIGNAÇAO
                         VDesignacao = ""
                     Else
                         VDesignacao = ValoresLinha(My.Settings.VCDesignacao1) 'se tiver  DESIGNAÇAO
                     End If
 
-                    Dim VDesignacao2 As String 'DESIGNAÇAO2 DO ARTIGO
+                    Dim VDesignacao2 As String = "" 'DESIGNAÇAO2 DO ARTIGO
                     If My.Settings.VCDesignacao2 = "" Then 'se nao tiver designaçao 2
                         VDesignacao2 = ""
                     Else
                         VDesignacao2 = ValoresLinha(My.Settings.VCDesignacao2) 'se tiver designaçao 2
                     End If
 
-                    Dim VFamilia As String 'Familia do artigo 
+                    Dim VFamilia As String = "" 'Familia do artigo 
                     If My.Settings.VCFamilia = "" Then 'se nao tiver IFamilia
                         VFamilia = ""
                     Else
                         VFamilia = ValoresLinha(My.Settings.VCFamilia) 'se tiver Familia
                     End If
 
-                    Dim VIva As String 'Iva DO ARTIGO
+                    Dim VIva As String = "" 'Iva DO ARTIGO
                     If My.Settings.VCIva = "" Then 'se nao tiver IIva
                         VIva = ""
                     Else
                         VIva = ValoresLinha(My.Settings.VCIva) 'se tiver Iva
                     End If
 
-                    Dim VPreco2 As String 'PRECO2 DO ARTIGO 
+                    Dim VPreco2 As String = "0.00" 'PRECO2 DO ARTIGO 
                     If My.Settings.VCPreco2 = "" Then 'se nao tiver preco2
                         VPreco2 = "0.00"
                     Else
                         VPreco2 = ValoresLinha(My.Settings.VCPreco2) 'se tiver preço do 2
                     End If
 
-                    Dim VPreco3 As String 'PRECO3 DO ARTIGO 
+                    Dim VPreco3 As String = "0.00" 'PRECO3 DO ARTIGO 
                     If My.Settings.VCPreco3 = "" Then 'se nao tiver preco3
                         VPreco3 = "0.00"
                     Else
                         VPreco3 = ValoresLinha(My.Settings.VCPreco3) 'se tiver preço do 3
                     End If
 
-                    Dim VPreco4 As String 'PRECO4 DO ARTIGO 
+                    Dim VPreco4 As String = "0.00" 'PRECO4 DO ARTIGO 
                     If My.Settings.VCPreco4 = "" Then 'se nao tiver 
                         VPreco4 = "0.00"
                     Else

@@ -85,6 +85,7 @@ Public Class ImportacaoTests
     Public Sub ModoAutomaticoImportaOsFicheirosDaPastaUmaSoVezERenomeiaOsParaOLD()
         Dim Empresa = ArtigosFamiliasTests.EmpresaAtual()
         Dim A = ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO"), B = ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")
+        Dim C = ArtigosFamiliasTests.CodigoLivre("ARTIGOS", "CODIGO")
         Dim Pasta = NovaPasta()
         File.WriteAllText(Path.Combine(Pasta, "artigos.txt"), A & ";Caneta;2,50;P" & vbLf)
         Dim Ecra As CYRELIN.FrmImportarArtigos = Nothing
@@ -99,11 +100,13 @@ Public Class ImportacaoTests
                                Programa.Clicar(Ecra.Lbl6)
                            End Sub)
             Assert.Equal(60000, Programa.Ler(Function() If(Ecra.TimerDemo.Enabled, Ecra.TimerDemo.Interval, 0)))
-            File.WriteAllText(Path.Combine(Pasta, "novos.txt"), B & ";Borracha;0,30;U" & vbLf)
+            ' C's row has no price nor unit: it takes none of B's.
+            File.WriteAllText(Path.Combine(Pasta, "novos.txt"), B & ";Borracha;0,30;U" & vbLf & C & ";Regua" & vbLf)
             TickDoTimer()
             ' Every file of the folder is imported and renamed to name_yyyyMMdd_HHmmss.OLD.
             Assert.Equal({"artigos.txt", "novos.txt"}, Directory.GetFiles(Pasta).Select(Function(f) Regex.Match(Path.GetFileName(f), "^(.+)_\d{8}_\d{6}\.OLD$").Groups(1).Value).OrderBy(Function(f) f).ToArray())
             Assert.Equal({"Borracha;0.3;UN"}, Artigos(B, Empresa))
+            Assert.Equal({"Regua;0;"}, Artigos(C, Empresa))
             ' Renamed, the file is not imported again.
             Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", B)
             TickDoTimer()
@@ -112,7 +115,7 @@ Public Class ImportacaoTests
         Finally
             ' Automatic mode off again.
             If Ecra IsNot Nothing Then Programa.Fazer(Sub() If Ecra.PBChkVer.Visible Then Programa.Clicar(Ecra.PBChkVer))
-            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", A, B)
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1, @p2)", A, B, C)
             Directory.Delete(Pasta, True)
         End Try
     End Sub
