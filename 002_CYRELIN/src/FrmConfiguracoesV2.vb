@@ -84,7 +84,7 @@ Public Class FrmConfiguracoesV2
 
     End Sub
 
-    Private Sub LblConfig1_Click(sender As Object, e As EventArgs) Handles LblConfig1.Click
+    Private Sub LblConfig2_Click(sender As Object, e As EventArgs) Handles LblConfig2.Click
 
     End Sub
 
@@ -207,7 +207,7 @@ Public Class FrmConfiguracoesV2
         PBVoltar_Click(PBVoltar, Nothing)
     End Sub
 
-    Private Sub LblConfig2_Click(sender As Object, e As EventArgs) Handles LblConfig2.Click
+    Private Sub LblConfig1_Click(sender As Object, e As EventArgs) Handles LblConfig1.Click
         FrmPrincipal.Close()
         CEmpresas()
         Dim nomes_forms() As String = {""}
