@@ -236,8 +236,9 @@ Partial Public Class FrmVisualizacao
             Dim myCommand As SqlCommand
             myConnection = New SqlConnection(StrQueryLig)
 
-            comando = New SqlCommand("UPDATE FAMILIAPOSTO SET ENVIAR = 1 WHERE CODPOSTO = @CodPosto", myConnection)
+            comando = New SqlCommand("UPDATE FAMILIAPOSTO SET ENVIAR = 1 WHERE CODPOSTO = @CodPosto AND CODEMPRESA = @CodEmpresa", myConnection)
             comando.Parameters.AddWithValue("@CodPosto", value)
+            comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
             myConnection.Open()
             comando.ExecuteNonQuery()
             myConnection.Close()
@@ -353,8 +354,9 @@ Partial Public Class FrmVisualizacao
         Dim myCommand As SqlCommand
         myConnection = New SqlConnection(StrQueryLig)
 
-        comando = New SqlCommand("UPDATE FAMILIAPOSTO SET ENVIAR = 0 WHERE CODPOSTO = @CodPosto", myConnection)
+        comando = New SqlCommand("UPDATE FAMILIAPOSTO SET ENVIAR = 0 WHERE CODPOSTO = @CodPosto AND CODEMPRESA = @CodEmpresa", myConnection)
         comando.Parameters.AddWithValue("@CodPosto", value)
+        comando.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
         myConnection.Open()
         comando.ExecuteNonQuery()
         myConnection.Close()

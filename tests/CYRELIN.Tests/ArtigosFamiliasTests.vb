@@ -314,6 +314,9 @@ Public Class ArtigosFamiliasTests
         Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, 'Balancas', '127.0.0.1', '7878', @p0, @p1, @p2)", Empresa, Servidor, Seccao)
         Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '7', @p1, 'Balanca 7', @p2, 0, 1)", Empresa, Seccao, Servidor)
         Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, '5', @p1, 'Balanca 5', @p2, 0, 1)", Empresa, Caixa5, Servidor)
+        ' Another company's terminal 5 shows a family of the same code.
+        Dim Outra = CodigoLivre("EMPRESAS", "CODEMPRESA")
+        Programa.Executar("INSERT INTO FAMILIAPOSTO (CodEmpresa, CodPosto, CodFamilia, Enviar) VALUES (@p0, '5', @p1, 1)", Outra, Familia)
         ' The family's blacklist: byte n holds n while terminal n shows the family (n = 0: none does).
         Dim Lista = Function(n As Integer)
                         Dim Bytes(127) As Byte
@@ -349,6 +352,7 @@ Public Class ArtigosFamiliasTests
             Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
             Assert.True(Programa.Esperar(Function() Programa.Ler(Function() Not Ecra.Timer1.Enabled), 10))
             Programa.Fazer(Sub() Programa.Clicar(Ecra.PBChkVerF))
+            Assert.True(CBool(Programa.Consultar("SELECT ENVIAR FROM FAMILIAPOSTO WHERE CODEMPRESA = @p0 AND CODPOSTO = '5' AND CODFAMILIA = @p1", Outra, Familia).Rows(0)(0)))
             Escolher(Ecra.DGVTerminais1, "Cash_ID", Seccao, "Cash_Desc")
             ClicarCelulaAtual(Ecra.DGVTerminais1)
             Escolher(Ecra.DGVFamiliasPosto, "CodFamilia", Familia, "Enviar")
