@@ -499,8 +499,9 @@ Partial Public Class FrmOrganigramaV3
             End Try
 
             Dim sqlcon2 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-            Dim sqlcom2 As New SqlCommand("DELETE FROM CAIXAIP WHERE CODEMPRESA = @CODEMPRESA", sqlcon2)
+            Dim sqlcom2 As New SqlCommand("DELETE FROM CAIXAIP WHERE CODEMPRESA = @CODEMPRESA AND POSTO = @POSTO", sqlcon2)
             sqlcom2.Parameters.AddWithValue("@CODEMPRESA", Convert.ToString(NEmpresa()))
+            sqlcom2.Parameters.AddWithValue("@POSTO", LblCodigo2.Text)
             Try
                 sqlcon2.Open()
                 sqlcom2.ExecuteNonQuery()
@@ -510,7 +511,9 @@ Partial Public Class FrmOrganigramaV3
             End Try
 
             Dim sqlcon3 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-            Dim sqlcom3 As New SqlCommand("DELETE FROM SERVIDORES WHERE CODEMPRESA = @CODEMPRESA", sqlcon3)
+            ' Servers belong to a section by its ID (SERVIDORES.ID holds the section's CASH_ID), and
+            ' the store's sections are gone by now: the servers left without a section go with them.
+            Dim sqlcom3 As New SqlCommand("DELETE FROM SERVIDORES WHERE CODEMPRESA = @CODEMPRESA AND ID NOT IN (SELECT CASH_ID FROM CAIXAIP WHERE CODEMPRESA = @CODEMPRESA)", sqlcon3)
             sqlcom3.Parameters.AddWithValue("@CODEMPRESA", Convert.ToString(NEmpresa()))
             Try
                 sqlcon3.Open()
@@ -521,8 +524,9 @@ Partial Public Class FrmOrganigramaV3
             End Try
 
             Dim sqlcon4 As New SqlConnection(ClsLigacaoSql.StrQueryLig)
-            Dim sqlcom4 As New SqlCommand("DELETE FROM BM5CAIXAIP WHERE CODEMPRESA = @CODEMPRESA", sqlcon4)
+            Dim sqlcom4 As New SqlCommand("DELETE FROM BM5CAIXAIP WHERE CODEMPRESA = @CODEMPRESA AND POSTO = @POSTO", sqlcon4)
             sqlcom4.Parameters.AddWithValue("@CODEMPRESA", Convert.ToString(NEmpresa()))
+            sqlcom4.Parameters.AddWithValue("@POSTO", LblCodigo2.Text)
             Try
                 sqlcon4.Open()
                 sqlcom4.ExecuteNonQuery()

@@ -508,4 +508,34 @@ Public Class LojasEmpresasTests
             Restaurar(Principal, Anterior, Codigo)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LojaEliminadaNoOrganigramaLevaSoAsSuasSeccoesEServidores()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        For Each Loja In {"1 Loja", "2 Outra"}
+            Dim Posto = Loja.Split(" "c)(0), Nome = Loja.Split(" "c)(1)
+            Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (@p0, @p1, @p2, 'Porto')", Posto, Codigo, Nome)
+            Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, @p1, @p1, @p2)", Codigo, Posto, "Seccao " & Nome)
+            Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, CASH_ID, CASH_DESC) VALUES (@p0, @p1, @p1, @p2)", Codigo, Posto, "Seccao " & Nome)
+            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, @p0, '127.0.0.1', '7878', @p1, '127.0.0.17878', @p2)", "Balanca " & Nome, Codigo, Posto)
+        Next
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Dim Linhas = Function(Sql As String) Programa.Consultar(Sql, Codigo).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+        Try
+            ' The chart shows the first store; its delete icon, answered Yes, deletes that store only.
+            Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Organigrama.PBEliminarBranco))
+            Assert.Equal("Deseja Eliminar a Loja ( 1 - LOJA ) ?", Programa.UltimaMensagem())
+            Assert.Equal({"Outra"}, Linhas("SELECT NOMEPOSTO FROM IP WHERE CODEMPRESA = @p0"))
+            Assert.Equal({"Seccao Outra"}, Linhas("SELECT CASH_DESC FROM CAIXAIP WHERE CODEMPRESA = @p0"))
+            Assert.Equal({"Seccao Outra"}, Linhas("SELECT CASH_DESC FROM BM5CAIXAIP WHERE CODEMPRESA = @p0"))
+            Assert.Equal({"Balanca Outra"}, Linhas("SELECT NOME FROM SERVIDORES WHERE CODEMPRESA = @p0"))
+        Finally
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", Codigo)
+            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CODEMPRESA = @p0", Codigo)
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
 End Class
