@@ -563,11 +563,10 @@ Partial Public Class FrmDepartamentosV2
         connetionString = ClsLigacaoSql.StrQueryLig
 
         ' The filter applies only when the box holds real text, not the translated "Pesquisar"
-        ' placeholder, and a store is already set in TxtControloF. Because the query also requires
-        ' POSTO = @Posto, a match can only return the selected store's own row.
-        If TxtProcurarLojas.Text <> ClsIdioma.Traducoes("Pesquisar") And TxtProcurarLojas.Text.Length > 0 And TxtControloF.Text.Trim() <> "" Then
+        ' placeholder; it lists every store of the company whose name, IP or number matches.
+        If TxtProcurarLojas.Text <> ClsIdioma.Traducoes("Pesquisar") And TxtProcurarLojas.Text.Length > 0 Then
 
-            sql = "SELECT POSTO, NOMEPOSTO, IP FROM " + TSQLL + " WITH (NOLOCK) WHERE (NOMEPOSTO LIKE '%' + @Valor + '%' OR IP LIKE '%' + @Valor + '%' OR POSTO LIKE '%' + @Valor + '%') AND CODEMPRESA = " + NEmpresa() + " AND POSTO = @Posto"
+            sql = "SELECT POSTO, NOMEPOSTO, IP FROM " + TSQLL + " WITH (NOLOCK) WHERE (NOMEPOSTO LIKE '%' + @Valor + '%' OR IP LIKE '%' + @Valor + '%' OR POSTO LIKE '%' + @Valor + '%') AND CODEMPRESA = " + NEmpresa()
             ' The clear-search icon is shown only while a filter is active.
             PBApagarPesquisa.Visible = True
         Else
@@ -577,10 +576,9 @@ Partial Public Class FrmDepartamentosV2
 
         sqlConnection1 = New SqlConnection(connetionString)
         cmd = New SqlCommand(sql, sqlConnection1)
-        ' Both parameters are added on either branch; the unfiltered query ignores them. A Nothing
+        ' The parameter is added on either branch; the unfiltered query ignores it. A Nothing
         ' argument becomes "", so @Valor always carries a value.
         cmd.Parameters.AddWithValue("@Valor", If(ValoraProcurar, ""))
-        cmd.Parameters.AddWithValue("@Posto", TxtControloF.Text)
         da = New SqlDataAdapter(cmd)
         dt = New DataTable()
         da.Fill(dt)

@@ -510,6 +510,28 @@ Public Class LojasEmpresasTests
     End Sub
 
     <Fact>
+    Public Sub PesquisaDeLojasNasSeccoesListaAsLojasQueCorrespondem()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre()
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja Norte', 'Porto')", Codigo)
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (2, @p0, 'Loja Sul', 'Faro')", Codigo)
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Try
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnDepartamentos))
+            Dim Seccoes = Ecra(Of CYRELIN.FrmDepartamentosV2)(Principal)
+            Dim Lojas = Function() Programa.Ler(Function() Seccoes.DGVLojas.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("NomePosto").Value)).ToArray())
+            ' A name typed in the stores' search box lists the stores that have it, whichever is chosen.
+            Programa.Escrever(Seccoes.TxtProcurarLojas, "Sul")
+            Assert.Equal({"Loja Sul"}, Lojas())
+            Programa.Fazer(Sub() Seccoes.TxtProcurarLojas.Text = "")
+            Programa.Escrever(Seccoes.TxtProcurarLojas, "Norte")
+            Assert.Equal({"Loja Norte"}, Lojas())
+        Finally
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LojaEliminadaNoOrganigramaLevaSoAsSuasSeccoesEServidores()
         Dim Principal = Programa.Entrar()
         Dim Codigo = CodigoLivre()
