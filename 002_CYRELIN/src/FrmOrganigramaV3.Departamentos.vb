@@ -17,10 +17,10 @@ Partial Public Class FrmOrganigramaV3
     Public Function Delete_Departamento() As String
         Dim TabCaixas As String = "CAIXAIP"
 
-        Dim LojaDepCod2 = DGVDepartamentos.CurrentRow.DataBoundItem("Cash_ID").ToString
-        Dim LojaDepDesc = DGVDepartamentos.CurrentRow.DataBoundItem("Cash_Desc").ToString
-
         If DGVDepartamentos.RowCount > 0 Then
+            Dim LojaDepCod2 = DGVDepartamentos.CurrentRow.DataBoundItem("Cash_ID").ToString
+            Dim LojaDepDesc = DGVDepartamentos.CurrentRow.DataBoundItem("Cash_Desc").ToString
+
             Dim answer As MsgBoxResult =
                 MsgBox(ClsIdioma.Traducoes("Deseja Eliminar a Secção ") & "( " & LojaDepCod2 & " - " & LojaDepDesc & " ) ?",
                        MsgBoxStyle.YesNo + MsgBoxStyle.Information, ClsIdioma.Traducoes("INFORMAÇÃO"))
