@@ -52,7 +52,7 @@ Partial Public Class FrmDepartamentosV2
             Dim NumLinhas = Me.DGVDepartamentos.Rows.Count
             ' The row count before the reload is used as the new row's index afterwards. With 5
             ' rows (indices 0–4), the new row is expected at index 5, which holds only if it sorts
-            ' last by company then ID.
+            ' last by company then ID; SelecaoGrid, before the message, selects the saved one.
             VSelecao = NumLinhas
             BCancelar = False
 
@@ -218,10 +218,11 @@ Partial Public Class FrmDepartamentosV2
             ' passes "".
             TxtIPLoja.Text = MGetIPTerminais(EmpresaDep)
 
-            MsgBox(ClsIdioma.Traducoes("Secção inserida com sucesso!"), vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
-
-            ' Runs after the message box, once the text boxes hold the saved row.
+            ' Runs once the text boxes hold the saved row, so the message shows over that row
+            ' selected, not over the row at NumLinhas.
             SelecaoGrid(DGVDepartamentos)
+
+            MsgBox(ClsIdioma.Traducoes("Secção inserida com sucesso!"), vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
 
             BCancelar = False
 
@@ -402,9 +403,9 @@ Partial Public Class FrmDepartamentosV2
             TxtDDNSIP.Text = IPDep
             TxtIPLoja.Text = MGetIPTerminais(EmpresaDep)
 
-            MsgBox(ClsIdioma.Traducoes("Secção alterada com sucesso!"), vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
-
             SelecaoGrid(DGVDepartamentos)
+
+            MsgBox(ClsIdioma.Traducoes("Secção alterada com sucesso!"), vbInformation, ClsIdioma.Traducoes("INFORMAÇÃO"))
 
             BCancelar = False
 
