@@ -336,14 +336,15 @@ ErrMsg:
             ' From here on, any failure (connection, query, terminal count) shows the "no servers"
             ' state.
             On Error GoTo ERRO1
-            ' The join relates CaixaIP only by company, so each CaixaIP row of that company
+            ' The servers are the current company's (another company's sections may have the same
+            ' ID). The join relates CaixaIP only by company, so each CaixaIP row of that company
             ' repeats the server row. DISTINCT collapses those repeats, and a company with no
             ' CaixaIP row yields nothing. NOLOCK reads without shared locks, so uncommitted rows
             ' can appear.
             Dim StrSqlQuary As String =
                     "SELECT DISTINCT Servidores.TipoServidor AS TipoServidor, Servidores.Nome AS Nome, Servidores.IP AS IP, Servidores.Porta AS Porta, '' AS T, '' as Vazio" &
                     " FROM " & Tab & " WITH (NOLOCK) INNER JOIN CaixaIP ON Servidores.ID = @ID" &
-                    " AND Servidores.CodEmpresa = CaixaIP.CodEmpresa "
+                    " AND Servidores.CodEmpresa = CaixaIP.CodEmpresa AND Servidores.CodEmpresa = @CodEmpresa "
 
 
             Dim con As New SqlConnection(ClsLigacaoSql.StrQueryLig)
@@ -351,6 +352,7 @@ ErrMsg:
 
             cmd = New SqlCommand(StrSqlQuary, con)
             cmd.Parameters.AddWithValue("@ID", CodEmpresa)
+            cmd.Parameters.AddWithValue("@CodEmpresa", NEmpresa())
             adp = New SqlDataAdapter(cmd)
             builder = New SqlCommandBuilder(adp)
             ds = New DataSet()

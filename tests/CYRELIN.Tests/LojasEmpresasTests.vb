@@ -560,4 +560,25 @@ Public Class LojasEmpresasTests
             Restaurar(Principal, Anterior, Codigo)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SeccaoDoOrganigramaListaSoOsServidoresDaEmpresa()
+        Dim Principal = Programa.Entrar()
+        Dim Codigo = CodigoLivre(), Outra = CStr(CInt(Codigo) + 1000)
+        Programa.Executar("INSERT INTO IP (Posto, CodEmpresa, NomePosto, Localizacao) VALUES (1, @p0, 'Loja', 'Porto')", Codigo)
+        ' Another company has a section with the same ID, and a server of its own for it.
+        For Each Empresa In {Codigo, Outra}
+            Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho')", Empresa)
+            Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, @p0, '127.0.0.1', '7878', @p1, '127.0.0.17878', '1')", "Balanca " & Empresa, Empresa)
+        Next
+        Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
+        Try
+            Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
+            Assert.Equal({"Balanca " & Codigo}, Programa.Ler(Function() Organigrama.DGVServersDep.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Nome").Value)).ToArray()))
+        Finally
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA IN (@p0, @p1)", Codigo, Outra)
+            Programa.Executar("DELETE FROM CAIXAIP WHERE CODEMPRESA = @p0", Outra)
+            Restaurar(Principal, Anterior, Codigo)
+        End Try
+    End Sub
 End Class
