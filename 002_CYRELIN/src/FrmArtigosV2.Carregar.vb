@@ -296,6 +296,7 @@ Partial Public Class FrmArtigosV2
         Dim DescUnidade As String = ""
         Dim TabelaU As String = "UNIDADES"
         Dim ValorCmb As String
+        Dim valorOriginal As String = TxtUnidades.Text
 
         ' PROCURA OS DADOS DA UNIDADE
         Dim CliU = New SqlConnection
@@ -328,7 +329,6 @@ Partial Public Class FrmArtigosV2
         End If
         CliU.Close()
         CmdU.Dispose()
-        Dim valorOriginal As String = TxtIva.Text
         Dim solicitado As String = NUnidade
         TxtUnidades.Text = NUnidade
         TxtDescUnidades.Text = DescUnidade

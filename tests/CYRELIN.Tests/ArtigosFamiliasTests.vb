@@ -453,4 +453,45 @@ Public Class ArtigosFamiliasTests
             Programa.Executar("DELETE FROM SERVIDORES WHERE ID = @p0", Seccao)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UnidadeEscolhidaNoEditorContaComoAlteracaoSoSeForOutra()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO"), Outro = CodigoLivre("ARTIGOS", "CODIGO")
+        ' Two units; the article has the first, and the rate number of the second (no rate has it).
+        Dim Numeros = Enumerable.Range(100, 156).Select(Function(n) CStr(n)).Where(Function(n) Programa.Consultar("SELECT 1 FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO = @p1", Empresa, n).Rows.Count = 0).Take(2).ToArray()
+        Dim Atual = Numeros(0), Nova = Numeros(1)
+        For Each n In Numeros
+            Programa.Executar("INSERT INTO UNIDADES (CodEmpresa, Numero, Descricao, CasasDecimais, Enviar, Selected) VALUES (@p0, @p1, @p2, 0, 0, 0)", Empresa, n, "Medida " & n)
+        Next
+        For Each c In {Artigo, Outro}
+            Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Num_Unidades, Unidades, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Arroz', '1', @p2, @p3, @p4, '1,00', 0, 0)",
+                              Empresa, c, CInt(Nova), CInt(Atual), "Medida " & Atual)
+        Next
+        Dim Pergunta = "Pretende descartar as alterações realizadas?"
+        Dim Escolhe = Sub(Artigos As CYRELIN.FrmArtigosV2, Numero As String) Programa.Fazer(Sub() Artigos.CmbUnidades.SelectedIndex = Artigos.CmbUnidades.Items.IndexOf("Medida " & Numero))
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnArtigos))
+            Dim Artigos = Programa.Aberto(Of CYRELIN.FrmArtigosV2)()
+            ' The unit the article has, picked again, changes nothing: another article opens without asking.
+            Escolher(Artigos.DGVArtigos, "Codigo", Artigo, "Designacao")
+            Escolhe(Artigos, Atual)
+            Programa.Limpar()
+            Escolher(Artigos.DGVArtigos, "Codigo", Outro, "Designacao")
+            Assert.DoesNotContain(Pergunta, Programa.Mensagens)
+            Assert.Equal(Outro, Programa.Ler(Function() Artigos.TxtCodigo.Text))
+            ' Another unit is a change: leaving the article asks first.
+            Escolher(Artigos.DGVArtigos, "Codigo", Artigo, "Designacao")
+            Escolhe(Artigos, Nova)
+            Assert.Equal({Nova, "Medida " & Nova}, Programa.Ler(Function() {Artigos.TxtUnidades.Text, Artigos.TxtDescUnidades.Text}))
+            Programa.Limpar()
+            Escolher(Artigos.DGVArtigos, "Codigo", Outro, "Designacao")
+            Assert.Contains(Pergunta, Programa.Mensagens)
+        Finally
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1)", Artigo, Outro)
+            Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO IN (@p1, @p2)", Empresa, Atual, Nova)
+        End Try
+    End Sub
 End Class
