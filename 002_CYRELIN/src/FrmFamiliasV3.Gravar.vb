@@ -431,9 +431,10 @@ Partial Public Class FrmFamiliasV3
                 DGVFamilias.Rows(ROWDGV).Selected = True
 
                 Dim ROWDGV_1 As DataGridViewRow = DGVFamilias.Rows(ROWDGV)
-                ' As after an insert, the record is reread by the code found in the reselected
-                ' row.
-                Dim NumeroCodFamilia As String = ROWDGV_1.Cells("CodFamilia").Value.ToString
+                ' As after an insert, the record is reread by the code just saved (the rebinding
+                ' above has loaded a grid row into the fields, and the reselected row need not
+                ' hold that code).
+                Dim NumeroCodFamilia As String = CMD.Parameters("@CodFamilia").Value
                 Dim Codigo As String = ""
                 Dim Descricao As String = ""
                 Dim Descricao2 As String = ""

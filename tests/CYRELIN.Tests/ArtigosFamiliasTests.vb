@@ -494,4 +494,34 @@ Public Class ArtigosFamiliasTests
             Programa.Executar("DELETE FROM UNIDADES WHERE CODEMPRESA = @p0 AND NUMERO IN (@p1, @p2)", Empresa, Atual, Nova)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub FamiliaExistenteGravadaComOCodigoEscritoEMostradaNoEditor()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Codigos = {CodigoLivre("FAMILIAS", "CODFAMILIA"), CodigoLivre("FAMILIAS", "CODFAMILIA")}.OrderBy(Function(c) CInt(c)).ToArray()
+        Dim Escolhida = Codigos(0), Existente = Codigos(1)
+        For Each c In Codigos
+            Programa.Executar("INSERT INTO FAMILIAS (CodFamilia, CodEmpresa, NomeFamilia, Tipo_produto, Categoria) VALUES (@p0, @p1, @p2, '2', '3')", c, Empresa, "Bebidas " & c)
+        Next
+        Try
+            Programa.Limpar()
+            Programa.Fazer(Sub() Programa.Clicar(Principal.BtnFamilias))
+            Dim Familias = Programa.Aberto(Of CYRELIN.FrmFamiliasV3)()
+            ' With one family in the editor, the user types the code of another and a name: that one is changed and shown.
+            Escolher(Familias.DGVFamilias, "CodFamilia", Escolhida, "NomeFamilia")
+            Programa.Fazer(Sub()
+                               Familias.TxtCodigo.Text = Existente
+                               Familias.TxtCodigo.Modified = True
+                               Familias.TxtDescricao.Text = "Carnes"
+                               Familias.TxtDescricao.Modified = True
+                               Programa.Clicar(Familias.LblGravar)
+                           End Sub)
+            Assert.Equal("Família alterada com sucesso!", Programa.Mensagens.First())
+            Assert.Equal({"Bebidas " & Escolhida, "Carnes"}, Codigos.Select(Function(c) CStr(Programa.Consultar("SELECT NOMEFAMILIA FROM FAMILIAS WHERE CODFAMILIA = @p0 AND CODEMPRESA = @p1", c, Empresa).Rows(0)(0))).ToArray())
+            Assert.Equal({Existente, "Carnes"}, Programa.Ler(Function() {Familias.TxtCodigo.Text, Familias.TxtDescricao.Text}))
+        Finally
+            Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", Escolhida, Existente)
+        End Try
+    End Sub
 End Class
