@@ -261,13 +261,12 @@ Partial Public Class FrmArtigos
             CmdATT.Parameters.Add("@Designacao", SqlDbType.NVarChar).Value = TxtNome.Text
             CmdATT.Parameters.Add("@Designacao2", SqlDbType.NVarChar).Value = TxtNome2.Text
             CmdATT.Parameters.Add("@Familia", SqlDbType.NVarChar).Value = TxtFamilia.Text
-            ' Unlike the insert, the update passes the text boxes unchanged. TinyInt fields
-            ' therefore need a number from 0 to 255. An empty or non-numeric value fails when the
-            ' command runs.
-            CmdATT.Parameters.Add("@N_Iva", SqlDbType.TinyInt).Value = TxtIVA.Text
-            CmdATT.Parameters.Add("@Num_unidades", SqlDbType.TinyInt).Value = TxtUnidade.Text
+            ' As in the insert, an empty TinyInt field is stored as 0. A typed value must be a
+            ' number from 0 to 255, or the command fails when it runs.
+            CmdATT.Parameters.Add("@N_Iva", SqlDbType.TinyInt).Value = IIf(TxtIVA.Text <> "", TxtIVA.Text, 0)
+            CmdATT.Parameters.Add("@Num_unidades", SqlDbType.TinyInt).Value = IIf(TxtUnidade.Text <> "", TxtUnidade.Text, 0)
             CmdATT.Parameters.Add("@Unidades", SqlDbType.NVarChar).Value = LblUN.Text
-            CmdATT.Parameters.Add("@Num_isencao", SqlDbType.TinyInt).Value = TxtNIsencao.Text
+            CmdATT.Parameters.Add("@Num_isencao", SqlDbType.TinyInt).Value = IIf(TxtNIsencao.Text <> "", TxtNIsencao.Text, 0)
             CmdATT.Parameters.Add("@Preco1", SqlDbType.NVarChar).Value = TxtPreco1.Text
             CmdATT.Parameters.Add("@Preco2", SqlDbType.NVarChar).Value = TxtPreco2.Text
             CmdATT.Parameters.Add("@Preco3", SqlDbType.NVarChar).Value = TxtPreco3.Text
@@ -282,13 +281,13 @@ Partial Public Class FrmArtigos
             CmdATT.Parameters.Add("@DataValidade2", SqlDbType.NVarChar).Value = TxtValidade2.Text
             CmdATT.Parameters.Add("@Num_ing", SqlDbType.NVarChar).Value = TxtIngredientes.Text
             CmdATT.Parameters.Add("@Num_nutr", SqlDbType.NVarChar).Value = TxtNutrientes.Text
-            CmdATT.Parameters.Add("@Num_bal", SqlDbType.TinyInt).Value = TxtBalanca.Text
+            CmdATT.Parameters.Add("@Num_bal", SqlDbType.TinyInt).Value = IIf(TxtBalanca.Text <> "", TxtBalanca.Text, 0)
             CmdATT.Parameters.Add("@Tara_fixa", SqlDbType.NVarChar).Value = TxtTara.Text
             CmdATT.Parameters.Add("@Tara_Percentual", SqlDbType.NVarChar).Value = TxtTaraPercentagem.Text
             CmdATT.Parameters.Add("@Qtd_Min", SqlDbType.NVarChar).Value = TxtQtdmin.Text
             CmdATT.Parameters.Add("@Qtd_Def", SqlDbType.NVarChar).Value = TxtQtdDef.Text
             CmdATT.Parameters.Add("@Qtd_Max", SqlDbType.NVarChar).Value = TxtQtdMax.Text
-            CmdATT.Parameters.Add("@Num_etq", SqlDbType.TinyInt).Value = TxtEtiqueta.Text
+            CmdATT.Parameters.Add("@Num_etq", SqlDbType.TinyInt).Value = IIf(TxtEtiqueta.Text <> "", TxtEtiqueta.Text, 0)
             CmdATT.Parameters.Add("@Desconto", SqlDbType.NVarChar).Value = TxtDesconto.Text
             CmdATT.Parameters.Add("@Cod_lote", SqlDbType.NVarChar).Value = TxtLote.Text
             If ChkConfirmarPreco.Checked = True Then

@@ -524,4 +524,55 @@ Public Class ArtigosFamiliasTests
             Programa.Executar("DELETE FROM FAMILIAS WHERE CODFAMILIA IN (@p0, @p1)", Escolhida, Existente)
         End Try
     End Sub
+
+    ''' <summary>FrmArtigos, opened as the "Outros" panel's barcodes entry opens it (the panel's button shown as OutrosTests does).</summary>
+    Private Shared Function AbrirCodigosDeBarras(Principal As CYRELIN.FrmPrincipalV2) As CYRELIN.FrmArtigos
+        Programa.Fazer(Sub()
+                           Principal.BtnOutros.Visible = True
+                           Programa.Clicar(Principal.BtnOutros)
+                           Programa.Clicar(Principal.LblCBarras)
+                       End Sub)
+        Return Programa.Aberto(Of CYRELIN.FrmArtigos)()
+    End Function
+
+    Private Shared Sub FecharCodigosDeBarras(Principal As CYRELIN.FrmPrincipalV2, Artigos As CYRELIN.FrmArtigos)
+        Programa.Fazer(Sub()
+                           If Artigos IsNot Nothing AndAlso Not Artigos.IsDisposed Then Programa.Clicar(Artigos.PBClose)
+                           Principal.BtnOutros.Visible = False
+                       End Sub)
+    End Sub
+
+    ''' <summary>The article whose code (the grid's first column) is Codigo goes into the boxes.</summary>
+    Private Shared Sub EscolherArtigo(Artigos As CYRELIN.FrmArtigos, Codigo As String)
+        Programa.Fazer(Sub()
+                           Artigos.DGVArtigos.CurrentCell = Nothing
+                           Artigos.DGVArtigos.CurrentCell = Artigos.DGVArtigos.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value & "") = Codigo).Cells(0)
+                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CodigosDeBarrasAlteraUmArtigoComOIvaEOsNumerosEmBranco()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO")
+        Dim Artigos As CYRELIN.FrmArtigos = Nothing
+        ' As the article editor saves it: no exemption, scale or label number.
+        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Num_Unidades, Unidades, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Pao', '1', 2, 0, '', '1,00', 0, 0)", Empresa, Artigo)
+        Try
+            Artigos = AbrirCodigosDeBarras(Principal)
+            EscolherArtigo(Artigos, Artigo)
+            Programa.Limpar()
+            Programa.Fazer(Sub()
+                               Artigos.TxtIVA.Text = ""
+                               Artigos.TxtNome.Text = "Pao de forma"
+                               Programa.Clicar(Artigos.PBGuardar)
+                           End Sub)
+            Assert.Equal({"Artigo alterado com sucesso!"}, Programa.Mensagens)
+            Dim Linha = Programa.Consultar("SELECT DESIGNACAO, N_IVA, NUM_ISENCAO, NUM_BAL, NUM_ETQ FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)
+            Assert.Equal({"Pao de forma", "0", "0", "0", "0"}, Linha.ItemArray.Select(Function(v) CStr(v)).ToArray())
+        Finally
+            FecharCodigosDeBarras(Principal, Artigos)
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
+        End Try
+    End Sub
 End Class
