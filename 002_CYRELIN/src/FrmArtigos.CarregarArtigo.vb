@@ -336,8 +336,8 @@ Partial Public Class FrmArtigos
                     Else
                         Img = ""
                     End If
-                    If Not IsDBNull(SQLDataReader1("Flg_preco")) Then
-                        FlgConfirmarPreco = SQLDataReader1("Flg_preco")
+                    If Not IsDBNull(SQLDataReader1("Confirmar_Preco")) Then
+                        FlgConfirmarPreco = SQLDataReader1("Confirmar_Preco")
                     Else
                         FlgConfirmarPreco = False
                     End If

@@ -575,4 +575,32 @@ Public Class ArtigosFamiliasTests
             Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub CodigosDeBarrasGuardaEMostraOConfirmarPrecoDoArtigo()
+        Dim Principal = Programa.Entrar()
+        Dim Empresa = EmpresaAtual()
+        Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO")
+        Dim Artigos As CYRELIN.FrmArtigos = Nothing
+        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Num_Unidades, Num_Isencao, Num_Bal, Num_Etq, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Queijo', '1', 0, 0, 0, 0, 0, '4,00', 0, 1)", Empresa, Artigo)
+        Try
+            Artigos = AbrirCodigosDeBarras(Principal)
+            EscolherArtigo(Artigos, Artigo)
+            ' The price confirmed at the terminal, without the price sent: kept, and shown ticked again.
+            Programa.Limpar()
+            Programa.Fazer(Sub()
+                               Artigos.ChkConfirmarPreco.Checked = True
+                               Artigos.ChkEnviarPreco.Checked = False
+                               Programa.Clicar(Artigos.PBGuardar)
+                           End Sub)
+            Assert.Equal({"Artigo alterado com sucesso!"}, Programa.Mensagens)
+            Dim Linha = Programa.Consultar("SELECT CONFIRMAR_PRECO, FLG_PRECO FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)
+            Assert.Equal({True, False}, {Not IsDBNull(Linha(0)) AndAlso CBool(Linha(0)), CBool(Linha(1))})
+            EscolherArtigo(Artigos, Artigo)
+            Assert.Equal({True, False}, Programa.Ler(Function() {Artigos.ChkConfirmarPreco.Checked, Artigos.ChkEnviarPreco.Checked}))
+        Finally
+            FecharCodigosDeBarras(Principal, Artigos)
+            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
+        End Try
+    End Sub
 End Class
