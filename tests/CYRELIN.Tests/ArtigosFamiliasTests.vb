@@ -551,51 +551,29 @@ Public Class ArtigosFamiliasTests
     End Sub
 
     <Fact>
-    Public Sub CodigosDeBarrasAlteraUmArtigoComOIvaEOsNumerosEmBranco()
+    Public Sub CodigosDeBarrasAlteraUmArtigoComOsNumerosEmBrancoEOConfirmarPreco()
         Dim Principal = Programa.Entrar()
         Dim Empresa = EmpresaAtual()
         Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO")
         Dim Artigos As CYRELIN.FrmArtigos = Nothing
         ' As the article editor saves it: no exemption, scale or label number.
-        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Num_Unidades, Unidades, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Pao', '1', 2, 0, '', '1,00', 0, 0)", Empresa, Artigo)
+        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Num_Unidades, Unidades, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Pao', '1', 2, 0, '', '1,00', 0, 1)", Empresa, Artigo)
         Try
             Artigos = AbrirCodigosDeBarras(Principal)
             EscolherArtigo(Artigos, Artigo)
+            ' The rate box emptied, and the price confirmed at the terminal without the price sent.
             Programa.Limpar()
             Programa.Fazer(Sub()
                                Artigos.TxtIVA.Text = ""
                                Artigos.TxtNome.Text = "Pao de forma"
-                               Programa.Clicar(Artigos.PBGuardar)
-                           End Sub)
-            Assert.Equal({"Artigo alterado com sucesso!"}, Programa.Mensagens)
-            Dim Linha = Programa.Consultar("SELECT DESIGNACAO, N_IVA, NUM_ISENCAO, NUM_BAL, NUM_ETQ FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)
-            Assert.Equal({"Pao de forma", "0", "0", "0", "0"}, Linha.ItemArray.Select(Function(v) CStr(v)).ToArray())
-        Finally
-            FecharCodigosDeBarras(Principal, Artigos)
-            Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO = @p0", Artigo)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub CodigosDeBarrasGuardaEMostraOConfirmarPrecoDoArtigo()
-        Dim Principal = Programa.Entrar()
-        Dim Empresa = EmpresaAtual()
-        Dim Artigo = CodigoLivre("ARTIGOS", "CODIGO")
-        Dim Artigos As CYRELIN.FrmArtigos = Nothing
-        Programa.Executar("INSERT INTO ARTIGOS (CodEmpresa, Codigo, Designacao, Familia, N_IVA, Num_Unidades, Num_Isencao, Num_Bal, Num_Etq, Preco1, Enviar, Flg_Preco) VALUES (@p0, @p1, 'Queijo', '1', 0, 0, 0, 0, 0, '4,00', 0, 1)", Empresa, Artigo)
-        Try
-            Artigos = AbrirCodigosDeBarras(Principal)
-            EscolherArtigo(Artigos, Artigo)
-            ' The price confirmed at the terminal, without the price sent: kept, and shown ticked again.
-            Programa.Limpar()
-            Programa.Fazer(Sub()
                                Artigos.ChkConfirmarPreco.Checked = True
                                Artigos.ChkEnviarPreco.Checked = False
                                Programa.Clicar(Artigos.PBGuardar)
                            End Sub)
             Assert.Equal({"Artigo alterado com sucesso!"}, Programa.Mensagens)
-            Dim Linha = Programa.Consultar("SELECT CONFIRMAR_PRECO, FLG_PRECO FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)
-            Assert.Equal({True, False}, {Not IsDBNull(Linha(0)) AndAlso CBool(Linha(0)), CBool(Linha(1))})
+            Dim Linha = Programa.Consultar("SELECT DESIGNACAO, N_IVA, NUM_ISENCAO, NUM_BAL, NUM_ETQ, CONFIRMAR_PRECO, FLG_PRECO FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Artigo, Empresa).Rows(0)
+            Assert.Equal({"Pao de forma", "0", "0", "0", "0", "True", "False"}, Linha.ItemArray.Select(Function(v) CStr(v)).ToArray())
+            ' Opened again, the confirm-price box shows ticked.
             EscolherArtigo(Artigos, Artigo)
             Assert.Equal({True, False}, Programa.Ler(Function() {Artigos.ChkConfirmarPreco.Checked, Artigos.ChkEnviarPreco.Checked}))
         Finally
