@@ -410,13 +410,19 @@ Public Class OutrosTests
             Ecra = Artigos
             Escolher(Artigos.DGVArtigos, 0, Codigo)
             Programa.Limpar()
+            ' The rate box left empty is stored as 0, and the price confirmed at the terminal is kept apart from the price sent.
             Programa.Fazer(Sub()
                                Artigos.TxtNome.Text = "Pao Novo"
+                               Artigos.TxtIVA.Text = ""
+                               Artigos.ChkConfirmarPreco.Checked = True
                                Programa.Clicar(Artigos.PBGuardar)
                            End Sub)
             Assert.Equal({"Artigo alterado com sucesso!"}, Programa.Mensagens.ToArray())
+            Dim Linha = Programa.Consultar("SELECT N_IVA, CONFIRMAR_PRECO, FLG_PRECO FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", Codigo, Empresa()).Rows(0)
+            Assert.Equal({"0", "True", "False"}, Linha.ItemArray.Select(Function(v) CStr(v)).ToArray())
 
             Escolher(Artigos.DGVArtigos, 0, Codigo)
+            Assert.True(Programa.Ler(Function() Artigos.ChkConfirmarPreco.Checked))
             Escolher(Artigos.DGVCBarras, "Data", Barras)
             Programa.Limpar()
             Programa.Fazer(Sub()
