@@ -111,12 +111,12 @@ Public Class FrmSplash
             PBQORE.Image = My.Resources.CYRELIN_splash_screen_load
             ClsRoundForms.ArredondaForm(Me)
             ClsCriarPastas.Criar()
-            ' RenameFile throws if a file with the target name already exists.
+            ' A reinstall's new uninstaller replaces the one an earlier start renamed.
             If File.Exists(Application.StartupPath & "\unins000.exe") Then
-                My.Computer.FileSystem.RenameFile(Application.StartupPath & "\unins000.exe", "Uninstall CYRELIN.exe")
+                My.Computer.FileSystem.MoveFile(Application.StartupPath & "\unins000.exe", Application.StartupPath & "\Uninstall CYRELIN.exe", True)
             End If
             If File.Exists(Application.StartupPath & "\unins000.dat") Then
-                My.Computer.FileSystem.RenameFile(Application.StartupPath & "\unins000.dat", "Uninstall CYRELIN.dat")
+                My.Computer.FileSystem.MoveFile(Application.StartupPath & "\unins000.dat", Application.StartupPath & "\Uninstall CYRELIN.dat", True)
             End If
             If My.Settings.VersaoAposFree = True Then
                 ClsCriarBD.Criar_Base_de_Dados()

@@ -22,8 +22,13 @@ Public Class AtualizacaoTests
         Dim data = File.GetLastWriteTime(exe)
         Try
             Publicar(exe, data)
+            ' A reinstall wrote a new uninstaller beside the one an earlier start renamed.
+            File.WriteAllText(Path.Combine(pasta, "unins000.exe"), "nova")
+            File.WriteAllText(Path.Combine(pasta, "Uninstall CYRELIN.exe"), "antiga")
             Dim cyrelin = Iniciar(exe)
             Assert.True(Programa.Esperar(Function() File.Exists(Path.Combine(pasta, "CYRELIN.ini")), 180), "login")
+            Assert.Equal("nova", File.ReadAllText(Path.Combine(pasta, "Uninstall CYRELIN.exe")))
+            Assert.False(File.Exists(Path.Combine(pasta, "unins000.exe")))
 
             ' Nothing replaced: the same CYRELIN.exe, no _OLD, no zip left, the program that waited goes on.
             Assert.Equal(data, File.GetLastWriteTime(exe))
