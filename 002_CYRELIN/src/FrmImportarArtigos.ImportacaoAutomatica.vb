@@ -573,13 +573,14 @@ Partial Public Class FrmImportarArtigos
                 End If
             Next
 
-            ' Success needs both VCInformacao on and an empty Controlo. With VCInformacao off, the
-            ' NOK branch runs even when every send left Controlo empty.
-            If My.Settings.VCInformacao = True And ClsEnviarArtigos.Controlo = "" Then
+            ' Success needs an empty Controlo; VCInformacao only decides whether it is shown.
+            If ClsEnviarArtigos.Controlo = "" Then
                 UpdateArtImportarOK()
-                My.Application.DoEvents()
-                FrmPrincipalV2.LblInformacao.Text = ClsIdioma.Traducoes("Dados enviados com sucesso") & "!"
-                My.Application.DoEvents()
+                If My.Settings.VCInformacao = True Then
+                    My.Application.DoEvents()
+                    FrmPrincipalV2.LblInformacao.Text = ClsIdioma.Traducoes("Dados enviados com sucesso") & "!"
+                    My.Application.DoEvents()
+                End If
             Else
                 'caso tenha havido erro o campo é notificado
                 UpdateArtImportarNOK()
@@ -605,11 +606,13 @@ Partial Public Class FrmImportarArtigos
             EnvioImport = False
             ' With no file imported, success is also reported only when the table holds at least
             ' one product.
-            If My.Settings.VCInformacao = True And ClsEnviarArtigos.Controlo = "" And ToTalArtigos() > 0 Then
+            If ClsEnviarArtigos.Controlo = "" And ToTalArtigos() > 0 Then
                 UpdateArtImportarOK()
-                My.Application.DoEvents()
-                FrmPrincipalV2.LblInformacao.Text = ClsIdioma.Traducoes("Dados enviados com sucesso") & "!"
-                My.Application.DoEvents()
+                If My.Settings.VCInformacao = True Then
+                    My.Application.DoEvents()
+                    FrmPrincipalV2.LblInformacao.Text = ClsIdioma.Traducoes("Dados enviados com sucesso") & "!"
+                    My.Application.DoEvents()
+                End If
             End If
         End If
 L0:

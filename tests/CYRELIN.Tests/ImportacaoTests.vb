@@ -90,7 +90,8 @@ Public Class ImportacaoTests
         File.WriteAllText(Path.Combine(Pasta, "artigos.txt"), A & ";Caneta;2,50;P" & vbLf)
         Dim Ecra As CYRELIN.FrmImportarArtigos = Nothing
         ' The timer's Tick, as the interval ends.
-        Dim TickDoTimer = Sub() Programa.Fazer(Sub() GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.TimerDemo, New Object() {EventArgs.Empty}), Nothing, 120)
+        Dim Tick = Sub() GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ecra.TimerDemo, New Object() {EventArgs.Empty})
+        Dim TickDoTimer = Sub() Programa.Fazer(Tick, Nothing, 120)
         Try
             ' Automatic mode is offered once a file was imported by hand; ticked, with an interval.
             Ecra = Carregar(Path.Combine(Pasta, "artigos.txt"))
@@ -112,10 +113,21 @@ Public Class ImportacaoTests
             TickDoTimer()
             Assert.Empty(Artigos(B, Empresa))
             Assert.Equal(2, Directory.GetFiles(Pasta).Length)
+            ' Automatic mode switched off while an import runs (the click waits for the import's first DoEvents): the
+            ' send to the terminal that follows still went through, so the articles' send flags are cleared.
+            TerminaisTests.Servidor()
+            File.WriteAllText(Path.Combine(Pasta, "ultimos.txt"), B & ";Borracha;0,30;U" & vbLf)
+            Programa.Fazer(Sub()
+                               Ecra.BeginInvoke(Sub() Programa.Clicar(Ecra.PBChkVer))
+                               Tick()
+                           End Sub, Nothing, 120)
+            Assert.False(Programa.Ler(Function() Ecra.ChkAuto.Checked))
+            Assert.False(CBool(Programa.Consultar("SELECT ENVIAR FROM ARTIGOS WHERE CODIGO = @p0 AND CODEMPRESA = @p1", B, Empresa).Rows(0)(0)))
         Finally
             ' Automatic mode off again.
             If Ecra IsNot Nothing Then Programa.Fazer(Sub() If Ecra.PBChkVer.Visible Then Programa.Clicar(Ecra.PBChkVer))
             Programa.Executar("DELETE FROM ARTIGOS WHERE CODIGO IN (@p0, @p1, @p2)", A, B, C)
+            Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", Empresa)
             Directory.Delete(Pasta, True)
         End Try
     End Sub

@@ -19,7 +19,7 @@ Public Class TerminaisTests
     End Function
 
     ''' <summary>The current company's only server: the stand-in (or, with another port, nothing).</summary>
-    Private Shared Sub Servidor(Optional Porta As Integer = 7878)
+    Friend Shared Sub Servidor(Optional Porta As Integer = 7878)
         Dim emp = Empresa()
         Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA = @p0", emp)
         Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, TipoServidorPOS, ServidorPOS, ID) " &
