@@ -393,14 +393,14 @@ ErrMsg:
                 End If
 
                 ' With one row, its own type is used. With two, row 0 is counted as type 0 and row
-                ' 1 as type 1, both using the current row's IP and port. With three or more rows,
-                ' the terminal cells stay empty.
+                ' 1 as type 1, each at its own IP and port. With three or more rows, the terminal
+                ' cells stay empty.
                 Select Case DGVServersDep.RowCount
                     Case 1
                         DGVServersDep.Rows(0).Cells(9).Value = TotTerminais(IpNSPorta, CInt(TipoServidor))
                     Case 2
-                        DGVServersDep.Rows(0).Cells(9).Value = TotTerminais(IpNSPorta, 0)
-                        DGVServersDep.Rows(1).Cells(9).Value = TotTerminais(IpNSPorta, 1)
+                        DGVServersDep.Rows(0).Cells(9).Value = TotTerminais(DGVServersDep.Rows(0).Cells("IP").Value.ToString & DGVServersDep.Rows(0).Cells("Porta").Value.ToString, 0)
+                        DGVServersDep.Rows(1).Cells(9).Value = TotTerminais(DGVServersDep.Rows(1).Cells("IP").Value.ToString & DGVServersDep.Rows(1).Cells("Porta").Value.ToString, 1)
                 End Select
             Else
                 DGVServersDep.Visible = False

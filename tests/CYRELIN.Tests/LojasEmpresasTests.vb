@@ -571,12 +571,19 @@ Public Class LojasEmpresasTests
             Programa.Executar("INSERT INTO CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc) VALUES (@p0, '1', '1', 'Talho')", Empresa)
             Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (0, @p0, '127.0.0.1', '7878', @p1, '127.0.0.17878', '1')", "Balanca " & Empresa, Empresa)
         Next
+        ' The section's second server, at another address: each counts its own terminals (one and two).
+        Programa.Executar("INSERT INTO SERVIDORES (TipoServidor, Nome, IP, Porta, CodEmpresa, Codigo, ID) VALUES (1, 'Etiquetas', '127.0.0.2', '7879', @p0, '127.0.0.27879', '1')", Codigo)
+        For Each Terminal In {"1|127.0.0.17878|0", "2|127.0.0.27879|1", "3|127.0.0.27879|1"}
+            Dim Campos = Terminal.Split("|"c)
+            Programa.Executar("INSERT INTO BM5CAIXAIP (CodEmpresa, Posto, Cash_ID, Cash_Desc, Servidor, TipoServidor, OnOff) VALUES (@p0, @p1, '1', 'Talho', @p2, @p3, 1)", Codigo, Campos(0), Campos(1), CInt(Campos(2)))
+        Next
         Dim Anterior = UsarNovaEmpresa(Principal, Codigo)
         Try
             Dim Organigrama = Ecra(Of CYRELIN.FrmOrganigramaV3)(Principal)
-            Assert.Equal({"Balanca " & Codigo}, Programa.Ler(Function() Organigrama.DGVServersDep.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Nome").Value)).ToArray()))
+            Assert.Equal({"Balanca " & Codigo & "=1", "Etiquetas=2"}, Programa.Ler(Function() Organigrama.DGVServersDep.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Nome").Value) & "=" & CStr(r.Cells(9).Value)).ToArray()))
         Finally
             Programa.Executar("DELETE FROM SERVIDORES WHERE CODEMPRESA IN (@p0, @p1)", Codigo, Outra)
+            Programa.Executar("DELETE FROM BM5CAIXAIP WHERE CODEMPRESA = @p0", Codigo)
             Programa.Executar("DELETE FROM CAIXAIP WHERE CODEMPRESA = @p0", Outra)
             Restaurar(Principal, Anterior, Codigo)
         End Try
